@@ -1,0 +1,45 @@
+Public Class Form1
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.ReflectionUserControl1.HPProgramName = "LJPRNT"
+        Me.ReflectionUserControl1.HPWorkMode = "ADD"
+        Me.ReflectionUserControl1.ReflectionRunProgram()
+    End Sub
+
+    Private Sub ReflectionUserControl1_ProgramRunning() Handles ReflectionUserControl1.ProgramRunning
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Shows the startup folder in a message box on every load.
+        MsgBox(System.Windows.Forms.Application.StartupPath)
+    End Sub
+
+    Private Sub ButtonBar1_ItemClick(ByVal sender As System.Object, _
+                                     ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) _
+                                     Handles ButtonBar1.ItemClick
+
+        ' Every item click starts the same program with the same key value. The clicked item's
+        ' TagString is not read here.
+        Me.ReflectionUserControl1.JButnBarItem = e.Item
+        Me.ReflectionUserControl1.HPProgramName = "P=A6150.PUB.AMS2000"
+        Me.ReflectionUserControl1.HPWorkMode = "ADD"
+        ' The value is passed as written, spaces included. Trimming it changes what is sent.
+        Me.ReflectionUserControl1.HPMainFieldValue = "102T    ASH "
+
+        Me.ReflectionUserControl1.ReflectionRunProgram()
+        ' The control is shown only after the run call returns.
+        Me.ReflectionUserControl1.Visible = True
+
+    End Sub
+End Class

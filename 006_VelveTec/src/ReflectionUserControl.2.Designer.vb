@@ -1,0 +1,4 @@
+Partial Class ReflectionUserControl
+    Inherits System.Windows.Forms.UserControl
+
+End Class

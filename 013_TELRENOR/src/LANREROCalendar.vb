@@ -1,0 +1,34 @@
+Public Class LANREROCalendar
+    Inherits Janus.Windows.CalendarCombo.CalendarCombo
+
+    Public Sub New()
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    <System.ComponentModel.Bindable(True)> _
+    Public Property HP3000Date() As String
+        Get
+            Return Format(Me.Value, "yyyyMMdd")
+        End Get
+        Set(ByVal value As String)
+            Dim d As String
+
+            If value Is Nothing Then Exit Property
+            ' Nothing, blank or non-eight-character input leaves Value unchanged.
+            If value > " " Then
+                If value.Length = 8 Then
+                    ' Reorders yyyyMMdd into MM/dd/yyyy for CDate, which reads it in the current
+                    ' culture's date order.
+                    d = value.Substring(4, 2) & "/" & value.Substring(6, 2) & "/" & value.Substring(0, 4)
+                    Me.Value = CDate(d)
+                End If
+            End If
+        End Set
+    End Property
+
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no members; the forms beside it carry the behaviour.
+''' </summary>
+Public Class InfoWin
+
+End Class
