@@ -50,5 +50,12 @@ namespace PCL2PDFDEVLIBLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();
+
+        public virtual extern string Compression { get; set; }
+        public virtual extern bool MultipleMaster { get; set; }
+        public virtual extern string DocInfoTitle { get; set; }
+        public virtual extern string Options { get; set; }
+        public virtual extern string PageSize { get; set; }
+        public virtual extern event _DPcl2pdfDevLibEvents_PageEndEventHandler PageEnd;
     }
 }

@@ -108,6 +108,8 @@ namespace R1AXCTRLLib
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
         [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60010008)]
         public virtual extern void _ViewSettings(int lhwndParent);
+
+        public virtual extern event _R1winEvents_OnReflectionEventEventHandler OnReflectionEvent;
     }
 
     [ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("15B168AC-AD3C-11D1-A8D8-00A0C9200E61"), TypeLibType(TypeLibTypeFlags.FDispatchable)]
