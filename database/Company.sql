@@ -638,3 +638,974 @@ BEGIN
     FROM PUB.dbo.ALNETO_VENDOR ORDER BY [ACCOUNT-NO]
 END
 GO
+
+-- ================================================================ Commerce views and lists
+
+-- A4150 Salespeople.
+CREATE PROCEDURE dbo.GetSALESREP
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [SLSM-NO] AS [Salesperson ID], NAME AS [Salesperson Name], TERRITORY AS Territory, PHONE AS Phone,
+           EMAIL AS Email, CAST([COMM-RATE] AS decimal(5,2)) / 100 AS [Commission %]
+    FROM dbo.AMS2_SLSM ORDER BY [SLSM-NO]
+END
+GO
+
+-- A7100 Contacts (also the InfoWin list and the typed GetCustomerList adapter).
+CREATE PROCEDURE dbo.GetCustomerList
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, [ADDRESS-1] AS Address, [ADDRESS-2] AS [Address cont],
+           CITY AS City, STATE AS State, [ZIP-CODE] AS [Zip Code], COUNTRY AS Country, PHONE AS Phone,
+           [BILL-TO-NO] AS [Bill To ID], [PAY-FROM-NO] AS [Pay From ID], [SHIP-TO-NO] AS [Ship To ID],
+           [CORP-NO] AS [Corporate ID], REGION AS Region, TERMS AS Terms, [CREDIT-LIMIT] AS CreditLimit,
+           STATUS AS Status, [DATE-OPEN] AS DateOpen, [DUNS-NO] AS DunsNo, FACTORED AS Factored,
+           [FACTOR-NO] AS FactorNo, '' AS BillInstruct1, '' AS BillInstruct2, '' AS BillInstruct3,
+           [SLSM-NO] AS SalesRep, '' AS ShipInstruct1, '' AS ShipInstruct2, '' AS ShipInstruct3,
+           '' AS ShipInstruct4, BUYER AS Buyer, PRIORITY AS Priority, [SHIP-VIA] AS ShipVia1, '' AS ShipVia2,
+           '' AS ShipVia3, '' AS SpecialInst, 'A' AS CreditStatus, 0 AS Weight1, 0 AS Weight2, 0 AS Weight3,
+           [DATE-OPEN] AS DateLastEntry, CATEGORY AS Category, [VENDOR-NO] AS VendorNo, 'N' AS Consolidated
+    FROM PUB.dbo.NABASE_NA ORDER BY [CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetCustomerNames
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, CITY AS City, STATE AS State FROM PUB.dbo.NABASE_NA ORDER BY NAME
+END
+GO
+
+CREATE PROCEDURE dbo.GetBILLTO
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, CITY AS City, STATE AS State
+    FROM PUB.dbo.NABASE_NA WHERE [BILL-TO-NO] = [CUST-NO] ORDER BY [CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetPAYFROM
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, CITY AS City, STATE AS State
+    FROM PUB.dbo.NABASE_NA WHERE [PAY-FROM-NO] = [CUST-NO] ORDER BY [CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetSHIPTO
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, CITY AS City, STATE AS State
+    FROM PUB.dbo.NABASE_NA ORDER BY [CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetCORPCustomers
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], NAME AS Name, CITY AS City, STATE AS State
+    FROM PUB.dbo.NABASE_NA WHERE [CORP-NO] = [CUST-NO] ORDER BY [CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetStatuses
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING([TABLE-KEY], 3, 2) AS [Status], [LITERAL] AS [Description]
+    FROM dbo.AMS2_TABLE WHERE [TABLE-NO] = 'FS' ORDER BY [TABLE-KEY]
+END
+GO
+
+-- A2000 Customer Orders (InfoWin reads Order ID and column 1).
+CREATE PROCEDURE dbo.GetOrders
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT o.[ORDER-NO] AS [Order ID], o.[CUST-NO] AS [Contact ID], c.NAME AS Name, o.PO, o.DEPT,
+           o.STATUS AS Status, o.TERMS AS Terms, o.[SLSM-NO] AS Salesperson, o.[ORDER-DATE] AS [Order Date],
+           o.[START-DATE] AS [Start Date], o.[CANCEL-DATE] AS [Cancel Date],
+           SUM(l.[ORIG-QTY]) AS [ORIG-QTY], CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS [Original Amount],
+           SUM(l.[SHIP-QTY]) AS [Invoice Units], CAST(SUM(l.[SHIP-QTY] * l.PRICE) AS money) / 100 AS [Shipped Dollars],
+           CAST(SUM((l.[ORIG-QTY] - l.[SHIP-QTY] - l.[CO-CX-QTY] - l.[CU-CX-QTY]) * l.PRICE) AS money) / 100 AS [Open Dollars],
+           SUM(l.[CO-CX-QTY]) AS [Company CX Units], CAST(SUM(l.[CO-CX-QTY] * l.PRICE) AS money) / 100 AS [Company CX Dollars],
+           SUM(l.[CU-CX-QTY]) AS [Customer CX Units], CAST(SUM(l.[CU-CX-QTY] * l.PRICE) AS money) / 100 AS [Customer CX Dollars]
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE o.[ORDER-TYPE] <> 'B'
+    GROUP BY o.[ORDER-NO], o.[CUST-NO], c.NAME, o.PO, o.DEPT, o.STATUS, o.TERMS, o.[SLSM-NO], o.[ORDER-DATE],
+             o.[START-DATE], o.[CANCEL-DATE]
+    ORDER BY o.[ORDER-NO]
+END
+GO
+
+-- A5001 Bulk Orders.
+CREATE PROCEDURE dbo.GetBulkOrders
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT o.[ORDER-NO] AS [Order ID], o.[CUST-NO] AS [Contact ID], c.NAME AS Name, o.PO, o.STATUS AS Status,
+           o.[START-DATE] AS [Start Date], o.[CANCEL-DATE] AS [Cancel Date],
+           SUM(l.[ORIG-QTY]) AS [Original Units], CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS [Original Dollars],
+           SUM(l.[SHIP-QTY]) AS [Invoiced Units], CAST(SUM(l.[SHIP-QTY] * l.PRICE) AS money) / 100 AS [Invoiced Dollars],
+           CAST(SUM((l.[ORIG-QTY] - l.[SHIP-QTY] - l.[CO-CX-QTY] - l.[CU-CX-QTY]) * l.PRICE) AS money) / 100 AS [Open Dollars],
+           SUM(l.[CO-CX-QTY]) AS [Company CX Units], CAST(SUM(l.[CO-CX-QTY] * l.PRICE) AS money) / 100 AS [Company CX Dollars],
+           SUM(l.[CU-CX-QTY]) AS [Customer CX Units], CAST(SUM(l.[CU-CX-QTY] * l.PRICE) AS money) / 100 AS [Customer CX Dollars]
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE o.[ORDER-TYPE] = 'B'
+    GROUP BY o.[ORDER-NO], o.[CUST-NO], c.NAME, o.PO, o.STATUS, o.[START-DATE], o.[CANCEL-DATE]
+    ORDER BY o.[ORDER-NO]
+END
+GO
+
+-- Customer order log (InfoWin: 0 order, 1 customer, 2 PO).
+CREATE PROCEDURE dbo.GetCustLog
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [ORDER-NO] AS [Order ID], [CUST-NO] AS [Contact ID], PO, STATUS AS Status, [CANCEL-DATE] AS [Cancel Date]
+    FROM dbo.AMS2_ORDERS WHERE [ORDER-TYPE] <> 'B' ORDER BY [ORDER-NO]
+END
+GO
+
+-- Bulk order log (InfoWin: 0 customer, 1 order, 3 PO).
+CREATE PROCEDURE dbo.GetBulkCustLog
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUST-NO] AS [Contact ID], [ORDER-NO] AS [Order ID], STATUS AS Status, PO, [CANCEL-DATE] AS [Cancel Date]
+    FROM dbo.AMS2_ORDERS WHERE [ORDER-TYPE] = 'B' ORDER BY [ORDER-NO]
+END
+GO
+
+-- MPC242 Orders Holding For Release (status H).
+CREATE PROCEDURE dbo.GetHoldOrders
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT o.[ORDER-NO] AS [Order ID], o.[CUST-NO] AS [Contact ID], c.NAME AS Name, o.PO, o.DEPT,
+           o.[ORDER-DATE] AS [Order Date], o.[START-DATE] AS [Start Date], o.[CANCEL-DATE] AS [Cancel Date],
+           SUM(l.[ORIG-QTY]) AS Units, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS Dollars
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE o.STATUS = 'H'
+    GROUP BY o.[ORDER-NO], o.[CUST-NO], c.NAME, o.PO, o.DEPT, o.[ORDER-DATE], o.[START-DATE], o.[CANCEL-DATE]
+    ORDER BY o.[ORDER-NO]
+END
+GO
+
+-- ================================================================ EDI views
+
+CREATE PROCEDURE dbo.GetEDI_NA_XREF
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT x.[CUST-NO] AS [Contact ID], c.NAME AS Name, x.RETAILER AS Retailer, x.[EDI-ID] AS [EDI ID],
+           x.QUALIFIER AS Qualifier
+    FROM dbo.EDI_NA_XREF x LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = x.[CUST-NO]
+    ORDER BY x.[CUST-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.GetEDI_NRMA_Colors
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [COLOR-CODE] AS [Color Code], [NRMA-CODE] AS [NRMA Code], DESCRIPTION AS [Description]
+    FROM dbo.EDI_NRMA_COLORS ORDER BY [COLOR-CODE]
+END
+GO
+
+CREATE PROCEDURE dbo.GetEDI_SIZE_XREF
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT HOUSE AS House, DIVISION AS Division, [SIZE-SCALE] AS [Size Scale], [SIZE-BUCKET] AS [Size Bucket],
+           [NRF-SIZE] AS [NRF Size Code], DESCRIPTION AS [Size Description]
+    FROM dbo.EDI_SIZE_XREF ORDER BY HOUSE, DIVISION, [SIZE-SCALE], [SIZE-BUCKET]
+END
+GO
+
+CREATE PROCEDURE dbo.GetEDI_Buyer_Items
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT b.[CUST-NO] AS [Contact ID], b.[BUYER-ITEM] AS [Buyer Item], SUBSTRING(b.[STYLE/CLR], 1, 8) AS [Product ID],
+           SUBSTRING(b.[STYLE/CLR], 9, 4) AS Color, b.[SIZE-BUCKET] AS [Size Bucket], s.[LONG-DESCR] AS [Description]
+    FROM dbo.EDI_BUYER_ITEMS b LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = b.[STYLE/CLR]
+    ORDER BY b.[CUST-NO], b.[BUYER-ITEM]
+END
+GO
+
+-- A1750 UPC Codes (Inovis CSV reads UPC-NUMBER, Product ID, Color, LONG-DESCR, ITEM-DESCR, HOUSE,
+-- NRF Color Code, Color Description, NRF Size Code, Size Description, STATUS, SIZE BUCKET and the
+-- option columns [LEAD-TIME], [PROJ-SCALE], [COOR-GRP], [GROUP], CATEGORY, DIVISION).
+CREATE PROCEDURE dbo.GetEDI_UPC_Numbers
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT u.[UPC-NUMBER], SUBSTRING(u.[STYLE/CLR], 1, 8) AS [Product ID], SUBSTRING(u.[STYLE/CLR], 9, 4) AS Color,
+           u.[SIZE-BUCKET] AS [SIZE BUCKET], u.[NRF-COLOR] AS [NRF Color Code], n.DESCRIPTION AS [Color Description],
+           u.[NRF-SIZE] AS [NRF Size Code], z.DESCRIPTION AS [Size Description], u.STATUS, u.HOUSE,
+           s.[LONG-DESCR], s.[DESCR-1] AS [ITEM-DESCR], s.[LEAD-TIME], s.[PROJ-SCALE], s.[COOR-GRP], s.[GROUP],
+           s.CATEGORY, s.DIVISION
+    FROM dbo.EDI_UPC u
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = u.[STYLE/CLR]
+    LEFT JOIN dbo.EDI_NRMA_COLORS n ON n.[COLOR-CODE] = SUBSTRING(u.[STYLE/CLR], 9, 4)
+    LEFT JOIN dbo.EDI_SIZE_XREF z ON z.HOUSE = u.HOUSE AND z.DIVISION = s.DIVISION
+         AND z.[SIZE-SCALE] = s.[SIZE-SCALE] AND z.[SIZE-BUCKET] = u.[SIZE-BUCKET]
+    ORDER BY u.[UPC-NUMBER]
+END
+GO
+
+-- ================================================================ Production views
+
+-- A3510 Contractors (column 0 is the contractor number).
+CREATE PROCEDURE dbo.GETContractor
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT v.[ACCOUNT-NO] AS [Contractor ID], v.NAME AS Name, v.[CONTACT-NAME] AS Contact, v.TELEPHONE AS Phone,
+           v.CITY AS City, v.COUNTRY AS Country, v.[PROCESS-CODE] AS [Process], v.STATUS AS Status,
+           COUNT(w.[CUT-NO]) AS Cuts, SUM(w.[TOTAL-CUT]) AS [Total Cut]
+    FROM PUB.dbo.ALNETO_VENDOR v LEFT JOIN dbo.AMS2_WIP w ON w.[CONTR-NO] = v.[ACCOUNT-NO] AND w.STATUS <> 'D'
+    WHERE v.[VENDOR-TYPE] = 'C'
+    GROUP BY v.[ACCOUNT-NO], v.NAME, v.[CONTACT-NAME], v.TELEPHONE, v.CITY, v.COUNTRY, v.[PROCESS-CODE], v.STATUS
+    ORDER BY v.[ACCOUNT-NO]
+END
+GO
+
+-- InfoWin list of cuts: 0 cut, 1 style/color (12), 2 contractor.
+CREATE PROCEDURE dbo.GetWIP
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUT-NO] AS [Cut Number], [STYLE/CLR] AS [Product], [CONTR-NO] AS Contractor, STATUS AS Status,
+           [TOTAL-CUT] AS [Total Cut]
+    FROM dbo.AMS2_WIP ORDER BY [CUT-NO]
+END
+GO
+
+-- A6240 WIP Required: open order lines and the material they need.
+CREATE PROCEDURE dbo.GetWipRequired
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[ORDER-NO] AS [Order ID], l.[LINE-NO] AS Line, SUBSTRING(l.[STYLE/CLR], 1, 8) AS Style,
+           SUBSTRING(l.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Style Description], n.PICTURE AS Picture,
+           c.NAME AS Customer, o.PO, o.PRIORITY AS Priority, o.[CANCEL-DATE] AS [Completion Date],
+           o.STATUS AS APPROVED, SUBSTRING(x.[FABRIC/CLR], 1, 8) AS [Material ID], f.[FAB-DESCR] AS [Fabric Description],
+           CAST(x.[QTY-PER-UNIT] AS decimal(9,2)) / 100 AS Yield,
+           CAST(x.[QTY-PER-UNIT] * l.[ORIG-QTY] AS decimal(12,2)) / 100 AS Usage, l.[ORIG-QTY] AS QTY,
+           l.Q1 AS ORD1, l.Q2 AS ORD2, l.Q3 AS ORD3, l.Q4 AS ORD4, l.Q5 AS ORD5, l.Q6 AS ORD6,
+           l.Q7 AS ORD7, l.Q8 AS ORD8, l.Q9 AS ORD9, l.Q10 AS ORD10, l.Q11 AS ORD11, l.Q12 AS ORD12,
+           z.S1, z.S2, z.S3, z.S4, z.S5, z.S6, z.S7, z.S8, z.S9, z.S10, z.S11, z.S12
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = l.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = l.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_SIZES z ON z.[SIZE SCALE] = s.[SIZE-SCALE]
+    LEFT JOIN dbo.AMS2_XREF x ON x.[STYLE/CLR] = l.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_FAB f ON f.[FABRIC/CLR] = x.[FABRIC/CLR]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE l.[CUT-NO] = '' AND l.STATUS <> 'S'
+    ORDER BY l.[ORDER-NO], l.[LINE-NO]
+END
+GO
+
+-- A3700 WIP Allocated to Orders.
+CREATE PROCEDURE dbo.GetWIPAllocated
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] AS [Cut Number], SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color,
+           c.NAME AS Customer, w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR, w.[TOTAL-CUT] AS [Total Cut],
+           l.[ORIG-QTY] AS QTY, n.PICTURE AS Picture, w.[CONTR-NO] AS [Contractor ID], v.NAME AS Name,
+           w.[PROJ-CUT-DATE] AS [Projected Date], w.[ORIG-COMPL] AS [Original Complete Date],
+           w.[PROC-CODE] AS [PROC-CODE], p.[LITERAL] AS [Process], l.[ORDER-NO] AS [Order ID], l.[LINE-NO] AS Line,
+           o.PO, w.[CUT-DATE] AS [Cut Date], w.[COMPL-DATE] AS [Complete Date],
+           w.[PROC-CONTR-NO] AS [Process Contractor], s.[LONG-DESCR] AS [Style Description], w.STATUS AS Status,
+           w.[IN-PROC] AS [InProcess Date], SUBSTRING(w.[COMPL-DATE], 1, 6) AS YEARMONTH, pv.NAME AS [P Contractor Name]
+    FROM dbo.AMS2_WIP w
+    INNER JOIN dbo.AMS2_LINES l ON l.[CUT-NO] = w.[CUT-NO]
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO] AND v.[VENDOR-TYPE] = 'C'
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR pv ON pv.[ACCOUNT-NO] = w.[PROC-CONTR-NO] AND pv.[VENDOR-TYPE] = 'C'
+    LEFT JOIN dbo.AMS2_TABLE p ON p.[TABLE-NO] = 'PL' AND SUBSTRING(p.[TABLE-KEY], 3, 2) = w.[PROC-CODE]
+    ORDER BY w.[CUT-NO], l.[ORDER-NO]
+END
+GO
+
+-- A6130C Production Lots: material lots issued to cuts.
+CREATE PROCEDURE dbo.GetWIPLots
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[CUT-NO] AS [Cut Number], SUBSTRING(l.[FABRIC/CLR], 1, 8) AS [Material ID],
+           SUBSTRING(l.[FABRIC/CLR], 9, 4) AS Color, l.[LOT-NO] AS Lot, l.LOCATION AS Location,
+           CAST(l.[YDS-USED] AS decimal(12,2)) / 100 AS YARDAGE, l.[RECD-DATE] AS [Recieved Date]
+    FROM dbo.AMS2_LOTS l WHERE l.[CUT-NO] <> ''
+    ORDER BY l.[CUT-NO], l.[FABRIC/CLR]
+END
+GO
+
+-- A3070 Domestic Manufacturing (columns of the typed table GetProduction).
+CREATE PROCEDURE dbo.GetProduction
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR, w.[CUT-NO] AS [Cut Number], w.[REF-NO] AS [Reference Number],
+           SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color,
+           s.[LONG-DESCR] AS [Style Description], n.PICTURE AS Picture, w.MARKER AS Marker, w.[TOTAL-CUT] AS [Total Cut],
+           w.STATUS AS Status, w.[CONTR-NO] AS Contractor, v.NAME AS Name, SUBSTRING(w.[FABRIC/CLR], 1, 8) AS [Material ID],
+           w.LOCATION AS Location, SUBSTRING(w.[FABRIC/CLR], 9, 4) AS Xref, CAST(w.YIELD AS decimal(9,2)) / 100 AS Yield,
+           CAST(w.YIELD * w.[TOTAL-CUT] / 100 AS int) AS Req, w.[PROJ-CUT-DATE] AS [Projected Date], w.[CUT-DATE] AS [Cut Date],
+           w.[IN-PROC] AS [InProcess Date], w.[ORIG-COMPL] AS [Original Complete Date], w.[COMPL-DATE] AS [Complete Date],
+           SUBSTRING(w.[COMPL-DATE], 1, 6) AS YEARMONTH,
+           w.CU1, w.CU2, w.CU3, w.CU4, w.CU5, w.CU6, w.CU7, w.CU8, w.CU9, w.CU10, w.CU11, w.CU12,
+           z.S1, z.S2, z.S3, z.S4, z.S5, z.S6, z.S7, z.S8, z.S9, z.S10, z.S11, z.S12,
+           w.[PROC-CODE] AS [PROC-CODE], p.[LITERAL] AS [Process], w.[PROC-CONTR-NO] AS [Process Contractor],
+           pv.NAME AS [P Contractor Name]
+    FROM dbo.AMS2_WIP w
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_SIZES z ON z.[SIZE SCALE] = s.[SIZE-SCALE]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO] AND v.[VENDOR-TYPE] = 'C'
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR pv ON pv.[ACCOUNT-NO] = w.[PROC-CONTR-NO] AND pv.[VENDOR-TYPE] = 'C'
+    LEFT JOIN dbo.AMS2_TABLE p ON p.[TABLE-NO] = 'PL' AND SUBSTRING(p.[TABLE-KEY], 3, 2) = w.[PROC-CODE]
+    WHERE w.[IMPORT-FLAG] <> 'Y'
+    ORDER BY w.[CUT-NO]
+END
+GO
+
+-- I3080 Import Manufacturing (also an InfoWin list).
+CREATE PROCEDURE dbo.GetProductionImport
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] AS [Cut Number], w.[SPLIT-NO] AS [Split No], SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style,
+           SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Style Description], n.PICTURE AS Picture,
+           w.[CONTR-NO] AS Contractor, v.NAME AS Name, w.STATUS AS Status, w.[TOTAL-CUT] AS [Total Cut],
+           i.TrustReceipt, i.Container, i.Vessel, i.BillOfLading, i.LetterOfCredit, w.[ORIG-COMPL] AS [Original Complete Date],
+           w.[COMPL-DATE] AS [Complete Date], CAST(w.[UNIT-COST] AS money) / 100 AS [Unit Cost],
+           w.CU1, w.CU2, w.CU3, w.CU4, w.CU5, w.CU6, w.CU7, w.CU8, w.CU9, w.CU10, w.CU11, w.CU12,
+           w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR
+    FROM dbo.AMS2_WIP w
+    LEFT JOIN dbo.AMS2_IMPORT i ON i.[CUT-NO] = w.[CUT-NO] AND i.[SPLIT-NO] = w.[SPLIT-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO] AND v.[VENDOR-TYPE] = 'C'
+    WHERE w.[IMPORT-FLAG] = 'Y'
+    ORDER BY w.[CUT-NO], w.[SPLIT-NO]
+END
+GO
+
+-- InfoWin list of import shipments (bills of lading).
+CREATE PROCEDURE dbo.GetProductionImportBOL
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [CUT-NO] AS [Cut Number], [SPLIT-NO] AS [Split No], Cartons, LetterOfCredit, Container, Vessel, EntryNo,
+           BillOfLading, BankCollect, TrustReceipt, Lot
+    FROM dbo.AMS2_IMPORT ORDER BY [CUT-NO], [SPLIT-NO]
+END
+GO
+
+-- I3580 Import Recievers (module MOD_I3200).
+CREATE PROCEDURE dbo.GetImportReciepts
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT i.[CUT-NO] AS [Cut Number], i.[SPLIT-NO] AS [Split No], w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR,
+           SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color,
+           s.[LONG-DESCR] AS [Style Description], n.PICTURE AS Picture, w.[CONTR-NO] AS Contractor, v.NAME AS NAME,
+           i.ReceiptNo, i.ReceiptDate, i.ReceivingCode, i.EntryDate, i.BillOfLading, i.Container, i.Lot, i.EntryNo,
+           i.Cartons, i.CustomsFiledDate, i.BrokerDate, i.DateAvailable, i.InvoiceDate, i.InvoiceNo, i.BankCollect,
+           o.TERMS AS Terms, i.TrustReceipt, i.LetterOfCredit, i.VesselPlaneCode, i.Vessel, i.PortOfShipment,
+           i.PortOfEntry,
+           i.R1 + i.R2 + i.R3 + i.R4 + i.R5 + i.R6 + i.R7 + i.R8 + i.R9 + i.R10 + i.R11 + i.R12 AS TotalReceived,
+           i.R1, i.R2, i.R3, i.R4, i.R5, i.R6, i.R7, i.R8, i.R9, i.R10, i.R11, i.R12,
+           z.S1, z.S2, z.S3, z.S4, z.S5, z.S6, z.S7, z.S8, z.S9, z.S10, z.S11, z.S12
+    FROM dbo.AMS2_IMPORT i
+    INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = i.[CUT-NO] AND w.[SPLIT-NO] = i.[SPLIT-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_SIZES z ON z.[SIZE SCALE] = s.[SIZE-SCALE]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO] AND v.[VENDOR-TYPE] = 'C'
+    LEFT JOIN dbo.AMS2_LINES l ON l.[CUT-NO] = w.[CUT-NO]
+    LEFT JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    WHERE i.ReceiptNo <> ''
+    ORDER BY i.[CUT-NO], i.[SPLIT-NO]
+END
+GO
+
+-- ================================================================ Billing and accounting views
+
+-- B0000 Orders Not Allocated: lines without a picking ticket.
+CREATE PROCEDURE dbo.GetB0000
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[ORDER-NO] AS [Order ID], l.[LINE-NO] AS [Line #], o.[CUST-NO] AS [Contact ID], c.NAME AS Name, o.PO,
+           SUBSTRING(l.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(l.[STYLE/CLR], 9, 4) AS Color, l.[ORIG-QTY] AS Units,
+           CAST(l.[ORIG-QTY] * l.PRICE AS money) / 100 AS Dollars, o.[START-DATE] AS [Start Date],
+           o.[CANCEL-DATE] AS [Cancel Date], l.STATUS AS Status
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE l.[PT-NO] = '' AND l.STATUS <> 'S'
+    ORDER BY l.[ORDER-NO], l.[LINE-NO]
+END
+GO
+
+-- A5220 Allocation: lines on a picking ticket.
+CREATE PROCEDURE dbo.GetA5220
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[ORDER-NO] AS [Order ID], l.[LINE-NO] AS Line, l.[PT-NO] AS [Picking Ticket], l.[PT-DATE] AS [Ticket Date],
+           o.[CUST-NO] AS [Contact ID], c.NAME AS Name, o.PO, SUBSTRING(l.[STYLE/CLR], 1, 8) AS Style,
+           SUBSTRING(l.[STYLE/CLR], 9, 4) AS Color, l.[ORIG-QTY] AS Units,
+           CAST(l.[ORIG-QTY] * l.PRICE AS money) / 100 AS Dollars, o.[SHIP-VIA] AS [Ship Via], l.STATUS AS Status
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE l.[PT-NO] <> ''
+    ORDER BY l.[PT-NO], l.[ORDER-NO], l.[LINE-NO]
+END
+GO
+
+-- AINQ6 Invoices.
+CREATE PROCEDURE dbo.GetInvoices
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT i.[INVOICE-NO] AS Invoice, i.[ORDER-NO] AS [Order ID], i.[CUST-NO] AS [Contact ID], c.NAME AS Name,
+           i.[INV-DATE] AS [Invoice Date], i.QTY AS Qty, CAST(i.AMOUNT AS money) / 100 AS Amount, i.TERMS AS Terms
+    FROM dbo.AMS2_INVOICES i LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = i.[CUST-NO]
+    WHERE i.TYPE = 'I'
+    ORDER BY i.[INVOICE-NO]
+END
+GO
+
+-- AINQ7 Credit Memos.
+CREATE PROCEDURE dbo.GetCreditMemos
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT i.[INVOICE-NO] AS [Credit Memo], i.[ORDER-NO] AS [Order ID], i.[CUST-NO] AS [Contact ID], c.NAME AS Name,
+           i.[INV-DATE] AS [Credit Date], i.TERMS AS Terms, i.QTY AS Qty, CAST(i.AMOUNT AS money) / 100 AS Amount
+    FROM dbo.AMS2_INVOICES i LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = i.[CUST-NO]
+    WHERE i.TYPE = 'C'
+    ORDER BY i.[INVOICE-NO]
+END
+GO
+
+-- A8900 Return Authorizations.
+CREATE PROCEDURE dbo.GetRAHeader
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT r.[RTN-AUTHORIZE-NO], r.[CUST-NO] AS [Contact ID], c.NAME AS Name, r.[INVOICE-NO] AS Invoice,
+           r.[RA-DATE] AS [RA Date], r.QTY AS Qty, CAST(r.AMOUNT AS money) / 100 AS Amount, r.REASON AS Reason,
+           r.STATUS AS Status
+    FROM dbo.AMS2_RA r LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = r.[CUST-NO]
+    ORDER BY r.[RTN-AUTHORIZE-NO]
+END
+GO
+
+-- GL General Ledger.
+CREATE PROCEDURE dbo.GetGLView
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT ACCOUNT AS Account, DESCRIPTION AS [Description], PERIOD AS Period, [JOURNAL] AS Journal,
+           DEBIT AS Debit, CREDIT AS Credit, DEBIT - CREDIT AS Balance
+    FROM dbo.GL_DETAIL ORDER BY ACCOUNT, PERIOD
+END
+GO
+
+-- ================================================================ Today's Orders (UCToday)
+-- Dates come as short-date text; orders are chosen by cancel date. CANCEL and START are returned
+-- as yyyy-MM-dd text (the dashboard appends a time to them).
+
+CREATE PROCEDURE dbo.GetYears
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT DISTINCT SUBSTRING([CANCEL-DATE], 1, 4) AS [YEAR] FROM dbo.AMS2_ORDERS ORDER BY [YEAR]
+END
+GO
+
+CREATE PROCEDURE dbo.GetToday @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT l.STATUS, SUM(l.[ORIG-QTY]) AS UNITS, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS
+    FROM dbo.AMS2_LINES l INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    GROUP BY l.STATUS ORDER BY l.STATUS
+END
+GO
+
+-- Column 0 the salesperson's name, column 9 the salesperson number.
+CREATE PROCEDURE dbo.GetTOPSLSMs @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT s.NAME, SUM(l.[ORIG-QTY]) AS UNITS, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS,
+           COUNT(DISTINCT o.[ORDER-NO]) AS ORDERS, COUNT(DISTINCT o.[CUST-NO]) AS CUSTOMERS, s.TERRITORY,
+           s.PHONE, s.EMAIL, CAST(s.[COMM-RATE] AS decimal(5,2)) / 100 AS COMMISSION, s.[SLSM-NO]
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    INNER JOIN dbo.AMS2_SLSM s ON s.[SLSM-NO] = o.[SLSM-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    GROUP BY s.NAME, s.TERRITORY, s.PHONE, s.EMAIL, s.[COMM-RATE], s.[SLSM-NO]
+    ORDER BY DOLLARS DESC
+END
+GO
+
+CREATE PROCEDURE dbo.GetTOPStyleColor @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT SUBSTRING(l.[STYLE/CLR], 1, 8) AS STYLE, SUBSTRING(l.[STYLE/CLR], 9, 4) AS COLOR, s.[DESCR-2],
+           SUM(l.[ORIG-QTY]) AS UNITS, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = l.[STYLE/CLR]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    GROUP BY l.[STYLE/CLR], s.[DESCR-2]
+    ORDER BY DOLLARS DESC
+END
+GO
+
+CREATE PROCEDURE dbo.GetTOPCustomers @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT c.NAME, o.[BILL-TO-NO], SUM(l.[ORIG-QTY]) AS UNITS, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[BILL-TO-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    GROUP BY c.NAME, o.[BILL-TO-NO]
+    ORDER BY DOLLARS DESC
+END
+GO
+
+-- One row per cancel day; @Status is a LIKE pattern ('%' for all, 'A%' for one status).
+CREATE PROCEDURE dbo.GETTODAYCALENDAR @FromDate datetime, @ToDate datetime, @Status varchar(10) = '%'
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT SUBSTRING(o.[CANCEL-DATE], 1, 4) + '-' + SUBSTRING(o.[CANCEL-DATE], 5, 2) + '-' + SUBSTRING(o.[CANCEL-DATE], 7, 2) AS CANCEL,
+           SUM(l.[ORIG-QTY]) AS UNITS, CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS
+    FROM dbo.AMS2_ORDERS o INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T AND l.STATUS LIKE @Status
+    GROUP BY o.[CANCEL-DATE] ORDER BY o.[CANCEL-DATE]
+END
+GO
+
+CREATE PROCEDURE dbo.GetTodayCustomers @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT o.[BILL-TO-NO] AS CorpID, c.NAME, o.[ORDER-NO] AS OrderID, o.STATUS, SUM(l.[ORIG-QTY]) AS UNITS,
+           CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS,
+           SUBSTRING(o.[START-DATE], 1, 4) + '-' + SUBSTRING(o.[START-DATE], 5, 2) + '-' + SUBSTRING(o.[START-DATE], 7, 2) AS START,
+           SUBSTRING(o.[CANCEL-DATE], 1, 4) + '-' + SUBSTRING(o.[CANCEL-DATE], 5, 2) + '-' + SUBSTRING(o.[CANCEL-DATE], 7, 2) AS CANCEL
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[BILL-TO-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    GROUP BY o.[BILL-TO-NO], c.NAME, o.[ORDER-NO], o.STATUS, o.[START-DATE], o.[CANCEL-DATE]
+    ORDER BY o.[CANCEL-DATE]
+END
+GO
+
+CREATE PROCEDURE dbo.GETAINQ3ORDERS @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT o.[ORDER-NO] AS OrderID, c.NAME, o.PO, o.DEPT, o.PRIORITY AS Priority, o.[SPEC-INST] AS [Special Instuctions],
+           o.TERMS, SUBSTRING(o.[CANCEL-DATE], 1, 6) AS YEARMONTH,
+           SUBSTRING(o.[CANCEL-DATE], 1, 4) + '-' + SUBSTRING(o.[CANCEL-DATE], 5, 2) + '-' + SUBSTRING(o.[CANCEL-DATE], 7, 2) AS [Completion Date],
+           o.STATUS, o.[BILL-TO-NO] AS CorpID
+    FROM dbo.AMS2_ORDERS o LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    ORDER BY o.[ORDER-NO]
+END
+GO
+
+-- By position: 5 size scale, 6-17 the quantities of sizes 1-12.
+CREATE PROCEDURE dbo.GETAINQ3DETAIL @FromDate datetime, @ToDate datetime
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @F char(8), @T char(8)
+    SET @F = CONVERT(char(8), @FromDate, 112)
+    SET @T = CONVERT(char(8), @ToDate, 112)
+    SELECT l.[ORDER-NO] AS OrderID, SUBSTRING(o.[CANCEL-DATE], 1, 6) AS YEARMONTH, l.[ORIG-QTY] AS Units,
+           CAST(l.[ORIG-QTY] * l.PRICE AS money) / 100 AS DOLLARS, l.[STYLE/CLR] AS STYLE, s.[SIZE-SCALE] AS [SIZE SCALE],
+           l.Q1 AS S1, l.Q2 AS S2, l.Q3 AS S3, l.Q4 AS S4, l.Q5 AS S5, l.Q6 AS S6,
+           l.Q7 AS S7, l.Q8 AS S8, l.Q9 AS S9, l.Q10 AS S10, l.Q11 AS S11, l.Q12 AS S12,
+           l.[INVOICE-NO] AS Invoice, l.[PT-NO] AS [Pick Ticket], o.[SHIP-VIA] AS [Ship Via], l.STATUS
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = l.[STYLE/CLR]
+    WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
+    ORDER BY l.[ORDER-NO], l.[LINE-NO]
+END
+GO
+
+-- ================================================================ Today's WIP (UCTodayWIP)
+
+CREATE PROCEDURE dbo.GetYearsWIP
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT DISTINCT SUBSTRING([COMPL-DATE], 1, 4) AS [YEAR] FROM dbo.AMS2_WIP ORDER BY [YEAR]
+END
+GO
+
+-- @YearMonth is yyyyMM; cuts by status with units and cost.
+CREATE PROCEDURE dbo.GetTodayWip @YearMonth varchar(6)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT STATUS, SUM([TOTAL-CUT]) AS UNITS, CAST(SUM([TOTAL-CUT] * [UNIT-COST]) AS money) / 100 AS COST,
+           SUBSTRING([COMPL-DATE], 1, 6) AS YEARMONTH
+    FROM dbo.AMS2_WIP WHERE SUBSTRING([COMPL-DATE], 1, 6) = @YearMonth
+    GROUP BY STATUS, SUBSTRING([COMPL-DATE], 1, 6) ORDER BY STATUS
+END
+GO
+
+-- ================================================================ screens
+
+-- A6150 material screen: one material/color at one location, with the literals of its codes.
+CREATE PROCEDURE dbo.GetA6150F01 @House char(2), @FabricClr char(12), @Location char(2)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING(f.[FABRIC/CLR], 1, 8) AS Material, SUBSTRING(f.[FABRIC/CLR], 9, 4) AS Color, f.LOCATION AS Location,
+           f.WIDTH AS Width, f.[FAB-UN-MEAS] AS UnitOfMeasure, CAST(f.[CONV-FACTOR] AS decimal(18,2)) / 100 AS ConversionFactor,
+           f.[LEAD-TIME] AS LeadTime, CAST(f.[STD-COST] AS decimal(18,2)) / 100 AS StandardCost,
+           CAST(f.[FAB-COST] AS decimal(18,2)) / 100 AS ActualCost, f.STATUS AS Status, ts.[LITERAL] AS StatusLit,
+           d.[LITERAL] AS LongDescription, f.[FAB-DESCR] AS Description, f.PATTERN AS Pattern, f.[MILL-NO] AS Vendor,
+           v.NAME AS VendorName, tl.[LITERAL] AS LocationLit, f.ORIGIN AS Origin, tor.[LITERAL] AS OriginLit,
+           CAST(f.[FAB-ACT-INVEN] AS varchar(11)) AS Inventory, f.SEASON AS Season, tse.[LITERAL] AS SeasonLit,
+           CAST(f.[PO-PURCH-TOTAL] AS varchar(11)) AS OpenPO, f.DIVISION AS Division, tdi.[LITERAL] AS DivisionLit,
+           CAST(f.[FAB-RECD] AS varchar(11)) AS Receipts, f.[FAB-TYPE] AS [Type], tty.[LITERAL] AS TypeLit,
+           CAST(f.[FAB-ISSUED] AS varchar(11)) AS IssuedYDS, f.[GROUP] AS [Group], tgr.[LITERAL] AS GroupLit,
+           CAST(f.[FAB-CUT] AS varchar(11)) AS ActualCUT, f.CONTENT AS Content, tco.[LITERAL] AS ContentLit,
+           CAST(f.[FAB-TRAN-IN] AS varchar(11)) AS TranferedIn, f.CARE AS Care, tca.[LITERAL] AS CareLit,
+           CAST(f.[FAB-TRAN-OUT] AS varchar(11)) AS TransferedOut, f.[FLAME-RES] AS FlameRes,
+           f.[VENDOR-ITEM] AS VendorItem, f.HOUSE AS House, f.[RECORD-LOC] AS RecordLoc
+    FROM dbo.AMS2_FAB f
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = f.[MILL-NO] AND v.[VENDOR-TYPE] = 'M'
+    LEFT JOIN dbo.AMS2_TABLE d ON d.[TABLE-NO] = '86' AND SUBSTRING(d.[TABLE-KEY], 3, 12) = f.[FABRIC/CLR]
+    LEFT JOIN dbo.AMS2_TABLE ts ON ts.[TABLE-NO] = 'FS' AND SUBSTRING(ts.[TABLE-KEY], 3, 2) = f.STATUS
+    LEFT JOIN dbo.AMS2_TABLE tl ON tl.[TABLE-NO] = '26' AND SUBSTRING(tl.[TABLE-KEY], 3, 2) = f.LOCATION
+    LEFT JOIN dbo.AMS2_TABLE tor ON tor.[TABLE-NO] = 'FO' AND SUBSTRING(tor.[TABLE-KEY], 3, 2) = f.ORIGIN
+    LEFT JOIN dbo.AMS2_TABLE tse ON tse.[TABLE-NO] = '96' AND SUBSTRING(tse.[TABLE-KEY], 3, 2) = f.SEASON
+    LEFT JOIN dbo.AMS2_TABLE tdi ON tdi.[TABLE-NO] = '95' AND SUBSTRING(tdi.[TABLE-KEY], 3, 2) = f.DIVISION
+    LEFT JOIN dbo.AMS2_TABLE tty ON tty.[TABLE-NO] = 'FT' AND SUBSTRING(tty.[TABLE-KEY], 3, 2) = f.[FAB-TYPE]
+    LEFT JOIN dbo.AMS2_TABLE tgr ON tgr.[TABLE-NO] = '25' AND SUBSTRING(tgr.[TABLE-KEY], 3, 2) = f.[GROUP]
+    LEFT JOIN dbo.AMS2_TABLE tco ON tco.[TABLE-NO] = '98' AND SUBSTRING(tco.[TABLE-KEY], 3, 2) = f.CONTENT
+    LEFT JOIN dbo.AMS2_TABLE tca ON tca.[TABLE-NO] = 'FW' AND SUBSTRING(tca.[TABLE-KEY], 3, 2) = f.CARE
+    WHERE f.[FABRIC/CLR] = @FabricClr AND (f.LOCATION = @Location OR @Location = '  ' OR @Location = '')
+END
+GO
+
+CREATE PROCEDURE dbo.PutA6150F01 @SC_HOUSE char(2), @SC_FABRIC char(8), @SC_CLR char(4), @SC_LOCATION char(2),
+    @SC_WIDTH char(2), @SC_UM char(2), @SC_CONV_FACT decimal(18,2), @SC_LEAD_TIME char(2), @SC_STD_COST money,
+    @SC_ACT_COST money, @SC_STATUS char(2), @SC_LONG_DESCR char(30), @SC_DESCR char(8), @SC_PATTERN char(8),
+    @SC_VENDOR char(6), @SC_ORIGIN char(2), @SC_SEASON char(2), @SC_DIVISION char(2), @SC_TYPE char(2),
+    @SC_GROUP char(2), @SC_CONTENT char(2), @SC_CARE char(2), @SC_FLAME_RES char(2), @SC_VENDOR_ITEM char(16)
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @Loc bigint
+    UPDATE dbo.[AMS2_RECORD-LOC] SET [RECORD-LOC] = [RECORD-LOC] + 1 WHERE [REC-LOC-KEY] = '00'
+    SELECT @Loc = [RECORD-LOC] FROM dbo.[AMS2_RECORD-LOC] WHERE [REC-LOC-KEY] = '00'
+    INSERT INTO dbo.AMS2_FAB (HOUSE, [FABRIC/CLR], [FAB-DESCR], [MILL-NO], PATTERN, [FAB-UN-MEAS], [FAB-COST], [FAB-SOLD],
+        [FAB-CUT], [FAB-RECD], [FAB-PURCH], [FAB-TREND_1], [FAB-TREND_2], [FAB-TREND_3], [FAB-TREND_4], [FAB-PLAN], [GROUP],
+        LOCATION, FABRIC, SEASON, [LEAD-TIME], [FAB-OP-INVEN], [FAB-ACT-INVEN], [CONV-FACTOR], [PO-PURCH-TOTAL],
+        [RESTART-FLAG], [STD-COST], DIVISION, [FAB-TYPE], STATUS, [DAMAGED-GOODS], WIDTH, CONTENT, ORIGIN, CARE,
+        [FLAME-RES], [FAB-ISSUED], [VENDOR-ITEM], [FAB-TRAN-IN], [FAB-TRAN-OUT], FILLER20, [RECORD-LOC])
+    VALUES (@SC_HOUSE, @SC_FABRIC + @SC_CLR, @SC_DESCR, @SC_VENDOR, @SC_PATTERN, @SC_UM, CAST(@SC_ACT_COST * 100 AS int),
+        0, 0, 0, 0, 0, 0, 0, 0, 0, @SC_GROUP, @SC_LOCATION, @SC_FABRIC, @SC_SEASON, @SC_LEAD_TIME, 0, 0,
+        CAST(@SC_CONV_FACT * 100 AS int), 0, '', CAST(@SC_STD_COST * 100 AS int), @SC_DIVISION, @SC_TYPE, @SC_STATUS, 0,
+        @SC_WIDTH, @SC_CONTENT, @SC_ORIGIN, @SC_CARE, @SC_FLAME_RES, 0, @SC_VENDOR_ITEM, 0, 0, '', @Loc)
+    IF NOT EXISTS (SELECT * FROM dbo.AMS2_TABLE WHERE [TABLE-NO] = '86' AND [TABLE-KEY] = '86' + @SC_FABRIC + @SC_CLR)
+        INSERT INTO dbo.AMS2_TABLE (HOUSE, [TABLE-NO], [TABLE-KEY], [LITERAL], [RECORD-LOC])
+        VALUES (@SC_HOUSE, '86', '86' + @SC_FABRIC + @SC_CLR, @SC_LONG_DESCR, @Loc)
+END
+GO
+
+CREATE PROCEDURE dbo.UpdateA6150F01 @SC_HOUSE char(2), @SC_FABRIC char(8), @SC_CLR char(4), @SC_LOCATION char(2),
+    @SC_WIDTH char(2), @SC_UM char(2), @SC_CONV_FACT decimal(18,2), @SC_LEAD_TIME char(2), @SC_STD_COST money,
+    @SC_ACT_COST money, @SC_STATUS char(2), @SC_LONG_DESCR char(30), @SC_DESCR char(8), @SC_PATTERN char(8),
+    @SC_VENDOR char(6), @SC_ORIGIN char(2), @SC_SEASON char(2), @SC_DIVISION char(2), @SC_TYPE char(2),
+    @SC_GROUP char(2), @SC_CONTENT char(2), @SC_CARE char(2), @SC_FLAME_RES char(2), @SC_VENDOR_ITEM char(16),
+    @SC_RECORD_LOC bigint
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE dbo.AMS2_FAB SET HOUSE = @SC_HOUSE, [FABRIC/CLR] = @SC_FABRIC + @SC_CLR, [FAB-DESCR] = @SC_DESCR,
+        [MILL-NO] = @SC_VENDOR, PATTERN = @SC_PATTERN, [FAB-UN-MEAS] = @SC_UM, [FAB-COST] = CAST(@SC_ACT_COST * 100 AS int),
+        [GROUP] = @SC_GROUP, LOCATION = @SC_LOCATION, FABRIC = @SC_FABRIC, SEASON = @SC_SEASON, [LEAD-TIME] = @SC_LEAD_TIME,
+        [CONV-FACTOR] = CAST(@SC_CONV_FACT * 100 AS int), [STD-COST] = CAST(@SC_STD_COST * 100 AS int),
+        DIVISION = @SC_DIVISION, [FAB-TYPE] = @SC_TYPE, STATUS = @SC_STATUS, WIDTH = @SC_WIDTH, CONTENT = @SC_CONTENT,
+        ORIGIN = @SC_ORIGIN, CARE = @SC_CARE, [FLAME-RES] = @SC_FLAME_RES, [VENDOR-ITEM] = @SC_VENDOR_ITEM
+    WHERE [RECORD-LOC] = @SC_RECORD_LOC
+    UPDATE dbo.AMS2_TABLE SET [LITERAL] = @SC_LONG_DESCR WHERE [TABLE-NO] = '86' AND [TABLE-KEY] = '86' + @SC_FABRIC + @SC_CLR
+END
+GO
+
+CREATE PROCEDURE dbo.DeleteA6150F01 @House char(2), @Fabric char(8), @Color char(4), @Location char(2), @RecordLoc bigint
+AS
+BEGIN
+    SET NOCOUNT ON
+    DELETE FROM dbo.AMS2_FAB WHERE [RECORD-LOC] = @RecordLoc
+    IF NOT EXISTS (SELECT * FROM dbo.AMS2_FAB WHERE [FABRIC/CLR] = @Fabric + @Color)
+        DELETE FROM dbo.AMS2_TABLE WHERE [TABLE-NO] = '86' AND [TABLE-KEY] = '86' + @Fabric + @Color
+END
+GO
+
+-- UCA6170 Material Inventory: header (one row per material/color), detail (per location),
+-- detail2 (quality control of the lots).
+CREATE PROCEDURE dbo.GetA6170Header
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT f.[FABRIC/CLR], n.PICTURE AS Picture, SUBSTRING(f.[FABRIC/CLR], 1, 8) AS [Material ID], f.[FAB-DESCR] AS [Description],
+           f.PATTERN AS Pattern, SUBSTRING(f.[FABRIC/CLR], 9, 4) AS Color, f.[MILL-NO] AS [Supplier ID],
+           d.[LITERAL] AS [Long Description], d.[LITERAL] AS [Color Description], v.NAME AS Supplier, f.SEASON AS Season,
+           f.DIVISION AS Division, f.[GROUP] AS [Group], f.CONTENT AS [Content ID], f.ORIGIN AS [Origin ID],
+           f.[FAB-TYPE] AS [Type], tco.[LITERAL] AS [Content Description], tor.[LITERAL] AS [Origin Description],
+           CAST(f.[FAB-COST] AS money) / 100 AS Price, f.STATUS AS Status, f.[FAB-UN-MEAS] AS [Unit Of Measure],
+           f.WIDTH AS Width, f.[LEAD-TIME] AS [Lead Time], f.[FAB-PURCH] AS Purchased, f.[FAB-RECD] AS Recieved,
+           f.[FAB-CUT] AS Cut
+    FROM dbo.AMS2_FAB f
+    LEFT JOIN dbo.AMS2_FAB_NET n ON n.FABRIC_CLR = f.[FABRIC/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = f.[MILL-NO] AND v.[VENDOR-TYPE] = 'M'
+    LEFT JOIN dbo.AMS2_TABLE d ON d.[TABLE-NO] = '86' AND SUBSTRING(d.[TABLE-KEY], 3, 12) = f.[FABRIC/CLR]
+    LEFT JOIN dbo.AMS2_TABLE tor ON tor.[TABLE-NO] = 'FO' AND SUBSTRING(tor.[TABLE-KEY], 3, 2) = f.ORIGIN
+    LEFT JOIN dbo.AMS2_TABLE tco ON tco.[TABLE-NO] = '98' AND SUBSTRING(tco.[TABLE-KEY], 3, 2) = f.CONTENT
+    ORDER BY f.[FABRIC/CLR]
+END
+GO
+
+CREATE PROCEDURE dbo.GetA6170Detail
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[FABRIC/CLR], l.LOCATION AS Location, COUNT(l.[LOT-NO]) AS Lots,
+           CAST(SUM(l.[YDS-RECD]) AS decimal(12,2)) / 100 AS [Recieved Yards],
+           CAST(SUM(l.[YDS-USED]) AS decimal(12,2)) / 100 AS [Used Yards],
+           CAST(SUM(l.[YDS-RECD] - l.[YDS-USED]) AS decimal(12,2)) / 100 AS Available
+    FROM dbo.AMS2_LOTS l GROUP BY l.[FABRIC/CLR], l.LOCATION ORDER BY l.[FABRIC/CLR], l.LOCATION
+END
+GO
+
+CREATE PROCEDURE dbo.GetA6170Detail2 @FabricClr varchar(12) = ''
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[FABRIC/CLR], l.LOCATION AS Location, SUBSTRING(l.[FABRIC/CLR], 1, 8) AS [Material ID], l.[LOT-NO] AS Lot,
+           l.WEIGHT AS Weight, CAST(l.[CUTABLE-WIDTH] AS decimal(9,2)) / 100 AS [Cutable Width],
+           CAST(l.[SHRINK-WIDTH] AS decimal(9,2)) / 100 AS [Shrinkage Width],
+           CAST(l.[SHRINK-LENGTH] AS decimal(9,2)) / 100 AS [Shrinkage Length],
+           CAST(l.TORQUE AS decimal(9,2)) / 100 AS [Torque %]
+    FROM dbo.AMS2_LOTS l
+    WHERE @FabricClr = '' OR l.[FABRIC/CLR] = @FabricClr
+    ORDER BY l.[FABRIC/CLR], l.LOCATION, l.[LOT-NO]
+END
+GO
+
+-- ================================================================ starting rows (a few samples)
+
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1896, 0, 'UPC LEAD-TIME AS DESCRIPTION', 1)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1897, 0, 'UPC PROJ-SCALE AS DESCRIPTION', 2)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1898, 0, 'UPC COOR-GRP AS DESCRIPTION', 3)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1899, 0, 'UPC GROUP AS DESCRIPTION', 4)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1900, 0, 'UPC CATEGORY AS DESCRIPTION', 5)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (1901, 0, 'UPC DIVISION AS DESCRIPTION', 6)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (2175, 0, 'NO VENDOR CODE TABLES', 7)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (2213, 0, 'I3080 SECOND SCREEN', 8)
+INSERT INTO dbo.AMS2_OPTIONS VALUES (2217, 0, 'UPC ITEM-DESCR', 9)
+GO
+
+INSERT INTO dbo.[AMS2_RECORD-LOC] VALUES ('00', 5000)
+GO
+
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0301', 'NET 30 DAYS', 101)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0302', 'NET 60 DAYS', 102)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '26', '2601', 'MAIN WAREHOUSE', 103)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '26', '2602', 'CUTTING ROOM', 104)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FS', 'FSA ', 'ACTIVE', 105)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FS', 'FSI ', 'INACTIVE', 106)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FO', 'FOUS', 'UNITED STATES', 107)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FO', 'FOCN', 'CHINA', 108)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '96', '9624', 'FALL 2024', 109)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '95', '9501', 'WOMENS', 110)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '95', '9502', 'MENS', 111)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FT', 'FTKN', 'KNIT', 112)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FT', 'FTWV', 'WOVEN', 113)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '25', '2501', 'TOPS', 114)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '25', '2502', 'BOTTOMS', 115)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '98', '9801', '100% COTTON', 116)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '98', '9802', '65/35 POLY COTTON', 117)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FW', 'FW01', 'MACHINE WASH COLD', 118)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'PL', 'PLSW', 'SEWING', 119)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'PL', 'PLPR', 'PRESSING', 120)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'LC', 'LC01', 'SEW TOP', 121)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'WC', 'WC01', 'STONE WASH', 122)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'MI', 'MI000001', 'LAY FACE UP', 123)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'ED', 'EDSC61', 'EXAMPLE APPAREL', 124)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '86', '86JERSEY01BLK ', 'COTTON JERSEY BLACK', 125)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '86', '86TWILL200NAVY', 'COTTON TWILL NAVY', 126)
+GO
+
+INSERT INTO dbo.AMS2_SIZES VALUES ('01', 'XS  S   M   L   XL  XXL                         ',
+    'XS', 'S', 'M', 'L', 'XL', 'XXL', '', '', '', '', '', '')
+INSERT INTO dbo.AMS2_SIZES VALUES ('02', '28  30  32  34  36  38  40                      ',
+    '28', '30', '32', '34', '36', '38', '40', '', '', '', '', '')
+GO
+
+INSERT INTO dbo.AMS2_FAB VALUES ('61', 'JERSEY01BLK ', 'JERSEY', 'M00100', 'PLAIN', 'YD', 325, 0, 1200, 5000, 6000,
+    0, 0, 0, 0, 0, '01', '01', 'JERSEY01', '24', '30', 0, 3800, 100, 1000, '', 300, '01', 'KN', 'A ', 0, '60',
+    '01', 'US', '01', 'NO', 1200, 'MILL-J01', 0, 0, '', 3001)
+INSERT INTO dbo.AMS2_FAB VALUES ('61', 'TWILL200NAVY', 'TWILL', 'M00110', 'TWILL', 'YD', 450, 0, 800, 3000, 4000,
+    0, 0, 0, 0, 0, '02', '01', 'TWILL200', '24', '45', 0, 2200, 100, 1000, '', 425, '02', 'WV', 'A ', 0, '58',
+    '02', 'CN', '01', 'NO', 800, 'MILL-T200', 0, 0, '', 3002)
+GO
+
+INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '01', 'L0001', '10001', 180, 5800, 300, 450, 200, 250000, 120000, '20240410', 3101)
+INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '02', 'L0002', '', 182, 5850, 280, 400, 150, 250000, 0, '20240420', 3102)
+INSERT INTO dbo.AMS2_LOTS VALUES ('TWILL200NAVY', '01', 'L0003', '10002', 240, 5600, 150, 300, 100, 300000, 80000, '20240425', 3103)
+GO
+
+INSERT INTO dbo.AMS2_PO VALUES ('500001', 'JERSEY01BLK ', 'M00100', '000000100001', '20240401', '20240510', 6000, 5000, 'R00001', '20240410', 'O ', 3201)
+INSERT INTO dbo.AMS2_PO VALUES ('500002', 'TWILL200NAVY', 'M00110', '000000100002', '20240405', '20240520', 4000, 3000, 'R00002', '20240425', 'O ', 3202)
+GO
+
+INSERT INTO dbo.AMS2_STYLES VALUES ('61', '102T    ASH ', '01', 'TEE', 'CREW', 'CREW NECK TEE ASH', '020', '24', '01',
+    '01', 'KT', '01', 'A ', '102T', '01', '01', '30', 'N', 1200, 550, 325, 150, 8, 340,
+    10, 40, 80, 90, 70, 50, 0, 0, 0, 0, 0, 0, '20240601', 'C00200', 3301)
+INSERT INTO dbo.AMS2_STYLES VALUES ('61', '205P    NAVY', '01', 'PANT', 'CHINO', 'CHINO PANT NAVY', '410', '24', '02',
+    '02', 'PT', '02', 'A ', '205P', '02', '02', '45', 'N', 3500, 1500, 900, 400, 20, 150,
+    10, 20, 30, 30, 30, 20, 10, 0, 0, 0, 0, 0, '20240615', 'C00210', 3302)
+GO
+
+INSERT INTO dbo.AMS2_STYLES_NET VALUES ('102T    ASH ', 'Crew neck, rib collar.', NULL, NULL)
+INSERT INTO dbo.AMS2_STYLES_NET VALUES ('205P    NAVY', 'Flat front chino.', NULL, NULL)
+GO
+
+INSERT INTO dbo.AMS2_XREF VALUES ('102T    ASH ', 'JERSEY01BLK ', '01', 125, 325, 'TEXTILE MILLS INC', 3401)
+INSERT INTO dbo.AMS2_XREF VALUES ('205P    NAVY', 'TWILL200NAVY', '02', 180, 450, 'KNIT FABRICS LTD', 3402)
+GO
+
+INSERT INTO dbo.AMS2_SLSM VALUES ('0001', 'PAT SELLER', 'NORTHEAST', '212-555-0190', 'pat@example.com', 500, 3501)
+INSERT INTO dbo.AMS2_SLSM VALUES ('0002', 'LEE SELLER', 'SOUTHEAST', '305-555-0191', 'lee@example.com', 450, 3502)
+GO
+
+INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100001', '100001', '100001', 'PO-7781', '310', '01', '0001', 'A', '01', 'R',
+    '20240402', '20240601', '20240630', 'UPS', 'SHIP COMPLETE', 3601)
+INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100002', '100010', '100010', 'PO-1200', '12', '02', '0002', 'H', '02', 'R',
+    '20240410', '20240615', '20240715', 'UPS', '', 3602)
+INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100003', '100002', '100001', 'PO-7790', '310', '01', '0001', 'A', '01', 'B',
+    '20240415', '20240701', '20240731', 'FEDEX', 'BULK', 3603)
+GO
+
+INSERT INTO dbo.AMS2_LINES VALUES ('000000100001', '001', '102T    ASH ', 'A', 1200, 240, 0, 0, 0,
+    20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, 'P00001', '20240520', '', '10001', 3701)
+INSERT INTO dbo.AMS2_LINES VALUES ('000000100001', '002', '205P    NAVY', 'I', 3500, 120, 60, 0, 0,
+    0, 20, 30, 30, 20, 10, 10, 0, 0, 0, 0, 0, 'P00002', '20240521', 'I00001', '', 3702)
+INSERT INTO dbo.AMS2_LINES VALUES ('000000100002', '001', '102T    ASH ', 'H', 1200, 60, 0, 0, 0,
+    0, 10, 20, 20, 10, 0, 0, 0, 0, 0, 0, 0, '', '', '', '', 3703)
+INSERT INTO dbo.AMS2_LINES VALUES ('000000100003', '001', '205P    NAVY', 'A', 3200, 600, 0, 0, 0,
+    0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, '', '', '', '10003', 3704)
+GO
+
+INSERT INTO dbo.AMS2_INVOICES VALUES ('I00001', 'I', '000000100001', '100001', '20240525', 60, 210000, '01', 3801)
+INSERT INTO dbo.AMS2_INVOICES VALUES ('C00001', 'C', '000000100001', '100001', '20240530', 5, 17500, '01', 3802)
+GO
+
+INSERT INTO dbo.AMS2_RA VALUES ('RA0001', '100001', 'I00001', '20240528', 5, 17500, 'DAMAGED', 'O', 3901)
+GO
+
+INSERT INTO dbo.AMS2_WIP VALUES ('10001', '01', '102T    ASH ', '102T', 'REF-1', 'MK102T', 'C', 'C00200', 'JERSEY01BLK ', '01',
+    125, 240, 20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, '20240501', '20240505', '20240508', '20240601', '20240605',
+    'SW', 'C00210', 275, 'N', 4001)
+INSERT INTO dbo.AMS2_WIP VALUES ('10002', '01', '205P    NAVY', '205P', 'REF-2', 'MK205P', 'B', 'C00210', 'TWILL200NAVY', '01',
+    180, 300, 0, 40, 60, 80, 60, 40, 20, 0, 0, 0, 0, 0, '20240510', '20240512', '20240515', '20240610', '20240612',
+    'PR', 'C00200', 650, 'N', 4002)
+INSERT INTO dbo.AMS2_WIP VALUES ('10003', '01', '205P    NAVY', '205P', 'REF-3', '', 'C', 'C00200', 'TWILL200NAVY', '01',
+    180, 600, 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, '20240501', '20240503', '20240506', '20240620', '20240622',
+    '', '', 900, 'Y', 4003)
+GO
+
+INSERT INTO dbo.AMS2_IMPORT VALUES ('10003', '01', 'MSKU1234567', 'EVER GIVEN', 'OC', 'BOL-99881', 'TR-100', 'LC-5500', 'N',
+    'ENT-0001', 'LOT-9', 40, 'SHANGHAI', 'LONG BEACH', '20240615', '20240616', '20240617', '20240620', 'INV-3300',
+    '20240601', 'RC0001', '20240621', '01', 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, 4101)
+GO
+
+INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', ' ', '20240605', 20, 38, 78, 58, 30, 10, 0, 0, 0, 0, 0, 0, 4201)
+INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', 'D', '20240605', 0, 2, 2, 2, 0, 0, 0, 0, 0, 0, 0, 0, 4202)
+GO
+
+INSERT INTO dbo.EDI_NA_XREF VALUES ('100001', '0123456780000', '08', 'BIG STORE', 4301)
+INSERT INTO dbo.EDI_NRMA_COLORS VALUES ('ASH ', '020', 'ASH GREY', 4401)
+INSERT INTO dbo.EDI_NRMA_COLORS VALUES ('NAVY', '410', 'NAVY BLUE', 4402)
+INSERT INTO dbo.EDI_SIZE_XREF VALUES ('61', '01', '01', '03', '00003', 'MEDIUM', 4501)
+INSERT INTO dbo.EDI_SIZE_XREF VALUES ('61', '02', '02', '03', '00032', '32', 4502)
+INSERT INTO dbo.EDI_BUYER_ITEMS VALUES ('100001', 'BS-TEE-ASH-M', '102T    ASH ', '03', 4601)
+INSERT INTO dbo.EDI_UPC VALUES ('012345678905', '61', '102T    ASH ', '03', '020', '00003', 'N', 4701)
+INSERT INTO dbo.EDI_UPC VALUES ('012345678912', '61', '205P    NAVY', '03', '410', '00032', 'A', 4702)
+GO
+
+INSERT INTO dbo.GL_DETAIL VALUES ('1100', 'ACCOUNTS RECEIVABLE', '202405', 'SJ', 2100.00, 0)
+INSERT INTO dbo.GL_DETAIL VALUES ('4000', 'SALES', '202405', 'SJ', 0, 2100.00)
+INSERT INTO dbo.GL_DETAIL VALUES ('1300', 'INVENTORY', '202405', 'PJ', 950.00, 0)
+GO
+
+INSERT INTO dbo.DALREREL_Import_Agreement VALUES ('61', 'Goods are shipped FOB port of origin. Payment by letter of credit.')
+GO
