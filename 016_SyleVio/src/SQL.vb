@@ -6,6 +6,10 @@ Public Class SQL
     Public Enum DatabaseType
         SQL = 0
         ODBC = 1
+        Accounts = 2
+        SqlServer = 3
+        SQLDatabase = 4
+        MSSQL2008 = 5
     End Enum
 
     Private DBFlag, DBConnectionString, DBselectCMD, DBtable, DBError As String
