@@ -39,7 +39,7 @@ AGAIN:
 
 			With GridMain
 
-				RBS.Designer.JanusGrid.RedGrid(GridMain)
+				LANRERO.Designer.JanusGrid.RedGrid(GridMain)
 				.AutoSizeColumns()
 
 				.RootTable.Columns("Color Code").FilterEditType = Janus.Windows.GridEX.FilterEditType.DropDownList

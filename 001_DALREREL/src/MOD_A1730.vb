@@ -39,7 +39,7 @@ AGAIN:
 
             With GridMain
 
-                RBS.Designer.JanusGrid.RedGrid(GridMain)
+                LANRERO.Designer.JanusGrid.RedGrid(GridMain)
                 .AutoSizeColumns()
 
                 ' All four column names must exist in the GetEDI_SIZE_XREF results, because each

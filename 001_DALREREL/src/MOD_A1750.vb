@@ -26,7 +26,7 @@ Module MOD_A1750
 Retry:
         LastView = My.Settings.A1750LastView.Trim
         If LastView = "" Or LastView = "Default" Then
-            RBS.Designer.JanusGrid.RedGrid(GridMain)
+            LANRERO.Designer.JanusGrid.RedGrid(GridMain)
             GridMain.RootTable.Columns("Product ID").FilterEditType = Janus.Windows.GridEX.FilterEditType.Combo
             GridMain.RootTable.Columns("Color").FilterEditType = Janus.Windows.GridEX.FilterEditType.Combo
             GridMain.RootTable.Columns("SIZE BUCKET").FilterEditType = Janus.Windows.GridEX.FilterEditType.Combo

@@ -20,7 +20,7 @@ Module MOD_A1760
 Retry:
         LastView = My.Settings.A1760LastView.Trim
         If LastView = "" Or LastView = "Default" Then
-            RBS.Designer.JanusGrid.RedGrid(GridMain)
+            LANRERO.Designer.JanusGrid.RedGrid(GridMain)
             ' The default layout is saved under the grid's Tag name, so Tag must be set.
             SaveGridLayout(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\DALREREL\" & GridMain.Tag.ToString.Trim & ".gxl", GridMain)
         Else

@@ -30,7 +30,7 @@ Module MOD_A2000
 ' ends only after a successful load, or once the setting reads empty or Default.
 GetView:    currentview = My.Settings.A2000LastView.Trim
             If currentview = "" Or currentview = "Default" Then
-                RBS.Designer.JanusGrid.RedGrid(GridMain)
+                LANRERO.Designer.JanusGrid.RedGrid(GridMain)
 
                 GridMain.AutoSizeColumns()
                 GridMain.RootTable.Columns("Order ID").CellStyle.BackColor = Color.FromArgb(255, 187, 176, 180)

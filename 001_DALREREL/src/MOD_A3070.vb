@@ -31,7 +31,7 @@ Module MOD_A3070
 getview:    currentview = My.Settings.A3070LastView.Trim
             If currentview = "" Or currentview = "Default" Then
 
-                RBS.Designer.JanusGrid.RedGrid(GridMain)
+                LANRERO.Designer.JanusGrid.RedGrid(GridMain)
 
                 GridMain.RootTable.Columns("Cut Number").CellStyle.FontBold = TriState.True
                 GridMain.RootTable.Columns("CUT_STYLE_CLR").Visible = False

@@ -40,7 +40,7 @@ Module MOD_A3510
         While True
 getview:    currentview = My.Settings.A3510LastView.Trim
             If currentview = "" Or currentview = "Default" Then
-                RBS.Designer.JanusGrid.GreenGrid(GridMain)
+                LANRERO.Designer.JanusGrid.GreenGrid(GridMain)
                 ' Index 0 is whichever column the query returns first, so reordering the query's
                 ' columns moves this button.
                 GridMain.RootTable.Columns(0).ButtonStyle = Janus.Windows.GridEX.ButtonStyle.TextBox
