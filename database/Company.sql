@@ -1609,3 +1609,192 @@ GO
 
 INSERT INTO dbo.DALREREL_Import_Agreement VALUES ('61', 'Goods are shipped FOB port of origin. Payment by letter of credit.')
 GO
+
+-- ================================================================ Reports (UCMCP.MCP and VelveTec's Crystal reports)
+-- One procedure per report: MCP runs Report<name> with the values it cuts from its ReportParameters;
+-- the Reflection control's Documents tab runs ReportCostSheet, ReportCutTicket, ReportImportPO and
+-- ReportReturnAuthorization (and GetFabricLots, GetFabricPOs, GetFabricReciepts, GetA5220).
+-- Keys are compared without trailing blanks: a style/color key is 8 + 4 characters.
+
+CREATE PROCEDURE dbo.ReportCostSheet @Style varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING(s.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(s.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Description],
+           SUBSTRING(x.[FABRIC/CLR], 1, 8) AS Material, SUBSTRING(x.[FABRIC/CLR], 9, 4) AS [Material Color],
+           x.[MILL-NAME] AS Vendor, CAST(x.[QTY-PER-UNIT] AS decimal(9,2)) / 100 AS Yield,
+           CAST(x.[UNIT-COST] AS money) / 100 AS [Unit Cost],
+           CAST(x.[QTY-PER-UNIT] * x.[UNIT-COST] AS money) / 10000 AS [Material Cost],
+           CAST(s.[LABOR-COST] AS money) / 100 AS [Labor Cost], CAST(s.[COST-ACTUAL] AS money) / 100 AS [Total Cost],
+           CAST(s.[PRICE-1] AS money) / 100 AS Price
+    FROM dbo.AMS2_STYLES s LEFT JOIN dbo.AMS2_XREF x ON x.[STYLE/CLR] = s.[STYLE/CLR]
+    WHERE RTRIM(SUBSTRING(s.[STYLE/CLR], 1, 8)) = RTRIM(@Style) AND RTRIM(SUBSTRING(s.[STYLE/CLR], 9, 4)) = RTRIM(@Color)
+    ORDER BY x.[FABRIC/CLR]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportOrderConfirmation @Order varchar(12)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT o.[ORDER-NO] AS [Order ID], c.NAME AS Customer, o.PO, o.[ORDER-DATE] AS [Order Date],
+           o.[START-DATE] AS [Start Date], o.[CANCEL-DATE] AS [Cancel Date], o.[SHIP-VIA] AS [Ship Via],
+           l.[LINE-NO] AS Line, SUBSTRING(l.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(l.[STYLE/CLR], 9, 4) AS Color,
+           s.[LONG-DESCR] AS [Description], l.[ORIG-QTY] AS Units, CAST(l.PRICE AS money) / 100 AS Price,
+           CAST(l.[ORIG-QTY] * l.PRICE AS money) / 100 AS Amount
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = l.[STYLE/CLR]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE RTRIM(o.[ORDER-NO]) = RTRIM(@Order)
+    ORDER BY l.[LINE-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportMaterialPO @PO varchar(6)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT p.[PO-NO] AS [Purchase Order], v.NAME AS Supplier, p.[PO-DATE] AS [Order Date], p.[DELIV-DATE] AS [Delivery Date],
+           SUBSTRING(p.[FABRIC/CLR], 1, 8) AS Material, SUBSTRING(p.[FABRIC/CLR], 9, 4) AS Color,
+           f.[FAB-DESCR] AS [Description], f.[FAB-UN-MEAS] AS Unit, p.[QTY-PURCH] AS Purchased, p.[QTY-RECD] AS Received,
+           p.[QTY-PURCH] - p.[QTY-RECD] AS [Open], CAST(f.[FAB-COST] AS money) / 100 AS [Unit Cost],
+           CAST(p.[QTY-PURCH] * f.[FAB-COST] AS money) / 100 AS Amount
+    FROM dbo.AMS2_PO p
+    LEFT JOIN dbo.AMS2_FAB f ON f.[FABRIC/CLR] = p.[FABRIC/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = p.[MILL-NO]
+    WHERE RTRIM(p.[PO-NO]) = RTRIM(@PO)
+    ORDER BY p.[FABRIC/CLR]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportCutTicket @Cut varchar(5)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] AS [Cut Number], w.[SPLIT-NO] AS Split, SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style,
+           SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Description], w.MARKER AS Marker,
+           v.NAME AS Contractor, SUBSTRING(w.[FABRIC/CLR], 1, 8) AS Material, CAST(w.YIELD AS decimal(9,2)) / 100 AS Yield,
+           w.[CUT-DATE] AS [Cut Date], w.[COMPL-DATE] AS [Complete Date], w.[TOTAL-CUT] AS [Total Cut],
+           w.CU1, w.CU2, w.CU3, w.CU4, w.CU5, w.CU6, w.CU7, w.CU8, w.CU9, w.CU10, w.CU11, w.CU12
+    FROM dbo.AMS2_WIP w
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO]
+    WHERE RTRIM(w.[CUT-NO]) = RTRIM(@Cut)
+    ORDER BY w.[SPLIT-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportReturnAuthorization @RA varchar(6)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT r.[RTN-AUTHORIZE-NO] AS [RA Number], r.[CUST-NO] AS Customer, c.NAME AS Name, r.[INVOICE-NO] AS Invoice,
+           r.[RA-DATE] AS [RA Date], r.QTY AS Units, CAST(r.AMOUNT AS money) / 100 AS Amount, r.REASON AS Reason,
+           r.STATUS AS Status
+    FROM dbo.AMS2_RA r LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = r.[CUST-NO]
+    WHERE RTRIM(r.[RTN-AUTHORIZE-NO]) = RTRIM(@RA)
+END
+GO
+
+CREATE PROCEDURE dbo.ReportImportPO @Cut varchar(6), @Split varchar(6) = ''
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] AS [Cut Number], w.[SPLIT-NO] AS Split, v.NAME AS Vendor, SUBSTRING(w.[STYLE/CLR], 1, 8) AS Style,
+           SUBSTRING(w.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Description], w.[TOTAL-CUT] AS Units,
+           CAST(w.[UNIT-COST] AS money) / 100 AS [Unit Cost], CAST(w.[TOTAL-CUT] * w.[UNIT-COST] AS money) / 100 AS Amount,
+           w.[ORIG-COMPL] AS [Ship Date], i.Container, i.Vessel, i.PortOfShipment AS [Port Of Shipment],
+           i.PortOfEntry AS [Port Of Entry], i.LetterOfCredit AS [Letter Of Credit]
+    FROM dbo.AMS2_WIP w
+    LEFT JOIN dbo.AMS2_IMPORT i ON i.[CUT-NO] = w.[CUT-NO] AND i.[SPLIT-NO] = w.[SPLIT-NO]
+    LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+    LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO]
+    WHERE RTRIM(w.[CUT-NO]) = RTRIM(@Cut) AND (RTRIM(@Split) = '' OR RTRIM(w.[SPLIT-NO]) = RTRIM(@Split))
+    ORDER BY w.[SPLIT-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportMaterialInfo @Material varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING(f.[FABRIC/CLR], 1, 8) AS Material, SUBSTRING(f.[FABRIC/CLR], 9, 4) AS Color, f.[FAB-DESCR] AS [Description],
+           f.PATTERN AS Pattern, v.NAME AS Supplier, f.LOCATION AS Location, f.[FAB-UN-MEAS] AS Unit,
+           CAST(f.[FAB-COST] AS money) / 100 AS Cost, f.[FAB-PURCH] AS Purchased, f.[FAB-RECD] AS Received,
+           f.[FAB-CUT] AS Cut, f.[FAB-ISSUED] AS Issued, f.[FAB-ACT-INVEN] AS Inventory, f.[PO-PURCH-TOTAL] AS [Open PO]
+    FROM dbo.AMS2_FAB f LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = f.[MILL-NO]
+    WHERE RTRIM(SUBSTRING(f.[FABRIC/CLR], 1, 8)) = RTRIM(@Material) AND RTRIM(SUBSTRING(f.[FABRIC/CLR], 9, 4)) = RTRIM(@Color)
+    ORDER BY f.LOCATION
+END
+GO
+
+CREATE PROCEDURE dbo.ReportStyleInfo @Style varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING(s.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(s.[STYLE/CLR], 9, 4) AS Color, s.[LONG-DESCR] AS [Description],
+           s.SEASON AS Season, s.DIVISION AS Division, s.[GROUP] AS [Group], s.STATUS AS Status,
+           CAST(s.[PRICE-1] AS money) / 100 AS Price, CAST(s.[COST-ACTUAL] AS money) / 100 AS Cost, s.WEIGHT AS Weight,
+           s.[INV-QTY] AS Inventory, s.[NEXT-DATE-AVAIL] AS [Next Available]
+    FROM dbo.AMS2_STYLES s
+    WHERE RTRIM(SUBSTRING(s.[STYLE/CLR], 1, 8)) = RTRIM(@Style) AND RTRIM(SUBSTRING(s.[STYLE/CLR], 9, 4)) = RTRIM(@Color)
+END
+GO
+
+CREATE PROCEDURE dbo.ReportStyleInfoOrders @Style varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT l.[ORDER-NO] AS [Order ID], l.[LINE-NO] AS Line, c.NAME AS Customer, o.PO, o.[START-DATE] AS [Start Date],
+           o.[CANCEL-DATE] AS [Cancel Date], l.STATUS AS Status, l.[ORIG-QTY] AS Ordered, l.[SHIP-QTY] AS Shipped,
+           l.[ORIG-QTY] - l.[SHIP-QTY] - l.[CO-CX-QTY] - l.[CU-CX-QTY] AS [Open], CAST(l.PRICE AS money) / 100 AS Price
+    FROM dbo.AMS2_LINES l
+    INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE RTRIM(SUBSTRING(l.[STYLE/CLR], 1, 8)) = RTRIM(@Style) AND RTRIM(SUBSTRING(l.[STYLE/CLR], 9, 4)) = RTRIM(@Color)
+    ORDER BY l.[ORDER-NO], l.[LINE-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportStyleInfoWIP @Style varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT w.[CUT-NO] AS [Cut Number], w.[SPLIT-NO] AS Split, v.NAME AS Contractor, w.STATUS AS Status,
+           w.[TOTAL-CUT] AS [Total Cut], w.[CUT-DATE] AS [Cut Date], w.[COMPL-DATE] AS [Complete Date],
+           w.[IMPORT-FLAG] AS Import
+    FROM dbo.AMS2_WIP w LEFT JOIN PUB.dbo.ALNETO_VENDOR v ON v.[ACCOUNT-NO] = w.[CONTR-NO]
+    WHERE RTRIM(SUBSTRING(w.[STYLE/CLR], 1, 8)) = RTRIM(@Style) AND RTRIM(SUBSTRING(w.[STYLE/CLR], 9, 4)) = RTRIM(@Color)
+    ORDER BY w.[CUT-NO], w.[SPLIT-NO]
+END
+GO
+
+CREATE PROCEDURE dbo.ReportStyleInfoInventory @Style varchar(8), @Color varchar(4)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT SUBSTRING(s.[STYLE/CLR], 1, 8) AS Style, SUBSTRING(s.[STYLE/CLR], 9, 4) AS Color, s.[INV-QTY] AS Total,
+           z.S1, s.INV1, z.S2, s.INV2, z.S3, s.INV3, z.S4, s.INV4, z.S5, s.INV5, z.S6, s.INV6,
+           z.S7, s.INV7, z.S8, s.INV8, z.S9, s.INV9, z.S10, s.INV10, z.S11, s.INV11, z.S12, s.INV12
+    FROM dbo.AMS2_STYLES s LEFT JOIN dbo.AMS2_SIZES z ON z.[SIZE SCALE] = s.[SIZE-SCALE]
+    WHERE RTRIM(SUBSTRING(s.[STYLE/CLR], 1, 8)) = RTRIM(@Style) AND RTRIM(SUBSTRING(s.[STYLE/CLR], 9, 4)) = RTRIM(@Color)
+END
+GO
+
+-- Reports bar item MPC242 "ORDERS ON HOLD FILE".
+CREATE PROCEDURE dbo.ReportMPC242
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT o.[ORDER-NO] AS [Order ID], o.[CUST-NO] AS Customer, c.NAME AS Name, o.PO, o.[ORDER-DATE] AS [Order Date],
+           o.[START-DATE] AS [Start Date], o.[CANCEL-DATE] AS [Cancel Date], SUM(l.[ORIG-QTY]) AS Units,
+           CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS Dollars
+    FROM dbo.AMS2_ORDERS o
+    INNER JOIN dbo.AMS2_LINES l ON l.[ORDER-NO] = o.[ORDER-NO]
+    LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    WHERE o.STATUS = 'H'
+    GROUP BY o.[ORDER-NO], o.[CUST-NO], c.NAME, o.PO, o.[ORDER-DATE], o.[START-DATE], o.[CANCEL-DATE]
+    ORDER BY o.[ORDER-NO]
+END
+GO

@@ -4,7 +4,7 @@ Imports A1100
 Imports ZenvoMex.Profiler
 Imports DALREREL.FileControl
 Imports SyleVio
-Imports RBSPhoto
+Imports LANREROPhoto
 Imports System.Net.Mail
 Imports System.Net.Mime
 Imports A6150

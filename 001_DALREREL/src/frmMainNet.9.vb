@@ -1,7 +1,7 @@
 Imports A1750.MOD_A1750
 Imports VelveTec
-Imports RBSPhoto
-Imports RBSPhoto.FrmMain
+Imports LANREROPhoto
+Imports LANREROPhoto.FrmMain
 
 Partial Public Class frmMainNet
     Inherits System.Windows.Forms.Form
@@ -43,7 +43,7 @@ Partial Public Class frmMainNet
                 Select Case UCGridMain1.GetWhat
                     Case "A1100"
                         ' Each command creates a new photo window; earlier ones stay open.
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         ' The photo key is 12 characters: the ID is padded or cut to 8, then the
                         ' colour to 4. "TEE1" and "RED" give "TEE1    RED ". A DBNull cell cannot
                         ' convert to String and throws here.
@@ -55,21 +55,21 @@ Partial Public Class frmMainNet
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "A1400"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Product ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1400"
                         obj.Show()
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "A6150"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Material ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A6150"
                         obj.Show()
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "I3080"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         ' I3080 rows take the 8-character slot from the Style column but look the
                         ' photo up under program A1100, the same as style rows.
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Style"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
@@ -81,28 +81,28 @@ Partial Public Class frmMainNet
             Case "CommandPicture"
                 Select Case UCGridMain1.GetWhat
                     Case "A1100"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Product ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1100"
                         obj.Show()
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "A1400"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Product ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1400"
                         obj.Show()
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "A6150"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Material ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A6150"
                         obj.Show()
                         obj.PictureType = "P"
                         obj.ShowPicture()
                     Case "I3080"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Style"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1100"
                         obj.Show()
@@ -113,21 +113,21 @@ Partial Public Class frmMainNet
             Case "CommandSketch"
                 Select Case UCGridMain1.GetWhat
                     Case "A1100"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Product ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1100"
                         obj.Show()
                         obj.PictureType = "S"
                         obj.ShowPicture()
                     Case "A1400"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Product ID"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1400"
                         obj.Show()
                         obj.PictureType = "S"
                         obj.ShowPicture()
                     Case "I3080"
-                        Dim obj As New RBSPhoto.FrmMain
+                        Dim obj As New LANREROPhoto.FrmMain
                         obj.HPMainFieldValue = LSet(UCGridMain1.GridEXMain.GetValue("Style"), 8) + LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4)
                         obj.HPProgramName = "A1100"
                         obj.Show()

@@ -99,7 +99,7 @@ Partial Public Class VBFORM
 
     Private Sub PICTUREPictureBox_Click(ByVal sender As System.Object, _
                                  ByVal e As System.EventArgs) Handles PICTUREPictureBox.Click, SKETCHPictureBox.Click
-        Dim frmphoto As New RBSPhoto.FrmMain
+        Dim frmphoto As New LANREROPhoto.FrmMain
         Dim whatphoto As String
         frmphoto.StartPosition = FormStartPosition.CenterScreen
         ' The photo key is the style padded or cut to 8 characters, then the color padded or cut
