@@ -1,0 +1,163 @@
+' Stand-in for the Janus GridEX exporter and print document, written for this project. The exporter
+' writes an Excel 2003 XML spreadsheet (Excel opens it, also when the file is named .xls); the print
+' document prints the grid's lines as a table, with the page header and footer texts.
+Imports System.ComponentModel
+Imports System.Drawing.Printing
+
+Namespace Janus.Windows.GridEX.Export
+
+    Public Class GridEXExporter
+        Inherits Component
+
+        Public Property GridEX As GridEX
+        Public Property IncludeChildTables As Boolean
+        Public Property IncludeFormatStyle As Boolean = True
+        Public Property SheetName As String = "Sheet1"
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        ''' <summary>Writes the visible columns and the shown lines as an XML spreadsheet.</summary>
+        Public Sub Export(ByVal stream As IO.Stream)
+            Dim cols As List(Of GridEXColumn) = GridEX.RootTable.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
+            Dim w As New IO.StreamWriter(stream, New System.Text.UTF8Encoding(False))
+            w.WriteLine("<?xml version=""1.0""?>")
+            w.WriteLine("<?mso-application progid=""Excel.Sheet""?>")
+            w.WriteLine("<Workbook xmlns=""urn:schemas-microsoft-com:office:spreadsheet"" xmlns:ss=""urn:schemas-microsoft-com:office:spreadsheet"">")
+            w.WriteLine("<Styles><Style ss:ID=""h""><Font ss:Bold=""1""/></Style></Styles>")
+            w.WriteLine("<Worksheet ss:Name=""" & Esc(SheetName) & """><Table>")
+            w.Write("<Row>")
+            For Each c As GridEXColumn In cols
+                w.Write("<Cell ss:StyleID=""h""><Data ss:Type=""String"">" & Esc(c.Caption) & "</Data></Cell>")
+            Next
+            w.WriteLine("</Row>")
+            For i As Integer = 0 To GridEX.RowCount - 1
+                Dim r As GridEXRow = GridEX.GetRow(i)
+                GridEX.LoadLine(r)
+                w.Write("<Row>")
+                If r.RowType = RowType.GroupHeader Then
+                    w.Write("<Cell ss:StyleID=""h""><Data ss:Type=""String"">" & Esc(r.GroupCaption) & "</Data></Cell>")
+                Else
+                    For Each c As GridEXColumn In cols
+                        Dim v As Object = r.Cells(c).Value
+                        Dim num As Boolean = v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso IsNumeric(v)
+                        Dim s As String = If(num, Convert.ToString(v, Globalization.CultureInfo.InvariantCulture), r.Cells(c).Text)
+                        w.Write("<Cell><Data ss:Type=""" & If(num, "Number", "String") & """>" & Esc(s) & "</Data></Cell>")
+                    Next
+                End If
+                w.WriteLine("</Row>")
+            Next
+            w.WriteLine("</Table></Worksheet></Workbook>")
+            w.Flush()
+        End Sub
+
+        Private Shared Function Esc(ByVal s As String) As String
+            Return System.Security.SecurityElement.Escape(If(s, ""))
+        End Function
+    End Class
+End Namespace
+
+Namespace Janus.Windows.GridEX
+
+    Public Class GridEXPrintDocument
+        Inherits PrintDocument
+        Private _line As Integer
+
+        Public Property GridEX As GridEX
+        Public Property PrintCollapsedRows As Boolean = True
+        Public Property PrintHierarchical As Boolean
+        Public Property TranslateSystemColors As Boolean
+        Public Property RepeatHeaders As Boolean = True
+        Public Property FitColumns As FitColumnsMode
+        Public Property HeaderDistance As Integer = 10
+        Public Property FooterDistance As Integer = 10
+        Public Property PageHeaderLeft As String = ""
+        Public Property PageHeaderCenter As String = ""
+        Public Property PageHeaderRight As String = ""
+        Public Property PageFooterLeft As String = ""
+        Public Property PageFooterCenter As String = ""
+        Public Property PageFooterRight As String = ""
+        Public Property PageHeaderFormatStyle As New GridEXFormatStyle
+        Public Property PageFooterFormatStyle As New GridEXFormatStyle
+        ''' <summary>The page being printed (1-based).</summary>
+        Public ReadOnly Property Page As Integer
+        Public ReadOnly Property TotalPages As Integer
+
+        Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
+            _line = 0
+            _Page = 0
+            _TotalPages = 0
+            MyBase.OnBeginPrint(e)
+        End Sub
+
+        ''' <summary>Raises PrintPage (handlers set the header and footer texts), then prints the next lines.</summary>
+        Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
+            _Page += 1
+            MyBase.OnPrintPage(e)
+            Dim g As Graphics = e.Graphics
+            Dim m As Rectangle = e.MarginBounds
+            Dim f As Font = If(GridEX Is Nothing OrElse GridEX.Font Is Nothing, SystemFonts.DefaultFont, GridEX.Font)
+            Dim bold As New Font(f, FontStyle.Bold)
+            Dim lh As Integer = CInt(f.GetHeight(g)) + 4
+            Dim top As Integer = m.Top
+            DrawThree(g, bold, m.Left, m.Right, m.Top - HeaderDistance - lh, PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
+            DrawThree(g, f, m.Left, m.Right, m.Bottom + FooterDistance, PageFooterLeft, PageFooterCenter, PageFooterRight)
+            If GridEX Is Nothing Then Return
+            Dim cols As List(Of GridEXColumn) = GridEX.RootTable.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
+            Dim total As Integer = Math.Max(1, cols.Sum(Function(c) c.Width))
+            Dim scale As Double = If(FitColumns <> FitColumnsMode.NoFit OrElse total > m.Width, m.Width / total, 1.0)
+            If _line = 0 OrElse RepeatHeaders Then
+                DrawRow(g, bold, cols, scale, m.Left, top, lh, Function(c) c.Caption, Color.Gainsboro)
+                top += lh
+            End If
+            While _line < GridEX.RowCount AndAlso top + lh <= m.Bottom
+                Dim r As GridEXRow = GridEX.GetRow(_line)
+                GridEX.LoadLine(r)
+                _line += 1
+                If r.RowType = RowType.GroupHeader Then
+                    g.FillRectangle(Brushes.LightGray, m.Left, top, CInt(total * scale), lh)
+                    g.DrawString(r.GroupCaption, bold, Brushes.Black, m.Left + 2 + r.Indent * 10, top + 2)
+                Else
+                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols, scale, m.Left, top, lh, Function(c) r.Cells(c).Text, Color.Empty)
+                End If
+                top += lh
+            End While
+            e.HasMorePages = _line < GridEX.RowCount
+            If Not e.HasMorePages Then _TotalPages = _Page
+        End Sub
+
+        Private Shared Sub DrawRow(ByVal g As Graphics, ByVal f As Font, ByVal cols As List(Of GridEXColumn), ByVal scale As Double,
+                                   ByVal x As Integer, ByVal y As Integer, ByVal h As Integer, ByVal text As Func(Of GridEXColumn, String), ByVal back As Color)
+            For Each c As GridEXColumn In cols
+                Dim w As Integer = CInt(c.Width * scale)
+                Dim box As New Rectangle(x, y, w, h)
+                If back <> Color.Empty Then
+                    Using b As New SolidBrush(back)
+                        g.FillRectangle(b, box)
+                    End Using
+                End If
+                g.DrawRectangle(Pens.Gray, box)
+                Using sf As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+                    g.DrawString(text(c), f, Brushes.Black, New RectangleF(x + 2, y + 2, w - 4, h - 2), sf)
+                End Using
+                x += w
+            Next
+        End Sub
+
+        Private Shared Sub DrawThree(ByVal g As Graphics, ByVal f As Font, ByVal left As Integer, ByVal right As Integer, ByVal y As Integer,
+                                     ByVal l As String, ByVal c As String, ByVal r As String)
+            Dim box As New RectangleF(left, y, right - left, f.GetHeight(g) + 2)
+            Using sf As New StringFormat
+                g.DrawString(l, f, Brushes.Black, box, sf)
+                sf.Alignment = StringAlignment.Center
+                g.DrawString(c, f, Brushes.Black, box, sf)
+                sf.Alignment = StringAlignment.Far
+                g.DrawString(r, f, Brushes.Black, box, sf)
+            End Using
+        End Sub
+    End Class
+End Namespace
