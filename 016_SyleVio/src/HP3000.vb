@@ -111,7 +111,7 @@ Public Class HP3000
         Else
             c_w = 0
         End If
-        FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, 0, r_n, c_l, b_a, f_a, RowNumber)
+        FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, d_l, r_n, c_l, b_a, f_a, RowNumber)
         STATUS_AREA = FM_STATUS_AREA(d_l)
         DBput = FM_STATUS_AREA(d_l)
     End Function
@@ -142,7 +142,7 @@ Public Class HP3000
         Else
             c_w = 0
         End If
-        FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, 0, r_n, c_l, b_a, f_a, RowNumber)
+        FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, d_l, r_n, c_l, b_a, f_a, RowNumber)
         STATUS_AREA = FM_STATUS_AREA(d_l)
         DBupdate = FM_STATUS_AREA(d_l)
     End Function
@@ -285,7 +285,7 @@ Public Class HP3000
             Case 3
             Case 4
                 '/# MODE 4 READ DIRECT #/;
-                FillFMDataset(FMTableName, " SELECT" & ITEM & " FROM " & FMTableName & " WHERE [RECORD-LOC]=" & Val(CHAIN), c_w)
+                FillFMDataset(FMTableName, " SELECT " & ITEM & " FROM " & FMTableName & " WHERE [RECORD-LOC]=" & Val(CHAIN), c_w)
                 If Not c_w = 17 Then
                     RowNumber = 1
                     c_l = FM.Tables(FMTableName).Rows.Count
@@ -355,7 +355,7 @@ Public Class HP3000
             Case 1
             Case 2
                 If RowNumber = 0 And c_l = 0 Then
-                    Call FillFMDataset(FMTableName, " SELECT" & ITEM & " FROM" & FMTableName, c_w)
+                    Call FillFMDataset(FMTableName, " SELECT " & ITEM & " FROM " & FMTableName, c_w)
                     If Not c_w = 17 Then
                         RowNumber = 1
                         c_l = FM.Tables(FMTableName).Rows.Count
@@ -368,7 +368,7 @@ Public Class HP3000
             Case 3
             Case 4
                 '/# MODE 4 READ DIRECT #/;
-                FillFMDataset(FMTableName, " SELECT" & ITEM & " FROM" & FMTableName & " WHERE [RECORD-LOC]=" & Val(CHAIN), c_w)
+                FillFMDataset(FMTableName, " SELECT " & ITEM & " FROM " & FMTableName & " WHERE [RECORD-LOC]=" & Val(CHAIN), c_w)
                 If Not c_w = 17 Then RowNumber = 1 : c_l = FM.Tables(FMTableName).Rows.Count
             Case 5
                 '/# MODE 5 READ NEXT #/;
@@ -501,7 +501,7 @@ Public Class HP3000
             Case 1
             Case 2
                 If RowNumber = 0 And c_l = 0 Then
-                    Call FillFMDataset(FMTableName, " SELECT " & ITEM & " FROM" & FMTableName, c_w)
+                    Call FillFMDataset(FMTableName, " SELECT " & ITEM & " FROM " & FMTableName, c_w)
                     If Not c_w = 17 Then
                         RowNumber = 1
                         c_l = FM.Tables(FMTableName).Rows.Count

@@ -675,8 +675,7 @@ Namespace SqlServer
 
         Private Function DeclType(r As SqliteDataReader, k As Integer) As String
             Try
-                Dim tb = r.GetSchemaTable()
-                Return Convert.ToString(tb.Rows(k)("DataTypeName"))
+                Return r.GetDataTypeName(k)
             Catch
                 Return ""
             End Try

@@ -1,0 +1,68 @@
+Imports Xunit
+
+' SyleVio.HP3000 (the TurboIMAGE calls over the SQL mirror tables, on the SqlServer stand-in) and
+' SyleVio.ODBC (the HP3000 over ODBC, on the stand-in driver of stubs/HP3000: ODBCSYSINI must name
+' stubs/HP3000/bin, made by stubs/HP3000/setup.sh).
+Public Class HP3000Tests
+
+    Private Shared Sub UseCompanyHS61()
+        Dim port = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
+        ' The setter saves it in the test's user.config, so it is set on every run (port as SqlServerTests).
+        ZenvoMex.Profiler.SQLServerName = If(String.IsNullOrEmpty(port), "127.0.0.1", "127.0.0.1," & port)
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "HS61")
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", "HS61")
+        SaveSetting("DALREREL", "CompanySettings1", "HPODBCType", "ODBCse")
+        SaveSetting("DALREREL", "CompanySettings1", "HPIPAddress", "127.0.0.1")
+        SaveSetting("DALREREL", "CompanySettings1", "HPAccount", "HS61")
+        SaveSetting("DALREREL", "CompanySettings1", "HPGroup", "PUB")
+        SaveSetting("DALREREL", "CompanySettings1", "HPSession", "MGR")
+    End Sub
+
+    <Fact>
+    Public Sub DBfindDBgetNextAndDBupdateChangeTheMirrorRecord()
+        UseCompanyHS61()
+        ' Fail here rather than in a message box of HP3000 when the stand-in is not answering.
+        ' HP3000 pads each text item to the column's MaxLength, so the stand-in must report varchar(8).
+        Dim schema As New DataTable
+        Call New System.Data.SqlClient.SqlDataAdapter("SELECT * FROM AMS2_FAB", ZenvoMex.Profiler.SQLConnection).FillSchema(schema, SchemaType.Source)
+        Assert.Equal(8, schema.Columns("FAB-DESCR").MaxLength)
+        Const Base = "  AMS2;", DSet = "01FAB"
+        Dim hp As New SyleVio.HP3000
+        Dim status As String = "", buffer As String = "", again As String = ""
+        hp.DBOPEN(Base, "", 1, status)
+
+        Assert.StartsWith("00000", hp.DBfind(Base, DSet, 1, status, "FABRIC", "TWILL200"))
+        Assert.StartsWith("00000", hp.DBget(Base, DSet, 5, status, "*", buffer, "FABRIC"))
+        ' HOUSE (2), FABRIC/CLR (12), then FAB-DESCR (8) in the record buffer.
+        Assert.Equal("61TWILL200NAVY", buffer.Substring(0, 14))
+        Assert.StartsWith("00000", hp.DBupdate(Base, DSet, 1, status, "*", buffer.Substring(0, 14) & LSet("TWILLX", 8) & buffer.Substring(22)))
+
+        hp.DBfind(Base, DSet, 1, status, "FABRIC", "TWILL200")
+        hp.DBget(Base, DSet, 5, status, "*", again, "FABRIC")
+        Assert.Equal("TWILLX  ", again.Substring(14, 8))
+        Assert.Equal(15, CInt(hp.DBget(Base, DSet, 5, status, "*", again, "FABRIC").Substring(0, 5)))
+        hp.DBupdate(Base, DSet, 1, status, "*", buffer)
+        hp.DBCLOSE(Base, DSet, 1, status)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectHPAndRunAnAMS2TableStatement()
+        UseCompanyHS61()
+        Using cn As New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)
+            cn.Open()
+        End Using
+        Dim hp As New SyleVio.ODBC
+        hp.ConnectHP()
+        Assert.True(hp.Connected)
+        hp.DBupdate(" UPDATE AMS2.TABLE SET LITERAL='NET 60 DAYS NET' WHERE RECORD_LOC='+0000000000000000102'")
+        Assert.Equal("", hp._Error)
+        Dim reader = hp.GetDataReader("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY='0302'")
+        Assert.True(reader.Read())
+        Assert.Equal("NET 60 DAYS NET", reader.GetString(0))
+        reader.Close()
+        hp.DBupdate(" UPDATE AMS2.TABLE SET LITERAL='NET 60 DAYS' WHERE RECORD_LOC='+0000000000000000102'")
+        hp.CloseHP()
+    End Sub
+
+End Class
