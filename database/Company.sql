@@ -132,6 +132,8 @@ CREATE TABLE dbo.AMS2_PO (
 )
 GO
 
+-- Styles (products) in the item order of the HP set, as A1100's ShowStyleInfo lists them.
+-- Money in cents, WEIGHT in hundredths.
 CREATE TABLE dbo.AMS2_STYLES (
     HOUSE varchar(2) NOT NULL,
     [STYLE/CLR] varchar(12) NOT NULL,
@@ -143,25 +145,49 @@ CREATE TABLE dbo.AMS2_STYLES (
     SEASON varchar(2) NOT NULL,
     DIVISION varchar(2) NOT NULL,
     [COOR-GRP] varchar(2) NOT NULL,
+    [PROJ-SALES] int NOT NULL,
     CATEGORY varchar(2) NOT NULL,
-    [GROUP] varchar(2) NOT NULL,
-    STATUS varchar(2) NOT NULL,
-    STYLE varchar(8) NOT NULL,
-    [SIZE-SCALE] varchar(2) NOT NULL,
-    [PROJ-SCALE] varchar(2) NOT NULL,
-    [LEAD-TIME] varchar(2) NOT NULL,
-    [OUT-OF-STOCK] varchar(2) NOT NULL,
-    [PRICE-1] int NOT NULL,
-    [COST-ACTUAL] int NOT NULL,
-    [FAB-COST] int NOT NULL,
-    [LABOR-COST] int NOT NULL,
-    WEIGHT int NOT NULL,
-    [INV-QTY] int NOT NULL,
     INV1 int NOT NULL, INV2 int NOT NULL, INV3 int NOT NULL, INV4 int NOT NULL, INV5 int NOT NULL,
     INV6 int NOT NULL, INV7 int NOT NULL, INV8 int NOT NULL, INV9 int NOT NULL, INV10 int NOT NULL,
     INV11 int NOT NULL, INV12 int NOT NULL,
+    [CURR-ORDERS] int NOT NULL,
+    [GROUP] varchar(2) NOT NULL,
+    [CURR-CUTS] int NOT NULL,
+    [COST-ACTUAL] int NOT NULL,
+    STATUS varchar(2) NOT NULL,
+    STYLE varchar(8) NOT NULL,
+    [PLAN-CUT] int NOT NULL,
+    [SIZE-SCALE] varchar(2) NOT NULL,
+    [PRICE-1] int NOT NULL,
+    [LABOR-COST] int NOT NULL,
+    [PROJ-SCALE] varchar(2) NOT NULL,
+    [PROJ-UNITS] int NOT NULL,
+    [HOLD-FROM-ALLOC] varchar(2) NOT NULL,
+    [OUT-OF-STOCK] varchar(2) NOT NULL,
+    [VALID-SIZES] varchar(12) NOT NULL,
+    [KEY-SIZES] varchar(12) NOT NULL,
     [NEXT-DATE-AVAIL] varchar(8) NOT NULL,
+    WEIGHT int NOT NULL,
+    [COMM-RATE] int NOT NULL,
+    [ACCUM-CUTS] int NOT NULL,
+    [ACCUM-ORDS] int NOT NULL,
+    [INV-QTY] int NOT NULL,
+    [RESTART-FLAG] int NOT NULL,
+    CODE varchar(2) NOT NULL,
+    [ORIG-QTY] int NOT NULL,
     [CONTR-NO] varchar(6) NOT NULL,
+    [OVERSELL-PCT] smallint NOT NULL,
+    [LEAD-TIME] varchar(2) NOT NULL,
+    [IMPORT-FLAG] varchar(2) NOT NULL,
+    [STYLE-GRP] varchar(2) NOT NULL,
+    [COMM-CODE] varchar(2) NOT NULL,
+    [WIP-TRACK-FLAG] varchar(2) NOT NULL,
+    [ACCUM-RCTS] int NOT NULL,
+    [SPEC-PRICE] int NOT NULL,
+    [FAB-COST] int NOT NULL,
+    [CURR-SHIPPED] int NOT NULL,
+    RETURNS int NOT NULL,
+    FILLER20 varchar(20) NOT NULL,
     [RECORD-LOC] bigint NOT NULL UNIQUE
 )
 GO
@@ -404,20 +430,180 @@ CREATE TABLE dbo.DALREREL_Import_Agreement (
 )
 GO
 
--- Contractors, as the Today WIP queries name them.
+-- Contractors, as the Today WIP queries name them: code table 12 of the company, which TELRENOR
+-- keeps with one row per contractor (key '12' + ACCOUNT-NO, literal NAME; table 34 holds the
+-- material vendors the same way), so the view stays inside the company catalog.
 CREATE VIEW dbo.CONTRACTORS AS
-SELECT [ACCOUNT-NO] AS [CONTR-NO], NAME FROM PUB.dbo.ALNETO_VENDOR WHERE [VENDOR-TYPE] = 'C'
+SELECT SUBSTRING([TABLE-KEY], 3, 6) AS [CONTR-NO], [LITERAL] AS NAME
+FROM dbo.AMS2_TABLE WHERE SUBSTRING([TABLE-KEY], 1, 2) = '12'
+GO
+
+-- ================================================================ views of Today's WIP (UCTodayWIP)
+-- A cut belongs to the month of its completion date: YEARMONTH is that yyyyMM as a number (the
+-- dashboard compares it with an unquoted number). Open WIP: the cuts whose STATUS is not D
+-- (delivered), STATUS A planning, B being issued, C contracting. Delivered WIP: the receipts
+-- (AMS2_WIPREC) with STATUS = REC-CODE: blank first quality, D damaged, S second, I incomplete,
+-- L lost. CANCEL is the completion date: datetime in the contractor views, 'yyyy-MM-dd' text in
+-- the day views (the calendar appends a time to it).
+
+CREATE VIEW dbo.[TODAY CONTRACTOR OPEN] AS
+SELECT w.[CONTR-NO], c.NAME, w.[CUT-NO], w.STATUS, w.[TOTAL-CUT] AS UNITS,
+       CAST(w.[TOTAL-CUT] * w.[UNIT-COST] AS money) / 100 AS COST,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH,
+       CASE WHEN w.[COMPL-DATE] > '19000101' THEN CONVERT(datetime, SUBSTRING(w.[COMPL-DATE], 1, 4) + '-' +
+            SUBSTRING(w.[COMPL-DATE], 5, 2) + '-' + SUBSTRING(w.[COMPL-DATE], 7, 2), 120) END AS CANCEL
+FROM dbo.AMS2_WIP w LEFT JOIN dbo.CONTRACTORS c ON c.[CONTR-NO] = w.[CONTR-NO]
+WHERE w.STATUS <> 'D'
+GO
+
+CREATE VIEW dbo.[TODAY CONTRACTOR DELIVERED] AS
+SELECT w.[CONTR-NO], c.NAME, r.[CUT-NO], r.[REC-CODE] AS STATUS,
+       r.S1 + r.S2 + r.S3 + r.S4 + r.S5 + r.S6 + r.S7 + r.S8 + r.S9 + r.S10 + r.S11 + r.S12 AS UNITS,
+       CAST((r.S1 + r.S2 + r.S3 + r.S4 + r.S5 + r.S6 + r.S7 + r.S8 + r.S9 + r.S10 + r.S11 + r.S12)
+            * w.[UNIT-COST] AS money) / 100 AS COST,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH,
+       CASE WHEN w.[COMPL-DATE] > '19000101' THEN CONVERT(datetime, SUBSTRING(w.[COMPL-DATE], 1, 4) + '-' +
+            SUBSTRING(w.[COMPL-DATE], 5, 2) + '-' + SUBSTRING(w.[COMPL-DATE], 7, 2), 120) END AS CANCEL
+FROM dbo.AMS2_WIPREC r
+INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
+LEFT JOIN dbo.CONTRACTORS c ON c.[CONTR-NO] = w.[CONTR-NO]
+GO
+
+CREATE VIEW dbo.[TODAY DAY WIP OPEN] AS
+SELECT w.STATUS, w.[TOTAL-CUT] AS UNITS, CAST(w.[TOTAL-CUT] * w.[UNIT-COST] AS money) / 100 AS COST,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH,
+       SUBSTRING(w.[COMPL-DATE], 1, 4) + '-' + SUBSTRING(w.[COMPL-DATE], 5, 2) + '-' + SUBSTRING(w.[COMPL-DATE], 7, 2) AS CANCEL
+FROM dbo.AMS2_WIP w
+WHERE w.STATUS <> 'D' AND w.[COMPL-DATE] > '19000101'
+GO
+
+CREATE VIEW dbo.[TODAY DAY WIP DELIVERED] AS
+SELECT r.[REC-CODE] AS STATUS,
+       r.S1 + r.S2 + r.S3 + r.S4 + r.S5 + r.S6 + r.S7 + r.S8 + r.S9 + r.S10 + r.S11 + r.S12 AS UNITS,
+       CAST((r.S1 + r.S2 + r.S3 + r.S4 + r.S5 + r.S6 + r.S7 + r.S8 + r.S9 + r.S10 + r.S11 + r.S12)
+            * w.[UNIT-COST] AS money) / 100 AS COST,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH,
+       SUBSTRING(w.[COMPL-DATE], 1, 4) + '-' + SUBSTRING(w.[COMPL-DATE], 5, 2) + '-' + SUBSTRING(w.[COMPL-DATE], 7, 2) AS CANCEL
+FROM dbo.AMS2_WIPREC r
+INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
+WHERE w.[COMPL-DATE] > '19000101'
+GO
+
+-- Open and delivered units and cost of each contractor (KIND O open, R received).
+CREATE VIEW dbo.[TODAY WIP MOVES] AS
+SELECT 'O' AS KIND, [CONTR-NO], STATUS, UNITS, COST, YEARMONTH FROM dbo.[TODAY CONTRACTOR OPEN]
+UNION ALL
+SELECT 'R' AS KIND, [CONTR-NO], STATUS, UNITS, COST, YEARMONTH FROM dbo.[TODAY CONTRACTOR DELIVERED]
+GO
+
+CREATE VIEW dbo.[TOP CONTRACTOR UNITS] AS
+SELECT c.NAME, SUM(CASE WHEN m.KIND = 'O' THEN m.UNITS ELSE 0 END) AS [OPEN],
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS NOT IN ('D', 'S', 'L', 'I') THEN m.UNITS ELSE 0 END) AS FIRSTS,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'D' THEN m.UNITS ELSE 0 END) AS DAMAGES,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'S' THEN m.UNITS ELSE 0 END) AS SECONDS,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'L' THEN m.UNITS ELSE 0 END) AS LOST,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'I' THEN m.UNITS ELSE 0 END) AS INCOMPLETE,
+       m.[CONTR-NO], m.YEARMONTH
+FROM dbo.[TODAY WIP MOVES] m INNER JOIN dbo.CONTRACTORS c ON c.[CONTR-NO] = m.[CONTR-NO]
+GROUP BY c.NAME, m.[CONTR-NO], m.YEARMONTH
+GO
+
+CREATE VIEW dbo.[TOP CONTRACTOR COSTS] AS
+SELECT c.NAME, SUM(CASE WHEN m.KIND = 'O' THEN m.COST ELSE CAST(0 AS money) END) AS [OPEN],
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS NOT IN ('D', 'S', 'L', 'I') THEN m.COST ELSE CAST(0 AS money) END) AS FIRSTS,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'D' THEN m.COST ELSE CAST(0 AS money) END) AS DAMAGES,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'S' THEN m.COST ELSE CAST(0 AS money) END) AS SECONDS,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'L' THEN m.COST ELSE CAST(0 AS money) END) AS LOST,
+       SUM(CASE WHEN m.KIND = 'R' AND m.STATUS = 'I' THEN m.COST ELSE CAST(0 AS money) END) AS INCOMPLETE,
+       m.[CONTR-NO], m.YEARMONTH
+FROM dbo.[TODAY WIP MOVES] m INNER JOIN dbo.CONTRACTORS c ON c.[CONTR-NO] = m.[CONTR-NO]
+GROUP BY c.NAME, m.[CONTR-NO], m.YEARMONTH
+GO
+
+-- WIP detail by size (key CUT_STYLE_CLR = CUT-NO + STYLE/CLR, as the header query builds it).
+CREATE VIEW dbo.[TODAY WIP DETAIL CUT] AS
+SELECT w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR, 'CUT' AS DESCR, w.STATUS,
+       w.CU1 AS S1, w.CU2 AS S2, w.CU3 AS S3, w.CU4 AS S4, w.CU5 AS S5, w.CU6 AS S6,
+       w.CU7 AS S7, w.CU8 AS S8, w.CU9 AS S9, w.CU10 AS S10, w.CU11 AS S11, w.CU12 AS S12,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH, ' ' AS [REC-CODE]
+FROM dbo.AMS2_WIP w
+GO
+
+CREATE VIEW dbo.[TODAY WIP DETAIL FIRST] AS
+SELECT r.[CUT-NO] + r.[STYLE/CLR] AS CUT_STYLE_CLR, 'FIRST QUALITY' AS DESCR, w.STATUS,
+       r.S1, r.S2, r.S3, r.S4, r.S5, r.S6, r.S7, r.S8, r.S9, r.S10, r.S11, r.S12,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH, r.[REC-CODE]
+FROM dbo.AMS2_WIPREC r INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
+WHERE r.[REC-CODE] NOT IN ('D', 'S', 'L', 'I')
+GO
+
+CREATE VIEW dbo.[TODAY WIP DETAIL SECOND] AS
+SELECT r.[CUT-NO] + r.[STYLE/CLR] AS CUT_STYLE_CLR, 'SECOND QUALITY' AS DESCR, w.STATUS,
+       r.S1, r.S2, r.S3, r.S4, r.S5, r.S6, r.S7, r.S8, r.S9, r.S10, r.S11, r.S12,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH, r.[REC-CODE]
+FROM dbo.AMS2_WIPREC r INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
+WHERE r.[REC-CODE] IN ('D', 'S', 'L', 'I')
+GO
+
+-- Cuts of the month by style/color and by customer (the lines the cuts are allocated to).
+-- DOLLARS: units at the style price (lines: at the line price); COST: at the cut's unit cost.
+CREATE VIEW dbo.[TOP STYLE COLOR] AS
+SELECT SUBSTRING(w.[STYLE/CLR], 1, 8) AS STYLE, SUBSTRING(w.[STYLE/CLR], 9, 4) AS COLOR, s.[DESCR-2],
+       SUM(w.[TOTAL-CUT]) AS UNITS, CAST(SUM(w.[TOTAL-CUT] * w.[UNIT-COST]) AS money) / 100 AS COST,
+       CAST(SUM(w.[TOTAL-CUT] * s.[PRICE-1]) AS money) / 100 AS DOLLARS,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH
+FROM dbo.AMS2_WIP w LEFT JOIN dbo.AMS2_STYLES s ON s.[STYLE/CLR] = w.[STYLE/CLR]
+GROUP BY SUBSTRING(w.[STYLE/CLR], 1, 8), SUBSTRING(w.[STYLE/CLR], 9, 4), s.[DESCR-2],
+         CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int)
+GO
+
+CREATE VIEW dbo.[TOP CUSTOMER] AS
+SELECT o.[BILL-TO-NO], c.NAME, SUM(l.[ORIG-QTY]) AS UNITS,
+       CAST(SUM(l.[ORIG-QTY] * w.[UNIT-COST]) AS money) / 100 AS COST,
+       CAST(SUM(l.[ORIG-QTY] * l.PRICE) AS money) / 100 AS DOLLARS,
+       CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH
+FROM dbo.AMS2_WIP w
+INNER JOIN dbo.AMS2_LINES l ON l.[CUT-NO] = w.[CUT-NO]
+INNER JOIN dbo.AMS2_ORDERS o ON o.[ORDER-NO] = l.[ORDER-NO]
+LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[BILL-TO-NO]
+GROUP BY o.[BILL-TO-NO], c.NAME, CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int)
+GO
+
+-- Per style/color: open cuts by size and open (not invoiced) order lines by size (ShowStyleInfo).
+CREATE VIEW dbo.STYLE_OPEN_WIP AS
+SELECT [STYLE/CLR], SUM(CU1) AS WIP1, SUM(CU2) AS WIP2, SUM(CU3) AS WIP3, SUM(CU4) AS WIP4, SUM(CU5) AS WIP5,
+       SUM(CU6) AS WIP6, SUM(CU7) AS WIP7, SUM(CU8) AS WIP8, SUM(CU9) AS WIP9, SUM(CU10) AS WIP10,
+       SUM(CU11) AS WIP11, SUM(CU12) AS WIP12, SUM([TOTAL-CUT]) AS TotalWIP
+FROM dbo.AMS2_WIP WHERE STATUS <> 'D'
+GROUP BY [STYLE/CLR]
+GO
+
+CREATE VIEW dbo.STYLE_OPEN_ORDERS AS
+SELECT [STYLE/CLR], SUM(Q1) AS O1, SUM(Q2) AS O2, SUM(Q3) AS O3, SUM(Q4) AS O4, SUM(Q5) AS O5, SUM(Q6) AS O6,
+       SUM(Q7) AS O7, SUM(Q8) AS O8, SUM(Q9) AS O9, SUM(Q10) AS O10, SUM(Q11) AS O11, SUM(Q12) AS O12,
+       SUM(Q1 + Q2 + Q3 + Q4 + Q5 + Q6 + Q7 + Q8 + Q9 + Q10 + Q11 + Q12) AS TotalOrders,
+       SUM([ORIG-QTY]) AS Units, CAST(SUM([ORIG-QTY] * PRICE) AS money) / 100 AS DOLLARS
+FROM dbo.AMS2_LINES WHERE [INVOICE-NO] = ''
+GROUP BY [STYLE/CLR]
 GO
 
 -- ================================================================ code tables, options
 
--- InfoWin lists 'TABLE xx' and A8110: the codes of one table.
+-- InfoWin lists 'TABLE xx' and A8110: the codes of one table (chosen by the key's first two
+-- characters, as [TABLE-NO] may be stored with a trailing blank). Table 03 (terms) splits its
+-- literal as FormTable joins it back: description 10, discount 4, type 1, days 3, due day 2.
 CREATE PROCEDURE dbo.GetTABLE @TableNo varchar(2)
 AS
 BEGIN
     SET NOCOUNT ON
-    SELECT SUBSTRING([TABLE-KEY], 3, 18) AS CODE, [LITERAL] AS VALUE, HOUSE, [RECORD-LOC]
-    FROM dbo.AMS2_TABLE WHERE [TABLE-NO] = @TableNo ORDER BY [TABLE-KEY]
+    IF @TableNo = '03'
+        SELECT SUBSTRING([TABLE-KEY], 3, 2) AS CODE, SUBSTRING([LITERAL], 1, 10) AS VALUE,
+               SUBSTRING([LITERAL], 11, 4) AS DISCOUNT, SUBSTRING([LITERAL], 15, 1) AS [DISC-TYPE],
+               SUBSTRING([LITERAL], 16, 3) AS DAYS, SUBSTRING([LITERAL], 19, 2) AS [DUE-DAY], HOUSE, [RECORD-LOC]
+        FROM dbo.AMS2_TABLE WHERE SUBSTRING([TABLE-KEY], 1, 2) = @TableNo ORDER BY [TABLE-KEY]
+    ELSE
+        SELECT SUBSTRING([TABLE-KEY], 3, 18) AS CODE, [LITERAL] AS VALUE, HOUSE, [RECORD-LOC]
+        FROM dbo.AMS2_TABLE WHERE SUBSTRING([TABLE-KEY], 1, 2) = @TableNo ORDER BY [TABLE-KEY]
 END
 GO
 
@@ -1304,15 +1490,20 @@ BEGIN
 END
 GO
 
--- @YearMonth is yyyyMM; cuts by status with units and cost.
+-- @YearMonth is yyyyMM; units and cost by status: the open cuts (A, B, C) and the receipts
+-- (blank first quality, D, S, I, L) of the month, from the day views above.
 CREATE PROCEDURE dbo.GetTodayWip @YearMonth varchar(6)
 AS
 BEGIN
     SET NOCOUNT ON
-    SELECT STATUS, SUM([TOTAL-CUT]) AS UNITS, CAST(SUM([TOTAL-CUT] * [UNIT-COST]) AS money) / 100 AS COST,
-           SUBSTRING([COMPL-DATE], 1, 6) AS YEARMONTH
-    FROM dbo.AMS2_WIP WHERE SUBSTRING([COMPL-DATE], 1, 6) = @YearMonth
-    GROUP BY STATUS, SUBSTRING([COMPL-DATE], 1, 6) ORDER BY STATUS
+    SELECT STATUS, SUM(UNITS) AS UNITS, SUM(COST) AS COST, YEARMONTH
+    FROM dbo.[TODAY DAY WIP OPEN] WHERE YEARMONTH = @YearMonth
+    GROUP BY STATUS, YEARMONTH
+    UNION ALL
+    SELECT STATUS, SUM(UNITS) AS UNITS, SUM(COST) AS COST, YEARMONTH
+    FROM dbo.[TODAY DAY WIP DELIVERED] WHERE YEARMONTH = @YearMonth
+    GROUP BY STATUS, YEARMONTH
+    ORDER BY STATUS
 END
 GO
 
@@ -1409,6 +1600,78 @@ BEGIN
 END
 GO
 
+-- A1100 product screen (StyleInfoDataSet.ShowStyleInfo, 115 columns): the style row, the literals
+-- of its codes, notes and pictures, its size names, open cuts (WIP1-12) and open orders (O1-12).
+CREATE PROCEDURE dbo.ShowStyleInfo @StyleClr char(12)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT s.HOUSE, s.[STYLE/CLR], s.TP, s.[DESCR-1], s.[DESCR-2], s.[LONG-DESCR], s.[NRMA-COLOR], s.SEASON,
+           tse.[LITERAL] AS SeasonName, s.DIVISION, tdi.[LITERAL] AS DivisionName, s.[COOR-GRP],
+           CAST(s.[PRICE-1] AS decimal(12,2)) / 100 AS Price, CAST(s.[COST-ACTUAL] AS decimal(12,2)) / 100 AS Cost,
+           s.[PROJ-SALES], s.CATEGORY, s.INV1, s.INV2, s.INV3, s.INV4, s.INV5, s.INV6, s.INV7, s.INV8, s.INV9,
+           s.INV10, s.INV11, s.INV12, s.[CURR-ORDERS], s.[GROUP], tgr.[LITERAL] AS GroupName, s.[CURR-CUTS],
+           s.[COST-ACTUAL], s.STATUS, s.STYLE, s.[PLAN-CUT], s.[SIZE-SCALE], s.[PRICE-1], s.[LABOR-COST],
+           s.[PROJ-SCALE], s.[PROJ-UNITS], s.[HOLD-FROM-ALLOC], s.[OUT-OF-STOCK], s.[VALID-SIZES], s.[KEY-SIZES],
+           s.[NEXT-DATE-AVAIL], CAST(s.WEIGHT AS decimal(12,2)) / 100 AS Weight, s.[COMM-RATE], s.[ACCUM-CUTS],
+           s.[ACCUM-ORDS], s.[INV-QTY], s.[RESTART-FLAG], s.CODE, s.[ORIG-QTY], s.[CONTR-NO], s.[OVERSELL-PCT],
+           s.[LEAD-TIME], s.[IMPORT-FLAG], s.[STYLE-GRP], s.[COMM-CODE], s.[WIP-TRACK-FLAG], s.[ACCUM-RCTS],
+           s.[SPEC-PRICE], s.[FAB-COST], s.[CURR-SHIPPED], s.RETURNS, s.FILLER20, s.[RECORD-LOC],
+           n.SKETCH, n.PICTURE, n.NOTES, ISNULL(o.Units, 0) AS Units, ISNULL(o.DOLLARS, 0) AS DOLLARS,
+           z.S1 AS [Size 1], z.S2 AS [Size 2], z.S3 AS [Size 3], z.S4 AS [Size 4], z.S5 AS [Size 5],
+           z.S6 AS [Size 6], z.S7 AS [Size 7], z.S8 AS [Size 8], z.S9 AS [Size 9], z.S10 AS [Size 10],
+           z.S11 AS [Size 11], z.S12 AS [Size 12], z.SIZES, ISNULL(w.TotalWIP, 0) AS TotalWIP,
+           (SELECT MIN(x.[FABRIC/CLR]) FROM dbo.AMS2_XREF x WHERE x.[STYLE/CLR] = s.[STYLE/CLR]) AS MaterialSelf,
+           SUBSTRING(s.[STYLE/CLR], 9, 4) AS COLOR, c.DESCRIPTION AS ColorDescription,
+           ISNULL(w.WIP1, 0) AS WIP1, ISNULL(w.WIP2, 0) AS WIP2, ISNULL(w.WIP3, 0) AS WIP3, ISNULL(w.WIP4, 0) AS WIP4,
+           ISNULL(w.WIP5, 0) AS WIP5, ISNULL(w.WIP6, 0) AS WIP6, ISNULL(w.WIP7, 0) AS WIP7, ISNULL(w.WIP8, 0) AS WIP8,
+           ISNULL(w.WIP9, 0) AS WIP9, ISNULL(w.WIP10, 0) AS WIP10, ISNULL(w.WIP11, 0) AS WIP11, ISNULL(w.WIP12, 0) AS WIP12,
+           ISNULL(o.O1, 0) AS O1, ISNULL(o.O2, 0) AS O2, ISNULL(o.O3, 0) AS O3, ISNULL(o.O4, 0) AS O4,
+           ISNULL(o.O5, 0) AS O5, ISNULL(o.O6, 0) AS O6, ISNULL(o.O7, 0) AS O7, ISNULL(o.O8, 0) AS O8,
+           ISNULL(o.O9, 0) AS O9, ISNULL(o.O10, 0) AS O10, ISNULL(o.O11, 0) AS O11, ISNULL(o.O12, 0) AS O12,
+           ISNULL(o.TotalOrders, 0) AS TotalOrders
+    FROM dbo.AMS2_STYLES s
+    LEFT JOIN dbo.AMS2_STYLES_NET n ON n.[STYLE/CLR] = s.[STYLE/CLR]
+    LEFT JOIN dbo.AMS2_SIZES z ON z.[SIZE SCALE] = s.[SIZE-SCALE]
+    LEFT JOIN dbo.STYLE_OPEN_WIP w ON w.[STYLE/CLR] = s.[STYLE/CLR]
+    LEFT JOIN dbo.STYLE_OPEN_ORDERS o ON o.[STYLE/CLR] = s.[STYLE/CLR]
+    LEFT JOIN dbo.EDI_NRMA_COLORS c ON c.[COLOR-CODE] = SUBSTRING(s.[STYLE/CLR], 9, 4)
+    LEFT JOIN dbo.AMS2_TABLE tse ON tse.[TABLE-NO] = '96' AND SUBSTRING(tse.[TABLE-KEY], 3, 2) = s.SEASON
+    LEFT JOIN dbo.AMS2_TABLE tdi ON tdi.[TABLE-NO] = '95' AND SUBSTRING(tdi.[TABLE-KEY], 3, 2) = s.DIVISION
+    LEFT JOIN dbo.AMS2_TABLE tgr ON tgr.[TABLE-NO] = '25' AND SUBSTRING(tgr.[TABLE-KEY], 3, 2) = s.[GROUP]
+    WHERE s.[STYLE/CLR] = @StyleClr
+END
+GO
+
+-- TELRENOR A6910 business contact of one account (vendors live in PUB); HP dates yyyyMMdd
+-- become datetime, blank or zero dates NULL.
+CREATE PROCEDURE dbo.GetA6910F01 @AccountNo varchar(6)
+AS
+BEGIN
+    SET NOCOUNT ON
+    SELECT [ACCOUNT-NO] AS AccountNo, [VENDOR-TYPE] AS VendorType, [FACTOR-NO] AS FactorNo, NAME AS Name,
+           [ADDRESS-1] AS Address1, [ADDRESS-2] AS Address2, CITY AS City, STATE AS State, [ZIP-CODE] AS ZipCode,
+           COUNTRY AS Country, [CONTACT-NAME] AS ContactName, TELEPHONE AS Telephone, MOBIL AS Mobil, FAX AS Fax,
+           [GARMENT-REG] AS GarmentReg,
+           CASE WHEN [GR-EXP-DATE] > '19000101' THEN CONVERT(datetime, SUBSTRING([GR-EXP-DATE], 1, 4) + '-' +
+                SUBSTRING([GR-EXP-DATE], 5, 2) + '-' + SUBSTRING([GR-EXP-DATE], 7, 2), 120) END AS GrExpDate,
+           [PROCESS-CODE] AS ProcessCode,
+           CASE WHEN [DATE-LAST-ORDER] > '19000101' THEN CONVERT(datetime, SUBSTRING([DATE-LAST-ORDER], 1, 4) + '-' +
+                SUBSTRING([DATE-LAST-ORDER], 5, 2) + '-' + SUBSTRING([DATE-LAST-ORDER], 7, 2), 120) END AS DateLastOrder,
+           STATUS AS Status, NOTES AS Notes, [REGULAR-TERMS] AS RegularTerms,
+           CASE WHEN [DATE-CREATED] > '19000101' THEN CONVERT(datetime, SUBSTRING([DATE-CREATED], 1, 4) + '-' +
+                SUBSTRING([DATE-CREATED], 5, 2) + '-' + SUBSTRING([DATE-CREATED], 7, 2), 120) END AS DateCreated,
+           CASE WHEN [DATE-LAST-CHANGD] > '19000101' THEN CONVERT(datetime, SUBSTRING([DATE-LAST-CHANGD], 1, 4) + '-' +
+                SUBSTRING([DATE-LAST-CHANGD], 5, 2) + '-' + SUBSTRING([DATE-LAST-CHANGD], 7, 2), 120) END AS DateLastChanged,
+           [WORKERS-COMP-NO] AS WorkersCompNumber, [POLICY-NO] AS PolicyNo,
+           CASE WHEN [POLICY-EXP-DATE] > '19000101' THEN CONVERT(datetime, SUBSTRING([POLICY-EXP-DATE], 1, 4) + '-' +
+                SUBSTRING([POLICY-EXP-DATE], 5, 2) + '-' + SUBSTRING([POLICY-EXP-DATE], 7, 2), 120) END AS PolicyExpDate,
+           EMAIL AS Email, WEBSITE AS Website, FILLER20 AS Filler20, [RECORD-LOC] AS RecordLoc
+    FROM PUB.dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @AccountNo
+    ORDER BY [VENDOR-TYPE]
+END
+GO
+
 -- UCA6170 Material Inventory: header (one row per material/color), detail (per location),
 -- detail2 (quality control of the lots).
 CREATE PROCEDURE dbo.GetA6170Header
@@ -1476,8 +1739,8 @@ GO
 INSERT INTO dbo.[AMS2_RECORD-LOC] VALUES ('00', 5000)
 GO
 
-INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0301', 'NET 30 DAYS', 101)
-INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0302', 'NET 60 DAYS', 102)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0301', 'NET 30    0000003000', 101)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '03', '0302', 'NET 60    0000006000', 102)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', '26', '2601', 'MAIN WAREHOUSE', 103)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', '26', '2602', 'CUTTING ROOM', 104)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'FS', 'FSA ', 'ACTIVE', 105)
@@ -1499,6 +1762,10 @@ INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'PL', 'PLPR', 'PRESSING', 120)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'LC', 'LC01', 'SEW TOP', 121)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'WC', 'WC01', 'STONE WASH', 122)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'MI', 'MI000001', 'LAY FACE UP', 123)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '12', '12C00200', 'SEW RIGHT CONTRACTORS', 127)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '12', '12C00210', 'PRESS AND FOLD SA', 128)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '34', '34M00100', 'TEXTILE MILLS INC', 129)
+INSERT INTO dbo.AMS2_TABLE VALUES ('61', '34', '34M00110', 'KNIT FABRICS LTD', 130)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', 'ED', 'EDSC61', 'EXAMPLE APPAREL', 124)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', '86', '86JERSEY01BLK ', 'COTTON JERSEY BLACK', 125)
 INSERT INTO dbo.AMS2_TABLE VALUES ('61', '86', '86TWILL200NAVY', 'COTTON TWILL NAVY', 126)
@@ -1518,21 +1785,23 @@ INSERT INTO dbo.AMS2_FAB VALUES ('61', 'TWILL200NAVY', 'TWILL', 'M00110', 'TWILL
     '02', 'CN', '01', 'NO', 800, 'MILL-T200', 0, 0, '', 3002)
 GO
 
-INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '01', 'L0001', '10001', 180, 5800, 300, 450, 200, 250000, 120000, '20240410', 3101)
-INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '02', 'L0002', '', 182, 5850, 280, 400, 150, 250000, 0, '20240420', 3102)
-INSERT INTO dbo.AMS2_LOTS VALUES ('TWILL200NAVY', '01', 'L0003', '10002', 240, 5600, 150, 300, 100, 300000, 80000, '20240425', 3103)
+INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '01', 'L0001', '10001', 180, 5800, 300, 450, 200, 250000, 120000, '20261010', 3101)
+INSERT INTO dbo.AMS2_LOTS VALUES ('JERSEY01BLK ', '02', 'L0002', '', 182, 5850, 280, 400, 150, 250000, 0, '20261020', 3102)
+INSERT INTO dbo.AMS2_LOTS VALUES ('TWILL200NAVY', '01', 'L0003', '10002', 240, 5600, 150, 300, 100, 300000, 80000, '20261025', 3103)
 GO
 
-INSERT INTO dbo.AMS2_PO VALUES ('500001', 'JERSEY01BLK ', 'M00100', '000000100001', '20240401', '20240510', 6000, 5000, 'R00001', '20240410', 'O ', 3201)
-INSERT INTO dbo.AMS2_PO VALUES ('500002', 'TWILL200NAVY', 'M00110', '000000100002', '20240405', '20240520', 4000, 3000, 'R00002', '20240425', 'O ', 3202)
+INSERT INTO dbo.AMS2_PO VALUES ('500001', 'JERSEY01BLK ', 'M00100', '000000100001', '20261001', '20261110', 6000, 5000, 'R00001', '20261010', 'O ', 3201)
+INSERT INTO dbo.AMS2_PO VALUES ('500002', 'TWILL200NAVY', 'M00110', '000000100002', '20261005', '20261120', 4000, 3000, 'R00002', '20261025', 'O ', 3202)
 GO
 
 INSERT INTO dbo.AMS2_STYLES VALUES ('61', '102T    ASH ', '01', 'TEE', 'CREW', 'CREW NECK TEE ASH', '020', '24', '01',
-    '01', 'KT', '01', 'A ', '102T', '01', '01', '30', 'N', 1200, 550, 325, 150, 8, 340,
-    10, 40, 80, 90, 70, 50, 0, 0, 0, 0, 0, 0, '20240601', 'C00200', 3301)
+    '01', 1000, 'KT', 10, 40, 80, 90, 70, 50, 0, 0, 0, 0, 0, 0, 300, '01', 240, 550, 'A ', '102T', 500, '01', 1200, 150,
+    '01', 1000, 'N', 'N', 'YYYYYY', 'NNYYNN', '20261220', 8, 500, 1200, 1500, 340, 0, 'A ', 1500, 'C00200', 10, '30',
+    'N', 'KN', '01', 'Y', 1000, 0, 325, 1100, 5, '', 3301)
 INSERT INTO dbo.AMS2_STYLES VALUES ('61', '205P    NAVY', '01', 'PANT', 'CHINO', 'CHINO PANT NAVY', '410', '24', '02',
-    '02', 'PT', '02', 'A ', '205P', '02', '02', '45', 'N', 3500, 1500, 900, 400, 20, 150,
-    10, 20, 30, 30, 30, 20, 10, 0, 0, 0, 0, 0, '20240615', 'C00210', 3302)
+    '02', 800, 'PT', 10, 20, 30, 30, 30, 20, 10, 0, 0, 0, 0, 0, 720, '02', 900, 1500, 'A ', '205P', 900, '02', 3500, 400,
+    '02', 800, 'N', 'N', 'YYYYYYY', 'NNYYYNN', '20261215', 20, 450, 900, 720, 150, 0, 'A ', 720, 'C00210', 5, '45',
+    'N', 'WV', '02', 'Y', 300, 0, 900, 60, 0, '', 3302)
 GO
 
 INSERT INTO dbo.AMS2_STYLES_NET VALUES ('102T    ASH ', 'Crew neck, rib collar.', NULL, NULL)
@@ -1548,48 +1817,48 @@ INSERT INTO dbo.AMS2_SLSM VALUES ('0002', 'LEE SELLER', 'SOUTHEAST', '305-555-01
 GO
 
 INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100001', '100001', '100001', 'PO-7781', '310', '01', '0001', 'A', '01', 'R',
-    '20240402', '20240601', '20240630', 'UPS', 'SHIP COMPLETE', 3601)
+    '20261002', '20261201', '20261230', 'UPS', 'SHIP COMPLETE', 3601)
 INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100002', '100010', '100010', 'PO-1200', '12', '02', '0002', 'H', '02', 'R',
-    '20240410', '20240615', '20240715', 'UPS', '', 3602)
+    '20261010', '20261215', '20261215', 'UPS', '', 3602)
 INSERT INTO dbo.AMS2_ORDERS VALUES ('000000100003', '100002', '100001', 'PO-7790', '310', '01', '0001', 'A', '01', 'B',
-    '20240415', '20240701', '20240731', 'FEDEX', 'BULK', 3603)
+    '20261015', '20261201', '20261231', 'FEDEX', 'BULK', 3603)
 GO
 
 INSERT INTO dbo.AMS2_LINES VALUES ('000000100001', '001', '102T    ASH ', 'A', 1200, 240, 0, 0, 0,
-    20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, 'P00001', '20240520', '', '10001', 3701)
+    20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, 'P00001', '20261120', '', '10001', 3701)
 INSERT INTO dbo.AMS2_LINES VALUES ('000000100001', '002', '205P    NAVY', 'I', 3500, 120, 60, 0, 0,
-    0, 20, 30, 30, 20, 10, 10, 0, 0, 0, 0, 0, 'P00002', '20240521', 'I00001', '', 3702)
+    0, 20, 30, 30, 20, 10, 10, 0, 0, 0, 0, 0, 'P00002', '20261121', 'I00001', '', 3702)
 INSERT INTO dbo.AMS2_LINES VALUES ('000000100002', '001', '102T    ASH ', 'H', 1200, 60, 0, 0, 0,
     0, 10, 20, 20, 10, 0, 0, 0, 0, 0, 0, 0, '', '', '', '', 3703)
 INSERT INTO dbo.AMS2_LINES VALUES ('000000100003', '001', '205P    NAVY', 'A', 3200, 600, 0, 0, 0,
     0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, '', '', '', '10003', 3704)
 GO
 
-INSERT INTO dbo.AMS2_INVOICES VALUES ('I00001', 'I', '000000100001', '100001', '20240525', 60, 210000, '01', 3801)
-INSERT INTO dbo.AMS2_INVOICES VALUES ('C00001', 'C', '000000100001', '100001', '20240530', 5, 17500, '01', 3802)
+INSERT INTO dbo.AMS2_INVOICES VALUES ('I00001', 'I', '000000100001', '100001', '20261125', 60, 210000, '01', 3801)
+INSERT INTO dbo.AMS2_INVOICES VALUES ('C00001', 'C', '000000100001', '100001', '20261130', 5, 17500, '01', 3802)
 GO
 
-INSERT INTO dbo.AMS2_RA VALUES ('RA0001', '100001', 'I00001', '20240528', 5, 17500, 'DAMAGED', 'O', 3901)
+INSERT INTO dbo.AMS2_RA VALUES ('RA0001', '100001', 'I00001', '20261128', 5, 17500, 'DAMAGED', 'O', 3901)
 GO
 
 INSERT INTO dbo.AMS2_WIP VALUES ('10001', '01', '102T    ASH ', '102T', 'REF-1', 'MK102T', 'C', 'C00200', 'JERSEY01BLK ', '01',
-    125, 240, 20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, '20240501', '20240505', '20240508', '20240601', '20240605',
+    125, 240, 20, 40, 80, 60, 30, 10, 0, 0, 0, 0, 0, 0, '20261101', '20261105', '20261108', '20261201', '20261205',
     'SW', 'C00210', 275, 'N', 4001)
 INSERT INTO dbo.AMS2_WIP VALUES ('10002', '01', '205P    NAVY', '205P', 'REF-2', 'MK205P', 'B', 'C00210', 'TWILL200NAVY', '01',
-    180, 300, 0, 40, 60, 80, 60, 40, 20, 0, 0, 0, 0, 0, '20240510', '20240512', '20240515', '20240610', '20240612',
+    180, 300, 0, 40, 60, 80, 60, 40, 20, 0, 0, 0, 0, 0, '20261110', '20261112', '20261115', '20261210', '20261212',
     'PR', 'C00200', 650, 'N', 4002)
 INSERT INTO dbo.AMS2_WIP VALUES ('10003', '01', '205P    NAVY', '205P', 'REF-3', '', 'C', 'C00200', 'TWILL200NAVY', '01',
-    180, 600, 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, '20240501', '20240503', '20240506', '20240620', '20240622',
+    180, 600, 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, '20261101', '20261103', '20261106', '20261220', '20261222',
     '', '', 900, 'Y', 4003)
 GO
 
 INSERT INTO dbo.AMS2_IMPORT VALUES ('10003', '01', 'MSKU1234567', 'EVER GIVEN', 'OC', 'BOL-99881', 'TR-100', 'LC-5500', 'N',
-    'ENT-0001', 'LOT-9', 40, 'SHANGHAI', 'LONG BEACH', '20240615', '20240616', '20240617', '20240620', 'INV-3300',
-    '20240601', 'RC0001', '20240621', '01', 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, 4101)
+    'ENT-0001', 'LOT-9', 40, 'SHANGHAI', 'LONG BEACH', '20261215', '20261216', '20261217', '20261220', 'INV-3300',
+    '20261201', 'RC0001', '20261221', '01', 0, 100, 150, 150, 100, 60, 40, 0, 0, 0, 0, 0, 4101)
 GO
 
-INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', ' ', '20240605', 20, 38, 78, 58, 30, 10, 0, 0, 0, 0, 0, 0, 4201)
-INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', 'D', '20240605', 0, 2, 2, 2, 0, 0, 0, 0, 0, 0, 0, 0, 4202)
+INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', ' ', '20261205', 20, 38, 78, 58, 30, 10, 0, 0, 0, 0, 0, 0, 4201)
+INSERT INTO dbo.AMS2_WIPREC VALUES ('10001', '102T    ASH ', 'D', '20261205', 0, 2, 2, 2, 0, 0, 0, 0, 0, 0, 0, 0, 4202)
 GO
 
 INSERT INTO dbo.EDI_NA_XREF VALUES ('100001', '0123456780000', '08', 'BIG STORE', 4301)
@@ -1602,9 +1871,9 @@ INSERT INTO dbo.EDI_UPC VALUES ('012345678905', '61', '102T    ASH ', '03', '020
 INSERT INTO dbo.EDI_UPC VALUES ('012345678912', '61', '205P    NAVY', '03', '410', '00032', 'A', 4702)
 GO
 
-INSERT INTO dbo.GL_DETAIL VALUES ('1100', 'ACCOUNTS RECEIVABLE', '202405', 'SJ', 2100.00, 0)
-INSERT INTO dbo.GL_DETAIL VALUES ('4000', 'SALES', '202405', 'SJ', 0, 2100.00)
-INSERT INTO dbo.GL_DETAIL VALUES ('1300', 'INVENTORY', '202405', 'PJ', 950.00, 0)
+INSERT INTO dbo.GL_DETAIL VALUES ('1100', 'ACCOUNTS RECEIVABLE', '202611', 'SJ', 2100.00, 0)
+INSERT INTO dbo.GL_DETAIL VALUES ('4000', 'SALES', '202611', 'SJ', 0, 2100.00)
+INSERT INTO dbo.GL_DETAIL VALUES ('1300', 'INVENTORY', '202611', 'PJ', 950.00, 0)
 GO
 
 INSERT INTO dbo.DALREREL_Import_Agreement VALUES ('61', 'Goods are shipped FOB port of origin. Payment by letter of credit.')

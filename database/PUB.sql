@@ -163,6 +163,14 @@ CREATE TABLE dbo.ALNETO_VENDOR (
 )
 GO
 
+-- Record counter of the PUB-side HP mirror sets (ALNETO VENDOR), like [AMS2_RECORD-LOC] of a
+-- company catalog: read [RECORD-LOC], add one, write it back WHERE [REC-LOC-KEY] = '00'.
+CREATE TABLE dbo.[ALNETO_RECORD-LOC] (
+    [REC-LOC-KEY] varchar(2) NOT NULL PRIMARY KEY,
+    [RECORD-LOC] bigint NOT NULL
+)
+GO
+
 -- HP3000 mirror of NABASE NA (customers and contacts).
 CREATE TABLE dbo.NABASE_NA (
     [CUST-NO] varchar(6) NOT NULL PRIMARY KEY,
@@ -511,15 +519,15 @@ GO
 INSERT INTO dbo.Tasks (ProjectID, ModifiedBy, AssignedTo, TaskSummary, TaskDescription, PriorityID, StatusID,
     Progress, IsDeleted, DateDue, DateModified, DateCreated, Remind, RemindDateTime)
 VALUES (1, 1, 1, 'Review open orders', 'Check the orders on hold before release.', 2, 2, 50, 0,
-    '2024-06-03 09:00', '2024-05-20 10:00', '2024-05-20 10:00', 0, NULL)
+    '2026-12-16 09:00', '2026-12-01 10:00', '2026-12-01 10:00', 0, NULL)
 INSERT INTO dbo.Tasks (ProjectID, ModifiedBy, AssignedTo, TaskSummary, TaskDescription, PriorityID, StatusID,
     Progress, IsDeleted, DateDue, DateModified, DateCreated, Remind, RemindDateTime)
 VALUES (1, 1, 1, 'Approve cost sheet', 'Approve the cost sheet of style 102T.', 3, 1, 0, 0,
-    '2024-06-10 14:00', '2024-05-21 11:00', '2024-05-21 11:00', 1, '2024-06-09 09:00')
+    '2026-12-21 14:00', '2026-12-02 11:00', '2026-12-02 11:00', 1, '2026-12-18 09:00')
 INSERT INTO dbo.Tasks (ProjectID, ModifiedBy, AssignedTo, TaskSummary, TaskDescription, PriorityID, StatusID,
     Progress, IsDeleted, DateDue, DateModified, DateCreated, Remind, RemindDateTime)
 VALUES (2, 1, 1, 'Order new sample', 'Ask the contractor for a new sample in ash.', 1, 3, 100, 0,
-    '2024-05-28 12:00', '2024-05-22 08:30', '2024-05-22 08:30', 0, NULL)
+    '2026-12-11 12:00', '2026-12-03 08:30', '2026-12-03 08:30', 0, NULL)
 GO
 
 INSERT INTO dbo.DALREREL_Import_QuotaGroups ([MATERIAL QUALITY], GARMENT, CLASS, CATEGORY, RATE)
@@ -549,6 +557,9 @@ INSERT INTO dbo.ALNETO_VENDOR VALUES ('C00200', 'C', '', 'SEW RIGHT CONTRACTORS'
 INSERT INTO dbo.ALNETO_VENDOR VALUES ('C00210', 'C', '', 'PRESS AND FOLD SA', '40 Iron St', '', 'GUADALAJARA',
     'JA', '44100', 'MEXICO', 'MARIA FOLD', '33-555-0150', '', '', 'GR5678', '20251231', 'PR', '20240512',
     'A', '', 'NET 15', '20200901', '20240512', 'WC-88', 'POL-66', '20251231', '', '', '', 1004)
+GO
+
+INSERT INTO dbo.[ALNETO_RECORD-LOC] VALUES ('00', 1100)
 GO
 
 INSERT INTO dbo.NABASE_NA VALUES ('100001', 'BIG STORE INC', '1 Retail Plaza', '', 'NEW YORK', 'NY', '10001',
