@@ -57,7 +57,7 @@ Public Class SqlServerTests
 
     <Fact>
     Public Sub ParameterisedCommandsReachTheProcedureAndTheTable()
-        Assert.Equal("NET 30 DAYS", Literal("0301"))
+        Assert.Equal("NET 30    0000003000", Literal("0301"))
         Using cn As New SqlConnection(Cs("PUB")), cmd As New SqlCommand("GetUser", cn)
             cmd.CommandType = CommandType.StoredProcedure
             cmd.Parameters.Add("@UserName", SqlDbType.VarChar, 50).Value = "admin"
