@@ -280,7 +280,7 @@ Namespace SqlServer
                 End If
                 r.Add(k) : i += 1
             End While
-            Dim outl = RewriteLevel(r)
+            Dim outl = RewriteLevel(AliasEquals(r))
             Concat(outl, strVar)
             Dim sb As New StringBuilder
             For j = 0 To outl.Count - 1
@@ -288,6 +288,35 @@ Namespace SqlServer
                 sb.Append(outl(j).Sql())
             Next
             Return sb.ToString()
+        End Function
+
+        ' A select list's "[alias] = expression" becomes "expression AS [alias]", at any depth.
+        Private Function AliasEquals(t As List(Of Tok)) As List(Of Tok)
+            Dim o As New List(Of Tok)
+            Dim i = 0
+            While i < t.Count
+                o.Add(t(i))
+                If Not t(i).IsWord("SELECT") Then i += 1 : Continue While
+                Dim e = i + 1, d = 0
+                While e < t.Count
+                    If t(e).IsOp("(") Then d += 1
+                    If t(e).IsOp(")") Then d -= 1
+                    If d < 0 OrElse (d = 0 AndAlso (t(e).IsWord("FROM") OrElse t(e).IsWord("WHERE") OrElse t(e).IsWord("UNION") OrElse t(e).IsWord("ORDER") OrElse t(e).IsWord("GROUP"))) Then Exit While
+                    e += 1
+                End While
+                Dim items = SplitCommas(t.GetRange(i + 1, e - i - 1))
+                For n = 0 To items.Count - 1
+                    Dim it = items(n)
+                    If n > 0 Then o.Add(New Tok(TokKind.Op, ","))
+                    If it.Count > 2 AndAlso it(0).IsName AndAlso it(1).IsOp("=") Then
+                        o.AddRange(AliasEquals(it.GetRange(2, it.Count - 2))) : o.Add(W("AS")) : o.Add(New Tok(TokKind.Ident, it(0).Text))
+                    Else
+                        o.AddRange(AliasEquals(it))
+                    End If
+                Next
+                i = e
+            End While
+            Return o
         End Function
 
         Private Function W(s As String) As Tok
