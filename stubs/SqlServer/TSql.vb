@@ -182,7 +182,7 @@ Namespace SqlServer
                 Case "SET"
                     If first.IsWord("UPDATE") AndAlso Not cur.Any(Function(x) x.IsWord("SET")) Then Return False
                 Case "INSERT", "UPDATE", "DELETE"
-                    If prev.IsWord("ON") OrElse prev.IsWord("FOR") OrElse prev.IsWord("AFTER") OrElse prev.IsWord("OF") OrElse prev.IsOp(",") Then Return False
+                    If (prev.IsWord("ON") AndAlso Not first.IsWord("SET")) OrElse prev.IsWord("FOR") OrElse prev.IsWord("AFTER") OrElse prev.IsWord("OF") OrElse prev.IsOp(",") Then Return False
             End Select
             Return True
         End Function

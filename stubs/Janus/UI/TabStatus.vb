@@ -150,6 +150,7 @@ Namespace Janus.Windows.UI.StatusBar
         Public Property Control As Control
         Public Property ToolTipText As String = ""
         Public Property FormatStyle As New FormatStyle
+        Public ReadOnly Property HotFormatStyle As New FormatStyle
         Public Property ProgressBarMaximum As Integer = 100
         Public Property ProgressBarMinimum As Integer
         Public Property Tag As Object
