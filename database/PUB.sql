@@ -360,7 +360,7 @@ GO
 CREATE PROCEDURE dbo.InsertProject @ProjectName varchar(100), @ProjectDescription varchar(255)
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     INSERT INTO dbo.Projects (ProjectName, ProjectDescription) VALUES (@ProjectName, @ProjectDescription)
     SELECT ProjectID, ProjectName, ProjectDescription FROM dbo.Projects WHERE ProjectID = SCOPE_IDENTITY()
 END
@@ -460,7 +460,7 @@ CREATE PROCEDURE dbo.InsertTask @ProjectID int, @ModifiedBy int, @AssignedTo int
     @Remind bit, @RemindDateTime datetime
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     INSERT INTO dbo.Tasks (ProjectID, ModifiedBy, AssignedTo, TaskSummary, TaskDescription, PriorityID,
         StatusID, Progress, IsDeleted, DateDue, DateModified, DateCreated, Remind, RemindDateTime)
     VALUES (@ProjectID, @ModifiedBy, @AssignedTo, @TaskSummary, @TaskDescription, @PriorityID,
@@ -476,7 +476,7 @@ CREATE PROCEDURE dbo.Updatetask @p0 int, @p1 int, @p2 int, @p3 int, @p4 varchar(
     @p23 bit, @p24 datetime, @p25 datetime, @p26 datetime, @p27 bit, @p28 datetime
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE dbo.Tasks SET ProjectID = @p1, ModifiedBy = @p2, AssignedTo = @p3, TaskSummary = @p4,
         TaskDescription = @p5, PriorityID = @p6, StatusID = @p7, Progress = @p8, IsDeleted = @p9,
         DateDue = @p10, DateModified = @p11, DateCreated = @p12, Remind = @p13, RemindDateTime = @p14

@@ -107,6 +107,10 @@ Module [Global]
                 My.Settings.B0000LastView = FileName
             Case "I3080"
                 My.Settings.I3080LastView = FileName
+            Case "I3200", "I3580"
+                My.Settings.I3200LastView = FileName
+            Case "GL"
+                SaveSetting("DALREREL", "GL", "LastView", FileName)
             Case "MPC242"
                 My.Settings.MPC242LastView = FileName
             Case "UTL1200"

@@ -82,7 +82,7 @@ A6130_GridexView_Loop:
         Else
             ' False re-reads the setting; control leaves only on a successful load or an empty or
             ' Default setting.
-            If [Global].LoadGridLayout("A6130", LayoutName, GridMain) = False Then GoTo A6130_GridexView_Loop
+            If [Global].LoadGridLayout("A6130C", LayoutName, GridMain) = False Then GoTo A6130_GridexView_Loop
         End If
 
         LayoutName = Nothing

@@ -53,7 +53,7 @@ StartSet:
                 SaveGridLayout(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\DALREREL\" & GridMain.Tag.ToString.Trim & ".gxl", GridMain)
             Case Else
                 ' A False result loops back to StartSet and the setting is matched again.
-                If LoadGridLayout("B00000", My.Settings.B0000LastView.Trim, GridMain) = False Then GoTo StartSet
+                If LoadGridLayout("B0000", My.Settings.B0000LastView.Trim, GridMain) = False Then GoTo StartSet
         End Select
     End Sub
 

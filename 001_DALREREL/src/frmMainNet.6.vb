@@ -287,7 +287,7 @@ Partial Public Class frmMainNet
                 ' column 0 to already be on that bar, and only toggles its visibility.
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        If Not ButtonBarProducts.Groups(0).Items.Contains(itm) And dr.GetBoolean(3) Then
+                        If Not ButtonBarProducts.Groups(0).Items.Contains(itm.Key) And dr.GetBoolean(3) Then
                             ButtonBarProducts.Groups(0).Items.Add(itm)
                         End If
                     Else
@@ -298,11 +298,11 @@ Partial Public Class frmMainNet
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        If Not ButtonBarProduct_prgm.Groups(0).Items.Contains(itm) And dr.GetBoolean(3) Then
+                        If Not ButtonBarProduct_prgm.Groups(0).Items.Contains(itm.Key) And dr.GetBoolean(3) Then
                             ButtonBarProduct_prgm.Groups(0).Items.Add(itm)
                         End If
-                        If ButtonBarProduct_prgm.Groups(0).Items.Contains(itm) And dr.GetBoolean(3) = False Then
-                            ButtonBarProduct_prgm.Groups(0).Items.Remove(itm)
+                        If ButtonBarProduct_prgm.Groups(0).Items.Contains(itm.Key) And dr.GetBoolean(3) = False Then
+                            ButtonBarProduct_prgm.Groups(0).Items.Remove(ButtonBarProduct_prgm.Groups(0).Items(itm.Key))
 
                         End If
                     Else
@@ -356,14 +356,14 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarCommerce.Groups(0).Items.Add(itm)
+                        If Not ButtonBarCommerce.Groups(0).Items.Contains(itm.Key) Then ButtonBarCommerce.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarCommerce.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
                     End If
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarCommerce_prgm.Groups(0).Items.Add(itm)
+                        If Not ButtonBarCommerce_prgm.Groups(0).Items.Contains(itm.Key) Then ButtonBarCommerce_prgm.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarCommerce_prgm.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
                     End If
@@ -407,14 +407,14 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarProduction.Groups(0).Items.Add(itm)
+                        If Not ButtonBarProduction.Groups(0).Items.Contains(itm.Key) Then ButtonBarProduction.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarProduction.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
                     End If
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarProduction_prgm.Groups(0).Items.Add(itm)
+                        If Not ButtonBarProduction_prgm.Groups(0).Items.Contains(itm.Key) Then ButtonBarProduction_prgm.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarProduction_prgm.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -461,7 +461,7 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarProduction_prgm.Groups(1).Items.Add(itm)
+                        If Not ButtonBarProduction_prgm.Groups(1).Items.Contains(itm.Key) Then ButtonBarProduction_prgm.Groups(1).Items.Add(itm)
                     Else
                         ButtonBarProduction_prgm.Groups(1).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -497,7 +497,7 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarBilling.Groups(0).Items.Add(itm)
+                        If Not ButtonBarBilling.Groups(0).Items.Contains(itm.Key) Then ButtonBarBilling.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarBilling.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -505,7 +505,7 @@ Partial Public Class frmMainNet
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarBilling_prgm.Groups(0).Items.Add(itm)
+                        If Not ButtonBarBilling_prgm.Groups(0).Items.Contains(itm.Key) Then ButtonBarBilling_prgm.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarBilling_prgm.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -538,7 +538,7 @@ Partial Public Class frmMainNet
         dr = SyleVio.SQL.GetDataReader("GetUserOptionGroup '" & ZenvoMex.Profiler.CurrentCompany.Trim.Replace("'", "''") & "'," & ZenvoMex.Profiler.UserID & ",'Shipping'", ZenvoMex.Profiler.SQLConnectionStringPUB)
 
         ButtonBarShipping_Rep.Groups(0).Items.Clear()
-        ButtonBarShipping_Rep.Groups(0).Items.Clear()
+        ButtonBarShipping_Rep.Groups(1).Items.Clear()
 
         Try
 
@@ -551,7 +551,7 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarShipping.Groups(0).Items.Add(itm)
+                        If Not ButtonBarShipping.Groups(0).Items.Contains(itm.Key) Then ButtonBarShipping.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarShipping.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -559,7 +559,7 @@ Partial Public Class frmMainNet
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarShipping_prgm.Groups(0).Items.Add(itm)
+                        If Not ButtonBarShipping_prgm.Groups(0).Items.Contains(itm.Key) Then ButtonBarShipping_prgm.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarShipping_prgm.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -605,7 +605,7 @@ Partial Public Class frmMainNet
 
                 If dr.GetBoolean(5) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarAccounting.Groups(0).Items.Add(itm)
+                        If Not ButtonBarAccounting.Groups(0).Items.Contains(itm.Key) Then ButtonBarAccounting.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarAccounting.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 
@@ -613,7 +613,7 @@ Partial Public Class frmMainNet
                 End If
                 If dr.GetBoolean(4) Then
                     If dr.GetBoolean(7) Then
-                        ButtonBarAccounting_prgm.Groups(0).Items.Add(itm)
+                        If Not ButtonBarAccounting_prgm.Groups(0).Items.Contains(itm.Key) Then ButtonBarAccounting_prgm.Groups(0).Items.Add(itm)
                     Else
                         ButtonBarAccounting_prgm.Groups(0).Items(dr.GetString(0).Trim).Visible = dr.GetBoolean(3)
 

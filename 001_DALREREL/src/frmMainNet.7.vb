@@ -130,7 +130,7 @@ Partial Public Class frmMainNet
         Select Case e.Command.Key.Trim
             Case "CommandNew"
                 ' Launches the host program named by the grid's Tag in ADD mode.
-                ShowReflection(UCGridMain1.GridEXMain.Tag, GetHPProgramTitle(UCGridMain1.GridEXMain.Tag), "ADD")
+                ShowReflection("P=" & UCGridMain1.GridEXMain.Tag.ToString.Trim & ".PUB.AMS2000", GetHPProgramTitle(UCGridMain1.GridEXMain.Tag), "ADD")
             Case "CommandDelete"
             Case "CommandSearch"
                 If e.Command.Checked = Janus.Windows.UI.InheritableBoolean.True Then
@@ -151,7 +151,7 @@ Partial Public Class frmMainNet
                 UCGridMain1.PrintPreviewDialog1.ShowDialog(Me)
             Case "CommandPrint"
                 UCGridMain1.GridEXPrintDocument1.Print()
-            Case "Edit"
+            Case "CommandEdit"
             Case "CommandGroupBy"
                 If UCGridMain1.GridEXMain.View <> Janus.Windows.GridEX.View.TableView Then
                     Exit Sub

@@ -142,7 +142,7 @@ Partial Public Class frmMainNet
             Case "CommandViewContract"
                 ' Inquiry sends cut and style only, 13 characters, without color.
                 ShowReflection("P=I3080.PUB.AMS2000", GetHPProgramTitle("I3080"), "INQUIRE", True, LSet(UCGridMain1.GridEXMain.GetValue("Cut Number"), 5) & LSet(UCGridMain1.GridEXMain.GetValue("Style"), 8))
-            Case "CommandRecContract"
+            Case "CommandRecImport"
                 ' This uses the same 71-character layout as the cut receipt: 5 + 8 + 4 + 6 + 12 ×
                 ' 4.
                 ShowReflection("P=I3200.PUB.AMS2000", GetHPProgramTitle("I3200"), "UPDATE", True, LSet(UCGridMain1.GridEXMain.GetValue("Cut Number"), 5) & LSet(UCGridMain1.GridEXMain.GetValue("Style"), 8) & LSet(UCGridMain1.GridEXMain.GetValue("Color"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("Total Cut"), 6) & LSet(UCGridMain1.GridEXMain.GetValue("CU1"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU2"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU3"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU4"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU5"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU6"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU7"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU8"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU9"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU10"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU11"), 4) & LSet(UCGridMain1.GridEXMain.GetValue("CU12"), 4))

@@ -331,13 +331,13 @@ Public Class UCSPD
 1540:
         End If
 
-        ' FileOpen in Append mode would add to an earlier .PCL file, so any existing one is
+        ' FileOpen in Append mode would add to an earlier .pcl file, so any existing one is
         ' removed first.
-        If System.IO.File.Exists(Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".PCL") Then System.IO.File.Delete(Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".PCL")
+        If System.IO.File.Exists(Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".pcl") Then System.IO.File.Delete(Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".pcl")
         F = New Microsoft.VisualBasic.FileIO.TextFieldParser(Application.StartupPath & "\" & FILENAME.Substring(1).Trim())
         F.TextFieldType = FileIO.FieldType.FixedWidth
         F.SetFieldWidths(-1) 'Splits each line into one field 
-        FileOpen(9, Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".PCL", OpenMode.Append)
+        FileOpen(9, Application.StartupPath & "\" & FILENAME.Substring(1).Trim() & ".pcl", OpenMode.Append)
 
         ' PTLAB reports get only ESC E, the PCL reset. All other reports get the reset followed by
         ' the setup string chosen above.
@@ -668,8 +668,8 @@ Public Class UCSPD
             Exit Sub
         End Try
 
-        ' The raw download is deleted only after a full pass. Windows matches the ".PCL" written
-        ' here to the ".pcl" that PCL2PDF reads.
+        ' The raw download is deleted only after a full pass. The ".pcl" written here is the file
+        ' that PCL2PDF reads.
         FileClose(9)
         F.Close()
         If System.IO.File.Exists(Application.StartupPath & "\" & FILENAME.Substring(1).Trim()) Then System.IO.File.Delete(Application.StartupPath & "\" & FILENAME.Substring(1).Trim())
@@ -695,7 +695,9 @@ Public Class UCSPD
 
             myMail.Subject = "HP3000 Reports from " & ZenvoMex.Profiler.FullName & " "
             myMail.Body = "<font face=verdana color=red><h4> Note: " & myBody.Trim & " </h4><pre><font color=blue> was sent by " & ZenvoMex.Profiler.UserName.Trim & " via HP Report Queue. </pre></font>"
-            smtp.UseDefaultCredentials = True
+            ' The default credentials, as UseDefaultCredentials = True gives them (Mono does not
+            ' implement that setter).
+            smtp.Credentials = System.Net.CredentialCache.DefaultNetworkCredentials
             smtp.DeliveryMethod = System.Net.Mail.SmtpDeliveryMethod.Network
 
 
@@ -726,6 +728,8 @@ Public Class UCSPD
             Catch ex As System.Exception
                 MsgBox(ex.Message)
             End Try
+            ' Closes the attachments' files, so the PDFs can be made again or zipped.
+            myMail.Attachments.Dispose()
 
             ' Whether or not sending succeeded, every .pdf under My Documents and its subfolders
             ' is deleted permanently, with the system dialogs shown.

@@ -45,7 +45,23 @@ Public Class FrmWeb
         ' folder.
         FileName = Application.StartupPath & "\" & SpoolID.Substring(1).Trim & "_" & SpoolName.Trim & ".pdf"
         WebBrowser1.Navigate(New Uri(FileName))
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ShowPdfText()
         Me.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's WebBrowser has no engine to show a PDF, so the text of its pages is shown instead.
+    ''' </summary>
+    Private Sub ShowPdfText()
+        Dim pdf = IO.File.ReadAllText(FileName, System.Text.Encoding.GetEncoding(28591))
+        Dim pages As New System.Text.StringBuilder
+        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(pdf, "\((?<t>(?:\\.|[^\\)])*)\) Tj|/Type /Page\b")
+            pages.AppendLine(If(m.Groups("t").Success, System.Text.RegularExpressions.Regex.Replace(m.Groups("t").Value, "\\(.)", "$1"), New String("-"c, 80)))
+        Next
+        Dim view As New TextBox With {.Name = "PdfText", .Multiline = True, .ReadOnly = True, .WordWrap = False, .ScrollBars = ScrollBars.Both,
+                                      .Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 9), .Text = pages.ToString()}
+        Controls.Add(view)
+        view.BringToFront()
     End Sub
 
 End Class

@@ -23,7 +23,7 @@ Public Class frmAccountList
     End Sub
 
     Private Sub UiCommandManagerList_CommandClick(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles UiCommandManagerList.CommandClick
-        Select Case e.Command.Name
+        Select Case e.Command.Key
             Case Is = "CommandFinish"
                 ' Finish restores the catalog to SQLCatalogName. Set As Current instead sets it to
                 ' the account name.
@@ -46,6 +46,10 @@ Public Class frmAccountList
     '############################################################
 #Region " LOAD LIST "
     '############################################################
+    ' Refresh and Modify start the worker; the list is reloaded on the form's thread when it completes.
+    Private Sub BackgroundWorkerGetCompanyList_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerGetCompanyList.RunWorkerCompleted
+        GetCompanyList()
+    End Sub
     Private Sub GetCompanyList()
         ' Each load gets a new connection built from SQLConnectionStringPUB.
         Me.GetCompaniesTableAdapter.Connection = New SqlClient.SqlConnection(Profiler.SQLConnectionStringPUB)

@@ -155,7 +155,7 @@ Partial Public Class A6150F01
         Application.DoEvents()
 
         If Me.A6150F01DataSet.HasChanges Then
-            Using cnn As OdbcConnection = New OdbcConnection(ODBCConnection)
+            Using cnn As System.Data.Odbc.OdbcConnection = New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)
                 Dim cmd As OdbcCommand = New OdbcCommand
                 Try
                     cnn.Open()
@@ -178,6 +178,9 @@ Partial Public Class A6150F01
                     ' The insert loops catch errors per row, so Commit still runs and keeps the
                     ' rows that did succeed.
                     Transaction.Commit()
+                    ' The SQL mirror follows: changes and deletes through UpdateA6150F01/DeleteA6150F01.
+                    GetA6150F01TableAdapter.Update(Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
+                    Me.A6150F01DataSet.AcceptChanges()
                     Console.WriteLine("Both records are written to database.")
 
                 Catch e As Exception
@@ -216,10 +219,9 @@ Partial Public Class A6150F01
             UiStatusBar1.Panels.Item(1).Text = "Processing Adding..."
             Application.DoEvents()
             Dim row As DataRow
-            ' GetChanges returns a copy, so this loop does not change the state of the bound rows.
             ' Each row gets its FAB insert and then its table 86 insert. If the FAB insert fails,
             ' that row's table insert is skipped and the loop goes on.
-            For Each row In Me.A6150F01DataSet.GetA6150F01.GetChanges(DataRowState.Added).Rows
+            For Each row In Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.Added)
                 Try
 
                     Command.CommandText = CreateODBCAMS2_FAB_Insert(row)
@@ -245,11 +247,11 @@ Partial Public Class A6150F01
     Private Function CreateODBCAMS2_FAB_Insert(ByVal row As DataRow) As String
         Const WhoAmI = "CreateODBCAMS2_FAB_Insert"
         Dim Snum As String
-        ' RECORD-LOC becomes a sign and 19 digits, e.g. 42 gives "+0000000000000000042". Val turns
-        ' it back into 42.
-        Snum = Format(row("RECORD-LOC"), "+000000000000000000#")
+        ' A new row has no record location yet: the next one of the counter, a sign and 19 digits,
+        ' e.g. "+0000000000000000042". Val turns it back into 42.
+        Snum = GetAMS2NextRecordLoc()
         ALNETO_Rec_Loc = Val(Snum)
-        ' ODBC parameters are positional. The 15 ? marks take values in exactly the order
+        ' ODBC parameters are positional. The 16 ? marks take values in exactly the order
         ' AddAMS2_FAB_Parameters adds them, so change both together.
         Return " INSERT INTO AMS2.FAB" & _
                      " (HOUSE, FABRIC_CLR, FAB_DESCR, MILL_NO, PATTERN, FAB_UN_MEAS, FAB_COST, FAB_SOLD, FAB_CUT," & _
@@ -283,6 +285,7 @@ Partial Public Class A6150F01
                      " '" & Format(row(Me.A6150F01DataSet.GetA6150F01.StandardCostColumn) * 100, "+00000000#") & "', " & _
                      " ?," & _
                      " ?, " & _
+                     " ?, " & _
                      " 0, " & _
                      " ?, " & _
                      " ?, " & _
@@ -311,6 +314,7 @@ Partial Public Class A6150F01
             AddTextParameter(command, row(.LeadTimeColumn))
             AddTextParameter(command, row(.DivisionColumn))
             AddTextParameter(command, row(.TypeColumn))
+            AddTextParameter(command, row(.StatusColumn))
             AddTextParameter(command, row(.WidthColumn))
             AddTextParameter(command, row(.ContentColumn))
             AddTextParameter(command, row(.OriginColumn))
@@ -374,7 +378,7 @@ Partial Public Class A6150F01
         If Me.A6150F01DataSet.HasChanges(DataRowState.Added) Then
 
             Dim row As DataRow
-            For Each row In Me.A6150F01DataSet.GetA6150F01.GetChanges(DataRowState.Added).Rows
+            For Each row In Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.Added)
 
                 Try
                     ' Substring(2) keeps everything from index 2 on, not just the two characters

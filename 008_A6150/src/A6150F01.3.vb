@@ -8,13 +8,13 @@ Partial Public Class A6150F01
 
     Public Delegate Sub InfowinClickEventHandler(ByVal Obj As Object, ByVal WhatToView As String, ByVal Title As String)
 
-    Private Sub ProcessChanges(ByVal command As Odbc.OdbcCommand)
+    Private Sub ProcessChanges(ByVal command As System.Data.Odbc.OdbcCommand)
         Dim row As DataRow
         Dim rdr As SqlDataReader
 
         UiStatusBar1.Panels(1).Text = "Processing Changes..."
         Application.DoEvents()
-        For Each row In A6150F01DataSet.GetA6150F01.GetChanges(DataRowState.Modified).Rows
+        For Each row In A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.ModifiedCurrent)
             With A6150F01DataSet.GetA6150F01
                 rdr = SQL.GetDataReader("SELECT [FAB-SOLD],[FAB-CUT],[FAB-RECD],[FAB-PURCH],[FAB-TREND_1],[FAB-TREND_2],[FAB-TREND_3],[FAB-TREND_4], [FAB-PLAN],[FAB-OP-INVEN],[FAB-ACT-INVEN],[PO-PURCH-TOTAL], [RESTART-FLAG],[DAMAGED-GOODS],[FAB-ISSUED],[FAB-TRAN-IN],[FAB-TRAN-OUT] FROM AMS2_FAB " & _
                                         " WHERE [RECORD-LOC]=" & row(.RecordLocColumn), Profiler.SQLConnection)
@@ -26,7 +26,7 @@ Partial Public Class A6150F01
                                                 " MILL_NO='" & MOD_Global.padQuotes(row(.VendorColumn)) & "', " & _
                                                 " PATTERN='" & MOD_Global.padQuotes(row(.PatternColumn)) & "'," & _
                                                 " FAB_UN_MEAS='" & MOD_Global.padQuotes(row(.UnitOfMeasureColumn)) & "', " & _
-                                                " FAB_COST=" & row(.ActualCostColumn) * 1000 & ", " & _
+                                                " FAB_COST=" & row(.ActualCostColumn) * 100 & ", " & _
                                                 " FAB_SOLD=" & rdr.GetValue(0) & ", " & _
                                                 " FAB_CUT=" & rdr.GetValue(1) & ", " & _
                                                 " FAB_RECD=" & rdr.GetValue(2) & ", " & _
@@ -45,8 +45,8 @@ Partial Public Class A6150F01
                                                 " FAB_ACT_INVEN=" & rdr.GetValue(10) & "," & _
                                                 " CONV_FACTOR=" & row(.ConversionFactorColumn) * 100 & ", " & _
                                                 " PO_PURCH_TOTAL=" & rdr.GetValue(11) & ", " & _
-                                                " RESTART_FLAG=" & rdr.GetValue(12) & "," & _
-                                                " STD_COST=" & row(.StandardCostColumn) * 1000 & ", " & _
+                                                " RESTART_FLAG='" & rdr.GetValue(12) & "'," & _
+                                                " STD_COST=" & row(.StandardCostColumn) * 100 & ", " & _
                                                 " DIVISION='" & MOD_Global.padQuotes(row(.DivisionColumn)) & "', " & _
                                                 " FAB_TYPE='" & MOD_Global.padQuotes(row(.TypeColumn)) & "', " & _
                                                 " STATUS='" & MOD_Global.padQuotes(row(.StatusColumn)) & "', " & _
@@ -74,7 +74,7 @@ Partial Public Class A6150F01
         Next row
     End Sub
 
-    Private Sub UPDATE_AMS2_TABLE(ByVal command As Odbc.OdbcCommand, ByRef row As DataRow, ByVal TABLE_NO As String)
+    Private Sub UPDATE_AMS2_TABLE(ByVal command As System.Data.Odbc.OdbcCommand, ByRef row As DataRow, ByVal TABLE_NO As String)
         UiStatusBar1.Panels(1).Text = "Processing Changes HP..."
         Dim rdr As SqlDataReader
         Application.DoEvents()
@@ -97,7 +97,7 @@ Partial Public Class A6150F01
         End With
     End Sub
 
-    Private Sub ProcessALNETODeletes(ByVal command As Odbc.OdbcCommand)
+    Private Sub ProcessALNETODeletes(ByVal command As System.Data.Odbc.OdbcCommand)
         Dim table As DataTable
         Dim row As DataRow
 
@@ -106,7 +106,7 @@ Partial Public Class A6150F01
         table = A6150F01DataSet.GetA6150F01.GetChanges(DataRowState.Deleted)
         table.RejectChanges()
         For Each row In table.Rows
-            command.CommandText = " DELETE FROM AMS2.FAB WHERE RECORD_LOC='" & Format(row("RECORD-LOC"), "+000000000000000000#") & "'"
+            command.CommandText = " DELETE FROM AMS2.FAB WHERE RECORD_LOC='" & Format(row("RecordLoc"), "+000000000000000000#") & "'"
             Application.DoEvents()
             command.ExecuteNonQuery()
             Application.DoEvents()
@@ -122,13 +122,13 @@ Partial Public Class A6150F01
         Application.DoEvents()
     End Sub
 
-    Private Sub DELETE_AMS2_TABLE(ByVal command As Odbc.OdbcCommand, ByRef row As DataRow, ByVal TABLE_NO As String)
+    Private Sub DELETE_AMS2_TABLE(ByVal command As System.Data.Odbc.OdbcCommand, ByRef row As DataRow, ByVal TABLE_NO As String)
         Dim rdr As SqlDataReader
         UiStatusBar1.Panels(1).Text = "Processing Deletes on HP Table " & TABLE_NO.Trim & " ..."
 
         Application.DoEvents()
         With A6150F01DataSet.GetA6150F01
-            rdr = SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & MOD_Global.padQuotes(TABLE_NO.Trim & row(.MaterialColumn) & row(.ColorColumn)) & "'", Profiler.SQLConnection)
+            rdr = SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & MOD_Global.padQuotes(TABLE_NO.Trim & row("Material") & row("Color")) & "'", Profiler.SQLConnection)
             While rdr.Read
                 command.CommandText = " DELETE FROM AMS2.TABLE WHERE RECORD_LOC='" & Format(rdr.GetValue(4), "+000000000000000000#") & "'"
                 Application.DoEvents()

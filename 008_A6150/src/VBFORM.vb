@@ -14,6 +14,8 @@ Public Class VBFORM
     End Sub
     Public Sub New()
         InitializeComponent()
+        ' The material control reports its Save progress in this window's status bar.
+        A6150F011.UiStatusBar1 = UiStatusBar1
     End Sub
     Public WriteOnly Property MaterialID() As String
         Set(ByVal Value As String)

@@ -64,6 +64,10 @@ Partial Public Class VBFORM
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding casts a NULL picture to Image (InvalidCastException, and the bindings
+        ' after it stay empty) unless NullValue is set; an empty bitmap shows nothing, as .NET does.
+        PICTUREPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
+        SKETCHPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
     End Sub
 
     'Form overrides dispose to clean up the component list.

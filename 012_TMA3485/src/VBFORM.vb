@@ -168,6 +168,12 @@ restart:
 
     End Function
 
+    ' Mono's ContainerControl.Validate does nothing; validating the children runs the text boxes'
+    ' Validating, so their bindings write the typed text into the row as Validate does on .NET.
+    Private Shadows Function Validate() As Boolean
+        Return Me.ValidateChildren()
+    End Function
+
     Private Sub DALREREL_Import_AgreementBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DALREREL_Import_AgreementBindingNavigatorSaveItem.Click
         ' Validate and EndEdit must come first so the value still in the text box reaches the row
         ' before Update sends it.

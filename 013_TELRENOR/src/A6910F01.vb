@@ -349,13 +349,14 @@ RetryFill:
     End Sub
 
 
-    Private Sub ProcessALNETOChanges(ByVal command As System.Data.Odbc.OdbcCommand)
+    ''' <summary>Also VBFORM's step for its changed contacts: DS is then its PUBDataSet, whose ALNETO_VENDOR the names below fit.</summary>
+    Friend Sub ProcessALNETOChanges(ByVal command As System.Data.Odbc.OdbcCommand, Optional ByVal DS As DataSet = Nothing)
         Dim changeds As Boolean = True
         UiStatusBar1.Panels(1).Text = "Processing Changes..."
         Application.DoEvents()
 
         Dim C_R As DataRow
-        For Each C_R In Me.A6910F01DataSet.Tables("ALNETO_VENDOR").GetChanges(DataRowState.Modified).Rows
+        For Each C_R In If(DS, Me.A6910F01DataSet).Tables("ALNETO_VENDOR").GetChanges(DataRowState.Modified).Rows
 
             ' Existence is checked in the SQL Server copy PUB.dbo.ALNETO_VENDOR, not in
             ' ALNETO.VENDOR. When the record location is absent there, the change goes to ODBC as

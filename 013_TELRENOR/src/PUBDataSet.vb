@@ -8,7 +8,7 @@ Partial Class PUBDataSet
                 ' restores the row and undoes the delete.
                 If CantDelete = True Then
                     e.Row.RejectChanges()
-                    VBFORM.ALNETO_VENDORBindingSource.Position -= 1
+                    Application.OpenForms.OfType(Of VBFORM)().First(Function(f) f.PUBDataSet Is Me.DataSet).ALNETO_VENDORBindingSource.Position -= 1
                     MsgBox("Account " & e.Row("ACCOUNT-NO") & vbLf & "Can not be deleted. Records exist that use this account.", MsgBoxStyle.Critical, "TELRENOR Deleting Record")
                 End If
 

@@ -54,7 +54,7 @@ Partial Class VBFORM
         Me.txt_policyNo = New Janus.Windows.GridEX.EditControls.EditBox
         Me.txt_website = New Janus.Windows.GridEX.EditControls.EditBox
         Me.txt_workersComp = New Janus.Windows.GridEX.EditControls.EditBox
-        Me.RbsCalendar1 = New TELRENOR.RBSCalendar
+        Me.LanreroCalendar1 = New TELRENOR.LANREROCalendar
         Me.UiGroupBox2 = New Janus.Windows.EditControls.UIGroupBox
         Me.txt_mobile = New Janus.Windows.GridEX.EditControls.MaskedEditBox
         Me.txt_GarmentReg = New Janus.Windows.GridEX.EditControls.EditBox
@@ -65,7 +65,7 @@ Partial Class VBFORM
         Me.txt_terms = New Janus.Windows.GridEX.EditControls.EditBox
         Me.txt_account_no = New Janus.Windows.GridEX.EditControls.EditBox
         Me.txt_FactorName = New Janus.Windows.GridEX.EditControls.EditBox
-        Me.RbsCalendar2 = New TELRENOR.RBSCalendar
+        Me.LanreroCalendar2 = New TELRENOR.LANREROCalendar
         Me.txt_zip = New Janus.Windows.GridEX.EditControls.MaskedEditBox
         Me.txt_ProcessLiteral = New Janus.Windows.GridEX.EditControls.EditBox
         Me.txt_processCode = New Janus.Windows.GridEX.EditControls.EditBox
@@ -524,7 +524,7 @@ Partial Class VBFORM
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_workersComp)
         Me.uiPanelProgramContainer.Controls.Add(NOTESLabel)
         Me.uiPanelProgramContainer.Controls.Add(MOBILLabel)
-        Me.uiPanelProgramContainer.Controls.Add(Me.RbsCalendar1)
+        Me.uiPanelProgramContainer.Controls.Add(Me.LanreroCalendar1)
         Me.uiPanelProgramContainer.Controls.Add(Me.UiGroupBox2)
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_mobile)
         Me.uiPanelProgramContainer.Controls.Add(GR_EXP_DATELabel)
@@ -547,7 +547,7 @@ Partial Class VBFORM
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_terms)
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_account_no)
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_FactorName)
-        Me.uiPanelProgramContainer.Controls.Add(Me.RbsCalendar2)
+        Me.uiPanelProgramContainer.Controls.Add(Me.LanreroCalendar2)
         Me.uiPanelProgramContainer.Controls.Add(Me.txt_zip)
         Me.uiPanelProgramContainer.Controls.Add(CITYLabel)
         Me.uiPanelProgramContainer.Controls.Add(TELEPHONELabel)
@@ -672,19 +672,19 @@ Partial Class VBFORM
         Me.txt_workersComp.TextAlignment = Janus.Windows.GridEX.TextAlignment.Near
         Me.txt_workersComp.VisualStyle = Janus.Windows.GridEX.VisualStyle.Office2003
         '
-        'RbsCalendar1
+        'LanreroCalendar1
         '
-        Me.RbsCalendar1.DataBindings.Add(New System.Windows.Forms.Binding("HP3000Date", Me.ALNETO_VENDORBindingSource, "POLICY-EXP-DATE", True))
-        Me.RbsCalendar1.DropDownCalendar.FirstMonth = New Date(2006, 8, 1, 0, 0, 0, 0)
-        Me.RbsCalendar1.DropDownCalendar.Name = ""
-        Me.RbsCalendar1.DropDownCalendar.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
-        Me.RbsCalendar1.HP3000Date = "20060707"
-        Me.RbsCalendar1.Location = New System.Drawing.Point(402, 408)
-        Me.RbsCalendar1.Name = "RbsCalendar1"
-        Me.RbsCalendar1.Size = New System.Drawing.Size(118, 20)
-        Me.RbsCalendar1.TabIndex = 84
-        Me.RbsCalendar1.Value = New Date(2006, 7, 7, 0, 0, 0, 0)
-        Me.RbsCalendar1.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
+        Me.LanreroCalendar1.DataBindings.Add(New System.Windows.Forms.Binding("HP3000Date", Me.ALNETO_VENDORBindingSource, "POLICY-EXP-DATE", True))
+        Me.LanreroCalendar1.DropDownCalendar.FirstMonth = New Date(2006, 8, 1, 0, 0, 0, 0)
+        Me.LanreroCalendar1.DropDownCalendar.Name = ""
+        Me.LanreroCalendar1.DropDownCalendar.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
+        Me.LanreroCalendar1.HP3000Date = "20060707"
+        Me.LanreroCalendar1.Location = New System.Drawing.Point(402, 408)
+        Me.LanreroCalendar1.Name = "LanreroCalendar1"
+        Me.LanreroCalendar1.Size = New System.Drawing.Size(118, 20)
+        Me.LanreroCalendar1.TabIndex = 84
+        Me.LanreroCalendar1.Value = New Date(2006, 7, 7, 0, 0, 0, 0)
+        Me.LanreroCalendar1.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
         '
         'UiGroupBox2
         '
@@ -805,19 +805,19 @@ Partial Class VBFORM
         Me.txt_FactorName.TextAlignment = Janus.Windows.GridEX.TextAlignment.Near
         Me.txt_FactorName.VisualStyle = Janus.Windows.GridEX.VisualStyle.Office2003
         '
-        'RbsCalendar2
+        'LanreroCalendar2
         '
-        Me.RbsCalendar2.DataBindings.Add(New System.Windows.Forms.Binding("HP3000Date", Me.ALNETO_VENDORBindingSource, "GR-EXP-DATE", True))
-        Me.RbsCalendar2.DropDownCalendar.FirstMonth = New Date(2006, 8, 1, 0, 0, 0, 0)
-        Me.RbsCalendar2.DropDownCalendar.Name = ""
-        Me.RbsCalendar2.DropDownCalendar.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
-        Me.RbsCalendar2.HP3000Date = "20060707"
-        Me.RbsCalendar2.Location = New System.Drawing.Point(98, 408)
-        Me.RbsCalendar2.Name = "RbsCalendar2"
-        Me.RbsCalendar2.Size = New System.Drawing.Size(109, 20)
-        Me.RbsCalendar2.TabIndex = 85
-        Me.RbsCalendar2.Value = New Date(2006, 7, 7, 0, 0, 0, 0)
-        Me.RbsCalendar2.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
+        Me.LanreroCalendar2.DataBindings.Add(New System.Windows.Forms.Binding("HP3000Date", Me.ALNETO_VENDORBindingSource, "GR-EXP-DATE", True))
+        Me.LanreroCalendar2.DropDownCalendar.FirstMonth = New Date(2006, 8, 1, 0, 0, 0, 0)
+        Me.LanreroCalendar2.DropDownCalendar.Name = ""
+        Me.LanreroCalendar2.DropDownCalendar.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
+        Me.LanreroCalendar2.HP3000Date = "20060707"
+        Me.LanreroCalendar2.Location = New System.Drawing.Point(98, 408)
+        Me.LanreroCalendar2.Name = "LanreroCalendar2"
+        Me.LanreroCalendar2.Size = New System.Drawing.Size(109, 20)
+        Me.LanreroCalendar2.TabIndex = 85
+        Me.LanreroCalendar2.Value = New Date(2006, 7, 7, 0, 0, 0, 0)
+        Me.LanreroCalendar2.VisualStyle = Janus.Windows.CalendarCombo.VisualStyle.Office2003
         '
         'txt_zip
         '

@@ -184,4 +184,9 @@ Partial Public Class VBFORM
 
     End Sub
 
+    ''' <summary>Changed contacts go to ALNETO.VENDOR and AMS2.TABLE through the Document tab's control, which holds the step.</summary>
+    Private Sub ProcessALNETOChanges(ByVal command As OdbcCommand)
+        A6910F011.ProcessALNETOChanges(command, Me.PUBDataSet)
+    End Sub
+
 End Class

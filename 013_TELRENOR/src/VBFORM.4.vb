@@ -53,13 +53,13 @@ Partial Public Class VBFORM
         Dim DR2 As SqlDataReader
         UiStatusBar1.Panels(1).Text = "Processing Deletes on HP Table " & TABLE_NO.Trim & " ..."
         Application.DoEvents()
-        DR2 = GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & padQuotes(TABLE_NO.Trim & row("ACCOUNT-NO").ToString.Trim) & "'", SQLConnection)
+        DR2 = GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & padQuotes(TABLE_NO.Trim & row("ACCOUNT-NO").ToString.Trim) & "'", ZenvoMex.Profiler.SQLConnection)
         While DR2.Read
             command.CommandText = " DELETE FROM AMS2.TABLE WHERE RECORD_LOC='" & Format(DR2.GetValue(4), "+000000000000000000#") & "'"
             Application.DoEvents()
             command.ExecuteNonQuery()
             Application.DoEvents()
-            MOD_Global.RBSSQL.DBupdate(" DELETE FROM AMS2_TABLE WHERE [RECORD-LOC]=" & DR2.GetValue(4), SQLConnection)
+            MOD_Global.RBSSQL.DBupdate(" DELETE FROM AMS2_TABLE WHERE [RECORD-LOC]=" & DR2.GetValue(4), ZenvoMex.Profiler.SQLConnection)
             Application.DoEvents()
         End While
         Application.DoEvents()

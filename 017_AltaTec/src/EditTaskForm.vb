@@ -170,8 +170,8 @@ Public Class EditTaskForm
                 cmd.Parameters.AddWithValue("@p24", Original_DateDue)
                 cmd.Parameters.AddWithValue("@p25", Original_DateModified)
                 cmd.Parameters.AddWithValue("@p26", Original_DateCreated)
-                cmd.Parameters.AddWithValue("@p27", rememInt)
-                cmd.Parameters.AddWithValue("@p28", daterem)
+                cmd.Parameters.AddWithValue("@p27", Original_Remind)
+                cmd.Parameters.AddWithValue("@p28", If(Original_RemindDateTime = DateTime.MinValue, CObj(DBNull.Value), Original_RemindDateTime))
                 conn.Open()
                 cmd.ExecuteNonQuery()
             End Using

@@ -143,7 +143,8 @@ Public Class TaskGrid
             If PDTS.Tables(0).Rows.Count > 0 Then
                 If Not IsDBNull(PDTS.Tables(0).Rows(0).Item(0)) Then
                     Project_ID = CInt(PDTS.Tables(0).Rows(0).Item(0))
-                    FillUpTasks(Project_ID)
+                    ' In user mode the project only gives Project_ID; the grid keeps the user's list.
+                    If UsersTasks = False Then FillUpTasks(Project_ID)
                 End If
             Else
                 AddProject("Project")
@@ -154,8 +155,9 @@ Public Class TaskGrid
     Protected Sub AddProject(ByVal dtable As String)
         RBSSQL = New ClassSQL
         AddHandler RBSSQL.DBGetComplete, AddressOf ViewAddProject
-        ' Project_Name is passed for both parameters in either mode.
-        RBSSQL.dbget("EXEC InsertProject '" & Replace(Project_Name, "'", "''") & "','" & Replace(Project_Name, "'", "''") & "'", Profile.SQLConnectionStringPUB, "Project")
+        ' The project is made under the name FillupProject looked up: the user's full name in user mode.
+        Dim Name As String = If(UsersTasks, Profile.FullName, Project_Name)
+        RBSSQL.dbget("EXEC InsertProject '" & Replace(Name, "'", "''") & "','" & Replace(Name, "'", "''") & "'", Profile.SQLConnectionStringPUB, "Project")
 
     End Sub
     Protected Sub ViewAddProject(ByVal PDTS As DataSet, ByVal PTable As String)

@@ -103,7 +103,7 @@ Partial Public Class UCToday
     Private Sub FindAllYears()
         CmpSQL = New ClassSQL
         AddHandler CmpSQL.DBGetComplete, New SyleVio.ClassSQL.DBGetCompleteEventHandler(AddressOf RebindAllYears)
-        CmpSQL.dbget("Exec GetYears", SQLConnection, "GetYears")
+        CmpSQL.dbget("Exec GetYears", ZenvoMex.Profiler.SQLConnection, "GetYears")
     End Sub
 
     Private Sub RebindAllYears(ByVal AYDTSGrid As System.Data.DataSet, ByVal AYDTSTable As String)
@@ -223,7 +223,7 @@ Partial Public Class UCToday
     Private Sub FillUpSizeHeading()
         CmpSQL = New ClassSQL
         AddHandler CmpSQL.DBGetComplete, New SyleVio.ClassSQL.DBGetCompleteEventHandler(AddressOf ViewSizes)
-        CmpSQL.dbget("Exec GetSizeHeadings", SQLConnection, "SIZES")
+        CmpSQL.dbget("Exec GetSizeHeadings", ZenvoMex.Profiler.SQLConnection, "SIZES")
     End Sub
 
     Private Sub ViewSizes(ByVal VSDTSGrid As System.Data.DataSet, ByVal VSDTSTable As String)

@@ -261,7 +261,7 @@ Partial Public Class UCTodayWIP
         GridEXStatus.RootTable.Columns("Description").EditType = EditType.NoEdit
         GridEXStatus.RootTable.Columns("STATUS").EditType = EditType.NoEdit
 
-        GridEXStatus.TotalRow = InheritableBoolean.False
+        GridEXStatus.TotalRow = Janus.Windows.GridEX.InheritableBoolean.False
 
 
         AddGridexStatusFormat()

@@ -1,7 +1,7 @@
 ' Stand-in for a Reflection1 terminal session, written for this project: an 80x24 screen in memory
 ' that shows what the program transmits and answers screen reads from it. There is no HP3000: a
-' line sent with CR goes to a stand-in host that writes back HostAnswers' text for it, and ends the
-' program (END OF PROGRAM) on EXIT or BYE; HostWrite puts host text on the screen.
+' line sent with CR goes to a stand-in host that writes back HostAnswers' text (or a host file's)
+' for it, and ends the program (END OF PROGRAM) on EXIT or BYE; HostWrite puts host text on the screen.
 Imports System.IO
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -187,13 +187,19 @@ Namespace Reflection1
             End If
         End Sub
 
-        ''' <summary>Writes the display memory as XML, one TEXT element per line.</summary>
+        ''' <summary>Writes the display memory as XML, one TEXT element per line: the LINE, then its
+        ''' blank-separated fields W1, W2, ...</summary>
         Public Sub SaveDisplayMemory(fileName As String, Optional options As Object = Nothing, Optional size As Object = Nothing)
             Dim doc As New XmlDocument
             Dim root = doc.AppendChild(doc.CreateElement("DisplayMemory"))
             SyncLock sync
                 For Each line In memory
-                    root.AppendChild(doc.CreateElement("TEXT")).InnerText = New String(line)
+                    Dim text = root.AppendChild(doc.CreateElement("TEXT"))
+                    text.AppendChild(doc.CreateElement("LINE")).InnerText = New String(line)
+                    Dim words = New String(line).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    For w = 0 To words.Length - 1
+                        text.AppendChild(doc.CreateElement("W" & (w + 1))).InnerText = words(w)
+                    Next
                 Next
             End SyncLock
             doc.Save(fileName)
@@ -291,13 +297,19 @@ Namespace Reflection1
             Next
         End Sub
 
-        ''' <summary>The stand-in host: answers from HostAnswers, ends the program on EXIT or BYE.</summary>
+        ''' <summary>The stand-in host: answers from HostAnswers, else from the host file named by the
+        ''' line's first word and ".txt" in HostFolder; ends the program on EXIT or BYE.</summary>
         Private Sub HostReceives(line As String)
             Dim key = ""
             For Each k In HostAnswers.Keys
                 If line.StartsWith(k, StringComparison.OrdinalIgnoreCase) AndAlso k.Length > key.Length Then key = k
             Next
-            If key <> "" Then HostWrite(HostAnswers(key))
+            Dim answerFile = Path.Combine(HostFolder, line.Split(" "c)(0) & ".txt")
+            If key <> "" Then
+                HostWrite(HostAnswers(key))
+            ElseIf line <> "" AndAlso File.Exists(answerFile) Then
+                HostWrite(Regex.Replace(File.ReadAllText(answerFile), "\r?\n", vbCrLf))
+            End If
             If line.Equals("EXIT", StringComparison.OrdinalIgnoreCase) OrElse line.Equals("BYE", StringComparison.OrdinalIgnoreCase) Then
                 HostWrite("END OF PROGRAM" & vbCrLf)
             End If

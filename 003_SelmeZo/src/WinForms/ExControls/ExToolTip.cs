@@ -61,7 +61,8 @@ namespace SelmeZo.WinForms.ExControls
 			None = 0,
 			Info = 1,
 			Warning = 2,
-			Error = 3
+			Error = 3,
+			Icon_16x16_Info = Info
 		}
 		
 		/// <summary>

@@ -1,0 +1,198 @@
+Imports System.Data.SqlClient
+Imports System.Linq
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+Imports ZenvoMex
+
+' ZenvoMex (007) against the stand-in SQL Server (stubs/SqlServer, started by tests/run): the login of
+' issue 8 and the account setup of issue 10, driven through the forms. Modal dialogs and message boxes
+' are answered by a timer that runs inside their message loop.
+Public Class ZenvoMexTests
+
+    Private Shared ReadOnly Port As String = If(Environment.GetEnvironmentVariable("SQLSERVER_PORT"), "1433")
+    Private Shared ReadOnly Server As String = "127.0.0.1," & Port
+    Private Shared ReadOnly Cs As String = "server=" & Server & ";database=PUB;user id=sa;password=sa;Pooling=False"
+
+    Private Shared Sub PointProfilerAtStandIn()
+        Profiler.SQLServerName = Server
+        Profiler.SQLUserName = "sa"
+        Profiler.SQLPassword = "sa"
+        Profiler.CurrentCompanyIndex = 1
+        Profiler.CurrentCatalog = "HS61"
+        Profiler.CurrentCompany = "HS61"
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String, ParamArray args() As Object) As Object
+        Using cn As New SqlConnection(Cs), cmd As New SqlCommand(sql, cn)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub AddCompany(ByVal account As String, ByVal name As String)
+        Scalar("DELETE FROM dbo.Company WHERE Account = @p0", account)
+        Scalar("INSERT INTO dbo.Company VALUES (@p0, @p1, '1 Test Road', '', 'RENO', 'NV', '89501', '775-555-0100', '', '', '', NULL, " &
+               "'127.0.0.1', 'MGR', '', @p0, '', 'PUB', '', 'MGR', '', 'ODBCse')", account, name)
+    End Sub
+
+    ''' <summary>Answers the dialogs that open while it runs: each open form is offered to the
+    ''' handler once; message boxes are recorded (caption: text) and closed.</summary>
+    Private Class Dialogs
+        Implements IDisposable
+        Public ReadOnly Messages As New List(Of String)
+        Private ReadOnly _seen As New HashSet(Of Form)
+        Private ReadOnly _handler As Func(Of Form, Boolean)
+        Private WithEvents _timer As New Timer With {.Interval = 150}
+
+        Public Sub New(ByVal handler As Func(Of Form, Boolean))
+            _handler = handler
+            For Each f As Form In Application.OpenForms
+                _seen.Add(f)
+            Next
+            _timer.Start()
+        End Sub
+
+        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If _seen.Contains(f) OrElse Not f.Visible Then Continue For
+                _seen.Add(f)
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If text IsNot Nothing Then
+                    Messages.Add(f.Text & ": " & CStr(text.GetValue(f)))
+                    f.Close()
+                ElseIf Not _handler(f) Then
+                    _seen.Remove(f)
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Types a user name and password into the login form and presses OK.</summary>
+    Private Shared Function Login(ByVal user As String, ByVal password As String) As Func(Of Form, Boolean)
+        Return Function(w)
+                   Dim lf = TryCast(w, LoginFormDALREREL)
+                   If lf Is Nothing Then Return True
+                   Ctl(lf, "UsernameTextBox").Text = user
+                   Ctl(lf, "PasswordTextBox").Text = password
+                   Ctl(lf, "UiButtonOK").PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A control or component of a form (the designer's Friend fields), as the user reaches it.</summary>
+    Private Shared Function Ctl(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form, Nothing)
+    End Function
+
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(20)
+        While Not done() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub LoginWithTheRightPasswordSetsTheProfile()
+        PointProfilerAtStandIn()
+        Profiler.CompanyName = ""
+        Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+            Assert.DoesNotContain(d.Messages, Function(m) m.Contains("Invalid"))
+        End Using
+        Assert.Equal(1, Profiler.UserID)
+        Assert.Equal("Administrator", Profiler.FullName)
+        Assert.Equal("HS61", Profiler.CurrentCatalog)
+        Assert.Equal("Example Apparel Co.", Profiler.CompanyName)
+        Assert.Equal("100 Main StreetSuite 1", Profiler.CompanyAddress)
+        Assert.Equal("ODBCse", Profiler.HPODBCType)
+        ' The password check alone (ChooseLogin(False)) answers whether the user is an administrator.
+        Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
+            Assert.True(f.ChooseLogin(False))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoginWithAWrongPasswordOrUnknownUserSaysSoAndCancelRaisesLoginCancelled()
+        PointProfilerAtStandIn()
+        Dim cancelled = False
+        Using d As New Dialogs(Function(w)
+                                   Dim lf = TryCast(w, LoginFormDALREREL)
+                                   If lf Is Nothing Then Return True
+                                   Ctl(lf, "UsernameTextBox").Text = "admin" : Ctl(lf, "PasswordTextBox").Text = "ADMIN"
+                                   Ctl(lf, "UiButtonOK").PerformClick()
+                                   Ctl(lf, "UsernameTextBox").Text = "nobody" : Ctl(lf, "PasswordTextBox").Text = "admin"
+                                   Ctl(lf, "UiButtonOK").PerformClick()
+                                   Ctl(lf, "UiButtonCancel").PerformClick()
+                                   Return True
+                               End Function), f As New LoginFormDALREREL
+            AddHandler f.LoginCancelled, Sub() cancelled = True
+            Assert.False(f.ChooseLogin(False))
+            Assert.True(cancelled)
+            Assert.Equal({"Invalid Password: Password Invalid. Please try again",
+                          "Invalid User: Invalid User Name or User does not exist.",
+                          "Invalid Password: Password Invalid. Please try again"}, d.Messages.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoginWithNoSqlServerOpensTheSqlSetupAndRetries()
+        PointProfilerAtStandIn()
+        Profiler.SQLServerName = "127.0.0.1,1"
+        Dim setupSeen = False
+        Using d As New Dialogs(Function(w)
+                                   If TypeOf w Is frmSQLSetup Then
+                                       Dim s = w
+                                       setupSeen = True
+                                       Assert.Equal("127.0.0.1,1", Ctl(s, "TxtSQLServerName").Text)
+                                       Ctl(s, "TxtSQLServerName").Text = Server
+                                       Ctl(s, "UiButtonOK").PerformClick()
+                                   Else
+                                       Return Login("admin", "admin")(w)
+                                   End If
+                                   Return True
+                               End Function), f As New LoginFormDALREREL
+            Assert.True(f.ChooseLogin(False))
+            Assert.True(setupSeen)
+            Assert.Contains("SQL Server Setup Error: There is a problem with the SQL server Settings." & Chr(10) &
+                            "Please confirm your settings and try again or contact your administrator.", d.Messages)
+        End Using
+        Assert.Equal(Server, Profiler.SQLServerName)
+    End Sub
+
+    <Fact>
+    Public Sub AccountListSetAsCurrentSwitchesTheAccountAndRefreshReloads()
+        PointProfilerAtStandIn()
+        AddCompany("ZT01", "Test Switch Co.")
+        Dim changed = 0
+        Using d As New Dialogs(Function(w) True), f As New frmAccountList
+            AddHandler f.AccountChanged, Sub() changed += 1
+            f.Show()
+            Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCompanyList")
+            Dim list As GetcompaniesDTS = Ctl(f, "GetcompaniesDTS")
+            Assert.Equal(Color.Lime, grid.RootTable.FormatConditions(0).FormatStyle.BackColor)
+            AddCompany("ZT02", "Test Refresh Co.")
+            Ctl(f, "CommandRefresh1").PerformClick()
+            WaitFor(Function() list.GetCompanies.Rows.Count = 3)
+            Assert.Equal({"HS61", "ZT01", "ZT02"}, list.GetCompanies.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Account"))).ToArray())
+            grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "ZT01")
+            Ctl(f, "CommandDefault1").PerformClick()
+            Assert.Empty(d.Messages.Where(Function(m) Not m.Contains("Create Failed")))
+        End Using
+        Assert.Equal(1, changed)
+        Assert.Equal("ZT01", Profiler.CurrentCompany)
+        Assert.Equal("ZT01", Profiler.CurrentCatalog)
+        Assert.Equal("Test Switch Co.", Profiler.CompanyName)
+        Assert.Equal("RENO", Profiler.CompanyCity)
+        Scalar("DELETE FROM dbo.Company WHERE Account IN ('ZT01', 'ZT02')")
+        PointProfilerAtStandIn()
+    End Sub
+End Class
