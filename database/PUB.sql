@@ -491,7 +491,7 @@ INSERT INTO dbo.Company (Account, [Company Name], Address1, address2, CITY, STAT
     WEBSITE, LOGO, HPAddress, HPUser, HPUserPassword, HPAccount, HPAccountPassword, HPGroup, HPGroupPassword,
     HPFtpUser, HPFtpPassword, HPODBCType)
 VALUES ('HS61', 'Example Apparel Co.', '100 Main Street', 'Suite 1', 'Los Angeles', 'CA', '90001',
-    '213-555-0100', '213-555-0101', 'info@example.com', 'www.example.com', NULL, '127.0.0.1', 'MGR', '',
+    '213-555-0100', '213-555-0101', '127.0.0.1', 'www.example.com', NULL, '127.0.0.1', 'MGR', '',
     'HS61', '', 'PUB', '', 'MGR', '', 'ODBCse')
 GO
 

@@ -112,7 +112,8 @@ Public Class ReportQueueTests
         Application.DoEvents()
     End Sub
 
-    Private Function SentAfterLoad() As List(Of String)
+    ''' <summary>What the program sent to the host (lines and keys), blanks left out.</summary>
+    Private Function SentLines() As List(Of String)
         Return Session.Sent.Select(Function(s) s.Trim()).Where(Function(s) s <> "").ToList()
     End Function
 
@@ -126,7 +127,7 @@ Public Class ReportQueueTests
     ' Opening the queue logs on and lists the READY and OPEN spool files from LISTSPF, grouped by state.
     <Fact>
     Public Sub QueueListsTheSpoolFilesOfTheHost()
-        Dim sent = SentAfterLoad()
+        Dim sent = SentLines()
         Assert.Equal("HELLO " & ZenvoMex.Profiler.HPLogon.Trim, sent(0))
         Assert.Contains("LISTSPF @;SELEQ=[(STATE=READY) OR(STATE=OPEN)];DETAIL", sent)
         Assert.Contains("SHOWDEV NETLP", sent)
@@ -144,7 +145,7 @@ Public Class ReportQueueTests
         Session.Sent.Clear()
         Answer("Yes")
         Click("btnTrash")
-        Dim sent = SentAfterLoad()
+        Dim sent = SentLines()
         Assert.Equal("DELETESPOOLFILE #O1235", sent(0))
         Assert.Contains("LISTSPF @;SELEQ=[(STATE=READY) OR(STATE=OPEN)];DETAIL", sent.Skip(1))
         Assert.Equal(3, Reports().Count)
@@ -164,7 +165,7 @@ Public Class ReportQueueTests
                         End Function)
         Click("btnPrint")
         Assert.Equal({"LP1 READY", "LP2 READY", "LP3 NOT READY"}, offered)
-        Assert.Contains("ALTSPOOLFILE #O1234    ;DEV=LP2;PRI=14", SentAfterLoad())
+        Assert.Contains("ALTSPOOLFILE #O1234    ;DEV=LP2;PRI=14", SentLines())
     End Sub
 
     ' PDF converts the report on the host (MCP2PCL), downloads it and shows it; closing the view
@@ -175,7 +176,7 @@ Public Class ReportQueueTests
         Session.Sent.Clear()
         Answer("No")
         Click("btnPDF")
-        Assert.Contains("RUN MCP2PCL.PUB.AMS2000;INFO=""1234,M8001,""", SentAfterLoad())
+        Assert.Contains("RUN MCP2PCL.PUB.AMS2000;INFO=""1234,M8001,""", SentLines())
         Dim view = Application.OpenForms.OfType(Of LJPRNT.FrmWeb)().Single()
         Assert.Equal("M8001", view.Text.Trim)
         Dim pages = Find(Of TextBox)(view, "PdfText").Text
@@ -191,35 +192,46 @@ Public Class ReportQueueTests
     ' Email sends the PDF of the selected report from the user's address to the one typed in.
     <Fact>
     Public Sub EmailSendsThePdfOfTheReport()
-        Dim mail = Path.Combine(Path.GetTempPath(), "ljprnt-mail-" & Guid.NewGuid().ToString("N"))
-        Dim server As New SmtpStandIn.SmtpServer(25, mail)
+        SelectReport("#O1234")
+        Dim eml = Email("No", "buyer@example.com").Single()
+        Assert.Contains("To: buyer@example.com", eml)
+        Assert.Contains("From: admin@hs61.example", eml)
+        Assert.Contains("Subject: HP3000 Reports from HS61 Administrator :#O1234    -M8001", eml)
+        Assert.Contains("Today's sales", eml)
+        Dim attachment = Regex.Match(eml, "O1234_M8001\.pdf[^\r\n]*\r\n(?:[^\r\n]+\r\n)*\r\n(?<b>(?:[A-Za-z0-9+/=]+\r\n)+)").Groups("b").Value
+        Dim pdf = Convert.FromBase64String(attachment.Replace(vbCrLf, ""))
+        Assert.Contains("DAILY SALES REPORT", PdfText(pdf))
+        ' The mail no longer holds the PDF, which stays in the startup folder (unless that is
+        ' under My Documents, whose PDFs are deleted).
+        Dim made = Path.Combine(Application.StartupPath, "O1234_M8001.pdf")
+        If File.Exists(made) Then
+            Using New FileStream(made, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            End Using
+            File.Delete(made)
+        End If
+    End Sub
+
+    ''' <summary>Email with the delete question answered and the recipient typed in; the mails
+    ''' that the mail server (the stand-in on port 25) received.</summary>
+    Private Function Email(deleteAfter As String, sendTo As String) As String()
+        Dim folder = Path.Combine(Path.GetTempPath(), "ljprnt-mail-" & Guid.NewGuid().ToString("N"))
+        Dim server As New SmtpStandIn.SmtpServer(25, folder)
         server.Start()
         Try
-            SelectReport("#O1234")
-            Answer("No")
+            Session.Sent.Clear()
+            Answer(deleteAfter)
             answers.Enqueue(Function(f)
-                                Find(Of Control)(f, "txt_EmailTo").Text = "buyer@example.com"
+                                Find(Of Control)(f, "txt_EmailTo").Text = sendTo
                                 Find(Of Control)(f, "txt_Subject").Text = "Today's sales"
                                 Return ClickButton(f, "Send")
                             End Function)
             Click("btnEmail")
-            Dim eml = File.ReadAllText(Directory.GetFiles(mail).Single())
-            Assert.Contains("To: buyer@example.com", eml)
-            Assert.Contains("From: admin@hs61.example", eml)
-            Assert.Contains("Subject: HP3000 Reports from HS61 Administrator :#O1234    -M8001", eml)
-            Assert.Contains("O1234_M8001.pdf", eml)
-            Dim attachment = Regex.Match(eml, "O1234_M8001\.pdf[^\r\n]*\r\n(?:[^\r\n]+\r\n)*\r\n(?<b>(?:[A-Za-z0-9+/=]+\r\n)+)").Groups("b").Value
-            Dim pdf = Convert.FromBase64String(attachment.Replace(vbCrLf, ""))
-            Assert.Contains("DAILY SALES REPORT", PdfText(pdf))
-            ' The PDF stays in the startup folder, no longer held by the mail.
-            Dim made = Path.Combine(Application.StartupPath, "O1234_M8001.pdf")
-            Using New FileStream(made, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
-            End Using
-            File.Delete(made)
+            Return Directory.GetFiles(folder).Select(Function(m) File.ReadAllText(m)).ToArray()
         Finally
             server.Stop()
+            Directory.Delete(folder, True)
         End Try
-    End Sub
+    End Function
 
     ' ZIP downloads the selected reports, makes their PDFs and packs them into the zip file chosen.
     <Fact>
@@ -235,7 +247,7 @@ Public Class ReportQueueTests
                         End Function)
         Answer("No")
         Click("btnZIP")
-        Assert.Contains("PRINTSPF O1234.OUT.HPSPOOL >XXPCLXX", SentAfterLoad())
+        Assert.Contains("PRINTSPF O1234.OUT.HPSPOOL >XXPCLXX", SentLines())
         Using zip = ZipFile.OpenRead(zipPath)
             Dim entry = zip.Entries.Single()
             Assert.Equal("O1234_M8001.pdf", entry.Name)
@@ -268,7 +280,7 @@ Public Class ReportQueueTests
         Session.Sent.Clear()
         Answer("Cancel")
         Click("btnPDF")
-        Assert.Empty(SentAfterLoad())
+        Assert.Empty(SentLines())
         Assert.Empty(Application.OpenForms.OfType(Of LJPRNT.FrmWeb)())
     End Sub
 
@@ -276,11 +288,21 @@ Public Class ReportQueueTests
     <Fact>
     Public Sub EmailWithoutRecipientSendsNothing()
         SelectReport("#O1234")
-        Session.Sent.Clear()
-        Answer("No")
-        answers.Enqueue(Function(f) ClickButton(f, "Send"))
-        Click("btnEmail")
-        Assert.DoesNotContain(SentAfterLoad(), Function(s) s.StartsWith("PRINTSPF"))
+        Assert.Empty(Email("No", ""))
+        Assert.DoesNotContain(SentLines(), Function(s) s.StartsWith("PRINTSPF"))
+    End Sub
+
+    ' Email answered "delete after emailing" downloads and sends the report before deleting it on
+    ' the host, and clears the PDFs out of My Documents.
+    <Fact>
+    Public Sub EmailThenDeleteSendsBeforeDeleting()
+        Dim old = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "ljprnt-old-" & Guid.NewGuid().ToString("N") & ".pdf")
+        File.WriteAllText(old, "%PDF-1.4")
+        SelectReport("#O1234")
+        Assert.Single(Email("Yes", "buyer@example.com"))
+        Dim sent = SentLines()
+        Assert.InRange(sent.IndexOf("PRINTSPF O1234.OUT.HPSPOOL >XXPCLXX"), 0, sent.IndexOf("DELETESPOOLFILE #O1234") - 1)
+        Assert.False(File.Exists(old))
     End Sub
 
     ' M610 reports are converted on legal paper, others on letter.

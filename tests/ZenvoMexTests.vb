@@ -64,8 +64,10 @@ Public Class ZenvoMexTests
                 If text IsNot Nothing Then
                     Messages.Add(f.Text & ": " & CStr(text.GetValue(f)))
                     f.Close()
-                ElseIf Not _handler(f) Then
-                    _seen.Remove(f)
+                Else
+                    ' After the tick, so that a dialog the handler opens runs while the timer ticks on.
+                    Dim form = f
+                    f.BeginInvoke(New MethodInvoker(Sub() _handler(form)))
                 End If
             Next
         End Sub
@@ -194,5 +196,139 @@ Public Class ZenvoMexTests
         Assert.Equal("RENO", Profiler.CompanyCity)
         Scalar("DELETE FROM dbo.Company WHERE Account IN ('ZT01', 'ZT02')")
         PointProfilerAtStandIn()
+    End Sub
+    ''' <summary>Opens Account Setup as an administrator (its password check) and waits for the options.</summary>
+    Private Shared Function OpenAccountSetup(ByVal d As Dialogs) As frmAccountSetup
+        Dim f As New frmAccountSetup
+        f.Show()
+        Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXOptions")
+        WaitFor(Function() grid.DataSource IsNot Nothing)
+        Assert.NotNull(grid.DataSource)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AccountSetupSavesCompaniesAndTheLogoButtonShowsTheLogo()
+        PointProfilerAtStandIn()
+        Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
+        Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
+            Assert.True(CType(Ctl(f, "TabAccounts"), Control).Enabled)
+            ' Accounts tab: Add New on its navigator, the row typed in, Save.
+            Ctl(f, "BindingNavigatorAddNewItem1").PerformClick()
+            Dim row As DataRowView = Ctl(f, "CompanyBindingSource").Current
+            For Each c As DataColumn In row.Row.Table.Columns
+                If c.DataType Is GetType(String) Then row(c.ColumnName) = ""
+            Next
+            row("Account") = "ZT03" : row("Company Name") = "Test Save Co." : row("CITY") = "FRESNO"
+            row("HPAddress") = "127.0.0.1" : row("HPODBCType") = "SQL"
+            Ctl(f, "SaveToolStripButton").PerformClick()
+            Assert.Equal("Test Save Co.", Scalar("SELECT [Company Name] FROM dbo.Company WHERE Account = 'ZT03'"))
+            ' An edited company.
+            Dim hs61 = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company.Rows.Cast(Of DataRow).First(Function(r) CStr(r("Account")) = "HS61")
+            hs61("PHONE") = "213-555-0199"
+            Ctl(f, "SaveToolStripButton").PerformClick()
+            Assert.Equal("213-555-0199", Scalar("SELECT PHONE FROM dbo.Company WHERE Account = 'HS61'"))
+            ' The LOGO button of the HS61 row opens the photo window on that account.
+            Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCustomers")
+            grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "HS61")
+            Dim cells = grid.Controls.OfType(Of DataGridView)().First()
+            Dim logo = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Logo").Index
+            cells.GetType().GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {New DataGridViewCellEventArgs(logo, grid.Row)})
+            Dim photo = Application.OpenForms.OfType(Of LANREROPhoto.FrmMain)().Single()
+            Assert.Equal("HS61", photo.HPMainFieldValue)
+            photo.Close()
+            hs61("PHONE") = "213-555-0100"
+            Ctl(f, "SaveToolStripButton").PerformClick()
+            Assert.Empty(d.Messages)
+        End Using
+        Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
+    End Sub
+
+    <Fact>
+    Public Sub AccountSetupSavesUsers()
+        PointProfilerAtStandIn()
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmtest'")
+        Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
+            Ctl(f, "BindingNavigatorAddNewItem").PerformClick()
+            Dim row As DataRowView = Ctl(f, "UsersBindingSource").Current
+            row("UserName") = "zmtest" : row("UserPassword") = "pw" : row("UserFullName") = "Test User"
+            row("UserEmail") = "" : row("IsAccountLocked") = False : row("IsAdministrator") = False
+            row("DateCreated") = Date.Today : row("CurrentCompany") = "HS61" : row("CurrentCatalog") = "HS61" : row("HPSessionName") = "MGR"
+            Ctl(f, "UsersBindingNavigatorSaveItem").PerformClick()
+            Assert.Equal("Test User", Scalar("SELECT UserFullName FROM dbo.Users WHERE UserName = 'zmtest'"))
+            row("UserFullName") = "Test User Two"
+            Ctl(f, "UsersBindingNavigatorSaveItem").PerformClick()
+            Assert.Equal("Test User Two", Scalar("SELECT UserFullName FROM dbo.Users WHERE UserName = 'zmtest'"))
+            Assert.Empty(d.Messages)
+        End Using
+        ' The new user is no administrator: Account Setup then leaves only the User tab.
+        Using d As New Dialogs(Login("zmtest", "pw")), f = OpenAccountSetup(d)
+            Assert.False(CType(Ctl(f, "TabUSERS"), Control).Enabled)
+            Assert.True(CType(Ctl(f, "TabUser"), Control).Enabled)
+        End Using
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmtest'")
+    End Sub
+
+    <Fact>
+    Public Sub AccountSetupSavesAndCopiesOptions()
+        PointProfilerAtStandIn()
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmcopy'")
+        Scalar("INSERT INTO dbo.Users (UserName, UserPassword, UserFullName, UserEmail, IsAccountLocked, IsAdministrator, DateCreated, CurrentCompany, CurrentCatalog, HPSessionName) " &
+               "VALUES ('zmcopy', 'pw', 'Copy Target', '', 0, 0, '2026-01-01', 'HS61', 'HS61', 'MGR')")
+        Dim target = CInt(Scalar("SELECT UserID FROM dbo.Users WHERE UserName = 'zmcopy'"))
+        AddCompany("ZT04", "Test Options Co.")
+        Scalar("DELETE FROM dbo.UserOptions WHERE Account = 'ZT04' OR UserID = @p0", target)
+        Try
+            Using d As New Dialogs(Function(w)
+                                       If TypeOf w Is frmCopyUser Then
+                                           Ctl(w, "txtFromUser").Value = 1 : Ctl(w, "txtfromAccount").Text = "HS61"
+                                           Ctl(w, "txtToUser").Value = target : Ctl(w, "txtTOAccount").Text = "HS61"
+                                           Ctl(w, "UiButtonCopy").PerformClick()
+                                           Return True
+                                       End If
+                                       Return Login("admin", "admin")(w)
+                                   End Function), f = OpenAccountSetup(d)
+                Dim options As DataTable = CType(Ctl(f, "GridEXOptions").DataSource, DataSet).Tables("Options")
+                Dim a6150 = options.Rows.Cast(Of DataRow).First(Function(r) CStr(r("Option")) = "A6150")
+                Assert.Equal(True, a6150("HS61"))
+                Assert.Equal("Programs", a6150("Grouping"))
+                ' Untick A6150 for HS61 (an existing option: UpdateUserOption) and tick it for ZT04 (new: InsertUserOption).
+                a6150("HS61") = False
+                a6150("ZT04") = True
+                Ctl(f, "CommandSaveOptions1").PerformClick()
+                Assert.Contains("Save Options: Options have been saved.", d.Messages)
+                Assert.Equal(False, Scalar("SELECT IsAvailable FROM dbo.UserOptions WHERE UserID = 1 AND Account = 'HS61' AND [Option] = 'A6150'"))
+                Assert.Equal("Materials", Scalar("SELECT Description FROM dbo.UserOptions WHERE UserID = 1 AND Account = 'ZT04' AND [Option] = 'A6150' AND IsAvailable = 1"))
+                ' Copy the options of admin/HS61 to the new user.
+                Ctl(f, "CommandCopyUserOptions1").PerformClick()
+                Assert.Contains(d.Messages, Function(m) m.StartsWith("Copy Options: Options copied"))
+                Assert.Equal(Scalar("SELECT COUNT(*) FROM dbo.UserOptions WHERE UserID = 1 AND Account = 'HS61'"),
+                             Scalar("SELECT COUNT(*) FROM dbo.UserOptions WHERE UserID = @p0 AND Account = 'HS61'", target))
+                Assert.Equal(False, Scalar("SELECT IsAvailable FROM dbo.UserOptions WHERE UserID = @p0 AND Account = 'HS61' AND [Option] = 'A6150'", target))
+            End Using
+        Finally
+            Scalar("UPDATE dbo.UserOptions SET IsAvailable = 1 WHERE UserID = 1 AND Account = 'HS61' AND [Option] = 'A6150'")
+            Scalar("DELETE FROM dbo.UserOptions WHERE Account = 'ZT04' OR UserID = @p0", target)
+            Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmcopy'")
+            Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT04'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CustomOptionsAreEditedAndSaved()
+        PointProfilerAtStandIn()
+        Scalar("DELETE FROM dbo.UserOptions WHERE [Option] = 'ZMCUSTOM'")
+        Scalar("INSERT INTO dbo.UserOptions VALUES ('Default', 1, 'Products', 'ZMCUSTOM', 'Custom view', 'ZMC', 0, 0, 1, 0, 1, 0, 1)")
+        Using d As New Dialogs(Function(w) True), f As New frmCustomOptions
+            f.Show()
+            Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXOptions")
+            Dim rows = grid.GetRows().Where(Function(r) CStr(r.Cells("Option").Value) = "ZMCUSTOM").ToList()
+            Assert.Single(rows)
+            grid.Row = grid.GetRows().ToList().IndexOf(rows(0))
+            grid.SetValue("Description", "Custom view two")
+            Ctl(f, "UserOptionsBindingNavigatorSaveItem").PerformClick()
+            Assert.Equal("Custom view two", Scalar("SELECT Description FROM dbo.UserOptions WHERE [Option] = 'ZMCUSTOM'"))
+        End Using
+        Scalar("DELETE FROM dbo.UserOptions WHERE [Option] = 'ZMCUSTOM'")
     End Sub
 End Class

@@ -110,6 +110,8 @@ Public Class UCSPD
         Select Case MsgBox("Do you want to delete the reports after emailing?", MsgBoxStyle.YesNoCancel, "Delete Reports")
 
             Case MsgBoxResult.Yes
+                ' The reports are downloaded and sent before their host copies are deleted.
+                send_email("", "Reports")
                 Dim i As Integer
                 For i = 0 To GridEXSPD.SelectedItems.Count - 1
 
@@ -117,8 +119,6 @@ Public Class UCSPD
                     Application.DoEvents()
 
                 Next
-
-                send_email("", "Reports")
 
             Case MsgBoxResult.No
                 send_email("", "Reports")
@@ -734,7 +734,9 @@ Public Class UCSPD
             ' Whether or not sending succeeded, every .pdf under My Documents and its subfolders
             ' is deleted permanently, with the system dialogs shown.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyDocuments, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.pdf")
-                My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
+                ' FileIO.FileSystem.DeleteFile is what My.Computer.FileSystem.DeleteFile calls (Mono's
+                ' My.Computer one deletes a directory instead).
+                FileIO.FileSystem.DeleteFile(foundFile, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
             Next
         End If
     End Sub

@@ -168,6 +168,14 @@ restart:
 
     End Function
 
+    ' Mono's BindingSource.AddNew (the navigator's Add new) leaves the position on the old row;
+    ' .NET moves it to the new row, where the user types.
+    Private Sub DALREREL_Import_AgreementBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DALREREL_Import_AgreementBindingSource.ListChanged
+        If e.ListChangedType = ListChangedType.ItemAdded AndAlso CType(DALREREL_Import_AgreementBindingSource(e.NewIndex), DataRowView).IsNew Then
+            DALREREL_Import_AgreementBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     ' Mono's ContainerControl.Validate does nothing; validating the children runs the text boxes'
     ' Validating, so their bindings write the typed text into the row as Validate does on .NET.
     Private Shadows Function Validate() As Boolean

@@ -273,6 +273,12 @@ Namespace Janus.Windows.GridEX.EditControls
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
             _source = dataSource
             _member = If(dataMember, "")
+            ' A DataSet in BeginInit holds its tables back until EndInit: bind when it is initialized.
+            Dim ds = TryCast(dataSource, DataSet)
+            If ds IsNot Nothing AndAlso Not ds.IsInitialized Then
+                AddHandler ds.Initialized, Sub() SetDataBinding(ds, _member)
+                Return
+            End If
             Dim display As String = DisplayMember, valueMember As String = Me.ValueMember
             If dataSource Is Nothing Then
                 MyBase.DataSource = Nothing

@@ -275,6 +275,9 @@ Namespace Janus.Windows.GridEX
         Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.ItemChanged Then
                 If Not _rendering Then _grid.Invalidate()
+            ElseIf e.ListChangedType = ListChangedType.PropertyDescriptorChanged OrElse e.ListChangedType = ListChangedType.Reset Then
+                If TypeOf _list Is ITypedList Then _props = DirectCast(_list, ITypedList).GetItemProperties(Nothing)
+                StructureChanged()
             Else
                 StructureChanged()
             End If

@@ -619,11 +619,13 @@ namespace SelmeZo.WinForms.ExControls
 				cp.Parent = TopLevelControl.Handle;
 				cp.ClassName = CommCtrl.TOOLTIPS_CLASS;
 				cp.ExStyle = User32.WindowStyles.WS_EX_TOPMOST;
-				cp.Caption = null;
+				// Empty, not null: Mono's X11 window creation sets the title from it and rejects null.
+				cp.Caption = String.Empty;
 				cp.X = User32.CW_USEDEFAULT;
 				cp.Y = User32.CW_USEDEFAULT;
-				cp.Height = User32.CW_USEDEFAULT;
-				cp.Width = User32.CW_USEDEFAULT;
+				// The tip sizes itself; a 1x1 start, not CW_USEDEFAULT, is a size Mono's X11 windows accept.
+				cp.Height = 1;
+				cp.Width = 1;
 				// TTS_ALWAYSTIP lets the tip show even when the owner window is inactive.
 				cp.Style = User32.WindowStyles.WS_POPUP | (int)CommCtrl.ToolTipStyles.TTS_ALWAYSTIP | (int)CommCtrl.ToolTipStyles.TTS_CLOSE;
 				

@@ -1,0 +1,267 @@
+Imports System.Data.Odbc
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+' Vendor and contractor master (TELRENOR VBFORM, opened as frmMainNet does on P=TELRENOR.NET: New,
+' Show) with A6910F01 on its Document tab, and A8110 table maintenance (InfoWin.FormTable.ShowA8110),
+' against the SqlServer stand-in (SQLSERVER_PORT) and the HP3000 ODBC stand-in (ODBCSYSINI).
+Public Class VendorTests
+
+    Private Const Acct = "C09901", Loc = 990101L
+
+    Private Shared Sub UseCompanyHS61()
+        Dim port = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
+        ZenvoMex.Profiler.SQLServerName = "127.0.0.1," & If(String.IsNullOrEmpty(port), "1433", port)
+        ZenvoMex.Profiler.SQLUserName = "sa"
+        ZenvoMex.Profiler.SQLPassword = "sa"
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "HS61")
+        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", "HS61")
+        SaveSetting("DALREREL", "CompanySettings1", "HPODBCType", "ODBCse")
+        SaveSetting("DALREREL", "CompanySettings1", "HPIPAddress", "127.0.0.1")
+        SaveSetting("DALREREL", "CompanySettings1", "HPAccount", "HS61")
+        SaveSetting("DALREREL", "CompanySettings1", "CompanyName", "Example Apparel Co.")
+    End Sub
+
+    Private Shared Function Sql(ByVal cs As String, ByVal text As String, ByVal ParamArray values() As Object) As Object
+        Using cn As New SqlConnection(cs), cmd As New SqlCommand(text, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Host(ByVal text As String, ByVal ParamArray values() As Object) As Object
+        Using cn As New OdbcConnection(ZenvoMex.Profiler.ODBCConnection), cmd As New OdbcCommand(text, cn)
+            For Each v In values
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' A contractor of the tests' own, in PUB and on the host, with the same record location.
+    Private Shared Sub SeedContractor()
+        UseCompanyHS61()
+        Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "DELETE FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct)
+        Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "INSERT INTO dbo.ALNETO_VENDOR VALUES (@p0, 'C', '', 'TEST SEWING CO', '1 Test St', '', " &
+            "'TIJUANA', 'BC', '22000', 'MEXICO', 'ANA TEST', '664-555-0199', '', '', 'GR9999', '20261231', 'SW', '00000000', 'A', '', " &
+            "'NET 15', '20240101', '20240101', 'WC-1', 'POL-1', '20261231', '', '', '', @p1)", Acct, Loc)
+        Host("DELETE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)
+        Host("INSERT INTO ALNETO.VENDOR (ACCOUNT_NO, VENDOR_TYPE, NAME, CONTACT_NAME, POLICY_EXP_DATE, RECORD_LOC) VALUES (?, 'C', 'TEST SEWING CO', 'ANA TEST', '20261231', ?)",
+             Acct, Format(Loc, "+000000000000000000#"))
+    End Sub
+
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim t0 = Now
+        Do Until done() OrElse (Now - t0).TotalSeconds > 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Shared Function Ctl(ByVal f As Control, ByVal name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Function Item(ByVal f As Control, ByVal name As String) As ToolStripItem
+        Return f.Controls.Find("ALNETO_VENDORBindingNavigator", True).Cast(Of ToolStrip)().Single().Items(name)
+    End Function
+
+    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
+        Return o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
+    End Function
+
+    ' A user's click or double-click through the control's protected On… method.
+    Private Shared Sub Raise(ByVal c As Object, ByVal method As String)
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Closes the message boxes that open while it runs and keeps their texts.</summary>
+    Private Class MessageBoxes
+        Implements IDisposable
+        Public ReadOnly Texts As New List(Of String)
+        Private WithEvents _timer As New Timer With {.Interval = 150}
+        Public Sub New()
+            _timer.Start()
+        End Sub
+        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If f.Visible AndAlso text IsNot Nothing Then
+                    Texts.Add(CStr(text.GetValue(f)))
+                    f.Close()
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _timer.Dispose()
+        End Sub
+    End Class
+
+    ' Opens the vendor master, lists the business contacts with the account's button and double-clicks one.
+    Private Shared Function OpenContact(ByVal account As String) As TELRENOR.VBFORM
+        Dim f As New TELRENOR.VBFORM
+        f.Show()
+        WaitFor(Function() CType(Ctl(f, "ALNETO_VENDORBindingNavigator"), Control).Enabled)
+        Raise(Ctl(f, "txt_account_no"), "OnButtonClick")
+        PickFromPanel(f, account)
+        WaitFor(Function() CStr(Ctl(f, "txt_Name").Text) <> "")
+        Return f
+    End Function
+
+    Private Shared Sub PickFromPanel(ByVal f As Control, ByVal account As String)
+        Dim grid = Ctl(Ctl(f, "UserControlInfoGrid2"), "GridEXInfo")
+        WaitFor(Function() grid.RecordCount > 0)
+        For i = 0 To grid.RecordCount - 1
+            grid.Row = i
+            If CStr(grid.GetValue(0)).Trim = account Then Exit For
+        Next
+        Raise(grid, "OnDoubleClick")
+    End Sub
+
+    Private Shared Sub SaveAndWait(ByVal f As Control)
+        Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
+        WaitFor(Function() CStr(Ctl(f, "UiStatusBar1").Panels(1).Text) = "Finished Processing")
+    End Sub
+
+    ' Types into a bound box and leaves it (the binding writes on validation).
+    Private Shared Sub Type(ByVal box As Control, ByVal prop As String, ByVal value As Object)
+        CallByName(box, prop, CallType.Let, value)
+        box.DataBindings(prop).WriteValue()
+    End Sub
+
+    <Fact>
+    Public Sub VendorMasterListsTheContactsAndShowsThePickedOne()
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Assert.Equal(Acct, CStr(Ctl(f, "txt_account_no").Text).Trim)
+            Assert.Equal("TEST SEWING CO", CStr(Ctl(f, "txt_Name").Text).Trim)
+            Assert.Equal("Contractor", CStr(Ctl(f, "txt_accountTypeDescr").Text))
+            Assert.Equal("SEWING", CStr(Ctl(f, "txt_ProcessLiteral").Text).Trim)
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditedContactIsSavedInSqlAndOnTheHost()
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Type(Ctl(f, "txt_contactName"), "Text", "JUAN NUEVO")
+            SaveAndWait(f)
+            Assert.Empty(m.Texts)
+        End Using
+        Assert.Equal("JUAN NUEVO", CStr(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [CONTACT-NAME] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct)).Trim)
+        Assert.Equal("JUAN NUEVO", CStr(Host("SELECT CONTACT_NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
+    End Sub
+
+    <Fact>
+    Public Sub PolicyExpirationPickedInTheCalendarIsSavedAsAnHP3000Date()
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Assert.Equal("20261231", CStr(Ctl(f, "LanreroCalendar1").HP3000Date))
+            Type(Ctl(f, "LanreroCalendar1"), "Value", New Date(2027, 3, 15))
+            SaveAndWait(f)
+            Assert.Empty(m.Texts)
+        End Using
+        Assert.Equal("20270315", Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [POLICY-EXP-DATE] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct))
+        Assert.Equal("20270315", Host("SELECT POLICY_EXP_DATE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentTabShowsTheBusinessContactPickedFromTheList()
+        SeedContractor()
+        Using m As New MessageBoxes, f As New TELRENOR.VBFORM
+            f.Show()
+            Dim doc = Ctl(f, "A6910F011")
+            Raise(Member(doc, "OpenToolStripButton"), "OnClick")
+            PickFromPanel(f, Acct)
+            Dim contact = Member(doc, "GetA6910F01BindingSource")
+            WaitFor(Function() contact.Count > 0)
+            Assert.Equal("Business Contact", Ctl(f, "uiPanelInfo").Text)
+            Assert.Equal("TEST SEWING CO", CStr(contact.Current("Name")).Trim)
+            Assert.Equal(New Date(2026, 12, 31), contact.Current("PolicyExpDate"))
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractorWithWorkInProcessIsNotDeleted()
+        UseCompanyHS61()
+        Using m As New MessageBoxes, f = OpenContact("C00200")
+            Item(f, "BindingNavigatorDeleteItem").PerformClick()
+            WaitFor(Function() m.Texts.Count > 0)
+            Assert.Contains("Can not be deleted", m.Texts.Single())
+            Dim ds As DataSet = Member(f, "PUBDataSet")
+            Assert.Equal(DataRowState.Unchanged, ds.Tables("ALNETO_VENDOR").Rows(0).RowState)
+        End Using
+    End Sub
+
+    ' ---------------------------------------------------------------- A8110 table maintenance
+
+    Private Shared Function OpenTable(ByVal tableNo As String) As InfoWin.FormTable
+        UseCompanyHS61()
+        Dim t As New InfoWin.FormTable
+        t.ShowA8110()
+        WaitFor(Function() CStr(Ctl(t, "UiStatusBar1").Panels(1).Text).StartsWith("Connected"))
+        Dim combo = Ctl(t, "ComboTableNo")
+        combo.Value = tableNo
+        WaitFor(Function() Ctl(t, "GridEXInfo").RecordCount > 0)
+        Return t
+    End Function
+
+    Private Shared Function Codes(ByVal t As Control) As DataTable
+        Return CType(Ctl(t, "GridEXInfo").DataSource, DataSet).Tables(0)
+    End Function
+
+    Private Shared Sub SaveTable(ByVal t As Control)
+        Member(t, "UiCommandManager1").Commands("CommandSave").PerformClick()
+        WaitFor(Function() CStr(Ctl(t, "UiStatusBar1").Panels(1).Text) = "Finished Processing")
+    End Sub
+
+    Private Shared Function Literal(ByVal key As String) As Object
+        Return Sql(ZenvoMex.Profiler.SQLConnection, "SELECT [LITERAL] FROM AMS2_TABLE WHERE [TABLE-KEY] = @p0", key)
+    End Function
+
+    <Fact>
+    Public Sub TableMaintenanceListsTheCodesOfThePickedTable()
+        Using m As New MessageBoxes, t = OpenTable("95")
+            Dim rows = Codes(t).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("CODE")).Trim, Function(r) CStr(r("VALUE")).Trim)
+            Assert.Equal("WOMENS", rows("01"))
+            Assert.Equal("MENS", rows("02"))
+            Assert.Equal("DIVISIONS", CStr(Ctl(t, "ComboTableNo").Text))
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TableMaintenanceAddsChangesAndDeletesACode()
+        UseCompanyHS61()
+        Sql(ZenvoMex.Profiler.SQLConnection, "DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = '96T9'")
+        Host("DELETE FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'")
+        Using m As New MessageBoxes, t = OpenTable("96")
+            Dim r = Codes(t).NewRow()
+            r("CODE") = "T9" : r("VALUE") = "TEST SEASON"
+            Codes(t).Rows.Add(r)
+            SaveTable(t)
+            Assert.Equal("TEST SEASON", CStr(Literal("96T9")).Trim)
+            Assert.Equal("TEST SEASON", CStr(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'")).Trim)
+
+            Codes(t).Select("CODE = 'T9'").Single()("VALUE") = "TEST SEASON 2"
+            SaveTable(t)
+            Assert.Equal("TEST SEASON 2", CStr(Literal("96T9")).Trim)
+            Assert.Equal("TEST SEASON 2", CStr(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'")).Trim)
+
+            Codes(t).Select("CODE = 'T9'").Single().Delete()
+            SaveTable(t)
+            Assert.Null(Literal("96T9"))
+            Assert.Null(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'"))
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+End Class
