@@ -219,6 +219,11 @@ Namespace Janus.Windows.GridEX.EditControls
     ''' DropDownList, a GridEX bound to the same data); Value is the ValueMember of the chosen row.</summary>
     Public Class MultiColumnCombo
         Inherits ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Private _source As Object
         Private _member As String = ""
         Private _layout As GridEXLayout
@@ -270,7 +275,34 @@ Namespace Janus.Windows.GridEX.EditControls
             End Set
         End Property
 
+        Private _rebinding As Boolean, _last As Object
+
+        ''' <summary>A new list, DisplayMember or ValueMember keeps the Value last chosen (none when it is
+        ''' not in the list) and raises no ValueChanged; ValueChanged comes only when the Value differs from it.</summary>
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
+            Rebind(Sub() BindList(dataSource, dataMember))
+        End Sub
+
+        Private Sub Rebind(ByVal change As Action)
+            If _rebinding Then change() : Return
+            _rebinding = True
+            Try
+                change()
+                Value = _last
+            Finally
+                _rebinding = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnDisplayMemberChanged(ByVal e As EventArgs)
+            Rebind(Sub() MyBase.OnDisplayMemberChanged(e))
+        End Sub
+
+        Protected Overrides Sub OnValueMemberChanged(ByVal e As EventArgs)
+            Rebind(Sub() MyBase.OnValueMemberChanged(e))
+        End Sub
+
+        Private Sub BindList(ByVal dataSource As Object, ByVal dataMember As String)
             _source = dataSource
             _member = If(dataMember, "")
             ' A DataSet in BeginInit holds its tables back until EndInit: bind when it is initialized.
@@ -310,6 +342,8 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
+            If _rebinding OrElse Equals(Value, _last) Then Return
+            _last = Value
             RaiseEvent ValueChanged(Me, e)
         End Sub
 

@@ -733,15 +733,9 @@ Namespace Janus.Windows.GridEX
             Row = Row - 1
         End Sub
 
-        ''' <summary>Adds an empty record and makes it current.</summary>
+        ''' <summary>Goes to the new-record line; a row is added only when the user types into it (as in Janus).</summary>
         Public Sub MoveToNewRecord()
-            If TypeOf _list Is IBindingList Then
-                Dim item As Object = DirectCast(_list, IBindingList).AddNew()
-                If TypeOf item Is IEditableObject Then DirectCast(item, IEditableObject).EndEdit()
-                EnsureLines()
-                Dim r As GridEXRow = _lines.FirstOrDefault(Function(x) x.Item Is item)
-                If r IsNot Nothing Then Row = r.Position
-            End If
+            If _grid.AllowUserToAddRows AndAlso _grid.Rows.Count > 0 Then _grid.CurrentCell = _grid.Rows(_grid.Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
         End Sub
 
         ''' <summary>Deletes the selected records and raises RecordsDeleted.</summary>

@@ -619,13 +619,11 @@ namespace SelmeZo.WinForms.ExControls
 				cp.Parent = TopLevelControl.Handle;
 				cp.ClassName = CommCtrl.TOOLTIPS_CLASS;
 				cp.ExStyle = User32.WindowStyles.WS_EX_TOPMOST;
-				// Empty, not null: Mono's X11 window creation sets the title from it and rejects null.
-				cp.Caption = String.Empty;
+				cp.Caption = null;
 				cp.X = User32.CW_USEDEFAULT;
 				cp.Y = User32.CW_USEDEFAULT;
-				// The tip sizes itself; a 1x1 start, not CW_USEDEFAULT, is a size Mono's X11 windows accept.
-				cp.Height = 1;
-				cp.Width = 1;
+				cp.Height = User32.CW_USEDEFAULT;
+				cp.Width = User32.CW_USEDEFAULT;
 				// TTS_ALWAYSTIP lets the tip show even when the owner window is inactive.
 				cp.Style = User32.WindowStyles.WS_POPUP | (int)CommCtrl.ToolTipStyles.TTS_ALWAYSTIP | (int)CommCtrl.ToolTipStyles.TTS_CLOSE;
 				
@@ -657,7 +655,8 @@ namespace SelmeZo.WinForms.ExControls
 			// The size must be filled in before the call.
 			initCommonControls.dwSize = Marshal.SizeOf(initCommonControls);
 			
-			CommCtrl.InitCommonControlsEx(ref initCommonControls);
+			// FALSE where comctl32 has no tooltip class (Mono maps it so, see SelmeZo.dll.config): no tooltip window then.
+			if (!CommCtrl.InitCommonControlsEx(ref initCommonControls)) return;
 
 			_window = new ExToolTipWindow(this);
 			CreateParams cp = WindowCreateParams;
@@ -764,7 +763,7 @@ namespace SelmeZo.WinForms.ExControls
 			
 			// A tool can only be registered once the control has a handle and an owning top-level
 			// window exists.
-			if (!control.IsHandleCreated || TopLevelControl == null)
+			if (!control.IsHandleCreated || TopLevelControl == null || !IsHandleCreated)
         	{
         		return;
         	}
