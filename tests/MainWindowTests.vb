@@ -35,8 +35,11 @@ Public Class MainWindowTests
                                               If Not TypeOf w Is ZenvoMex.LoginFormDALREREL Then Return True
                                               MainWindow.Ctl(w, "UsernameTextBox").Text = "admin"
                                               MainWindow.Ctl(w, "PasswordTextBox").Text = "wrong"
-                                              MainWindow.Ctl(w, "UiButtonOK").PerformClick()
-                                              MainWindow.Ctl(w, "UiButtonCancel").PerformClick()
+                                              ' Run from the message loop, so the answering timer can close the message box.
+                                              w.BeginInvoke(Sub()
+                                                                MainWindow.Ctl(w, "UiButtonOK").PerformClick()
+                                                                MainWindow.Ctl(w, "UiButtonCancel").PerformClick()
+                                                            End Sub)
                                               Return True
                                           End Function)
             f = MainWindow.Open()
@@ -57,8 +60,10 @@ Public Class MainWindowTests
                                                       Dim grid As Janus.Windows.GridEX.GridEX = MainWindow.Ctl(w, "GridEXCompanyList")
                                                       MainWindow.WaitFor(Function() grid.RowCount > 0)
                                                       grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "HS61")
-                                                      MainWindow.Ctl(w, "CommandDefault1").PerformClick()
-                                                      w.Close()
+                                                      w.BeginInvoke(Sub()
+                                                                        MainWindow.Ctl(w, "CommandDefault1").PerformClick()
+                                                                        w.Close()
+                                                                    End Sub)
                                                       Return True
                                                   End If
                                                   Return MainWindow.Login("admin", "admin")(w)
@@ -118,7 +123,7 @@ Public Class MainWindowTests
             Assert.Equal(before, group.Panels.IndexOf(group.SelectedPanel))
             ' The AMS bar's Orders, Production and Tasks items show their dashboards.
             Dim container As Control = MainWindow.Ctl(f, "uiPanelViewContainer")
-            For Each pair In {Tuple.Create(0, GetType(UCToday.UCToday)), Tuple.Create(1, GetType(UCTodayWIP.UCTodayWIP)), Tuple.Create(5, GetType(UCTasks.UCTasks))}
+            For Each pair In {Tuple.Create("TODAY", GetType(UCToday.UCToday)), Tuple.Create("TODAY WIP", GetType(UCTodayWIP.UCTodayWIP)), Tuple.Create("Today Tasks", GetType(UCTasks.UCTasks))}
                 MainWindow.ClickItem(f, "ButtonBarAMS", pair.Item1)
                 Assert.Contains(container.Controls.Cast(Of Control), Function(c) pair.Item2.IsInstanceOfType(c) AndAlso c.Visible)
             Next
@@ -177,12 +182,12 @@ Friend Module MainWindow
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
     End Sub
 
-    ''' <summary>Clicks item i of group 0 of a navigator button bar: its ItemClick handler runs.</summary>
-    Public Sub ClickItem(ByVal f As Form, ByVal bar As String, ByVal i As Integer)
+    ''' <summary>Clicks the item with this tag in group 0 of a navigator button bar: its ItemClick handler runs.</summary>
+    Public Sub ClickItem(ByVal f As Form, ByVal bar As String, ByVal tag As String)
         Dim b As ButtonBar = Ctl(f, bar)
         Dim handler = GetType(ButtonBar).GetField("ItemClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b)
-        CType(handler, [Delegate]).DynamicInvoke(b, New ItemEventArgs(b.Groups(0).Items(i)))
-        Application.DoEvents()
+        Dim item = b.Groups(0).Items.Cast(Of ButtonBarItem).First(Function(i) i.TagString = tag)
+        CType(handler, [Delegate]).DynamicInvoke(b, New ItemEventArgs(item))
     End Sub
 
     ''' <summary>Answers the forms that open while it runs: each is offered to the handler once

@@ -159,7 +159,9 @@ Partial Public Class frmMainNet
     End Sub
 
     Private Sub CloseDALREREL()
-        Me.Close()
+        ' Posted, so the close comes after the modal login has ended (Mono ignores Close on a form
+        ' that its open dialog keeps disabled).
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
     End Sub
 
     Private Sub SetupStatusBar()

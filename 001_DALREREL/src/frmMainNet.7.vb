@@ -253,7 +253,7 @@ Partial Public Class frmMainNet
                 uiPanelGroupMain.SelectedPanel = uiPanelView
                 uiPanelView.Text = CurrentCatalog.Trim & " - Material Inventory"
                 UiStatusBar1.Panels.Item(0).Text = "Material Inventory  "
-                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & CompanyName.Trim
+                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & ZenvoMex.Profiler.CompanyName.Trim
                 UCA6170s.FillupA6170Header()
 
             Case "TODAY"
@@ -264,7 +264,7 @@ Partial Public Class frmMainNet
                 uiPanelView.CaptionFormatStyle.FontSize = 18
                 uiPanelView.Text = CurrentCatalog.Trim & " - Today's Orders"
                 UiStatusBar1.Panels.Item(0).Text = "Today Orders "
-                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & CompanyName.Trim
+                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & ZenvoMex.Profiler.CompanyName.Trim
             Case "TODAY WIP"
                 SetupTodayWip()
                 SetupMainMenu(" ", "Today")
@@ -273,7 +273,7 @@ Partial Public Class frmMainNet
                 uiPanelView.CaptionFormatStyle.FontSize = 18
                 uiPanelView.Text = CurrentCatalog.Trim & " - Today's Work In Process"
                 UiStatusBar1.Panels.Item(0).Text = "Today Work In Process"
-                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & CompanyName.Trim
+                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & ZenvoMex.Profiler.CompanyName.Trim
 
             Case "Today Tasks"
                 SetupTasks()
@@ -282,7 +282,7 @@ Partial Public Class frmMainNet
                 uiPanelView.CaptionFormatStyle.FontSize = 18
                 uiPanelView.Text = FullName.Trim & " - Tasks"
                 UiStatusBar1.Panels.Item(0).Text = FullName & " Tasks"
-                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & CompanyName.Trim
+                UiStatusBar1.Panels.Item(1).Text = CurrentCompany.Trim & "-" & ZenvoMex.Profiler.CompanyName.Trim
             Case Else
                 CheckUCGridMain()
                 SetupUCGridMain()
