@@ -65,8 +65,15 @@ Public Class VendorTests
         Loop
     End Sub
 
+    ' The control of that name on f itself, not one of the same name inside a user control on f (A6910F01).
     Private Shared Function Ctl(ByVal f As Control, ByVal name As String) As Object
-        Return f.Controls.Find(name, True)(0)
+        Return f.Controls.Find(name, True).First(Function(c)
+                                                     Dim p = c.Parent
+                                                     Do Until p Is f OrElse TypeOf p Is UserControl
+                                                         p = p.Parent
+                                                     Loop
+                                                     Return p Is f
+                                                 End Function)
     End Function
 
     Private Shared Function Item(ByVal f As Control, ByVal name As String) As ToolStripItem
@@ -130,10 +137,10 @@ Public Class VendorTests
         WaitFor(Function() CStr(Ctl(f, "UiStatusBar1").Panels(1).Text) = "Finished Processing")
     End Sub
 
-    ' Types into a bound box and leaves it (the binding writes on validation).
-    Private Shared Sub Type(ByVal box As Control, ByVal prop As String, ByVal value As Object)
+    ' Types into a bound box (or picks in it) and leaves it: the binding of its bound property writes on validation.
+    Private Shared Sub Type(ByVal box As Control, ByVal prop As String, ByVal value As Object, Optional ByVal bound As String = Nothing)
         CallByName(box, prop, CallType.Let, value)
-        box.DataBindings(prop).WriteValue()
+        box.DataBindings(If(bound, prop)).WriteValue()
     End Sub
 
     <Fact>
@@ -165,7 +172,7 @@ Public Class VendorTests
         SeedContractor()
         Using m As New MessageBoxes, f = OpenContact(Acct)
             Assert.Equal("20261231", CStr(Ctl(f, "LanreroCalendar1").HP3000Date))
-            Type(Ctl(f, "LanreroCalendar1"), "Value", New Date(2027, 3, 15))
+            Type(Ctl(f, "LanreroCalendar1"), "Value", New Date(2027, 3, 15), "HP3000Date")
             SaveAndWait(f)
             Assert.Empty(m.Texts)
         End Using
@@ -205,6 +212,8 @@ Public Class VendorTests
     ' ---------------------------------------------------------------- A8110 table maintenance
 
     Private Shared Function OpenTable(ByVal tableNo As String) As InfoWin.FormTable
+        ' Without the combo of stubs/Janus that raises ValueChanged only for a new value, the table pick recurses until the process dies.
+        Assert.True(GetType(System.ComponentModel.ISupportInitialize).IsAssignableFrom(GetType(Janus.Windows.GridEX.EditControls.MultiColumnCombo)), "stubs/Janus MultiColumnCombo lacks the issue 16 fix")
         UseCompanyHS61()
         Dim t As New InfoWin.FormTable
         t.ShowA8110()
@@ -231,9 +240,8 @@ Public Class VendorTests
     <Fact>
     Public Sub TableMaintenanceListsTheCodesOfThePickedTable()
         Using m As New MessageBoxes, t = OpenTable("95")
-            Dim rows = Codes(t).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("CODE")).Trim, Function(r) CStr(r("VALUE")).Trim)
-            Assert.Equal("WOMENS", rows("01"))
-            Assert.Equal("MENS", rows("02"))
+            Assert.Equal("WOMENS", CStr(Codes(t).Select("CODE = '01'").Single()("VALUE")).Trim)
+            Assert.Equal("MENS", CStr(Codes(t).Select("CODE = '02'").Single()("VALUE")).Trim)
             Assert.Equal("DIVISIONS", CStr(Ctl(t, "ComboTableNo").Text))
             Assert.Empty(m.Texts)
         End Using
