@@ -110,7 +110,7 @@ Public Class ProductScreensTests
     End Sub
 
     ' Job 2: when the worker completes, the Task tab lists the tasks of project "A1100" + style/color.
-    <Fact(Skip:="PUB.dbo.Projects holds 'A1100102T    ASH ' with a trailing blank; SQL Server's = ignores it, the stand-in does not")>
+    <Fact>
     Public Sub ProductScreenTaskTabListsTheTasksOfTheStyle()
         Using f = OpenProduct("102T", "ASH")
             Dim g = CType(Ctl(f, "GridEXTask"), Janus.Windows.GridEX.GridEX)
@@ -252,6 +252,36 @@ Public Class ProductScreensTests
         Dim f = OpenAgreements()
         f.Close()
         Assert.True(f.IsDisposed)
+    End Sub
+
+    ' Closing with an unsaved edit asks; No keeps the screen open with the edit, Yes closes it.
+    <Fact>
+    Public Sub AgreementsScreenAsksBeforeDroppingAnUnsavedEdit()
+        Dim f = OpenAgreements()
+        Ctl(f, "AgreementTextBox").Text = "Not saved"
+        Dim asked As New List(Of String)
+        Dim answer = "No"
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Text = "TELRENOR-Business Contacts")
+                               If box Is Nothing Then Return
+                               asked.Add(answer)
+                               box.Controls.OfType(Of Button)().First(Function(b) b.Text = answer).PerformClick()
+                           End Sub
+        t.Start()
+        Try
+            f.Close()
+            Assert.Equal({"No"}, asked)
+            Assert.False(f.IsDisposed)
+            Assert.Equal("Not saved", Ctl(f, "AgreementTextBox").Text)
+            answer = "Yes"
+            f.Close()
+            Assert.Equal({"No", "Yes"}, asked)
+            Assert.True(f.IsDisposed)
+        Finally
+            t.Dispose()
+        End Try
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM dbo.DALREREL_Import_Agreement WHERE Agreement = 'Not saved'")))
     End Sub
 
 End Class

@@ -50,6 +50,8 @@ Public Class VBFORM
 
         'disable tables and panels
         DALREREL_Import_AgreementBindingNavigator.Enabled = False
+        HOUSETextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.Never
+        AgreementTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.Never
 
         'Set form key preview to enabled to capture shortcuts for save and help
         Me.KeyPreview = True
@@ -176,10 +178,16 @@ restart:
         End If
     End Sub
 
-    ' Mono's ContainerControl.Validate does nothing; validating the children runs the text boxes'
-    ' Validating, so their bindings write the typed text into the row as Validate does on .NET.
+    ' Mono's ContainerControl.Validate does nothing: write a changed text into the row as .NET's
+    ' Validate does. Mono's bindings would write on every focus change and mark a row with
+    ' unchanged text as modified, so vbform_Load sets them to Never and this is the one writer.
     Private Shadows Function Validate() As Boolean
-        Return Me.ValidateChildren()
+        Dim row = TryCast(DALREREL_Import_AgreementBindingSource.Current, DataRowView)
+        For Each box As TextBox In New TextBox() {HOUSETextBox, AgreementTextBox}
+            Dim b = box.DataBindings("Text")
+            If row IsNot Nothing AndAlso box.Text <> row(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
+        Next
+        Return True
     End Function
 
     Private Sub DALREREL_Import_AgreementBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DALREREL_Import_AgreementBindingNavigatorSaveItem.Click
