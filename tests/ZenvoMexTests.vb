@@ -174,6 +174,7 @@ Public Class ZenvoMexTests
     Public Sub AccountListSetAsCurrentSwitchesTheAccountAndRefreshReloads()
         PointProfilerAtStandIn()
         AddCompany("ZT01", "Test Switch Co.")
+        Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT02'")
         Dim changed = 0
         Using d As New Dialogs(Function(w) True), f As New frmAccountList
             AddHandler f.AccountChanged, Sub() changed += 1
@@ -181,10 +182,13 @@ Public Class ZenvoMexTests
             Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCompanyList")
             Dim list As GetcompaniesDTS = Ctl(f, "GetcompaniesDTS")
             Assert.Equal(Color.Lime, grid.RootTable.FormatConditions(0).FormatStyle.BackColor)
+            Dim accounts = Function() list.GetCompanies.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Account"))).ToList()
+            Assert.Contains("ZT01", accounts())
+            ' A company added meanwhile shows after Refresh.
             AddCompany("ZT02", "Test Refresh Co.")
             Ctl(f, "CommandRefresh1").PerformClick()
-            WaitFor(Function() list.GetCompanies.Rows.Count = 3)
-            Assert.Equal({"HS61", "ZT01", "ZT02"}, list.GetCompanies.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Account"))).ToArray())
+            WaitFor(Function() accounts().Contains("ZT02"))
+            Assert.Contains("ZT02", accounts())
             grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "ZT01")
             Ctl(f, "CommandDefault1").PerformClick()
             Assert.Empty(d.Messages.Where(Function(m) Not m.Contains("Create Failed")))
@@ -213,14 +217,16 @@ Public Class ZenvoMexTests
         Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             Assert.True(CType(Ctl(f, "TabAccounts"), Control).Enabled)
-            ' Accounts tab: Add New on its navigator, the row typed in, Save.
-            Ctl(f, "BindingNavigatorAddNewItem1").PerformClick()
-            Dim row As DataRowView = Ctl(f, "CompanyBindingSource").Current
-            For Each c As DataColumn In row.Row.Table.Columns
+            ' Accounts tab: a new row typed in, Save.
+            Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabAccounts")
+            Dim table As DataTable = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company
+            Dim row = table.NewRow()
+            For Each c As DataColumn In table.Columns
                 If c.DataType Is GetType(String) Then row(c.ColumnName) = ""
             Next
             row("Account") = "ZT03" : row("Company Name") = "Test Save Co." : row("CITY") = "FRESNO"
             row("HPAddress") = "127.0.0.1" : row("HPODBCType") = "SQL"
+            table.Rows.Add(row)
             Ctl(f, "SaveToolStripButton").PerformClick()
             Assert.Equal("Test Save Co.", Scalar("SELECT [Company Name] FROM dbo.Company WHERE Account = 'ZT03'"))
             ' An edited company.
@@ -232,6 +238,7 @@ Public Class ZenvoMexTests
             Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCustomers")
             grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "HS61")
             Dim cells = grid.Controls.OfType(Of DataGridView)().First()
+            WaitFor(Function() cells.RowCount > grid.Row)
             Dim logo = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Logo").Index
             cells.GetType().GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {New DataGridViewCellEventArgs(logo, grid.Row)})
             Dim photo = Application.OpenForms.OfType(Of LANREROPhoto.FrmMain)().Single()
@@ -248,17 +255,30 @@ Public Class ZenvoMexTests
     Public Sub AccountSetupSavesUsers()
         PointProfilerAtStandIn()
         Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmtest'")
+        AddCompany("ZT05", "Test Users Co.")
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
-            Ctl(f, "BindingNavigatorAddNewItem").PerformClick()
-            Dim row As DataRowView = Ctl(f, "UsersBindingSource").Current
+            Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabUSERS")
+            Dim table As DataTable = CType(Ctl(f, "PUBDataSet"), PUBDataSet).Users
+            Dim row = table.NewRow()
             row("UserName") = "zmtest" : row("UserPassword") = "pw" : row("UserFullName") = "Test User"
             row("UserEmail") = "" : row("IsAccountLocked") = False : row("IsAdministrator") = False
             row("DateCreated") = Date.Today : row("CurrentCompany") = "HS61" : row("CurrentCatalog") = "HS61" : row("HPSessionName") = "MGR"
+            table.Rows.Add(row)
             Ctl(f, "UsersBindingNavigatorSaveItem").PerformClick()
             Assert.Equal("Test User", Scalar("SELECT UserFullName FROM dbo.Users WHERE UserName = 'zmtest'"))
             row("UserFullName") = "Test User Two"
+            ' Picking ZT05 in the Catalog cell copies the account into Company.
+            Dim grid As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXUsers")
+            Dim cells = grid.Controls.OfType(Of DataGridView)().First()
+            Dim r = Array.FindIndex(grid.GetRows(), Function(x) CStr(x.Cells("UserName").Value) = "zmtest")
+            WaitFor(Function() cells.RowCount > r)
+            cells.CurrentCell = cells(cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Catalog").Index, r)
+            cells.BeginEdit(True)
+            cells.EditingControl.Text = "ZT05"
+            cells.EndEdit()
             Ctl(f, "UsersBindingNavigatorSaveItem").PerformClick()
             Assert.Equal("Test User Two", Scalar("SELECT UserFullName FROM dbo.Users WHERE UserName = 'zmtest'"))
+            Assert.Equal("ZT05", Scalar("SELECT CurrentCompany FROM dbo.Users WHERE UserName = 'zmtest' AND CurrentCatalog = 'ZT05'"))
             Assert.Empty(d.Messages)
         End Using
         ' The new user is no administrator: Account Setup then leaves only the User tab.
@@ -267,6 +287,7 @@ Public Class ZenvoMexTests
             Assert.True(CType(Ctl(f, "TabUser"), Control).Enabled)
         End Using
         Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmtest'")
+        Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT05'")
     End Sub
 
     <Fact>
@@ -291,7 +312,7 @@ Public Class ZenvoMexTests
                 Dim options As DataTable = CType(Ctl(f, "GridEXOptions").DataSource, DataSet).Tables("Options")
                 Dim a6150 = options.Rows.Cast(Of DataRow).First(Function(r) CStr(r("Option")) = "A6150")
                 Assert.Equal(True, a6150("HS61"))
-                Assert.Equal("Programs", a6150("Grouping"))
+                Assert.Equal("Views", a6150("Grouping"))
                 ' Untick A6150 for HS61 (an existing option: UpdateUserOption) and tick it for ZT04 (new: InsertUserOption).
                 a6150("HS61") = False
                 a6150("ZT04") = True

@@ -340,11 +340,25 @@ Namespace Janus.Windows.GridEX.EditControls
             End Set
         End Property
 
+        ''' <summary>True when the typed text is not the text of a row of the list.</summary>
+        Public ReadOnly Property NotInList As Boolean
+            Get
+                Return Text <> "" AndAlso FindStringExact(Text) < 0
+            End Get
+        End Property
+
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             If _rebinding OrElse Equals(Value, _last) Then Return
             _last = Value
             RaiseEvent ValueChanged(Me, e)
+        End Sub
+
+        ' Mono refills the items of a bound list that gets rows with no selection but keeps the
+        ' old text: clear it so the box shows what Value holds.
+        Protected Overrides Sub SetItemsCore(ByVal items As IList)
+            MyBase.SetItemsCore(items)
+            If SelectedIndex = -1 AndAlso MyBase.DataSource IsNot Nothing Then Text = ""
         End Sub
 
         Protected Overrides Sub OnDropDown(ByVal e As EventArgs)

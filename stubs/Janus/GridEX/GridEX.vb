@@ -181,14 +181,14 @@ Namespace Janus.Windows.GridEX
             End Set
         End Property
 
-        Public ReadOnly Property Tables As List(Of GridEXTable)
+        Public ReadOnly Property Tables As GridEXTableCollection
             Get
-                Dim l As New List(Of GridEXTable)
+                Dim l As New GridEXTableCollection
                 AddTables(RootTable, l)
                 Return l
             End Get
         End Property
-        Private Sub AddTables(ByVal t As GridEXTable, ByVal l As List(Of GridEXTable))
+        Private Sub AddTables(ByVal t As GridEXTable, ByVal l As GridEXTableCollection)
             l.Add(t)
             For Each c As GridEXTable In t.ChildTables
                 AddTables(c, l)
@@ -1046,6 +1046,9 @@ Namespace Janus.Windows.GridEX
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 Return
             End Try
+            ' A value picked from the column's drop-down is that drop-down's current row (matched on its first column).
+            Dim dd As GridEX = TryCast(c.DropDown, GridEX)
+            If dd IsNot Nothing Then dd.Row = Array.FindIndex(dd.GetRows(), Function(x) CStr(If(x.Cells(0).Value, "")).Trim() = CStr(If(args.Value, "")).Trim())
             RaiseEvent CellUpdated(Me, New ColumnActionEventArgs(c))
             RaiseEvent CellValueChanged(Me, New ColumnActionEventArgs(c))
         End Sub

@@ -84,8 +84,21 @@ Namespace Janus.Windows.GridEX
             If text Is Nothing OrElse Not text.TrimStart().StartsWith("<GridEXLayout") Then Return False
             Dim root As XElement = XElement.Parse(text)
             ReadProps(root, grid)
+            ' The layout's drop-down grids (<DropDown Key=...><Table .../></DropDown>) are GridEX.DropDowns.
+            For Each dx As XElement In root.Elements("DropDown")
+                Dim dd As GridEX = grid.DropDowns.FirstOrDefault(Function(d) d.Name = CStr(dx.Attribute("Key")))
+                If dd Is Nothing Then
+                    dd = New GridEX With {.Name = CStr(dx.Attribute("Key"))}
+                    grid.DropDowns.Add(dd)
+                End If
+                If dx.Element("Table") IsNot Nothing Then ReadTable(dx.Element("Table"), dd.RootTable)
+            Next
             Dim tx As XElement = root.Element("Table")
             If tx IsNot Nothing Then ReadTable(tx, grid.RootTable)
+            ' A column's DropDown attribute names one of them.
+            For Each c As GridEXColumn In grid.RootTable.Columns
+                If TypeOf c.DropDown Is String Then c.DropDown = grid.DropDowns.FirstOrDefault(Function(d) d.Name = CStr(c.DropDown))
+            Next
             Return True
         End Function
 

@@ -414,6 +414,8 @@ Namespace Janus.Windows.UI.CommandBars
             Dim m As UICommand = Master(instance)
             If m.CommandType = CommandType.ToggleButton Then
                 m.Checked = If(m.Checked = InheritableBoolean.True OrElse CInt(m.Checked) = -1, InheritableBoolean.False, InheritableBoolean.True)
+                ' Handlers read the state from e.Command, the clicked bar or menu instance.
+                If m IsNot instance Then instance.Checked = m.Checked
             End If
             Dim e As New CommandEventArgs(instance)
             instance.OnClick(e)
