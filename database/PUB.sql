@@ -513,7 +513,7 @@ INSERT INTO dbo.Priorities (PriorityText) VALUES ('High')
 GO
 
 INSERT INTO dbo.Projects (ProjectName, ProjectDescription) VALUES ('Administrator', 'Administrator')
-INSERT INTO dbo.Projects (ProjectName, ProjectDescription) VALUES ('A1100102T    ASH ', 'A1100102T    ASH ')
+INSERT INTO dbo.Projects (ProjectName, ProjectDescription) VALUES ('A1100102T    ASH', 'A1100102T    ASH')
 GO
 
 INSERT INTO dbo.Tasks (ProjectID, ModifiedBy, AssignedTo, TaskSummary, TaskDescription, PriorityID, StatusID,
