@@ -85,6 +85,49 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub CharParametersPadToTheirDeclaredLength()
+        ' PutA6150F01 joins @SC_FABRIC char(8) and @SC_CLR char(4) into the 12-character key
+        Dim s As New SyleVio.SQL()
+        s.DBupdate("EXEC PutA6150F01 '61','PADT','9','01','60','YD',1,'30',1,1,'A','PADDED','D','P','M00100','US','24','01','KN','01','01','01','NO','X'", Cs("HS61"))
+        Using r = SyleVio.SQL.GetDataReader("EXEC GetA6150F01 '61', 'PADT    9   ', '01'", Cs("HS61"))
+            Assert.True(r.Read())
+            Assert.Equal("PADT    ", r("Material"))
+            Assert.Equal("PADDED", CStr(r("LongDescription")).TrimEnd())
+        End Using
+        s.DBupdate("DELETE FROM AMS2_FAB WHERE [FABRIC/CLR] = 'PADT    9' DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = '86PADT    9'", Cs("HS61"))
+    End Sub
+
+    <Fact>
+    Public Sub InsertProjectReturnsTheNewRow()
+        Dim s As New SyleVio.SQL()
+        Dim ds = s.dbget("EXEC InsertProject 'SQLT-P1','SQLT-P1'", Cs("PUB"), CommandType.Text)
+        Assert.Equal("SQLT-P1", ds.Tables(0).Rows(0)("ProjectName"))
+        s.DBupdate("DELETE FROM Projects WHERE ProjectName = 'SQLT-P1'", Cs("PUB"))
+    End Sub
+
+    <Fact>
+    Public Sub TextComparedWithANumberConvertsToTheNumber()
+        ' UCTodayWIP's header query: the yyyyMM of a text date against an unquoted number
+        Dim ds = New SyleVio.SQL().dbget("SELECT [CUT-NO] FROM [AMS2_WIP] WHERE SUBSTRING(dbo.[AMS2_WIP].[COMPL-DATE], 1, 6) = 202612", Cs("HS61"), CommandType.Text)
+        Assert.True(ds.Tables(0).Rows.Count > 0)
+    End Sub
+
+    <Fact>
+    Public Sub UnionColumnsHoldTheLongerValuesOfALaterSelect()
+        ' UCTodayWIP's contractor grid: STATUS is varchar(1) in the first SELECT, '1ST' in the second
+        Dim t = New SyleVio.SQL().dbget("SELECT [CUT-NO], STATUS FROM [TODAY CONTRACTOR OPEN] UNION SELECT [CUT-NO], [STATUS]= CASE WHEN SUBSTRING([STATUS],1,1) = ' ' THEN '1ST' ELSE [STATUS] END FROM [TODAY CONTRACTOR DELIVERED]", Cs("HS61"), CommandType.Text).Tables(0)
+        Assert.Contains("1ST", t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("STATUS"))))
+    End Sub
+
+    <Fact>
+    Public Sub ConvertedDatesComeBackAsDateTime()
+        Dim s As New SyleVio.SQL()
+        Assert.Equal(GetType(DateTime), s.dbget("SELECT CANCEL FROM [TODAY CONTRACTOR OPEN]", Cs("HS61"), CommandType.Text).Tables(0).Columns(0).DataType)
+        Dim t = s.dbget("SELECT [Cut Date] = CASE WHEN [CUT-DATE] = '00000000' THEN '19010101' ELSE CAST([CUT-DATE] AS DATETIME) END FROM AMS2_WIP", Cs("HS61"), CommandType.Text).Tables(0)
+        Assert.Equal(GetType(DateTime), t.Columns(0).DataType)
+    End Sub
+
+    <Fact>
     Public Sub ErrorsComeBackAsSqlException()
         Using cn As New SqlConnection(Cs("PUB")), cmd As New SqlCommand("SELECT [OPT-FLAG] FROM PUB.dbo.AMS2_OPTIONS", cn)
             cn.Open()

@@ -52,6 +52,24 @@ Namespace SqlServer
         End Function
     End Class
 
+    ' CAST/CONVERT to datetime: the value in the one text form of datetime columns.
+    <SqliteFunction(Name:="tsql_date", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Public Class TsqlDate
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args As Object()) As Object
+            Return Session.ConvertTo("datetime", args(0))
+        End Function
+    End Class
+
+    ' SQL Server compares strings without case and without trailing spaces ('A' = 'a  ').
+    <SqliteFunction(Name:="TSQL", FuncType:=FunctionType.Collation)>
+    Public Class TsqlCollation
+        Inherits SqliteFunction
+        Public Overrides Function Compare(a As String, b As String) As Integer
+            Return String.CompareOrdinal(a.TrimEnd(" "c).ToLowerInvariant(), b.TrimEnd(" "c).ToLowerInvariant())
+        End Function
+    End Class
+
     Public Module Catalogs
         Public DataDir As String
         Private ReadOnly Procs As New Dictionary(Of String, ProcDef)(StringComparer.OrdinalIgnoreCase)
@@ -396,7 +414,7 @@ Namespace SqlServer
         End Sub
 
         ' datetime columns keep one text form (yyyy-MM-dd HH:mm:ss), so that '2024-01-02' written by a
-        ' script equals the DateTime parameter of an optimistic UPDATE.
+        ' script equals the DateTime parameter of an optimistic UPDATE; char(n) columns pad to n.
         Private Sub DateTriggers(t As List(Of Tok))
             Dim p = t.FindIndex(Function(x) x.IsOp("("))
             Dim tbl = t(p - 1).Text
@@ -404,7 +422,12 @@ Namespace SqlServer
             If p >= 5 AndAlso t(p - 2).IsOp(".") AndAlso t(p - 4).IsOp(".") Then schema = MapCat(t(p - 5).Text)
             If p >= 3 AndAlso t(p - 2).IsOp(".") AndAlso Not t(p - 3).Text.Equals("dbo", StringComparison.OrdinalIgnoreCase) Then schema = MapCat(t(p - 3).Text)
             Dim q = Function(x As String) """" & x & """"
+            Dim pads As New List(Of String), padCols As New List(Of String)
             For Each d In SplitCommas(t.GetRange(p + 1, CloseOf(t, p) - p - 1))
+                If d.Count > 3 AndAlso (d(1).IsWord("char") OrElse d(1).IsWord("nchar")) AndAlso d(3).Kind = TokKind.Num Then
+                    padCols.Add(q(d(0).Text))
+                    pads.Add(q(d(0).Text) & " = " & q(d(0).Text) & " || substr('" & New String(" "c, CInt(d(3).Text)) & "', 1, " & d(3).Text & " - length(" & q(d(0).Text) & "))")
+                End If
                 If d.Count < 2 OrElse Not d(1).Text.ToLowerInvariant().Contains("date") Then Continue For
                 Dim c = q(d(0).Text)
                 Dim norm = "COALESCE(datetime(" & c & "), " & c & ")"
@@ -412,6 +435,11 @@ Namespace SqlServer
                     Exec("CREATE TRIGGER " & q(schema) & "." & q(tbl & "_" & d(0).Text & "_" & ev.Substring(0, 3)) & " AFTER " & ev & " ON " & q(tbl) &
                          " BEGIN UPDATE " & q(tbl) & " SET " & c & " = " & norm & " WHERE rowid = NEW.rowid AND " & c & " <> " & norm & "; END")
                 Next
+            Next
+            If pads.Count = 0 Then Return
+            For Each ev In {"INSERT", "UPDATE OF " & String.Join(", ", padCols)}
+                Exec("CREATE TRIGGER " & q(schema) & "." & q(tbl & "_pad_" & ev.Substring(0, 3)) & " AFTER " & ev & " ON " & q(tbl) &
+                     " BEGIN UPDATE " & q(tbl) & " SET " & String.Join(", ", pads) & " WHERE rowid = NEW.rowid; END")
             Next
         End Sub
 
@@ -539,7 +567,7 @@ Namespace SqlServer
             Dim types As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             Dim q = False
             For Each d In SplitCommas(Tokenize(decl, q))
-                If d.Count > 1 Then types(d(0).Text) = d(1).Text.ToLowerInvariant()
+                If d.Count > 1 Then types(d(0).Text) = String.Join("", d.Skip(1).Select(Function(x) x.Text)).ToLowerInvariant()
             Next
             For k = 2 To args.Count - 1
                 Dim a = args(k)
@@ -664,6 +692,9 @@ Namespace SqlServer
                     For k = 0 To r.FieldCount - 1
                         Dim c = Column.FromDecl(r.GetName(k), DeclType(r, k))
                         If c Is Nothing Then c = Column.Infer(r.GetName(k), rows.Select(Function(x) x(k)))
+                        ' a UNION declares the type of its first SELECT: a longer value of a later one widens it
+                        Dim w = rows.Select(Function(x) If(TypeOf x(k) Is DBNull, 0, Convert.ToString(x(k), CultureInfo.InvariantCulture).Length)).DefaultIfEmpty(0).Max()
+                        If c.Kind = "nvarchar" AndAlso c.Len > 0 AndAlso w * 2 > c.Len Then c.Len = If(w > 4000, -1, w * 2)
                         cols.Add(c)
                     Next
                     LastCount = rows.Count
@@ -764,9 +795,13 @@ Namespace SqlServer
                 Return DBNull.Value
             End If
             If ty.Contains("char") OrElse ty.Contains("text") Then
-                If TypeOf v Is DateTime Then Return CDate(v).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
-                If TypeOf v Is Boolean Then Return If(CBool(v), "1", "0")
-                Return Convert.ToString(v, CultureInfo.InvariantCulture)
+                Dim s = Convert.ToString(v, CultureInfo.InvariantCulture)
+                If TypeOf v Is DateTime Then s = CDate(v).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+                If TypeOf v Is Boolean Then s = If(CBool(v), "1", "0")
+                ' char(n) holds n characters: shorter values pad with spaces, longer ones are cut
+                Dim m = Text.RegularExpressions.Regex.Match(ty, "^n?char\((\d+)\)$")
+                If m.Success Then s = s.PadRight(CInt(m.Groups(1).Value)).Substring(0, CInt(m.Groups(1).Value))
+                Return s
             End If
             Return Plain(v)
         End Function

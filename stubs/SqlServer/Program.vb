@@ -36,6 +36,8 @@ Namespace SqlServer
             Directory.CreateDirectory(dataDir)
             Catalogs.DataDir = dataDir
             SqliteFunction.RegisterFunction(GetType(TsqlAdd))
+            SqliteFunction.RegisterFunction(GetType(TsqlDate))
+            SqliteFunction.RegisterFunction(GetType(TsqlCollation))
             If fresh Then
                 For Each f In Directory.GetFiles(dataDir, "*.db*") : File.Delete(f) : Next
             End If

@@ -352,6 +352,7 @@ Namespace SqlServer
                         Case "YEAR", "MONTH", "DAY"
                             o.Add(W("CAST(strftime('" & If(name = "YEAR", "%Y", If(name = "MONTH", "%m", "%d")) & "',"))
                             o.AddRange(args(0)) : o.Add(W(") AS INTEGER)"))
+                        Case "LEN" : o.Add(W("LENGTH(RTRIM(")) : o.AddRange(args(0)) : o.Add(W("))"))
                         Case "CHARINDEX"
                             o.Add(W("INSTR(")) : o.AddRange(args(1)) : o.Add(W(",")) : o.AddRange(args(0)) : o.Add(W(")"))
                         Case "CAST"
@@ -359,7 +360,7 @@ Namespace SqlServer
                             Dim asAt = a.FindLastIndex(Function(x) x.IsWord("AS"))
                             Dim ty = MapType(a.GetRange(asAt + 1, a.Count - asAt - 1))
                             If ty = "" Then
-                                o.Add(W("(")) : o.AddRange(a.GetRange(0, asAt)) : o.Add(W(")"))
+                                o.Add(W("tsql_date(")) : o.AddRange(a.GetRange(0, asAt)) : o.Add(W(")"))
                             Else
                                 o.Add(W("CAST(")) : o.AddRange(a.GetRange(0, asAt)) : o.Add(W("AS " & ty & ")"))
                             End If
@@ -378,7 +379,7 @@ Namespace SqlServer
                             If ty = "TEXT" AndAlso fmt <> "" Then
                                 o.Add(W("strftime('" & fmt & "',")) : o.AddRange(args(1)) : o.Add(W(")"))
                             ElseIf ty = "" Then
-                                o.Add(W("(")) : o.AddRange(args(1)) : o.Add(W(")"))
+                                o.Add(W("tsql_date(")) : o.AddRange(args(1)) : o.Add(W(")"))
                             Else
                                 o.Add(W("CAST(")) : o.AddRange(args(1)) : o.Add(W("AS " & ty & ")"))
                             End If
@@ -389,15 +390,18 @@ Namespace SqlServer
                         Dim nm = k.Text
                         Select Case name
                             Case "ISNULL" : nm = "IFNULL"
-                            Case "LEN" : nm = "LENGTH"
                             Case "SUBSTRING" : nm = "SUBSTR"
                         End Select
+                        ' text compared with a number converts to the number (T-SQL's implicit conversion)
+                        Dim num = StrFuncs.Contains(name) AndAlso (IsNumCmp(t, c + 1, c + 2) OrElse IsNumCmp(t, i - 1, i - 2))
+                        If num Then o.Add(W("CAST("))
                         o.Add(W(nm)) : o.Add(t(i + 1))
                         For a = 0 To args.Count - 1
                             If a > 0 Then o.Add(New Tok(TokKind.Op, ","))
                             o.AddRange(args(a))
                         Next
                         o.Add(t(c))
+                        If num Then o.Add(W("AS NUMERIC)"))
                     End If
                     i = c + 1
                     Continue While
@@ -425,12 +429,36 @@ Namespace SqlServer
                 o.Add(k)
                 i += 1
             End While
+            DateCase(o)
             If limit IsNot Nothing Then o.Add(W("LIMIT")) : o.Add(limit)
             If o.Count > 0 AndAlso o(0).IsWord("DELETE") AndAlso o.Count > 1 AndAlso Not o(1).IsWord("FROM") Then o.Insert(1, W("FROM"))
             If o.Count > 0 AndAlso o(0).IsWord("INSERT") AndAlso o.Count > 1 AndAlso Not o(1).IsWord("INTO") Then o.Insert(1, W("INTO"))
             If o.Count > 1 AndAlso o(0).IsWord("TRUNCATE") AndAlso o(1).IsWord("TABLE") Then o(0) = W("DELETE") : o(1) = W("FROM")
             Return o
         End Function
+
+        Private ReadOnly StrFuncs As New HashSet(Of String) From {"SUBSTRING", "SUBSTR", "LEFT", "RIGHT", "LTRIM", "RTRIM", "REPLACE", "UPPER", "LOWER", "TRIM"}
+
+        Private Function IsNumCmp(t As List(Of Tok), op As Integer, num As Integer) As Boolean
+            If op < 0 OrElse num < 0 OrElse num >= t.Count OrElse op >= t.Count Then Return False
+            Return {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(t(op).Text) AndAlso t(op).Kind = TokKind.Op AndAlso t(num).Kind = TokKind.Num AndAlso Not t(num).Text.StartsWith("X")
+        End Function
+
+        ' A CASE with a datetime branch is datetime (T-SQL's type precedence): its text branches convert too.
+        Private Sub DateCase(o As List(Of Tok))
+            For i = o.Count - 1 To 0 Step -1
+                If Not o(i).IsWord("CASE") Then Continue For
+                Dim d = 0, e = i, isDate = False
+                While e < o.Count
+                    If o(e).IsWord("CASE") Then d += 1
+                    If o(e).IsWord("END") Then d -= 1
+                    If d = 0 Then Exit While
+                    If d = 1 AndAlso o(e).Text = "tsql_date(" AndAlso (o(e - 1).IsWord("THEN") OrElse o(e - 1).IsWord("ELSE")) Then isDate = True
+                    e += 1
+                End While
+                If isDate AndAlso e < o.Count Then o.Insert(e + 1, W(")")) : o.Insert(i, W("tsql_date("))
+            Next
+        End Sub
 
         ' T-SQL '+' joins strings: where a chain of '+' holds a string literal, it becomes '||'.
         Private Sub Concat(t As List(Of Tok), strVar As Func(Of String, Boolean))
@@ -526,7 +554,7 @@ Namespace SqlServer
         End Function
 
         ' CREATE TABLE for SQLite: IDENTITY becomes INTEGER PRIMARY KEY AUTOINCREMENT, strings compare
-        ' without case (SQL Server's default collation), storage options are dropped.
+        ' without case and trailing spaces (SQL Server's default collation), storage options are dropped.
         Public Function CreateTable(t As List(Of Tok)) As List(Of Tok)
             Dim p = t.FindIndex(Function(x) x.IsOp("("))
             If p < 0 Then Return t
@@ -566,7 +594,7 @@ Namespace SqlServer
                     End If
                 ElseIf x.Count > 1 AndAlso x(0).IsName AndAlso Not x(0).IsWord("CONSTRAINT") AndAlso Not x(0).IsWord("PRIMARY") AndAlso Not x(0).IsWord("UNIQUE") AndAlso Not x(0).IsWord("FOREIGN") AndAlso Not x(0).IsWord("CHECK") Then
                     Dim ty = x(1).Text.ToLowerInvariant()
-                    If ty.Contains("char") OrElse ty.Contains("text") OrElse ty = "sysname" Then x.Add(W("COLLATE NOCASE"))
+                    If ty.Contains("char") OrElse ty.Contains("text") OrElse ty = "sysname" Then x.Add(W("COLLATE TSQL"))
                 End If
                 outDefs.Add(x)
             Next
