@@ -367,22 +367,25 @@ END
 GO
 
 -- Task lists: 0 TaskID, 1 ProjectID, 2 ModifiedBy, 3 AssignedTo, 4 TaskSummary, 5 TaskDescription, ...
+CREATE VIEW dbo.TaskList
+AS
+SELECT t.TaskID, t.ProjectID, t.ModifiedBy, t.AssignedTo, t.TaskSummary, t.TaskDescription,
+       t.PriorityID, t.StatusID, t.Progress, t.IsDeleted, t.DateDue, t.DateModified, t.DateCreated,
+       m.UserFullName AS ModifiedByText, a.UserFullName AS AssignedToText, p.PriorityText,
+       s.StatusText, j.ProjectName
+FROM dbo.Tasks t
+LEFT JOIN dbo.Users m ON m.UserID = t.ModifiedBy
+LEFT JOIN dbo.Users a ON a.UserID = t.AssignedTo
+LEFT JOIN dbo.Priorities p ON p.PriorityID = t.PriorityID
+LEFT JOIN dbo.Statuses s ON s.StatusID = t.StatusID
+LEFT JOIN dbo.Projects j ON j.ProjectID = t.ProjectID
+GO
+
 CREATE PROCEDURE dbo.GetTasks @ProjectID int
 AS
 BEGIN
     SET NOCOUNT ON
-    SELECT t.TaskID, t.ProjectID, t.ModifiedBy, t.AssignedTo, t.TaskSummary, t.TaskDescription,
-           t.PriorityID, t.StatusID, t.Progress, t.IsDeleted, t.DateDue, t.DateModified, t.DateCreated,
-           m.UserFullName AS ModifiedByText, a.UserFullName AS AssignedToText, p.PriorityText,
-           s.StatusText, j.ProjectName
-    FROM dbo.Tasks t
-    LEFT JOIN dbo.Users m ON m.UserID = t.ModifiedBy
-    LEFT JOIN dbo.Users a ON a.UserID = t.AssignedTo
-    LEFT JOIN dbo.Priorities p ON p.PriorityID = t.PriorityID
-    LEFT JOIN dbo.Statuses s ON s.StatusID = t.StatusID
-    LEFT JOIN dbo.Projects j ON j.ProjectID = t.ProjectID
-    WHERE t.ProjectID = @ProjectID AND t.IsDeleted = 0
-    ORDER BY t.DateDue
+    SELECT * FROM dbo.TaskList WHERE ProjectID = @ProjectID AND IsDeleted = 0 ORDER BY DateDue
 END
 GO
 
@@ -390,18 +393,7 @@ CREATE PROCEDURE dbo.GetTaskCalendar @UserID int
 AS
 BEGIN
     SET NOCOUNT ON
-    SELECT t.TaskID, t.ProjectID, t.ModifiedBy, t.AssignedTo, t.TaskSummary, t.TaskDescription,
-           t.PriorityID, t.StatusID, t.Progress, t.IsDeleted, t.DateDue, t.DateModified, t.DateCreated,
-           m.UserFullName AS ModifiedByText, a.UserFullName AS AssignedToText, p.PriorityText,
-           s.StatusText, j.ProjectName
-    FROM dbo.Tasks t
-    LEFT JOIN dbo.Users m ON m.UserID = t.ModifiedBy
-    LEFT JOIN dbo.Users a ON a.UserID = t.AssignedTo
-    LEFT JOIN dbo.Priorities p ON p.PriorityID = t.PriorityID
-    LEFT JOIN dbo.Statuses s ON s.StatusID = t.StatusID
-    LEFT JOIN dbo.Projects j ON j.ProjectID = t.ProjectID
-    WHERE t.AssignedTo = @UserID AND t.IsDeleted = 0
-    ORDER BY t.DateDue
+    SELECT * FROM dbo.TaskList WHERE AssignedTo = @UserID AND IsDeleted = 0 ORDER BY DateDue
 END
 GO
 
@@ -409,22 +401,10 @@ CREATE PROCEDURE dbo.GetTaskCreatedBY @UserID int
 AS
 BEGIN
     SET NOCOUNT ON
-    SELECT t.TaskID, t.ProjectID, t.ModifiedBy, t.AssignedTo, t.TaskSummary, t.TaskDescription,
-           t.PriorityID, t.StatusID, t.Progress, t.IsDeleted, t.DateDue, t.DateModified, t.DateCreated,
-           m.UserFullName AS ModifiedByText, a.UserFullName AS AssignedToText, p.PriorityText,
-           s.StatusText, j.ProjectName
-    FROM dbo.Tasks t
-    LEFT JOIN dbo.Users m ON m.UserID = t.ModifiedBy
-    LEFT JOIN dbo.Users a ON a.UserID = t.AssignedTo
-    LEFT JOIN dbo.Priorities p ON p.PriorityID = t.PriorityID
-    LEFT JOIN dbo.Statuses s ON s.StatusID = t.StatusID
-    LEFT JOIN dbo.Projects j ON j.ProjectID = t.ProjectID
-    WHERE t.ModifiedBy = @UserID AND t.IsDeleted = 0
-    ORDER BY t.DateDue
+    SELECT * FROM dbo.TaskList WHERE ModifiedBy = @UserID AND IsDeleted = 0 ORDER BY DateDue
 END
 GO
 
--- 0 status text, 1 number of tasks, 2 status id.
 CREATE PROCEDURE dbo.GetTaskStatusCount @UserID int
 AS
 BEGIN
