@@ -37,7 +37,7 @@ Public Class MaterialsTests
         End Using
     End Function
 
-    ' A material of its own for one test: the SQL row through PutA6150F01, the host row with the same RECORD_LOC.
+    ' A material of its own for one test: the SQL row through PutA6150F01 at the next record locations, the host row with the same RECORD_LOC.
     Private Shared Sub SeedMaterial(ByVal fabric As String, ByVal color As String)
         Using cn As New SqlConnection(ZenvoMex.Profiler.SQLConnection), cmd As New SqlCommand("dbo.PutA6150F01", cn)
             cmd.CommandType = CommandType.StoredProcedure
@@ -49,6 +49,7 @@ Public Class MaterialsTests
             For Each p In {"CONV_FACT", "STD_COST", "ACT_COST"}
                 cmd.Parameters.AddWithValue("@SC_" & p, 1D)
             Next
+            cmd.Parameters.AddWithValue("@SC_RECORD_LOC", Sql("UPDATE [AMS2_RECORD-LOC] SET [RECORD-LOC] = [RECORD-LOC] + 2 WHERE [REC-LOC-KEY] = '00'; SELECT [RECORD-LOC] - 1 FROM [AMS2_RECORD-LOC] WHERE [REC-LOC-KEY] = '00'", ""))
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
@@ -119,12 +120,18 @@ Public Class MaterialsTests
             TypeInto(f, "NumericEditBox3", 1D)
             ToolItem(f, "SaveToolStripButton").PerformClick()
             Assert.Equal("Finished Processing", DirectCast(f.Controls.Find("UiStatusBar1", True)(0), Janus.Windows.UI.StatusBar.UIStatusBar).Panels(1).Text)
+            ' Changed in the same session: the row names the host records it was added as.
+            TypeInto(f, "Textbox017", "SATIN")
+            TypeInto(f, "Textbox015", "ADDED SATIN ROSE")
+            ToolItem(f, "SaveToolStripButton").PerformClick()
         End Using
         Const Key = "ADDTEST1ROSE"
+        Assert.Equal("SATIN", CStr(Host("SELECT PATTERN FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)).Trim)
+        Assert.Equal("ADDED SATIN ROSE", CStr(Host("SELECT LITERAL FROM AMS2.""TABLE"" WHERE TABLE_KEY=?", "86" & Key)).Trim)
+        Assert.Equal("SATIN", CStr(Sql("SELECT PATTERN FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", Key)).Trim)
         Assert.Equal("ADDED", CStr(Host("SELECT FAB_DESCR FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)).Trim)
         Assert.Equal(450L, CLng(Host("SELECT FAB_COST FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)))
         Assert.Equal("A", CStr(Host("SELECT STATUS FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)).Trim)
-        Assert.Equal("ADDED TWILL ROSE", CStr(Host("SELECT LITERAL FROM AMS2.""TABLE"" WHERE TABLE_KEY=?", "86" & Key)))
         Assert.Equal("M00110", CStr(Sql("SELECT [MILL-NO] FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", Key)))
         Assert.Equal(450, CInt(Sql("SELECT [FAB-COST] FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", Key)))
     End Sub

@@ -88,7 +88,7 @@ Public Class SqlServerTests
     Public Sub CharParametersPadToTheirDeclaredLength()
         ' PutA6150F01 joins @SC_FABRIC char(8) and @SC_CLR char(4) into the 12-character key
         Dim s As New SyleVio.SQL()
-        s.DBupdate("EXEC PutA6150F01 '61','PADT','9','01','60','YD',1,'30',1,1,'A','PADDED','D','P','M00100','US','24','01','KN','01','01','01','NO','X'", Cs("HS61"))
+        s.DBupdate("EXEC PutA6150F01 '61','PADT','9','01','60','YD',1,'30',1,1,'A','PADDED','D','P','M00100','US','24','01','KN','01','01','01','NO','X',9001", Cs("HS61"))
         Using r = SyleVio.SQL.GetDataReader("EXEC GetA6150F01 '61', 'PADT    9   ', '01'", Cs("HS61"))
             Assert.True(r.Read())
             Assert.Equal("PADT    ", r("Material"))

@@ -251,6 +251,9 @@ Partial Public Class A6150F01
         ' e.g. "+0000000000000000042". Val turns it back into 42.
         Snum = GetAMS2NextRecordLoc()
         ALNETO_Rec_Loc = Val(Snum)
+        ' The row keeps its host record and house, so a change or delete later in this session finds it.
+        row(Me.A6150F01DataSet.GetA6150F01.RecordLocColumn) = ALNETO_Rec_Loc
+        row(Me.A6150F01DataSet.GetA6150F01.HouseColumn) = CurrentCatalog.Substring(2, 2)
         ' ODBC parameters are positional. The 16 ? marks take values in exactly the order
         ' AddAMS2_FAB_Parameters adds them, so change both together.
         Return " INSERT INTO AMS2.FAB" & _
@@ -383,7 +386,7 @@ Partial Public Class A6150F01
                 Try
                     ' Substring(2) keeps everything from index 2 on, not just the two characters
                     ' used as HOUSE in the AMS2 inserts.
-                    GetA6150F01TableAdapter.Insert(CurrentCatalog.Substring(2), row(Me.A6150F01DataSet.GetA6150F01.MaterialColumn), row(Me.A6150F01DataSet.GetA6150F01.ColorColumn), row(Me.A6150F01DataSet.GetA6150F01.LocationColumn), row(Me.A6150F01DataSet.GetA6150F01.WidthColumn), row(Me.A6150F01DataSet.GetA6150F01.UnitOfMeasureColumn), row(Me.A6150F01DataSet.GetA6150F01.ConversionFactorColumn), row(Me.A6150F01DataSet.GetA6150F01.LeadTimeColumn), row(Me.A6150F01DataSet.GetA6150F01.StandardCostColumn), row(Me.A6150F01DataSet.GetA6150F01.ActualCostColumn), row(Me.A6150F01DataSet.GetA6150F01.StatusColumn), row(Me.A6150F01DataSet.GetA6150F01.LongDescriptionColumn), row(Me.A6150F01DataSet.GetA6150F01.DescriptionColumn), row(Me.A6150F01DataSet.GetA6150F01.PatternColumn), row(Me.A6150F01DataSet.GetA6150F01.VendorColumn), row(Me.A6150F01DataSet.GetA6150F01.OriginColumn), row(Me.A6150F01DataSet.GetA6150F01.SeasonColumn), row(Me.A6150F01DataSet.GetA6150F01.DivisionColumn), row(Me.A6150F01DataSet.GetA6150F01.TypeColumn), row(Me.A6150F01DataSet.GetA6150F01.GroupColumn), row(Me.A6150F01DataSet.GetA6150F01.ContentColumn), row(Me.A6150F01DataSet.GetA6150F01.CareColumn), row(Me.A6150F01DataSet.GetA6150F01.FlameResColumn), row(Me.A6150F01DataSet.GetA6150F01.VendorItemColumn))
+                    GetA6150F01TableAdapter.Insert(CurrentCatalog.Substring(2), row(Me.A6150F01DataSet.GetA6150F01.MaterialColumn), row(Me.A6150F01DataSet.GetA6150F01.ColorColumn), row(Me.A6150F01DataSet.GetA6150F01.LocationColumn), row(Me.A6150F01DataSet.GetA6150F01.WidthColumn), row(Me.A6150F01DataSet.GetA6150F01.UnitOfMeasureColumn), row(Me.A6150F01DataSet.GetA6150F01.ConversionFactorColumn), row(Me.A6150F01DataSet.GetA6150F01.LeadTimeColumn), row(Me.A6150F01DataSet.GetA6150F01.StandardCostColumn), row(Me.A6150F01DataSet.GetA6150F01.ActualCostColumn), row(Me.A6150F01DataSet.GetA6150F01.StatusColumn), row(Me.A6150F01DataSet.GetA6150F01.LongDescriptionColumn), row(Me.A6150F01DataSet.GetA6150F01.DescriptionColumn), row(Me.A6150F01DataSet.GetA6150F01.PatternColumn), row(Me.A6150F01DataSet.GetA6150F01.VendorColumn), row(Me.A6150F01DataSet.GetA6150F01.OriginColumn), row(Me.A6150F01DataSet.GetA6150F01.SeasonColumn), row(Me.A6150F01DataSet.GetA6150F01.DivisionColumn), row(Me.A6150F01DataSet.GetA6150F01.TypeColumn), row(Me.A6150F01DataSet.GetA6150F01.GroupColumn), row(Me.A6150F01DataSet.GetA6150F01.ContentColumn), row(Me.A6150F01DataSet.GetA6150F01.CareColumn), row(Me.A6150F01DataSet.GetA6150F01.FlameResColumn), row(Me.A6150F01DataSet.GetA6150F01.VendorItemColumn), row(Me.A6150F01DataSet.GetA6150F01.RecordLocColumn))
                 Catch er As Exception
                     MsgBox(er.Message)
                 End Try

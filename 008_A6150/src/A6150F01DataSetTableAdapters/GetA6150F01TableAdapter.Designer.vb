@@ -174,6 +174,7 @@ Namespace A6150F01DataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SC_CARE", Global.System.Data.SqlDbType.[Char], 2, Global.System.Data.ParameterDirection.Input, 0, 0, "Care", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SC_FLAME_RES", Global.System.Data.SqlDbType.[Char], 2, Global.System.Data.ParameterDirection.Input, 0, 0, "FlameRes", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SC_VENDOR_ITEM", Global.System.Data.SqlDbType.[Char], 16, Global.System.Data.ParameterDirection.Input, 0, 0, "VendorItem", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SC_RECORD_LOC", Global.System.Data.SqlDbType.BigInt, 8, Global.System.Data.ParameterDirection.Input, 19, 0, "RecordLoc", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "dbo.UpdateA6150F01"
@@ -349,7 +350,7 @@ Namespace A6150F01DataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
-        Public Overloads Overridable Function Insert(ByVal SC_HOUSE As String, ByVal SC_FABRIC As String, ByVal SC_CLR As String, ByVal SC_LOCATION As String, ByVal SC_WIDTH As String, ByVal SC_UM As String, ByVal SC_CONV_FACT As Global.System.Nullable(Of Decimal), ByVal SC_LEAD_TIME As String, ByVal SC_STD_COST As Global.System.Nullable(Of Decimal), ByVal SC_ACT_COST As Global.System.Nullable(Of Decimal), ByVal SC_STATUS As String, ByVal SC_LONG_DESCR As String, ByVal SC_DESCR As String, ByVal SC_PATTERN As String, ByVal SC_VENDOR As String, ByVal SC_ORIGIN As String, ByVal SC_SEASON As String, ByVal SC_DIVISION As String, ByVal SC_TYPE As String, ByVal SC_GROUP As String, ByVal SC_CONTENT As String, ByVal SC_CARE As String, ByVal SC_FLAME_RES As String, ByVal SC_VENDOR_ITEM As String) As Integer
+        Public Overloads Overridable Function Insert(ByVal SC_HOUSE As String, ByVal SC_FABRIC As String, ByVal SC_CLR As String, ByVal SC_LOCATION As String, ByVal SC_WIDTH As String, ByVal SC_UM As String, ByVal SC_CONV_FACT As Global.System.Nullable(Of Decimal), ByVal SC_LEAD_TIME As String, ByVal SC_STD_COST As Global.System.Nullable(Of Decimal), ByVal SC_ACT_COST As Global.System.Nullable(Of Decimal), ByVal SC_STATUS As String, ByVal SC_LONG_DESCR As String, ByVal SC_DESCR As String, ByVal SC_PATTERN As String, ByVal SC_VENDOR As String, ByVal SC_ORIGIN As String, ByVal SC_SEASON As String, ByVal SC_DIVISION As String, ByVal SC_TYPE As String, ByVal SC_GROUP As String, ByVal SC_CONTENT As String, ByVal SC_CARE As String, ByVal SC_FLAME_RES As String, ByVal SC_VENDOR_ITEM As String, ByVal SC_RECORD_LOC As Global.System.Nullable(Of Long)) As Integer
             If (SC_HOUSE Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
@@ -469,6 +470,11 @@ Namespace A6150F01DataSetTableAdapters
                 Me.Adapter.InsertCommand.Parameters(24).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.InsertCommand.Parameters(24).Value = CType(SC_VENDOR_ITEM,String)
+            End If
+            If (SC_RECORD_LOC.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(25).Value = CType(SC_RECORD_LOC.Value,Long)
+            Else
+                Me.Adapter.InsertCommand.Parameters(25).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
