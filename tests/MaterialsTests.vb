@@ -107,7 +107,8 @@ Public Class MaterialsTests
 
     <Fact>
     Public Sub AddedMaterialIsSavedToTheHostAndTheMirror()
-        Using f = OpenMaterial(" ")
+        ' Added while a material is shown: the new row becomes the current one.
+        Using f = OpenMaterial(LSet("TWILL200", 8) & LSet("NAVY", 4))
             ToolItem(f, "BindingNavigatorAddNewItem").PerformClick()
             For Each v In {"txtMaterial|ADDTEST1", "txtColor|ROSE", "txtLocation|01", "Textbox004|58", "Textbox005|YD", "Textbox008|20",
                            "txtStatus|A ", "Textbox015|ADDED TWILL ROSE", "Textbox016|ADDED", "Textbox017|TWILL", "txt_Vendor|M00110",

@@ -56,6 +56,14 @@ Partial Public Class A6150F01
         Me.txtMaterial.Focus()
     End Sub
 
+    ' Mono's BindingSource.AddNew (the navigator's Add new) leaves the position on the old row;
+    ' .NET moves it to the new row, where the user types.
+    Private Sub GetA6150F01BindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles GetA6150F01BindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(GetA6150F01BindingSource(e.NewIndex), DataRowView).IsNew Then
+            GetA6150F01BindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         Dim new_report As New frmReports
         ' LSet pads or cuts to a fixed width, so material "ABC" and color "12" give the

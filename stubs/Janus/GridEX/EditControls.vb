@@ -18,6 +18,7 @@ Namespace Janus.Windows.GridEX.EditControls
         Private _button As Button
         Private _buttonStyle As EditButtonStyle
         Private _buttonText As String = "..."
+        Private _buttonWidth As Integer = 22
         Private _align As TextAlignment
 
         Public Event ButtonClick As EventHandler
@@ -68,13 +69,24 @@ Namespace Janus.Windows.GridEX.EditControls
                 _buttonText = value
                 If _button IsNot Nothing AndAlso _buttonStyle = EditButtonStyle.TextButton Then
                     _button.Text = value
-                    _button.Width = Math.Max(22, TextRenderer.MeasureText(value, Font).Width + 8)
+                    _buttonWidth = Math.Max(22, TextRenderer.MeasureText(value, Font).Width + 8)
+                    FitButton()
                 End If
             End Set
         End Property
 
         Protected Overridable Sub OnButtonClick(ByVal e As EventArgs)
             RaiseEvent ButtonClick(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            FitButton()
+        End Sub
+
+        ' A text button takes at most half of a narrow box, so the code typed or picked in it stays visible.
+        Private Sub FitButton()
+            If _button IsNot Nothing Then _button.Width = Math.Min(_buttonWidth, Math.Max(22, Width \ 2))
         End Sub
     End Class
 
