@@ -170,6 +170,14 @@ Partial Public Class VBFORM
 
     End Sub
 
+    ' Mono's BindingSource.AddNew (the navigator's Add new) leaves the position on the old row;
+    ' .NET moves it to the new row, where the user types.
+    Private Sub ALNETO_VENDORBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ALNETO_VENDORBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(ALNETO_VENDORBindingSource(e.NewIndex), DataRowView).IsNew Then
+            ALNETO_VENDORBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
