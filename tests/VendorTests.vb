@@ -167,6 +167,16 @@ Public Class VendorTests
         Assert.Equal("JUAN NUEVO", CStr(Host("SELECT CONTACT_NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
+    ' M00100 of the starting data has the host's empty dates (00000000) in both calendars.
+    <Fact>
+    Public Sub ContactWithEmptyHostDatesIsShown()
+        UseCompanyHS61()
+        Using m As New MessageBoxes, f = OpenContact("M00100")
+            Assert.Equal("TEXTILE MILLS INC", CStr(Ctl(f, "txt_Name").Text).Trim)
+            Assert.Equal("JOHN MILL", CStr(Ctl(f, "txt_contactName").Text).Trim)
+        End Using
+    End Sub
+
     ' Add new while a contact is shown: the new row becomes the current one and is saved with one record location.
     <Fact>
     Public Sub AddedVendorIsSavedInSqlAndOnTheHost()

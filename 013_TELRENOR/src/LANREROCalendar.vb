@@ -24,6 +24,8 @@ Public Class LANREROCalendar
                     ' Reorders yyyyMMdd into MM/dd/yyyy for CDate, which reads it in the current
                     ' culture's date order.
                     d = value.Substring(4, 2) & "/" & value.Substring(6, 2) & "/" & value.Substring(0, 4)
+                    ' Mono's Binding lets CDate's error on an empty date (00000000) stop the other bindings; .NET catches it.
+                    If Not IsDate(d) Then Exit Property
                     Me.Value = CDate(d)
                 End If
             End If
