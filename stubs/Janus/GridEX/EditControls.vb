@@ -18,7 +18,6 @@ Namespace Janus.Windows.GridEX.EditControls
         Private _button As Button
         Private _buttonStyle As EditButtonStyle
         Private _buttonText As String = "..."
-        Private _buttonWidth As Integer = 22
         Private _align As TextAlignment
 
         Public Event ButtonClick As EventHandler
@@ -69,7 +68,6 @@ Namespace Janus.Windows.GridEX.EditControls
                 _buttonText = value
                 If _button IsNot Nothing AndAlso _buttonStyle = EditButtonStyle.TextButton Then
                     _button.Text = value
-                    _buttonWidth = Math.Max(22, TextRenderer.MeasureText(value, Font).Width + 8)
                     FitButton()
                 End If
             End Set
@@ -86,7 +84,9 @@ Namespace Janus.Windows.GridEX.EditControls
 
         ' A text button takes at most half of a narrow box, so the code typed or picked in it stays visible.
         Private Sub FitButton()
-            If _button IsNot Nothing Then _button.Width = Math.Min(_buttonWidth, Math.Max(22, Width \ 2))
+            If _button Is Nothing Then Return
+            Dim wanted As Integer = If(_buttonStyle = EditButtonStyle.TextButton, Math.Max(22, TextRenderer.MeasureText(_buttonText, Font).Width + 8), 22)
+            _button.Width = Math.Min(wanted, Math.Max(22, Width \ 2))
         End Sub
     End Class
 
