@@ -7,20 +7,6 @@ Imports Xunit
 ' (SQLSERVER_PORT) and the HP3000 ODBC stand-in (ODBCSYSINI = stubs/HP3000/bin); UCA6170 (Materials Inventory).
 Public Class MaterialsTests
 
-    Private Shared Sub UseCompanyHS61()
-        Dim port = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
-        ZenvoMex.Profiler.SQLServerName = "127.0.0.1," & If(String.IsNullOrEmpty(port), "1433", port)
-        ZenvoMex.Profiler.SQLUserName = "sa"
-        ZenvoMex.Profiler.SQLPassword = "sa"
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "HS61")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", "HS61")
-        SaveSetting("DALREREL", "CompanySettings1", "HPODBCType", "ODBCse")
-        SaveSetting("DALREREL", "CompanySettings1", "HPIPAddress", "127.0.0.1")
-        SaveSetting("DALREREL", "CompanySettings1", "HPAccount", "HS61")
-        SaveSetting("DALREREL", "CompanySettings1", "CompanyName", "Example Apparel Co.")
-    End Sub
-
     Private Shared Function Sql(ByVal text As String, ByVal key As String) As Object
         Using cn As New SqlConnection(ZenvoMex.Profiler.SQLConnection), cmd As New SqlCommand(text, cn)
             cmd.Parameters.AddWithValue("@Key", key)

@@ -11,20 +11,6 @@ Public Class VendorTests
 
     Private Const Acct = "C09901", Loc = 990101L
 
-    Private Shared Sub UseCompanyHS61()
-        Dim port = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
-        ZenvoMex.Profiler.SQLServerName = "127.0.0.1," & If(String.IsNullOrEmpty(port), "1433", port)
-        ZenvoMex.Profiler.SQLUserName = "sa"
-        ZenvoMex.Profiler.SQLPassword = "sa"
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "HS61")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", "HS61")
-        SaveSetting("DALREREL", "CompanySettings1", "HPODBCType", "ODBCse")
-        SaveSetting("DALREREL", "CompanySettings1", "HPIPAddress", "127.0.0.1")
-        SaveSetting("DALREREL", "CompanySettings1", "HPAccount", "HS61")
-        SaveSetting("DALREREL", "CompanySettings1", "CompanyName", "Example Apparel Co.")
-    End Sub
-
     Private Shared Function Sql(ByVal cs As String, ByVal text As String, ByVal ParamArray values() As Object) As Object
         Using cn As New SqlConnection(cs), cmd As New SqlCommand(text, cn)
             For i = 0 To values.Length - 1
