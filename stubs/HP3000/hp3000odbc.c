@@ -29,7 +29,7 @@ typedef unsigned char SQLCHAR;
 #define OK(rc) (((rc) & ~1) == 0)
 
 #ifndef REAL_DRIVER
-#define REAL_DRIVER "/usr/lib/x86_64-linux-gnu/odbc/libsqlite3odbc.so"
+#define REAL_DRIVER "libsqlite3odbc.so"  /* found through the rpath that setup.sh gives */
 #endif
 
 /* from libodbcinst (unixODBC) */

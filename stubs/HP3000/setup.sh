@@ -8,7 +8,7 @@
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
 bin="$here/bin"
-odbc=/usr/lib/x86_64-linux-gnu/odbc
+odbc=/usr/lib/$(gcc -print-multiarch)/odbc
 mkdir -p "$bin/hostdb"
 if [ ! -f "$bin/libhp3000odbc.so" ] || [ "$here/hp3000odbc.c" -nt "$bin/libhp3000odbc.so" ]; then
   gcc -shared -fPIC -O2 -o "$bin/libhp3000odbc.so" "$here/hp3000odbc.c" -ldl \
