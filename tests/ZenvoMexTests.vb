@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.Data.SqlClient
 Imports System.Linq
 Imports System.Reflection
@@ -120,6 +121,21 @@ Public Class ZenvoMexTests
         Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
             Assert.True(f.ChooseLogin(False))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoginSavesTheSqlSettingsForTheNextStart()
+        PointProfilerAtStandIn()
+        Dim settings = CType(GetType(Profiler).Assembly.GetType("ZenvoMex.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing), ApplicationSettingsBase)
+        ' As on a fresh HOME, the catalog is not stored yet and keeps its default.
+        settings.PropertyValues.Remove("SQLCatalogName")
+        settings.PropertyValues.Add(New SettingsPropertyValue(settings.Properties("SQLCatalogName")))
+        Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+        End Using
+        ' The next start reads them from the user.config that the login saved.
+        settings.Reload()
+        Assert.Equal({Server, "HS61", "sa", "sa"}, {Profiler.SQLServerName, Profiler.SQLCatalogName, Profiler.SQLUserName, Profiler.SQLPassword})
     End Sub
 
     <Fact>

@@ -16,6 +16,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono's settings provider writes every user setting on Save, one still at its default as empty
+        ' text that the next start reads instead of the default: each is given its own value first.
+        Public Overrides Sub Save()
+            For Each value As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1"), _
          Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
