@@ -86,7 +86,7 @@ Friend Class frmSort
             End If
         Next i
         mOk = False
-        ' OK and Cancel only hide the form, which ends the modal call; mOk tells them apart.
+        ' OK and Cancel set DialogResult, which ends the modal call; mOk tells them apart.
         Me.ShowDialog()
         sortKeys = grid.RootTable.SortKeys
         If mOk Then
@@ -164,7 +164,7 @@ Friend Class frmSort
 
 
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub cmdClearAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearAll.Click
@@ -173,7 +173,7 @@ Friend Class frmSort
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         mOk = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 

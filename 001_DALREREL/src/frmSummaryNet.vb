@@ -33,7 +33,7 @@ Public Class frmSummaryNet
         End If
         a = a & " View settings"
 
-        ' ShowDialog blocks until cmdOK hides the form. Only after that is the grid reference
+        ' ShowDialog blocks until cmdOK sets DialogResult. Only after that is the grid reference
         ' cleared and the form closed.
         Me.ShowDialog()
         M_GRIDEX = Nothing
@@ -103,8 +103,8 @@ Public Class frmSummaryNet
 
  
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        ' Hiding a modal form ends ShowDialog, which returns control to ShowSummary for cleanup.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog, which returns control to ShowSummary for cleanup.
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub cmdFormat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
