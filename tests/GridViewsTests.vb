@@ -204,4 +204,23 @@ Public Class GridViewsTests
             Assert.Empty(d.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GroupByAnotherColumnRegroupsTheViewAndGivesBackTheMainWindow()
+        Settings()("A6910LastView") = "Default"
+        Dim picks As New Queue(Of String)({"Country", "State"})
+        Using d As New MainWindow.Dialogs(Function(w)
+                                              If w.Name <> "frmGroupBy" Then Return MainWindow.Login("admin", "admin")(w)
+                                              CType(w, Object)._cboGroups_0.SelectedItem = picks.Dequeue()
+                                              CType(w, Object).cmdOK.PerformClick()
+                                              Return True
+                                          End Function), f = OpenView(d, "ButtonBarProducts", "TELRENOR")
+            ' View > Group By: Country, then State in its place.
+            Dim groupBy = MainWindow.Ctl(f, "UiCommandManager1").Commands("CommandGroupBy")
+            groupBy.PerformClick()
+            groupBy.PerformClick()
+            Assert.Equal("State", Grid(f).RootTable.Groups(0).Column.DataMember)
+            Assert.True(f.Enabled)
+        End Using
+    End Sub
 End Class

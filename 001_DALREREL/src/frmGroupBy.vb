@@ -119,7 +119,7 @@ Friend Class frmGroupBy
                 Else
                     If groups.Count >= i + 1 Then
                         group = groups.Item(i)
-                        If group.Column.Index <> cboGroups(i).SelectedIndex Then
+                        If group.Column.DataMember <> cboGroups(i).Text Then
                             MustReGroup = True
                             Exit For
                         Else
@@ -160,7 +160,7 @@ Friend Class frmGroupBy
 	End Sub
 	
 	Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-		Me.Hide()
+		Me.DialogResult = DialogResult.Cancel
 	End Sub
 
     Private Sub cmdClearAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearAll.Click
@@ -171,7 +171,7 @@ Friend Class frmGroupBy
 	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
 		
 		m_OK = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
 	End Sub
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         Dim g As Graphics = e.Graphics
