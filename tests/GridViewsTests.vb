@@ -223,4 +223,30 @@ Public Class GridViewsTests
             Assert.True(f.Enabled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub InovisExportWithOption1896TakesTheSelectionCodeFromLeadTime()
+        Settings()("A1750LastView") = "Default"
+        Dim csv = Path.Combine(Path.GetTempPath(), "inovis-1896.csv")
+        File.Delete(csv)
+        MainWindow.Sql("UPDATE dbo.AMS2_OPTIONS SET [OPT-FLAG] = 1 WHERE [OPT-NO] = 1896", "HS61")
+        Try
+            Using d As New MainWindow.Dialogs(Function(w)
+                                                  If w.GetType().Name <> "DialogForm" Then Return MainWindow.Login("admin", "admin")(w)
+                                                  ' Mono's save dialog: the file name box, then Save.
+                                                  w.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
+                                                  w.BeginInvoke(Sub() CType(w.AcceptButton, Button).PerformClick())
+                                                  Return True
+                                              End Function), f = OpenView(d, "ButtonBarEDI", "A1750")
+                ' The Inovis context menu's "all UPCs" export.
+                MainWindow.Ctl(MainWindow.Ctl(f, "UCGridMain1"), "UiCommandManager1").Commands("CommandInovisMakeCSVAllStyles").PerformClick()
+                Dim lines = File.ReadAllLines(csv)
+                Assert.Equal(3, lines.Length)
+                Assert.StartsWith("isrt,012345678905,UP,030,", lines(1))
+                Assert.StartsWith("isrt,012345678912,UP,045,", lines(2))
+            End Using
+        Finally
+            MainWindow.Sql("UPDATE dbo.AMS2_OPTIONS SET [OPT-FLAG] = 0 WHERE [OPT-NO] = 1896", "HS61")
+        End Try
+    End Sub
 End Class

@@ -140,20 +140,20 @@ Retry:
         ' These options are checked in order and each one overwrites the previous result. When
         ' several are on, the last one wins, with DIVISION taking precedence over all the others.
         If SQLconnection.CheckForAMS2Option(1896) = True Then
-            SelectionCode = Format(CInt(UPCGrid.Cells("[LEAD-TIME]").Value), "00#")
-            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("[LEAD-TIME]").Value).Trim)
+            SelectionCode = Format(CInt(UPCGrid.Cells("LEAD-TIME").Value), "00#")
+            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("LEAD-TIME").Value).Trim)
         End If
         If SQLconnection.CheckForAMS2Option(1897) = True Then
-            SelectionCode = Format(CInt(UPCGrid.Cells("[PROJ-SCALE]").Value), "00#")
-            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("[PROJ-SCALE]").Value).Trim)
+            SelectionCode = Format(CInt(UPCGrid.Cells("PROJ-SCALE").Value), "00#")
+            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("PROJ-SCALE").Value).Trim)
         End If
         If SQLconnection.CheckForAMS2Option(1898) = True Then
-            SelectionCode = Format(CInt(UPCGrid.Cells("[COOR-GRP]").Value), "00#")
-            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("[COOR-GRP]").Value).Trim)
+            SelectionCode = Format(CInt(UPCGrid.Cells("COOR-GRP").Value), "00#")
+            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("COOR-GRP").Value).Trim)
         End If
         If SQLconnection.CheckForAMS2Option(1899) = True Then
-            SelectionCode = Format(CInt(UPCGrid.Cells("[GROUP]").Value), "00#")
-            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("[GROUP]").Value).Trim)
+            SelectionCode = Format(CInt(UPCGrid.Cells("GROUP").Value), "00#")
+            SelectionCodeDescription = SQLconnection.GetAMS2_TABLE_LITERAL("EDSC" & CStr(UPCGrid.Cells("GROUP").Value).Trim)
         End If
         If SQLconnection.CheckForAMS2Option(1900) = True Then
             SelectionCode = Format(CInt(UPCGrid.Cells("CATEGORY").Value), "00#")
