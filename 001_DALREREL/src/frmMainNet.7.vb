@@ -85,9 +85,7 @@ Partial Public Class frmMainNet
                 uiPanelGroup1.SelectedPanel = uiPanelAMS
                 Exit Sub
             Case "CommandExit"
-                ' Closes the form that is currently active, which is this one only when it has
-                ' focus.
-                Form.ActiveForm.Close()
+                CloseDALREREL()
                 Exit Sub
             Case "CommandHelpAbout"
                 Dim ss As New SplashForm
