@@ -209,12 +209,10 @@ Public Class GridViewsTests
     Public Sub GroupByAnotherColumnRegroupsTheViewAndGivesBackTheMainWindow()
         Settings()("A6910LastView") = "Default"
         Dim picks As New Queue(Of String)({"Country", "State"})
-        Using d As New MainWindow.Dialogs(Function(w)
-                                              If w.Name <> "frmGroupBy" Then Return MainWindow.Login("admin", "admin")(w)
-                                              CType(w, Object)._cboGroups_0.SelectedItem = picks.Dequeue()
-                                              CType(w, Object).cmdOK.PerformClick()
-                                              Return True
-                                          End Function), f = OpenView(d, "ButtonBarProducts", "TELRENOR")
+        Using d As New MainWindow.Dialogs(MainWindow.LoginAnd("frmGroupBy", Sub(w As Object)
+                                                                                w._cboGroups_0.SelectedItem = picks.Dequeue()
+                                                                                w.cmdOK.PerformClick()
+                                                                            End Sub)), f = OpenView(d, "ButtonBarProducts", "TELRENOR")
             ' View > Group By: Country, then State in its place.
             Dim groupBy = MainWindow.Ctl(f, "UiCommandManager1").Commands("CommandGroupBy")
             groupBy.PerformClick()
@@ -231,13 +229,11 @@ Public Class GridViewsTests
         File.Delete(csv)
         MainWindow.Sql("UPDATE dbo.AMS2_OPTIONS SET [OPT-FLAG] = 1 WHERE [OPT-NO] = 1896", "HS61")
         Try
-            Using d As New MainWindow.Dialogs(Function(w)
-                                                  If w.GetType().Name <> "DialogForm" Then Return MainWindow.Login("admin", "admin")(w)
-                                                  ' Mono's save dialog: the file name box, then Save.
-                                                  w.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
-                                                  w.BeginInvoke(Sub() CType(w.AcceptButton, Button).PerformClick())
-                                                  Return True
-                                              End Function), f = OpenView(d, "ButtonBarEDI", "A1750")
+            ' Mono's save dialog: the file name box, then Save.
+            Using d As New MainWindow.Dialogs(MainWindow.LoginAnd("DialogForm", Sub(w)
+                                                                                    w.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
+                                                                                    w.BeginInvoke(Sub() CType(w.AcceptButton, Button).PerformClick())
+                                                                                End Sub)), f = OpenView(d, "ButtonBarEDI", "A1750")
                 ' The Inovis context menu's "all UPCs" export.
                 MainWindow.Ctl(MainWindow.Ctl(f, "UCGridMain1"), "UiCommandManager1").Commands("CommandInovisMakeCSVAllStyles").PerformClick()
                 Dim lines = File.ReadAllLines(csv)

@@ -163,6 +163,15 @@ Friend Module MainWindow
                End Function
     End Function
 
+    ''' <summary>Logs in as admin and hands each form of this type name to answer.</summary>
+    Public Function LoginAnd(ByVal typeName As String, ByVal answer As Action(Of Form)) As Func(Of Form, Boolean)
+        Return Function(w)
+                   If w.GetType().Name <> typeName Then Return Login("admin", "admin")(w)
+                   answer(w)
+                   Return True
+               End Function
+    End Function
+
     ''' <summary>A designer field (Friend WithEvents) of a form or control.</summary>
     Public Function Ctl(ByVal o As Object, ByVal name As String) As Object
         Return o.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(o, Nothing)
