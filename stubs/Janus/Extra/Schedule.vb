@@ -762,7 +762,7 @@ Namespace Janus.Windows.Schedule
 
     ''' <summary>Prints the view its Schedule shows, with a header and a footer line.</summary>
     Public Class SchedulePrintDocument
-        Inherits PrintDocument
+        Inherits Janus.Windows.Common.JanusPrintDocument
 
         Public Property Schedule As Schedule
         Public Property HeaderCenter As String = ""

@@ -64,7 +64,7 @@ End Namespace
 Namespace Janus.Windows.GridEX
 
     Public Class GridEXPrintDocument
-        Inherits PrintDocument
+        Inherits Janus.Windows.Common.JanusPrintDocument
         Private _line As Integer
 
         Public Property GridEX As GridEX
@@ -94,18 +94,26 @@ Namespace Janus.Windows.GridEX
             MyBase.OnBeginPrint(e)
         End Sub
 
-        ''' <summary>Raises PrintPage (handlers set the header and footer texts), then prints the next lines.</summary>
+        ''' <summary>Counts the pages (for a "Page n of m"), raises PrintPage (handlers set the header and
+        ''' footer texts), then prints the header and footer inside the margins, HeaderDistance and
+        ''' FooterDistance away from the grid, and the next lines between them.</summary>
         Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
-            _Page += 1
-            MyBase.OnPrintPage(e)
-            Dim g As Graphics = e.Graphics
+            Dim g As Graphics = PageGraphics(e)
             Dim m As Rectangle = e.MarginBounds
             Dim f As Font = If(GridEX Is Nothing OrElse GridEX.Font Is Nothing, SystemFonts.DefaultFont, GridEX.Font)
             Dim bold As New Font(f, FontStyle.Bold)
             Dim lh As Integer = CInt(f.GetHeight(g)) + 4
-            Dim top As Integer = m.Top
-            DrawThree(g, bold, m.Left, m.Right, m.Top - HeaderDistance - lh, PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
-            DrawThree(g, f, m.Left, m.Right, m.Bottom + FooterDistance, PageFooterLeft, PageFooterCenter, PageFooterRight)
+            Dim hh = Function() Height3(g, bold, PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
+            Dim fh = Function() Height3(g, f, PageFooterLeft, PageFooterCenter, PageFooterRight)
+            If _Page = 0 AndAlso GridEX IsNot Nothing Then
+                _TotalPages = Math.Max(1, CInt(Math.Ceiling(GridEX.RowCount / Math.Max(1, (m.Height - hh() - HeaderDistance - fh() - FooterDistance) \ lh - 1))))
+            End If
+            _Page += 1
+            MyBase.OnPrintPage(e)
+            Dim top As Integer = m.Top + hh() + HeaderDistance
+            Dim bottom As Integer = m.Bottom - fh()
+            DrawThree(g, bold, m.Left, m.Right, m.Top, hh(), PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
+            DrawThree(g, f, m.Left, m.Right, bottom, fh(), PageFooterLeft, PageFooterCenter, PageFooterRight)
             If GridEX Is Nothing Then Return
             Dim cols As List(Of GridEXColumn) = GridEX.RootTable.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
             Dim total As Integer = Math.Max(1, cols.Sum(Function(c) c.Width))
@@ -114,7 +122,7 @@ Namespace Janus.Windows.GridEX
                 DrawRow(g, bold, cols, scale, m.Left, top, lh, Function(c) c.Caption, Color.Gainsboro)
                 top += lh
             End If
-            While _line < GridEX.RowCount AndAlso top + lh <= m.Bottom
+            While _line < GridEX.RowCount AndAlso top + lh <= bottom - FooterDistance
                 Dim r As GridEXRow = GridEX.GetRow(_line)
                 GridEX.LoadLine(r)
                 _line += 1
@@ -148,9 +156,14 @@ Namespace Janus.Windows.GridEX
             Next
         End Sub
 
-        Private Shared Sub DrawThree(ByVal g As Graphics, ByVal f As Font, ByVal left As Integer, ByVal right As Integer, ByVal y As Integer,
+        ''' <summary>The height of a header or footer: as many lines as its longest text has.</summary>
+        Private Shared Function Height3(ByVal g As Graphics, ByVal f As Font, ByVal ParamArray texts() As String) As Integer
+            Return CInt(texts.Max(Function(t) If(t, "").Split(ChrW(10)).Length) * f.GetHeight(g)) + 2
+        End Function
+
+        Private Shared Sub DrawThree(ByVal g As Graphics, ByVal f As Font, ByVal left As Integer, ByVal right As Integer, ByVal y As Integer, ByVal h As Integer,
                                      ByVal l As String, ByVal c As String, ByVal r As String)
-            Dim box As New RectangleF(left, y, right - left, f.GetHeight(g) + 2)
+            Dim box As New RectangleF(left, y, right - left, h)
             Using sf As New StringFormat
                 g.DrawString(l, f, Brushes.Black, box, sf)
                 sf.Alignment = StringAlignment.Center
