@@ -245,4 +245,26 @@ Public Class GridViewsTests
             MainWindow.Sql("UPDATE dbo.AMS2_OPTIONS SET [OPT-FLAG] = 0 WHERE [OPT-NO] = 1896", "HS61")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PrintAfterPrintPreviewWritesTheViewsRowsIntoAPdfOfThePrinterStandIn()
+        ' cups-pdf writes into PDF under the printing user's home as /etc/passwd gives it.
+        Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
+        Dim before = Date.Now
+        Using d As New MainWindow.Dialogs(Function(w)
+                                              If Not TypeOf w Is PrintPreviewDialog Then Return MainWindow.Login("admin", "admin")(w)
+                                              w.Controls.OfType(Of PrintPreviewControl)().First().Refresh()
+                                              w.Close()
+                                              Return True
+                                          End Function), f = OpenView(d, "ButtonBarCommerce", "A4150")
+            ' File > Print Preview, then File > Print.
+            Dim commands = MainWindow.Ctl(f, "UiCommandManager1").Commands
+            commands("CommandPrintPreview").PerformClick()
+            commands("CommandPrint").PerformClick()
+            Dim names = Grid(f).GetRows().Select(Function(r) CStr(r.Cells("Salesperson Name").Value).Trim()).ToList()
+            Dim text = Function() String.Join("", Directory.GetFiles(pdfs, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= before).Select(Function(p) Process.Start(New ProcessStartInfo("pdftotext", "-q """ & p & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()))
+            Assert.True(MainWindow.WaitFor(Function() Directory.Exists(pdfs) AndAlso names.All(Function(n) text().Contains(n)), 60), String.Join(", ", names))
+            Assert.Empty(d.Messages)
+        End Using
+    End Sub
 End Class

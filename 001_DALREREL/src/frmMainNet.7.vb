@@ -148,6 +148,8 @@ Partial Public Class frmMainNet
                 UCGridMain1.PrintPreviewDialog1.SetBounds(Me.Bounds.Left, Me.Bounds.Top, Me.Bounds.Width, Me.Bounds.Height)
                 UCGridMain1.PrintPreviewDialog1.ShowDialog(Me)
             Case "CommandPrint"
+                ' Mono's preview leaves its controller on the document: print to the printer again.
+                UCGridMain1.GridEXPrintDocument1.PrintController = New StandardPrintController
                 UCGridMain1.GridEXPrintDocument1.Print()
             Case "CommandEdit"
             Case "CommandGroupBy"
