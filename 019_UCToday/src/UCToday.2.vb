@@ -295,6 +295,8 @@ Partial Public Class UCToday
         Dim YValues() As Integer
         Dim XValues() As String
         Dim LoopCounter, SeriesCount As Integer
+        ' The pie charts the column that the grid shows, following MonthChartSELECTION.
+        Dim Measure As String = If(MonthChartSELECTION = "UNITS", "UNITS", "DOLLARS")
         SeriesCount = 0
         ' A ReDim bound of Rows.Count gives Rows.Count + 1 slots. Slots past SeriesCount keep
         ' Nothing and 0.
@@ -303,15 +305,15 @@ Partial Public Class UCToday
         Chart2.Visible = False
         If DTSMonthChart.Tables(0).Rows.Count > 0 Then
             For LoopCounter = 0 To DTSMonthChart.Tables(0).Rows.Count - 1
-                ' Only rows checked in the grid's Chart column, with a value in column 1, become
-                ' chart points.
+                ' Only rows checked in the grid's Chart column, with a value in the Measure column,
+                ' become chart points.
                 If DTSMonthChart.Tables(0).Rows(LoopCounter)("Chart") = True Then
 
-                If Not IsDBNull(DTSMonthChart.Tables(0).Rows(LoopCounter)(1)) Then
+                If Not IsDBNull(DTSMonthChart.Tables(0).Rows(LoopCounter)(Measure)) Then
                         XValues(SeriesCount) = DTSMonthChart.Tables(0).Rows(LoopCounter)(0)
                         ' The value is stored in an Integer, so dollars are rounded half to even.
                         ' For example, 12.5 becomes 12 and 13.5 becomes 14.
-                        YValues(SeriesCount) = DTSMonthChart.Tables(0).Rows(LoopCounter)(1)
+                        YValues(SeriesCount) = DTSMonthChart.Tables(0).Rows(LoopCounter)(Measure)
                         SeriesCount = SeriesCount + 1
                     End If
                 End If
