@@ -229,10 +229,12 @@ Partial Public Class UCTodayWIP
 
     Private Sub GridEXOrders_FormattingRow(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles GridEXOrders.FormattingRow
 
-        ' FormattingRow fires for total rows at every level, and each of them has S1 to S12.
+        ' FormattingRow fires for total rows at every level. Only the two detail levels have S1 to
+        ' S12; the header level (FillupWIPHeader's query) has none, so its total row ends here.
         If e.Row.RowType = Janus.Windows.GridEX.RowType.TotalRow Then
             ' The label goes by position, so it moves if the column order changes.
             e.Row.Cells(2).Text = "Balance:"
+            If Not e.Row.Table.Columns.Contains("S1") Then Exit Sub
             ' The grid's own total text is replaced. -250 shows "(250)", and 0 shows a blank.
             e.Row.Cells("S1").Text = Format(e.Row.Cells("S1").Value, "###,###;(###,###); ")
             e.Row.Cells("S2").Text = Format(e.Row.Cells("S2").Value, "###,###;(###,###); ")
