@@ -163,9 +163,9 @@ Public Class UCTasks
         GridEXStatus.RootTable.AlternatingRowFormatStyle.BackColor = Color.AliceBlue
         GridEXStatus.RootTable.Columns(1).Caption = "Tasks"
         GridEXStatus.RootTable.Columns(0).Caption = "Status"
-        ' Count totals the number of status rows, not their task numbers, so counts of 3, 5 and 2
-        ' give a total of 3.
-        GridEXStatus.RootTable.Columns(1).AggregateFunction = Janus.Windows.GridEX.AggregateFunction.Count
+        ' Sum totals the task numbers of the status rows, so counts of 3, 5 and 2 give a total of
+        ' 10.
+        GridEXStatus.RootTable.Columns(1).AggregateFunction = Janus.Windows.GridEX.AggregateFunction.Sum
         AddGridexStatusFormat()
         GridEXStatus.TotalRow = Janus.Windows.GridEX.InheritableBoolean.True
         GridEXStatus.TotalRowFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
