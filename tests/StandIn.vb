@@ -16,4 +16,17 @@ Friend Module StandIn
         SaveSetting("DALREREL", "CompanySettings1", "CompanyName", "Example Apparel Co.")
     End Sub
 
+    ' A user's left click on a cell of a grid's line (in the DataGridView that the GridEX stand-in shows).
+    Friend Sub ClickCell(ByVal g As Janus.Windows.GridEX.GridEX, ByVal line As Integer, ByVal column As String)
+        Application.DoEvents()
+        Dim dgv = g.Controls.OfType(Of DataGridView)().Single()
+        Dim col = dgv.Columns.Cast(Of DataGridViewColumn)().Single(Function(x) x.Tag Is g.RootTable.Columns(column))
+        Dim r = dgv.GetCellDisplayRectangle(col.Index, line, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {e})
+        Next
+        Application.DoEvents()
+    End Sub
+
 End Module

@@ -24,6 +24,7 @@ Namespace Janus.Windows.GridEX
         Private _dirty As Boolean = True
         Private _renderPending As Boolean
         Private _rendering As Boolean
+        Private _pushing As Boolean
         Private ReadOnly _expanded As New Dictionary(Of String, Boolean)
         Private _current As Integer = -1
         Private _menuColumn As GridEXColumn
@@ -331,9 +332,9 @@ Namespace Janus.Windows.GridEX
             ClearStructure()
         End Sub
 
-        ''' <summary>Commits the edit in progress to the data source.</summary>
+        ''' <summary>Commits the edit in progress to the data source (from a CellValueChanged handler, the edit is already being ended).</summary>
         Public Sub UpdateData()
-            If _grid.IsCurrentCellInEditMode Then _grid.EndEdit()
+            If _grid.IsCurrentCellInEditMode AndAlso Not _pushing Then _grid.EndEdit()
             Dim cm As CurrencyManager = Manager()
             If cm IsNot Nothing Then
                 cm.EndCurrentEdit()
@@ -1049,8 +1050,18 @@ Namespace Janus.Windows.GridEX
             ' A value picked from the column's drop-down is that drop-down's current row (matched on its first column).
             Dim dd As GridEX = TryCast(c.DropDown, GridEX)
             If dd IsNot Nothing Then dd.Row = Array.FindIndex(dd.GetRows(), Function(x) CStr(If(x.Cells(0).Value, "")).Trim() = CStr(If(args.Value, "")).Trim())
-            RaiseEvent CellUpdated(Me, New ColumnActionEventArgs(c))
-            RaiseEvent CellValueChanged(Me, New ColumnActionEventArgs(c))
+            _pushing = True
+            Try
+                RaiseEvent CellUpdated(Me, New ColumnActionEventArgs(c))
+                RaiseEvent CellValueChanged(Me, New ColumnActionEventArgs(c))
+            Finally
+                _pushing = False
+            End Try
+        End Sub
+
+        ' A check box takes its new value at the click, as in Janus.
+        Private Sub _grid_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles _grid.CellContentClick
+            If _grid.IsCurrentCellInEditMode AndAlso TypeOf _grid.CurrentCell Is DataGridViewCheckBoxCell Then _grid.EndEdit()
         End Sub
 
         Private Sub _grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles _grid.CellBeginEdit
