@@ -273,6 +273,21 @@ Public Class ReportQueueTests
 
     ' --- rules the jobs rest on ---
 
+    ' With no report picked (as after loading), Trash says so and sends the host nothing.
+    <Fact>
+    Public Sub TrashWithNoReportPickedSaysSo()
+        Session.Sent.Clear()
+        Dim said As String = Nothing
+        answers.Enqueue(Function(f)
+                            said = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                            f.Close()
+                            Return True
+                        End Function)
+        Click("btnTrash")
+        Assert.StartsWith("No report was selected", said)
+        Assert.Empty(SentLines())
+    End Sub
+
     ' Cancel on the delete question of PDF leaves the host alone.
     <Fact>
     Public Sub PdfCancelledSendsNothing()

@@ -710,6 +710,7 @@ Namespace Janus.Windows.GridEX
             Next
             If l.Count = 0 AndAlso _current >= 0 AndAlso _current < _lines.Count AndAlso Not _grid.IsHandleCreated Then l.Add(_current)
             If l.Count = 0 AndAlso _current >= 0 AndAlso _current < _lines.Count AndAlso _grid.CurrentRow IsNot Nothing Then l.Add(_current)
+            l.RemoveAll(Function(i) _lines(i).RowType <> RowType.Record)
             l.Sort()
             Return l
         End Function
