@@ -233,11 +233,14 @@ Public Class ReportQueueTests
         End Try
     End Function
 
-    ' ZIP downloads the selected reports, makes their PDFs and packs them into the zip file chosen.
+    ' ZIP downloads the selected reports (the second picked with Ctrl, which adds its line to the
+    ' selection), makes their PDFs and packs them into the zip file chosen.
     <Fact>
     Public Sub ZipPacksThePdfsOfTheReports()
         Dim zipPath = Path.Combine(Path.GetTempPath(), "ljprnt-" & Guid.NewGuid().ToString("N") & ".zip")
-        SelectReport("#O1234")
+        SelectReport("#O1235")
+        Dim first = Enumerable.Range(0, Grid.RowCount).First(Function(i) Grid.GetRow(i).RowType = Janus.Windows.GridEX.RowType.Record AndAlso CStr(Grid.GetRow(i).Cells("SPOOLID").Value).Trim = "#O1234")
+        Grid.Controls.OfType(Of DataGridView)().Single().Rows(first).Selected = True
         Session.Sent.Clear()
         answers.Enqueue(Function(f)
                             Dim name = FindAll(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
@@ -249,8 +252,8 @@ Public Class ReportQueueTests
         Click("btnZIP")
         Assert.Contains("PRINTSPF O1234.OUT.HPSPOOL >XXPCLXX", SentLines())
         Using zip = ZipFile.OpenRead(zipPath)
-            Dim entry = zip.Entries.Single()
-            Assert.Equal("O1234_M8001.pdf", entry.Name)
+            Assert.Equal({"O1234_M8001.pdf", "O1235_M610.pdf"}, zip.Entries.Select(Function(e) e.Name).OrderBy(Function(n) n))
+            Dim entry = zip.Entries.Single(Function(e) e.Name = "O1234_M8001.pdf")
             Using s = entry.Open(), m As New MemoryStream
                 s.CopyTo(m)
                 Dim pdf = m.ToArray()

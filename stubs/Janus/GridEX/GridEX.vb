@@ -889,6 +889,8 @@ Namespace Janus.Windows.GridEX
 
         ''' <summary>Rebuilds the lines and shows them in the DataGridView (or as cards).</summary>
         Private Sub Render()
+            ' The records picked stay picked when the same lines are shown again (Mono refreshes a grid whose Enabled changes).
+            Dim picked As List(Of Object) = If(_renderPending, New List(Of Object), SelectedPositions().Select(Function(i) _lines(i).Item).ToList())
             _renderPending = False
             If _rendering Then Return
             _rendering = True
@@ -939,6 +941,9 @@ Namespace Janus.Windows.GridEX
                 _grid.RowCount = _lines.Count + FilterOffset()
                 If FilterOffset() = 1 AndAlso _grid.RowCount > 0 Then _grid.Rows(0).Frozen = True
                 SyncCurrent()
+                For i As Integer = 0 To _grid.RowCount - FilterOffset() - 1
+                    If picked.Contains(_lines(i).Item) Then _grid.Rows(i + FilterOffset()).Selected = True
+                Next
                 _grid.Invalidate()
             Finally
                 _rendering = False
