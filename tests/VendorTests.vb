@@ -287,4 +287,28 @@ Public Class VendorTests
             Assert.Empty(m.Texts)
         End Using
     End Sub
+
+    ' A click into a code opens its editor; Delete and Save then remove that code only, and the code
+    ' that moves up into its line keeps its own key.
+    <Fact>
+    Public Sub DeletedCodeLeavesTheNextCodesKey()
+        UseCompanyHS61()
+        For i = 1 To 2
+            Sql(ZenvoMex.Profiler.SQLConnection, "DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = @p0", "96T" & i)
+            Sql(ZenvoMex.Profiler.SQLConnection, "INSERT INTO AMS2_TABLE VALUES ('61', '96', @p0, @p1, @p2)", "96T" & i, "SEASON T" & i, 990200 + i)
+            Host("DELETE FROM AMS2.TABLE WHERE TABLE_KEY = ?", "96T" & i)
+            Host("INSERT INTO AMS2.TABLE VALUES ('61', '96', ?, ?, ?)", "96T" & i, "SEASON T" & i, Format(990200 + i, "+000000000000000000#"))
+        Next
+        Using m As New MessageBoxes, t = OpenTable("96")
+            Dim g As Janus.Windows.GridEX.GridEX = Ctl(t, "GridEXInfo")
+            Dim line = g.GetRows().First(Function(r) CStr(r.Cells("CODE").Value).Trim = "T1").Position
+            ClickCell(g, line, "CODE")
+            ClickCell(g, line, "CODE")
+            Member(t, "UiCommandManager1").Commands("CommandCancel").PerformClick()
+            SaveTable(t)
+            Assert.Null(Literal("96T1"))
+            Assert.Equal("SEASON T2", CStr(Literal("96T2")).Trim)
+            Assert.Equal("SEASON T2", CStr(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T2'")).Trim)
+        End Using
+    End Sub
 End Class

@@ -742,6 +742,8 @@ Namespace Janus.Windows.GridEX
 
         ''' <summary>Deletes the selected records and raises RecordsDeleted.</summary>
         Public Sub Delete()
+            ' An open editor is cancelled first, else its value would go into the line that moves up.
+            If _grid.IsCurrentCellInEditMode Then _grid.CancelEdit()
             EnsureLines()
             Dim items As New List(Of Object)
             For Each i As Integer In SelectedPositions()
