@@ -262,15 +262,17 @@ Public Class VendorTests
         End Using
     End Sub
 
+    ' A code typed into the new-record line, where the table opens, is added; then changed and deleted.
     <Fact>
     Public Sub TableMaintenanceAddsChangesAndDeletesACode()
         UseCompanyHS61()
         Sql(ZenvoMex.Profiler.SQLConnection, "DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = '96T9'")
         Host("DELETE FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'")
         Using m As New MessageBoxes, t = OpenTable("96")
-            Dim r = Codes(t).NewRow()
-            r("CODE") = "T9" : r("VALUE") = "TEST SEASON"
-            Codes(t).Rows.Add(r)
+            Dim g As Janus.Windows.GridEX.GridEX = Ctl(t, "GridEXInfo"), line = g.Row
+            Assert.Equal(Janus.Windows.GridEX.RowType.NewRecord, g.GetRow().RowType)
+            TypeInto(g, line, "CODE", "T9")
+            TypeInto(g, line, "VALUE", "TEST SEASON")
             SaveTable(t)
             Assert.Equal("TEST SEASON", CStr(Literal("96T9")).Trim)
             Assert.Equal("TEST SEASON", CStr(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'")).Trim)
@@ -286,6 +288,14 @@ Public Class VendorTests
             Assert.Null(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T9'"))
             Assert.Empty(m.Texts)
         End Using
+    End Sub
+
+    ' Types into a cell of a grid's line: a click makes it current, the next opens its editor.
+    Private Shared Sub TypeInto(ByVal g As Janus.Windows.GridEX.GridEX, ByVal line As Integer, ByVal column As String, ByVal text As String)
+        Dim dgv = g.Controls.OfType(Of DataGridView)().Single()
+        ClickCell(g, line, column)
+        If Not dgv.IsCurrentCellInEditMode Then ClickCell(g, line, column)
+        dgv.EditingControl.Text = text
     End Sub
 
     ' A click into a code opens its editor; Delete and Save then remove that code only, and the code

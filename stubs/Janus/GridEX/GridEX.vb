@@ -1,6 +1,6 @@
 ' Stand-in for the Janus GridEX control, written for this project. It hosts a DataGridView in virtual
 ' mode: the grid reads the rows of its DataSource, filters, sorts and groups them into its own list of
-' lines (records, group headers, group footers, total row), and the DataGridView shows and edits them.
+' lines (records, group headers, group footers, new-record line, total row), and the DataGridView shows and edits them.
 ' CardView and SingleCard show the records as simple cards instead.
 Imports System.ComponentModel
 
@@ -434,6 +434,7 @@ Namespace Janus.Windows.GridEX
             _records = recs
             Dim lines As New List(Of GridEXRow)
             AddLines(lines, recs, 0, "")
+            If AllowAddNew = InheritableBoolean.True OrElse RootTable.AllowAddNew = InheritableBoolean.True Then lines.Add(New GridEXRow(Me, RowType.NewRecord, Nothing))
             If TotalRow = InheritableBoolean.True OrElse RootTable.TotalRow = InheritableBoolean.True Then
                 Dim t As New GridEXRow(Me, RowType.TotalRow, Nothing)
                 t.Records = recs
@@ -594,7 +595,7 @@ Namespace Janus.Windows.GridEX
 #End Region
 
 #Region "Rows and values"
-        ''' <summary>Number of lines shown (records, group headers and footers, total row).</summary>
+        ''' <summary>Number of lines shown (records, group headers and footers, new-record line, total row).</summary>
         Public ReadOnly Property RowCount As Integer
             Get
                 EnsureLines()
@@ -737,7 +738,9 @@ Namespace Janus.Windows.GridEX
 
         ''' <summary>Goes to the new-record line; a row is added only when the user types into it (as in Janus).</summary>
         Public Sub MoveToNewRecord()
-            If _grid.AllowUserToAddRows AndAlso _grid.Rows.Count > 0 Then _grid.CurrentCell = _grid.Rows(_grid.Rows.Count - 1).Cells.Cast(Of DataGridViewCell)().FirstOrDefault(Function(c) c.Visible)
+            EnsureLines()
+            Dim i As Integer = _lines.FindIndex(Function(l) l.RowType = RowType.NewRecord)
+            If i >= 0 Then Row = i
         End Sub
 
         ''' <summary>Deletes the selected records and raises RecordsDeleted.</summary>
@@ -904,6 +907,7 @@ Namespace Janus.Windows.GridEX
                     RenderCards()
                     Return
                 End If
+                Dim col As Integer = Me.Col ' kept, so that typing goes on in the same column (e.g. of a record just added)
                 _grid.RowCount = 0
                 Dim cols As List(Of GridEXColumn) = RootTable.VisibleColumns()
                 If HideColumnsWhenGrouped = InheritableBoolean.True Then cols.RemoveAll(Function(c) RootTable.Groups.Any(Function(g) g.Column Is c))
@@ -943,6 +947,7 @@ Namespace Janus.Windows.GridEX
                 _grid.RowCount = _lines.Count + FilterOffset()
                 If FilterOffset() = 1 AndAlso _grid.RowCount > 0 Then _grid.Rows(0).Frozen = True
                 SyncCurrent()
+                Me.Col = col
                 For i As Integer = 0 To _grid.RowCount - FilterOffset() - 1
                     If picked.Contains(_lines(i).Item) Then _grid.Rows(i + FilterOffset()).Selected = True
                 Next
@@ -1046,6 +1051,11 @@ Namespace Janus.Windows.GridEX
                 Return
             End If
             Dim r As GridEXRow = LineAt(e.RowIndex)
+            ' A value typed into the new-record line adds a record to the bound list (committed by UpdateData or a move).
+            If r IsNot Nothing AndAlso r.RowType = RowType.NewRecord AndAlso Manager() IsNot Nothing Then
+                Manager().AddNew()
+                r = New GridEXRow(Me, RowType.Record, Manager().Current)
+            End If
             If r Is Nothing OrElse r.RowType <> RowType.Record Then Return
             Dim args As New UpdatingCellEventArgs(c, r.Cells(c).Value, e.Value)
             RaiseEvent UpdatingCell(Me, args)
@@ -1074,7 +1084,7 @@ Namespace Janus.Windows.GridEX
 
         Private Sub _grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles _grid.CellBeginEdit
             Dim r As GridEXRow = LineAt(e.RowIndex)
-            If e.RowIndex >= FilterOffset() AndAlso (r Is Nothing OrElse r.RowType <> RowType.Record) Then e.Cancel = True
+            If e.RowIndex >= FilterOffset() AndAlso (r Is Nothing OrElse (r.RowType <> RowType.Record AndAlso r.RowType <> RowType.NewRecord)) Then e.Cancel = True
         End Sub
 
         Private Sub _grid_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles _grid.CellFormatting
