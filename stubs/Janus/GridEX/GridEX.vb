@@ -944,7 +944,7 @@ Namespace Janus.Windows.GridEX
                 HeaderFormatStyle.ApplyTo(_grid.ColumnHeadersDefaultCellStyle, Font)
                 RootTable.HeaderFormatStyle.ApplyTo(_grid.ColumnHeadersDefaultCellStyle, Font)
                 _grid.EnableHeadersVisualStyles = False
-                _grid.RowCount = _lines.Count + FilterOffset()
+                _grid.RowCount = If(_grid.ColumnCount = 0, 0, _lines.Count + FilterOffset()) ' no columns: nothing to show
                 If FilterOffset() = 1 AndAlso _grid.RowCount > 0 Then _grid.Rows(0).Frozen = True
                 SyncCurrent()
                 Me.Col = col
