@@ -1,6 +1,7 @@
 ' Stand-in for the Janus GridEX control, written for this project. It hosts a DataGridView in virtual
 ' mode: the grid reads the rows of its DataSource, filters, sorts and groups them into its own list of
 ' lines (records, group headers, group footers, new-record line, total row), and the DataGridView shows and edits them.
+' A hierarchical grid shows under each record its child tables' lines (captions, records, total row) in the same places.
 ' CardView and SingleCard show the records as simple cards instead.
 Imports System.ComponentModel
 
@@ -32,6 +33,7 @@ Namespace Janus.Windows.GridEX
         Private _groupByBoxVisible As Boolean = True
         Private _filterMode As FilterMode
         Private _designLayout As GridEXLayout
+        Private ReadOnly _places As New List(Of GridEXColumn)
 
         Public Event FormattingRow As EventHandler(Of RowLoadEventArgs)
         Public Event LoadingRow As EventHandler(Of RowLoadEventArgs)
@@ -300,10 +302,11 @@ Namespace Janus.Windows.GridEX
             t.Key = If(member.Contains("."), member.Substring(member.LastIndexOf("."c) + 1), member)
             t.Caption = t.Key
             t.DataMember = member
+            t.Props = props
             For Each p As PropertyDescriptor In props
                 If GetType(IList).IsAssignableFrom(p.PropertyType) AndAlso p.PropertyType IsNot GetType(Byte()) Then
                     If path.Count < 3 Then
-                        Dim ct As New GridEXTable()
+                        Dim ct As New GridEXTable With {.ListProperty = p}
                         t.ChildTables.Add(ct)
                         Dim sub1 As New List(Of PropertyDescriptor)(path)
                         sub1.Add(p)
@@ -364,8 +367,9 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Private Function Prop(ByVal c As GridEXColumn) As PropertyDescriptor
-            If _props Is Nothing Then Return Nothing
-            Return If(_props.Find(If(c.DataMember <> "", c.DataMember, c.Key), True), _props.Find(c.Key, True))
+            Dim props As PropertyDescriptorCollection = If(c.Table IsNot Nothing AndAlso c.Table.Parent IsNot Nothing, c.Table.Props, _props)
+            If props Is Nothing Then Return Nothing
+            Return If(props.Find(If(c.DataMember <> "", c.DataMember, c.Key), True), props.Find(c.Key, True))
         End Function
 
         Friend Sub DeleteItem(ByVal item As Object)
@@ -418,19 +422,7 @@ Namespace Janus.Windows.GridEX
                 If g.Column IsNot Nothing Then keys.Add(New GridEXSortKey(g.Column, g.SortOrder))
             Next
             keys.AddRange(RootTable.SortKeys.Where(Function(k) k.Column IsNot Nothing))
-            If keys.Count > 0 Then
-                Dim idx As New Dictionary(Of GridEXRow, Integer)
-                For i As Integer = 0 To recs.Count - 1
-                    idx(recs(i)) = i
-                Next
-                recs.Sort(Function(a, b)
-                              For Each k As GridEXSortKey In keys
-                                  Dim r As Integer = GridEXFilterCondition.Compare(a.Cells(k.Column).Value, b.Cells(k.Column).Value)
-                                  If r <> 0 Then Return If(k.SortOrder = SortOrder.Descending, -r, r)
-                              Next
-                              Return idx(a).CompareTo(idx(b))
-                          End Function)
-            End If
+            Sort(recs, keys)
             _records = recs
             Dim lines As New List(Of GridEXRow)
             AddLines(lines, recs, 0, "")
@@ -448,10 +440,25 @@ Namespace Janus.Windows.GridEX
             If _current < 0 AndAlso lines.Count > 0 Then _current = 0
         End Sub
 
+        Private Shared Sub Sort(ByVal recs As List(Of GridEXRow), ByVal keys As List(Of GridEXSortKey))
+            If keys.Count = 0 Then Return
+            Dim idx As New Dictionary(Of GridEXRow, Integer)
+            For i As Integer = 0 To recs.Count - 1
+                idx(recs(i)) = i
+            Next
+            recs.Sort(Function(a, b)
+                          For Each k As GridEXSortKey In keys
+                              Dim r As Integer = GridEXFilterCondition.Compare(a.Cells(k.Column).Value, b.Cells(k.Column).Value)
+                              If r <> 0 Then Return If(k.SortOrder = SortOrder.Descending, -r, r)
+                          Next
+                          Return idx(a).CompareTo(idx(b))
+                      End Function)
+        End Sub
+
         Private Function Passes(ByVal r As GridEXRow) As Boolean
-            If RootTable.FilterCondition IsNot Nothing AndAlso Not RootTable.FilterCondition.Evaluate(r) Then Return False
+            If r.Table.FilterCondition IsNot Nothing AndAlso Not r.Table.FilterCondition.Evaluate(r) Then Return False
             If FilterMode <> FilterMode.None Then
-                For Each c As GridEXColumn In RootTable.Columns
+                For Each c As GridEXColumn In r.Table.Columns
                     If c.FilterText <> "" AndAlso Not GridEXFilterCondition.Test(r.Cells(c).Text, ConditionOperator.BeginsWith, c.FilterText, Nothing) Then Return False
                 Next
             End If
@@ -463,6 +470,7 @@ Namespace Janus.Windows.GridEX
                 For Each r As GridEXRow In recs
                     r.Indent = level
                     lines.Add(r)
+                    If Hierarchical Then AddChildLines(lines, r)
                 Next
                 Return
             End If
@@ -493,6 +501,25 @@ Namespace Janus.Windows.GridEX
                     lines.Add(f)
                 End If
             End While
+        End Sub
+
+        ''' <summary>Hierarchical: under a record, for each child table a line of its captions, its records
+        ''' (that pass its filter, in its sort order, each with its own child lines) and its total row.</summary>
+        Private Sub AddChildLines(ByVal lines As List(Of GridEXRow), ByVal parent As GridEXRow)
+            For Each t As GridEXTable In parent.Table.ChildTables.Where(Function(ct) ct.ListProperty IsNot Nothing)
+                Dim recs As New List(Of GridEXRow)
+                For Each item As Object In DirectCast(t.ListProperty.GetValue(parent.Item), IList)
+                    Dim r As New GridEXRow(Me, RowType.Record, item) With {.Table = t, .Indent = parent.Indent + 1}
+                    If Passes(r) Then recs.Add(r)
+                Next
+                Sort(recs, t.SortKeys.Where(Function(k) k.Column IsNot Nothing).ToList())
+                lines.Add(New GridEXRow(Me, RowType.TotalRow, Nothing) With {.Table = t, .Indent = parent.Indent + 1, .Captions = True})
+                For Each r As GridEXRow In recs
+                    lines.Add(r)
+                    AddChildLines(lines, r)
+                Next
+                If t.TotalRow = InheritableBoolean.True Then lines.Add(New GridEXRow(Me, RowType.TotalRow, Nothing) With {.Table = t, .Records = recs, .Indent = parent.Indent + 1})
+            Next
         End Sub
 
         Friend Function IsExpanded(ByVal key As String) As Boolean
@@ -766,7 +793,7 @@ Namespace Janus.Windows.GridEX
             Dim stp As Integer = If(direction < 0, -1, 1)
             Dim i As Integer = If(startRow < 0, If(stp > 0, 0, _lines.Count - 1), startRow)
             While i >= 0 AndAlso i < _lines.Count
-                If _lines(i).RowType = RowType.Record AndAlso GridEXFilterCondition.Test(_lines(i).Cells(column).Value, conditionOperator, value, Nothing) Then
+                If _lines(i).RowType = RowType.Record AndAlso _lines(i).Table Is column.Table AndAlso GridEXFilterCondition.Test(_lines(i).Cells(column).Value, conditionOperator, value, Nothing) Then
                     Row = i
                     Return True
                 End If
@@ -833,8 +860,8 @@ Namespace Janus.Windows.GridEX
             For Each c As GridEXColumn In table.Columns
                 Dim w As Integer = TextRenderer.MeasureText(c.Caption, f).Width + 16
                 If c.ColumnType = ColumnType.Image AndAlso c.BoundImageSize.Width > 0 Then w = Math.Max(w, c.BoundImageSize.Width + 4)
-                For Each r As GridEXRow In _records.Take(500)
-                    If table Is RootTable Then w = Math.Max(w, TextRenderer.MeasureText(r.Cells(c).Text, f).Width + 8)
+                For Each r As GridEXRow In If(table Is RootTable, _records, _lines.Where(Function(l) l.Table Is table AndAlso l.RowType = RowType.Record)).Take(500)
+                    w = Math.Max(w, TextRenderer.MeasureText(r.Cells(c).Text, f).Width + 8)
                 Next
                 c.Width = Math.Min(w, 400)
             Next
@@ -887,6 +914,14 @@ Namespace Janus.Windows.GridEX
             Return _lines(i)
         End Function
 
+        ''' <summary>The column a line shows at a place of the grid: a child table's line shows its own visible columns in order.</summary>
+        Private Function ColumnAt(ByVal r As GridEXRow, ByVal index As Integer) As GridEXColumn
+            Dim c As GridEXColumn = TryCast(_grid.Columns(index).Tag, GridEXColumn)
+            If r.Table Is RootTable Then Return If(_places.Contains(c), Nothing, c)
+            Dim cols As List(Of GridEXColumn) = r.Table.VisibleColumns()
+            Return If(index < cols.Count, cols(index), Nothing)
+        End Function
+
         Private Function Editable(ByVal c As GridEXColumn) As Boolean
             Return AllowEdit <> InheritableBoolean.False AndAlso RootTable.AllowEdit <> InheritableBoolean.False AndAlso
                    c.EditType <> EditType.NoEdit AndAlso c.ColumnType <> ColumnType.Image
@@ -911,6 +946,13 @@ Namespace Janus.Windows.GridEX
                 _grid.RowCount = 0
                 Dim cols As List(Of GridEXColumn) = RootTable.VisibleColumns()
                 If HideColumnsWhenGrouped = InheritableBoolean.True Then cols.RemoveAll(Function(c) RootTable.Groups.Any(Function(g) g.Column Is c))
+                ' Hierarchical: a child table's lines show its visible columns in the grid's places, so the grid has as many as its widest table.
+                Dim levels As List(Of List(Of GridEXColumn)) = If(Hierarchical, Tables.Skip(1).Select(Function(t) t.VisibleColumns()).ToList(), New List(Of List(Of GridEXColumn)))
+                Dim extra As Integer = levels.Select(Function(l) l.Count - cols.Count).DefaultIfEmpty(0).Max()
+                While _places.Count < extra
+                    _places.Add(New GridEXColumn With {.Width = 0})
+                End While
+                cols.AddRange(_places.Take(extra))
                 If Not SameColumns(cols) Then
                     _grid.Columns.Clear()
                     For Each c As GridEXColumn In cols
@@ -925,7 +967,7 @@ Namespace Janus.Windows.GridEX
                     Dim c As GridEXColumn = cols(i)
                     Dim dc As DataGridViewColumn = _grid.Columns(i)
                     dc.HeaderText = c.Caption
-                    dc.Width = Math.Max(c.Width, 5)
+                    dc.Width = Math.Max(levels.Where(Function(l) l.Count > dc.Index).Select(Function(l) l(dc.Index).Width).DefaultIfEmpty(0).Max(), Math.Max(c.Width, 5))
                     dc.ReadOnly = Not Editable(c)
                     dc.Frozen = i < FrozenColumns
                     Dim k As GridEXSortKey = RootTable.SortKeys.FirstOrDefault(Function(s) s.Column Is c)
@@ -1017,6 +1059,12 @@ Namespace Janus.Windows.GridEX
             End If
             Dim r As GridEXRow = LineAt(e.RowIndex)
             If r Is Nothing OrElse r.RowType = RowType.GroupHeader Then Return
+            c = ColumnAt(r, e.ColumnIndex)
+            If c Is Nothing Then Return
+            If r.Captions Then
+                e.Value = c.Caption
+                Return
+            End If
             LoadLine(r)
             Dim cell As GridEXCell = r.Cells(c)
             Select Case c.ColumnType
@@ -1057,6 +1105,8 @@ Namespace Janus.Windows.GridEX
                 r = New GridEXRow(Me, RowType.Record, Manager().Current)
             End If
             If r Is Nothing OrElse r.RowType <> RowType.Record Then Return
+            c = ColumnAt(r, e.ColumnIndex)
+            If c Is Nothing Then Return
             Dim args As New UpdatingCellEventArgs(c, r.Cells(c).Value, e.Value)
             RaiseEvent UpdatingCell(Me, args)
             If args.Cancel Then Return
@@ -1097,16 +1147,26 @@ Namespace Janus.Windows.GridEX
             End If
             Dim r As GridEXRow = LineAt(e.RowIndex)
             If r Is Nothing Then Return
+            c = ColumnAt(r, e.ColumnIndex)
+            ' A child table's line takes its own column's style, not that of the root column in whose place it shows.
+            If r.Table IsNot RootTable Then e.CellStyle = New DataGridViewCellStyle(_grid.DefaultCellStyle)
+            If r.Indent > 0 AndAlso e.ColumnIndex = 0 Then e.CellStyle.Padding = New Padding(r.Indent * 12, 0, 0, 0)
+            If c Is Nothing Then Return
+            If r.Table IsNot RootTable Then c.CellStyle.ApplyTo(e.CellStyle, Font)
+            If r.Captions Then
+                e.CellStyle.BackColor = SystemColors.Control
+                r.Table.HeaderFormatStyle.ApplyTo(e.CellStyle, Font)
+                Return
+            End If
             LoadLine(r)
             Select Case r.RowType
                 Case RowType.Record
-                    If r.Indent > 0 AndAlso e.ColumnIndex = 0 Then e.CellStyle.Padding = New Padding(r.Indent * 12, 0, 0, 0)
                     RowFormatStyle.ApplyTo(e.CellStyle, Font)
-                    RootTable.RowFormatStyle.ApplyTo(e.CellStyle, Font)
+                    r.Table.RowFormatStyle.ApplyTo(e.CellStyle, Font)
                     If AlternatingColors AndAlso r.Position Mod 2 = 1 Then
                         e.CellStyle.BackColor = If(AlternatingRowFormatStyle.BackColor <> Color.Empty, AlternatingRowFormatStyle.BackColor, Color.WhiteSmoke)
                     End If
-                    For Each fc As GridEXFormatCondition In RootTable.FormatConditions
+                    For Each fc As GridEXFormatCondition In r.Table.FormatConditions
                         If (fc.TargetColumn Is Nothing OrElse fc.TargetColumn Is c) AndAlso fc.Evaluate(r) Then fc.FormatStyle.ApplyTo(e.CellStyle, Font)
                     Next
                 Case RowType.GroupFooter, RowType.GroupTotalRow
@@ -1125,7 +1185,7 @@ Namespace Janus.Windows.GridEX
         Private Sub _grid_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles _grid.CellPainting
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim r As GridEXRow = LineAt(e.RowIndex)
-            If (r Is Nothing OrElse r.RowType <> RowType.Record) AndAlso Not TypeOf _grid.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
+            If (r Is Nothing OrElse r.RowType <> RowType.Record OrElse r.Table IsNot RootTable) AndAlso Not TypeOf _grid.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
                 e.PaintBackground(e.CellBounds, False)
                 If TypeOf e.Value Is String Then TextRenderer.DrawText(e.Graphics, CStr(e.Value), e.CellStyle.Font, e.CellBounds, e.CellStyle.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
                 e.Handled = True

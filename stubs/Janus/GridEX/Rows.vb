@@ -10,6 +10,7 @@ Namespace Janus.Windows.GridEX
         Friend Records As List(Of GridEXRow)
         Friend GroupKey As String
         Friend Formatted As Boolean
+        Friend Captions As Boolean ' the line of a child table's column captions (Hierarchical; no record, no FormattingRow)
         Private _cells As GridEXCellCollection
 
         Public Property RowType As RowType
@@ -82,7 +83,7 @@ Namespace Janus.Windows.GridEX
 
         Public Overrides Function ToString() As String
             If RowType = RowType.GroupHeader Then Return GroupCaption
-            Return String.Join(", ", Grid.RootTable.VisibleColumns().Select(Function(c) Cells(c).Text))
+            Return String.Join(", ", Table.VisibleColumns().Select(Function(c) Cells(c).Text))
         End Function
     End Class
 

@@ -1,6 +1,7 @@
 ' Stand-in for the Janus GridEX table model (tables, columns, column sets, groups, sort keys, format and
 ' filter conditions), written for this project. Each change tells the owning grid to rebuild its rows.
 Imports System.Collections.ObjectModel
+Imports System.ComponentModel
 
 Namespace Janus.Windows.GridEX
 
@@ -39,6 +40,9 @@ Namespace Janus.Windows.GridEX
         Private _filter As GridEXFilterCondition
         Friend Grid As GridEX
         Friend Parent As GridEXTable
+        ''' <summary>The properties of this table's items and, for a child table, the parent item's property that lists its items.</summary>
+        Friend Props As PropertyDescriptorCollection
+        Friend ListProperty As PropertyDescriptor
 
         Public Property Key As String = ""
         Public Property Caption As String = ""
