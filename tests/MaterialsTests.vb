@@ -139,6 +139,21 @@ Public Class MaterialsTests
         Assert.Equal("CHANGED LONG TEXT", CStr(Sql("SELECT [LITERAL] FROM AMS2_TABLE WHERE [TABLE-KEY]=@Key", "86" & Key)).Trim)
     End Sub
 
+    ' The field typed last still has the focus when Save is clicked: Validate writes it into the row (issue 26).
+    <Fact>
+    Public Sub FieldTypedLastIsSavedWithoutLeavingIt()
+        SeedMaterialOnce("FOCTEST1", "TEAL")
+        Const Key = "FOCTEST1TEAL"
+        Dim pattern = "P" & Now.ToString("HHmmss")
+        Using f = OpenMaterial(Key)
+            Dim box = Find(Of Control)(f, "Textbox017")
+            box.Focus()
+            box.Text = pattern
+            ToolItem(f, "SaveToolStripButton").PerformClick()
+        End Using
+        Assert.Equal(pattern, CStr(Host("SELECT PATTERN FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)).Trim)
+    End Sub
+
     <Fact>
     Public Sub DeletedMaterialLeavesTheHostAndTheMirror()
         SeedMaterialOnce("DELTEST1", "SAGE")

@@ -1,5 +1,10 @@
 Public Class frmQuotaGroups
 
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
+
     Private Sub DALREREL_Import_QuotaGroupsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DALREREL_Import_QuotaGroupsBindingNavigatorSaveItem.Click
         Me.Validate()
         ' Commits the row still being edited; otherwise Update misses the last change.

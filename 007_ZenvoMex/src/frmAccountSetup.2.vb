@@ -371,6 +371,10 @@ Partial Public Class frmAccountSetup
         ' company changes.
         FillUPHPSetupTab()
     End Sub
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         Me.Validate()
         Me.CompanyBindingSource.EndEdit()

@@ -4,6 +4,11 @@ Imports System.Windows.Forms
 
 Public Class frmCustomOptions
 
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
+
     Private Sub UserOptionsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserOptionsBindingNavigatorSaveItem.Click
         Me.Validate()
         ' Commits the row still being edited; otherwise Update skips it.

@@ -36,6 +36,11 @@ Partial Public Class A6150F01
         RaiseEvent InfowinClick(sender, sender.tag, My.Settings.Title)
     End Sub
 
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
+
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         Try
             ' Validate and EndEdit push the pending control edit into the dataset first; without

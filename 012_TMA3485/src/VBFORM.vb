@@ -50,6 +50,8 @@ Public Class VBFORM
 
         'disable tables and panels
         DALREREL_Import_AgreementBindingNavigator.Enabled = False
+        ' Mono's bindings would write an unchanged text on every focus change and mark the row as
+        ' modified: they wait for Validate, which writes a changed text (ZenvoMex.ValidateActiveControl).
         HOUSETextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.Never
         AgreementTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.Never
 
@@ -178,16 +180,9 @@ restart:
         End If
     End Sub
 
-    ' Mono's ContainerControl.Validate does nothing: write a changed text into the row as .NET's
-    ' Validate does. Mono's bindings would write on every focus change and mark a row with
-    ' unchanged text as modified, so vbform_Load sets them to Never and this is the one writer.
-    Private Shadows Function Validate() As Boolean
-        Dim row = TryCast(DALREREL_Import_AgreementBindingSource.Current, DataRowView)
-        For Each box As TextBox In New TextBox() {HOUSETextBox, AgreementTextBox}
-            Dim b = box.DataBindings("Text")
-            If row IsNot Nothing AndAlso box.Text <> row(b.BindingMemberInfo.BindingField).ToString Then b.WriteValue()
-        Next
-        Return True
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
     End Function
 
     Private Sub DALREREL_Import_AgreementBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DALREREL_Import_AgreementBindingNavigatorSaveItem.Click

@@ -28,6 +28,11 @@ Public Class A6910F01
 
     End Sub
 
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
+
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         Try
 

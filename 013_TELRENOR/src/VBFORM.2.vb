@@ -318,6 +318,11 @@ Partial Public Class VBFORM
         uiPanelInfo.Closed = False
     End Sub
 
+    ' Mono's ContainerControl.Validate does nothing: ValidateActiveControl (ZenvoMex) does what it does on .NET.
+    Public Shadows Function Validate() As Boolean
+        Return ZenvoMex.ValidateActiveControl(Me)
+    End Function
+
     Private Sub ALNETO_VENDORBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALNETO_VENDORBindingNavigatorSaveItem.Click
         ' Moving focus makes the control being edited run its Validating before Validate and
         ' EndEdit.
