@@ -182,6 +182,21 @@ Public Class VendorTests
         Assert.Equal("TEST SEWING CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
+    ' Add new fills the account with the placeholder {new}: Save refuses it (issue 26).
+    <Fact>
+    Public Sub AddedVendorLeftWithThePlaceholderAccountIsNotSaved()
+        SeedContractor()
+        Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "DELETE FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = '{new}'")
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Item(f, "BindingNavigatorAddNewItem").PerformClick()
+            Type(Ctl(f, "txt_Name"), "Text", "NO ACCOUNT CO")
+            Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
+            WaitFor(Function() m.Texts.Count > 0)
+            Assert.Contains("You must enter a valid account number", m.Texts)
+        End Using
+        Assert.Null(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = '{new}'"))
+    End Sub
+
     <Fact>
     Public Sub PolicyExpirationPickedInTheCalendarIsSavedAsAnHP3000Date()
         SeedContractor()

@@ -193,9 +193,9 @@ Partial Public Class VBFORM
     End Sub
 
     Private Sub txt_account_no_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txt_account_no.Validating
-        ' The "{NEW}" placeholder is refused and e.Cancel keeps focus in the box. Only a real
-        ' value clears the yellow set when a row is added.
-        If sender.text = "{NEW}" Then
+        ' The placeholder that Add new fills in ({new}) is refused and e.Cancel keeps focus in the
+        ' box. Only a real value clears the yellow set when a row is added.
+        If UCase(sender.text) = "{NEW}" Then
             MsgBox("You must enter a valid account number", MsgBoxStyle.Exclamation, "Invalid Account Number")
             e.Cancel = True
         Else
