@@ -197,6 +197,18 @@ Public Class VendorTests
         Assert.Null(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = '{new}'"))
     End Sub
 
+    ' The factor button lists the vendors (GetVendorList|0|0|6): the picked one goes into the factor box (issue 26).
+    <Fact>
+    Public Sub FactorPickedFromTheVendorListFillsTheFactor()
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Raise(Ctl(f, "txt_factor_no"), "OnButtonClick")
+            PickFromPanel(f, "M00100")
+            Assert.Equal("M00100", CStr(Ctl(f, "txt_factor_no").Text).Trim)
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PolicyExpirationPickedInTheCalendarIsSavedAsAnHP3000Date()
         SeedContractor()

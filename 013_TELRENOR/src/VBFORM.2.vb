@@ -244,7 +244,7 @@ Partial Public Class VBFORM
                             A6910F011.GetBusinessContact(Gridvalues)
                     End Select
 
-                Case "GetCustomerList|0|0|6"
+                Case "GetCustomerList|0|0|6", "GetVendorList|0|0|6"
                     txt_factor_no.Text = Gridvalues
                     txt_factor_no.Focus()
                 Case "ACCOUNT TYPES|0|0|0"
