@@ -153,13 +153,18 @@ Public Class VendorTests
         Assert.Equal("JUAN NUEVO", CStr(Host("SELECT CONTACT_NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
-    ' M00100 of the starting data has the host's empty dates (00000000) in both calendars.
+    ' M00100 of the starting data has the host's empty dates (00000000) in both calendars: picked after a
+    ' contact with dates, it shows no date and gives 00000000 back (issue 26).
     <Fact>
     Public Sub ContactWithEmptyHostDatesIsShown()
-        UseCompanyHS61()
-        Using m As New MessageBoxes, f = OpenContact("M00100")
-            Assert.Equal("TEXTILE MILLS INC", CStr(Ctl(f, "txt_Name").Text).Trim)
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Raise(Ctl(f, "txt_account_no"), "OnButtonClick")
+            PickFromPanel(f, "M00100")
+            WaitFor(Function() CStr(Ctl(f, "txt_Name").Text).Trim = "TEXTILE MILLS INC")
             Assert.Equal("JOHN MILL", CStr(Ctl(f, "txt_contactName").Text).Trim)
+            Assert.True(Ctl(f, "LanreroCalendar1").IsNullDate)
+            Assert.Equal("00000000", CStr(Ctl(f, "LanreroCalendar1").HP3000Date))
         End Using
     End Sub
 

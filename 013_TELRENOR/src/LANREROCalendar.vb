@@ -12,7 +12,7 @@ Public Class LANREROCalendar
     <System.ComponentModel.Bindable(True)> _
     Public Property HP3000Date() As String
         Get
-            Return Format(Me.Value, "yyyyMMdd")
+            Return If(IsNullDate, "00000000", Format(Me.Value, "yyyyMMdd"))
         End Get
         Set(ByVal value As String)
             Dim d As String
@@ -24,8 +24,8 @@ Public Class LANREROCalendar
                     ' Reorders yyyyMMdd into MM/dd/yyyy for CDate, which reads it in the current
                     ' culture's date order.
                     d = value.Substring(4, 2) & "/" & value.Substring(6, 2) & "/" & value.Substring(0, 4)
-                    ' Mono's Binding lets CDate's error on an empty date (00000000) stop the other bindings; .NET catches it.
-                    If Not IsDate(d) Then Exit Property
+                    ' The host's empty date (00000000) is no date: the box shows none and gives 00000000 back.
+                    If Not IsDate(d) Then IsNullDate = True : Exit Property
                     Me.Value = CDate(d)
                 End If
             End If

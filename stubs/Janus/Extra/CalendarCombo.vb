@@ -86,6 +86,7 @@ Namespace Janus.Windows.CalendarCombo
         Private ReadOnly _box As Box
         Private _dateFormat As DateFormat = DateFormat.Short
         Private _customFormat As String = ""
+        Private _isNullDate As Boolean
 
         Public Event ValueChanged As EventHandler
 
@@ -154,6 +155,18 @@ Namespace Janus.Windows.CalendarCombo
             End Get
             Set(ByVal value As Date)
                 _box.Value = value
+                IsNullDate = False
+            End Set
+        End Property
+
+        ''' <summary>True shows no date (an empty box) until a date is set.</summary>
+        Public Property IsNullDate As Boolean
+            Get
+                Return _isNullDate
+            End Get
+            Set(ByVal value As Boolean)
+                _isNullDate = value
+                ApplyFormat()
             End Set
         End Property
 
@@ -206,6 +219,11 @@ Namespace Janus.Windows.CalendarCombo
         End Property
 
         Private Sub ApplyFormat()
+            If _isNullDate Then
+                _box.CustomFormat = " "
+                _box.Format = DateTimePickerFormat.Custom
+                Return
+            End If
             Select Case _dateFormat
                 Case DateFormat.Short : _box.Format = DateTimePickerFormat.Short
                 Case DateFormat.Long : _box.Format = DateTimePickerFormat.Long
