@@ -137,6 +137,8 @@ Public Class VendorTests
             Assert.Equal("TEST SEWING CO", CStr(Ctl(f, "txt_Name").Text).Trim)
             Assert.Equal("Contractor", CStr(Ctl(f, "txt_accountTypeDescr").Text))
             Assert.Equal("SEWING", CStr(Ctl(f, "txt_ProcessLiteral").Text).Trim)
+            ' The country list is refilled after the contact is loaded: the combo still shows the contact's (issue 26).
+            Assert.Equal("MEXICO", CStr(Ctl(f, "CountryMultiColumnCombo").Text))
             Assert.Empty(m.Texts)
         End Using
     End Sub

@@ -301,6 +301,10 @@ Namespace Janus.Windows.GridEX.EditControls
             Try
                 change()
                 Value = _last
+                ' A bound combo shows the row of the value that its binding holds.
+                For Each b As Binding In DataBindings
+                    b.ReadValue()
+                Next
             Finally
                 _rebinding = False
             End Try
