@@ -233,13 +233,10 @@ Public Class ZenvoMexTests
         Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             Assert.True(CType(Ctl(f, "TabAccounts"), Control).Enabled)
-            ' Accounts tab: a new row typed in, Save.
+            ' Accounts tab: a new row typed in, the fields the DataSet allows empty left empty (issue 26), Save.
             Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabAccounts")
             Dim table As DataTable = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company
             Dim row = table.NewRow()
-            For Each c As DataColumn In table.Columns
-                If c.DataType Is GetType(String) Then row(c.ColumnName) = ""
-            Next
             row("Account") = "ZT03" : row("Company Name") = "Test Save Co." : row("CITY") = "FRESNO"
             row("HPAddress") = "127.0.0.1" : row("HPODBCType") = "SQL"
             table.Rows.Add(row)
