@@ -102,8 +102,7 @@ Public Class VendorTests
         Dim f As New TELRENOR.VBFORM
         f.Show()
         WaitFor(Function() CType(Ctl(f, "ALNETO_VENDORBindingNavigator"), Control).Enabled)
-        Raise(Ctl(f, "txt_account_no"), "OnButtonClick")
-        PickFromPanel(f, account)
+        PickWithButton(f, "txt_account_no", account)
         WaitFor(Function() CStr(Ctl(f, "txt_Name").Text) <> "")
         Return f
     End Function
@@ -116,6 +115,12 @@ Public Class VendorTests
             If CStr(grid.GetValue(0)).Trim = account Then Exit For
         Next
         Raise(grid, "OnDoubleClick")
+    End Sub
+
+    ' Lists with the button of a box and double-clicks the account in the list.
+    Private Shared Sub PickWithButton(ByVal f As Control, ByVal box As String, ByVal account As String)
+        Raise(Ctl(f, box), "OnButtonClick")
+        PickFromPanel(f, account)
     End Sub
 
     Private Shared Sub SaveAndWait(ByVal f As Control)
@@ -161,8 +166,7 @@ Public Class VendorTests
     Public Sub ContactWithEmptyHostDatesIsShown()
         SeedContractor()
         Using m As New MessageBoxes, f = OpenContact(Acct)
-            Raise(Ctl(f, "txt_account_no"), "OnButtonClick")
-            PickFromPanel(f, "M00100")
+            PickWithButton(f, "txt_account_no", "M00100")
             WaitFor(Function() CStr(Ctl(f, "txt_Name").Text).Trim = "TEXTILE MILLS INC")
             Assert.Equal("JOHN MILL", CStr(Ctl(f, "txt_contactName").Text).Trim)
             Assert.True(Ctl(f, "LanreroCalendar1").IsNullDate)
@@ -209,8 +213,7 @@ Public Class VendorTests
     Public Sub FactorPickedFromTheVendorListFillsTheFactor()
         SeedContractor()
         Using m As New MessageBoxes, f = OpenContact(Acct)
-            Raise(Ctl(f, "txt_factor_no"), "OnButtonClick")
-            PickFromPanel(f, "M00100")
+            PickWithButton(f, "txt_factor_no", "M00100")
             Assert.Equal("M00100", CStr(Ctl(f, "txt_factor_no").Text).Trim)
             Assert.Empty(m.Texts)
         End Using
