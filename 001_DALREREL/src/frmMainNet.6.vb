@@ -14,6 +14,8 @@ Partial Public Class frmMainNet
     ''' Windows Forms needs a single-threaded apartment for dialogs, clipboard and OLE controls.
     ''' </summary>
     <System.STAThread()> Public Shared Sub Main()
+        ' .NET shows an exception that a handler leaves and goes on; Mono would close every window.
+        AddHandler System.Windows.Forms.Application.ThreadException, Sub(sender, e) Call New ThreadExceptionDialog(e.Exception).ShowDialog()
         System.Windows.Forms.Application.Run(New frmMainNet)
     End Sub
 #End Region
