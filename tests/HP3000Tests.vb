@@ -5,16 +5,9 @@ Imports Xunit
 ' stubs/HP3000/bin, made by stubs/HP3000/setup.sh).
 Public Class HP3000Tests
 
+    ' The stand-ins of StandIn, with the host group and session that the ODBC connection names.
     Private Shared Sub UseCompanyHS61()
-        Dim port = Environment.GetEnvironmentVariable("SQLSERVER_PORT")
-        ' The setter saves it in the test's user.config, so it is set on every run (port as SqlServerTests).
-        ZenvoMex.Profiler.SQLServerName = If(String.IsNullOrEmpty(port), "127.0.0.1", "127.0.0.1," & port)
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "HS61")
-        SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", "HS61")
-        SaveSetting("DALREREL", "CompanySettings1", "HPODBCType", "ODBCse")
-        SaveSetting("DALREREL", "CompanySettings1", "HPIPAddress", "127.0.0.1")
-        SaveSetting("DALREREL", "CompanySettings1", "HPAccount", "HS61")
+        StandIn.UseCompanyHS61()
         SaveSetting("DALREREL", "CompanySettings1", "HPGroup", "PUB")
         SaveSetting("DALREREL", "CompanySettings1", "HPSession", "MGR")
     End Sub
