@@ -193,19 +193,22 @@ Public Class VendorTests
         Assert.Equal("TEST SEWING CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
-    ' Add new fills the account with the placeholder {new}: Save refuses it (issue 26).
+    ' Add new fills the account with the placeholder {new}: Save refuses it (issue 26), also under Mono,
+    ' whose binding set the Cancel of txt_account_no's Validating back to False (issue 31).
     <Fact>
     Public Sub AddedVendorLeftWithThePlaceholderAccountIsNotSaved()
         SeedContractor()
         Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "DELETE FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = '{new}'")
+        Host("DELETE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = '{new}'")
         Using m As New MessageBoxes, f = OpenContact(Acct)
             Item(f, "BindingNavigatorAddNewItem").PerformClick()
             Type(Ctl(f, "txt_Name"), "Text", "NO ACCOUNT CO")
             Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
-            WaitFor(Function() m.Texts.Count > 0)
+            WaitFor(Function() m.Texts.Count > 0 AndAlso Not Member(f, "BackgroundWorkerODBC").IsBusy)
             Assert.Contains("You must enter a valid account number", m.Texts)
         End Using
         Assert.Null(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = '{new}'"))
+        Assert.Null(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = '{new}'"))
     End Sub
 
     ' The factor button lists the vendors (GetVendorList|0|0|6): the picked one goes into the factor box (issue 26).

@@ -16,8 +16,23 @@ Public Module ActiveControlValidation
         Loop
         Do Until c Is Nothing OrElse c Is container
             If c.CausesValidation Then
+                ' Mono's binding writes in its own Validating handler and sets e.Cancel to whether that failed,
+                ' which undoes the Cancel of a handler raised before it (.NET's binding only sets it): the
+                ' bindings that write on validation wait while Validating is raised and write after it.
                 Dim e As New CancelEventArgs
-                GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e})
+                Dim waiting = c.DataBindings.Cast(Of Binding)().Where(Function(b) b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation).ToList()
+                Dim failed As BindingCompleteEventHandler = Sub(b, r) e.Cancel = e.Cancel OrElse r.BindingCompleteState <> BindingCompleteState.Success
+                waiting.ForEach(Sub(b) b.DataSourceUpdateMode = DataSourceUpdateMode.Never)
+                Try
+                    GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {e})
+                Finally
+                    waiting.ForEach(Sub(b) b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation)
+                End Try
+                For Each b In waiting
+                    AddHandler b.BindingComplete, failed
+                    b.WriteValue()
+                    RemoveHandler b.BindingComplete, failed
+                Next
                 If e.Cancel Then Return False
                 GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
             End If
