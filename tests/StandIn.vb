@@ -29,4 +29,12 @@ Friend Module StandIn
         Application.DoEvents()
     End Sub
 
+    ' Types into a cell of a grid's line: a click makes it current, the next opens its editor.
+    Friend Sub TypeInto(ByVal g As Janus.Windows.GridEX.GridEX, ByVal line As Integer, ByVal column As String, ByVal text As String)
+        Dim dgv = g.Controls.OfType(Of DataGridView)().Single()
+        ClickCell(g, line, column)
+        If Not dgv.IsCurrentCellInEditMode Then ClickCell(g, line, column)
+        dgv.EditingControl.Text = text
+    End Sub
+
 End Module

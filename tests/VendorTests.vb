@@ -327,14 +327,6 @@ Public Class VendorTests
         End Using
     End Sub
 
-    ' Types into a cell of a grid's line: a click makes it current, the next opens its editor.
-    Private Shared Sub TypeInto(ByVal g As Janus.Windows.GridEX.GridEX, ByVal line As Integer, ByVal column As String, ByVal text As String)
-        Dim dgv = g.Controls.OfType(Of DataGridView)().Single()
-        ClickCell(g, line, column)
-        If Not dgv.IsCurrentCellInEditMode Then ClickCell(g, line, column)
-        dgv.EditingControl.Text = text
-    End Sub
-
     ' A click into a code opens its editor; Delete and Save then remove that code only, and the code
     ' that moves up into its line keeps its own key.
     <Fact>

@@ -233,15 +233,15 @@ Public Class ZenvoMexTests
         Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             Assert.True(CType(Ctl(f, "TabAccounts"), Control).Enabled)
-            ' Accounts tab: a new row typed in, the fields the DataSet allows empty left empty (issue 26), Save.
+            ' Accounts tab: a new company typed into the new-record line, its name and the other fields the
+            ' DataSet allows empty left empty (issue 26), Save while the city is still in edit (issue 32).
             Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabAccounts")
-            Dim table As DataTable = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company
-            Dim row = table.NewRow()
-            row("Account") = "ZT03" : row("Company Name") = "Test Save Co." : row("CITY") = "FRESNO"
-            row("HPAddress") = "127.0.0.1" : row("HPODBCType") = "SQL"
-            table.Rows.Add(row)
+            Dim g As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCustomers")
+            g.MoveToNewRecord()
+            TypeInto(g, g.Row, "Account", "ZT03")
+            TypeInto(g, g.Row, "CITY", "FRESNO")
             Ctl(f, "SaveToolStripButton").PerformClick()
-            Assert.Equal("Test Save Co.", Scalar("SELECT [Company Name] FROM dbo.Company WHERE Account = 'ZT03'"))
+            Assert.Equal("FRESNO", Scalar("SELECT CITY FROM dbo.Company WHERE Account = 'ZT03'"))
             ' An edited company.
             Dim hs61 = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company.Rows.Cast(Of DataRow).First(Function(r) CStr(r("Account")) = "HS61")
             hs61("PHONE") = "213-555-0199"

@@ -371,10 +371,11 @@ Namespace Janus.Windows.GridEX.EditControls
         End Sub
 
         ' Mono refills the items of a bound list that gets rows with no selection but keeps the
-        ' old text: clear it so the box shows what Value holds.
+        ' old text: clear it (Nothing, as "" picks a row without text, such as a company added
+        ' without a name) so the box shows what Value holds.
         Protected Overrides Sub SetItemsCore(ByVal items As IList)
             MyBase.SetItemsCore(items)
-            If SelectedIndex = -1 AndAlso MyBase.DataSource IsNot Nothing Then Text = ""
+            If SelectedIndex = -1 AndAlso MyBase.DataSource IsNot Nothing Then Text = Nothing
         End Sub
 
         Protected Overrides Sub OnDropDown(ByVal e As EventArgs)

@@ -1261,6 +1261,11 @@ Namespace Janus.Windows.GridEX
             e.ThrowException = False
         End Sub
 
+        ' A form's Validate before a save ends the cell edit, as .NET's DataGridView does on Validating and Mono's does not.
+        Private Sub _grid_Validating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles _grid.Validating
+            If _grid.IsCurrentCellInEditMode Then _grid.EndEdit()
+        End Sub
+
         Private Sub _grid_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles _grid.MouseMove
             OnMouseMove(e)
             If e.Button = MouseButtons.Left AndAlso _grid.CurrentRow IsNot Nothing AndAlso _grid.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.Cell Then
