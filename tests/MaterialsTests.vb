@@ -179,19 +179,26 @@ Public Class MaterialsTests
         End Using
     End Sub
 
+    ' UCA6170's own Form1 after its load button, once its grid has its tables.
+    Private Shared Function OpenInventory() As UCA6170.Form1
+        UseCompanyHS61()
+        Dim f As New UCA6170.Form1
+        f.Show()
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dim grid = Find(Of Janus.Windows.GridEX.GridEX)(f, "GridEXA6170")
+        Dim until = Now.AddSeconds(30)
+        While grid.RootTable Is Nothing OrElse grid.RootTable.ChildTables.Count = 0
+            Application.DoEvents()
+            If Now > until Then Exit While
+        End While
+        Return f
+    End Function
+
     ' The Products bar's Materials Inventory item and UCA6170's own Form1 both call FillupA6170Header.
     <Fact>
     Public Sub MaterialsInventoryShowsMaterialsLocationsAndLots()
-        UseCompanyHS61()
-        Using f As New UCA6170.Form1
-            f.Show()
-            Find(Of Button)(f, "Button1").PerformClick()
+        Using f = OpenInventory()
             Dim grid = Find(Of Janus.Windows.GridEX.GridEX)(f, "GridEXA6170")
-            Dim until = Now.AddSeconds(30)
-            While grid.RootTable Is Nothing OrElse grid.RootTable.ChildTables.Count = 0
-                Application.DoEvents()
-                If Now > until Then Exit While
-            End While
             Dim ds = DirectCast(grid.DataSource, DataSet)
             Assert.True(grid.Hierarchical)
             Assert.True(ds.Tables("GetA6170Header").Rows.Count >= 2)
@@ -199,6 +206,23 @@ Public Class MaterialsTests
             Assert.True(ds.Tables("GetA6170Detail2").Rows.Count >= 1)
             Assert.False(grid.RootTable.ChildTables(0).Columns("FABRIC/CLR").Visible)
         End Using
+    End Sub
+
+    ' The locations' lines show in the places of the materials' columns, the Picture among them: the grid paints them and the program goes on.
+    <Fact>
+    Public Sub MaterialsInventoryPaintsTheLocationsUnderThePicture()
+        Dim fault As Exception = Nothing
+        Dim onFault As Threading.ThreadExceptionEventHandler = Sub(s, e) fault = e.Exception
+        AddHandler Application.ThreadException, onFault
+        Try
+            Using f = OpenInventory()
+                Find(Of Janus.Windows.GridEX.GridEX)(f, "GridEXA6170").Refresh()
+                Application.DoEvents()
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, onFault
+        End Try
+        Assert.Null(fault)
     End Sub
 
     Private Shared Sub SeedMaterialOnce(ByVal fabric As String, ByVal color As String)

@@ -1150,6 +1150,8 @@ Namespace Janus.Windows.GridEX
             c = ColumnAt(r, e.ColumnIndex)
             ' A child table's line takes its own column's style, not that of the root column in whose place it shows.
             If r.Table IsNot RootTable Then e.CellStyle = New DataGridViewCellStyle(_grid.DefaultCellStyle)
+            ' Its text in an image column's place is drawn by CellPainting: the image cell would take it for an image.
+            If r.Table IsNot RootTable AndAlso TypeOf _grid.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then e.Value = Nothing
             If r.Indent > 0 AndAlso e.ColumnIndex = 0 Then e.CellStyle.Padding = New Padding(r.Indent * 12, 0, 0, 0)
             If c Is Nothing Then Return
             If r.Table IsNot RootTable Then c.CellStyle.ApplyTo(e.CellStyle, Font)
