@@ -21,9 +21,9 @@ Friend Module StandIn
         Application.DoEvents()
         Dim dgv = g.Controls.OfType(Of DataGridView)().Single()
         Dim col = dgv.Columns.Cast(Of DataGridViewColumn)().Single(Function(x) x.Tag Is g.RootTable.Columns(column))
-        Dim r = dgv.GetCellDisplayRectangle(col.Index, line, False)
+        Dim r = dgv.GetCellDisplayRectangle(col.Index, line + If(g.FilterMode = Janus.Windows.GridEX.FilterMode.Automatic, 1, 0), False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
-        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnClick", "OnMouseClick"}
             GetType(DataGridView).GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {e})
         Next
         Application.DoEvents()

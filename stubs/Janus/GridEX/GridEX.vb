@@ -207,7 +207,7 @@ Namespace Janus.Windows.GridEX
 
         Public ReadOnly Property CurrentTable As GridEXTable
             Get
-                Return RootTable
+                Return If(GetRow() Is Nothing, RootTable, GetRow().Table)
             End Get
         End Property
 
