@@ -129,6 +129,15 @@ Public Class MainWindowTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MaterialsInventoryOpenedFirstAfterTheLoginIsShown()
+        Using d As New MainWindow.Dialogs(MainWindow.Login("admin", "admin")), f = MainWindow.Open()
+            Assert.True(MainWindow.WaitFor(Function() CBool(MainWindow.Ctl(f, "uiPanelProducts").Enabled)))
+            MainWindow.ClickItem(f, "ButtonBarProducts", "A6170")
+            Assert.True(CBool(MainWindow.Ctl(f, "UCA6170s").Visible))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Drives frmMainNet for MainWindowTests and GridViewsTests.</summary>

@@ -226,6 +226,7 @@ Partial Public Class frmMainNet
 
         UCA6170s.Visible = True
         UCA6170s.BringToFront()
+        uiPanelView.Visible = True
 
         ' Every command is disabled before Quick Launch is re-enabled; reversing the order would
         ' leave Quick Launch off. The "CommandQuickLaunch" key must exist in Commands.
