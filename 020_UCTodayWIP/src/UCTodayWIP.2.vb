@@ -295,9 +295,9 @@ Partial Public Class UCTodayWIP
             For i = 0 To DTSMonthChart.Tables(0).Rows.Count - 1
                 If DTSMonthChart.Tables(0).Rows(i).Item("Chart") = True Then
                     Vertical(ArrayPtr) = DTSMonthChart.Tables(0).Rows(i).ItemArray(0)
-                    ' The second column of the query result is stored as Integer, so cost values
-                    ' are rounded to whole units before charting.
-                    VerticalValue(ArrayPtr) = DTSMonthChart.Tables(0).Rows(i).ItemArray(1)
+                    ' The column that MonthChartSELECTION names (UNITS or COST) is stored as
+                    ' Integer, so cost values are rounded to whole dollars before charting.
+                    VerticalValue(ArrayPtr) = DTSMonthChart.Tables(0).Rows(i).Item(MonthChartSELECTION)
                     ArrayPtr = ArrayPtr + 1
                 End If
             Next
