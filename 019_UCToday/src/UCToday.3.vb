@@ -332,7 +332,7 @@ Partial Public Class UCToday
 
     End Sub
 
-    Private Sub GridEXCustomers_FormattingRow(ByVal sender As System.Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs)
+    Private Sub GridEXCustomers_FormattingRow(ByVal sender As System.Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles GridEXCustomers.FormattingRow
         'Change the total cells text
         If e.Row.RowType = RowType.TotalRow Then
             e.Row.Cells(0).Text = "Totals:"
