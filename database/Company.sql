@@ -520,7 +520,8 @@ FROM dbo.[TODAY WIP MOVES] m INNER JOIN dbo.CONTRACTORS c ON c.[CONTR-NO] = m.[C
 GROUP BY c.NAME, m.[CONTR-NO], m.YEARMONTH
 GO
 
--- WIP detail by size (key CUT_STYLE_CLR = CUT-NO + STYLE/CLR, as the header query builds it).
+-- WIP detail by size (key CUT_STYLE_CLR = CUT-NO + STYLE/CLR, as the header query builds it);
+-- received pieces count against the cut, so a cut's sizes add up to its balance.
 CREATE VIEW dbo.[TODAY WIP DETAIL CUT] AS
 SELECT w.[CUT-NO] + w.[STYLE/CLR] AS CUT_STYLE_CLR, 'CUT' AS DESCR, w.STATUS,
        w.CU1 AS S1, w.CU2 AS S2, w.CU3 AS S3, w.CU4 AS S4, w.CU5 AS S5, w.CU6 AS S6,
@@ -531,7 +532,8 @@ GO
 
 CREATE VIEW dbo.[TODAY WIP DETAIL FIRST] AS
 SELECT r.[CUT-NO] + r.[STYLE/CLR] AS CUT_STYLE_CLR, 'FIRST QUALITY' AS DESCR, w.STATUS,
-       r.S1, r.S2, r.S3, r.S4, r.S5, r.S6, r.S7, r.S8, r.S9, r.S10, r.S11, r.S12,
+       -r.S1 AS S1, -r.S2 AS S2, -r.S3 AS S3, -r.S4 AS S4, -r.S5 AS S5, -r.S6 AS S6,
+       -r.S7 AS S7, -r.S8 AS S8, -r.S9 AS S9, -r.S10 AS S10, -r.S11 AS S11, -r.S12 AS S12,
        CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH, r.[REC-CODE]
 FROM dbo.AMS2_WIPREC r INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
 WHERE r.[REC-CODE] NOT IN ('D', 'S', 'L', 'I')
@@ -539,7 +541,8 @@ GO
 
 CREATE VIEW dbo.[TODAY WIP DETAIL SECOND] AS
 SELECT r.[CUT-NO] + r.[STYLE/CLR] AS CUT_STYLE_CLR, 'SECOND QUALITY' AS DESCR, w.STATUS,
-       r.S1, r.S2, r.S3, r.S4, r.S5, r.S6, r.S7, r.S8, r.S9, r.S10, r.S11, r.S12,
+       -r.S1 AS S1, -r.S2 AS S2, -r.S3 AS S3, -r.S4 AS S4, -r.S5 AS S5, -r.S6 AS S6,
+       -r.S7 AS S7, -r.S8 AS S8, -r.S9 AS S9, -r.S10 AS S10, -r.S11 AS S11, -r.S12 AS S12,
        CAST(SUBSTRING(w.[COMPL-DATE], 1, 6) AS int) AS YEARMONTH, r.[REC-CODE]
 FROM dbo.AMS2_WIPREC r INNER JOIN dbo.AMS2_WIP w ON w.[CUT-NO] = r.[CUT-NO] AND w.[STYLE/CLR] = r.[STYLE/CLR]
 WHERE r.[REC-CODE] IN ('D', 'S', 'L', 'I')
