@@ -211,18 +211,12 @@ Public Class MaterialsTests
     ' The locations' lines show in the places of the materials' columns, the Picture among them: the grid paints them and the program goes on.
     <Fact>
     Public Sub MaterialsInventoryPaintsTheLocationsUnderThePicture()
-        Dim fault As Exception = Nothing
-        Dim onFault As Threading.ThreadExceptionEventHandler = Sub(s, e) fault = e.Exception
-        AddHandler Application.ThreadException, onFault
-        Try
-            Using f = OpenInventory()
-                Find(Of Janus.Windows.GridEX.GridEX)(f, "GridEXA6170").Refresh()
-                Application.DoEvents()
-            End Using
-        Finally
-            RemoveHandler Application.ThreadException, onFault
-        End Try
-        Assert.Null(fault)
+        Assert.Null(FaultIn(Sub()
+                                Using f = OpenInventory()
+                                    Find(Of Janus.Windows.GridEX.GridEX)(f, "GridEXA6170").Refresh()
+                                    Application.DoEvents()
+                                End Using
+                            End Sub))
     End Sub
 
     Private Shared Sub SeedMaterialOnce(ByVal fabric As String, ByVal color As String)

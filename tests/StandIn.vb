@@ -29,6 +29,19 @@ Friend Module StandIn
         Application.DoEvents()
     End Sub
 
+    ' The exception that a handler leaves (Application.ThreadException) while this runs, or Nothing.
+    Friend Function FaultIn(ByVal action As Action) As Exception
+        Dim fault As Exception = Nothing
+        Dim onFault As Threading.ThreadExceptionEventHandler = Sub(s, e) fault = e.Exception
+        AddHandler Application.ThreadException, onFault
+        Try
+            action()
+        Finally
+            RemoveHandler Application.ThreadException, onFault
+        End Try
+        Return fault
+    End Function
+
     ' Types into a cell of a grid's line: a click makes it current, the next opens its editor.
     Friend Sub TypeInto(ByVal g As Janus.Windows.GridEX.GridEX, ByVal line As Integer, ByVal column As String, ByVal text As String)
         Dim dgv = g.Controls.OfType(Of DataGridView)().Single()

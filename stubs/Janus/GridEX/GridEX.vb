@@ -207,7 +207,7 @@ Namespace Janus.Windows.GridEX
 
         Public ReadOnly Property CurrentTable As GridEXTable
             Get
-                Return If(GetRow() Is Nothing, RootTable, GetRow().Table)
+                Return If(GetRow()?.Table, RootTable)
             End Get
         End Property
 
