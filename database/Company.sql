@@ -1454,7 +1454,7 @@ BEGIN
     SET @T = CONVERT(char(8), @ToDate, 112)
     SELECT o.[ORDER-NO] AS OrderID, c.NAME, o.PO, o.DEPT, o.PRIORITY AS Priority, o.[SPEC-INST] AS [Special Instuctions],
            o.TERMS, SUBSTRING(o.[CANCEL-DATE], 1, 6) AS YEARMONTH,
-           SUBSTRING(o.[CANCEL-DATE], 1, 4) + '-' + SUBSTRING(o.[CANCEL-DATE], 5, 2) + '-' + SUBSTRING(o.[CANCEL-DATE], 7, 2) AS [Completion Date],
+           CAST(o.[CANCEL-DATE] AS datetime) AS [Completion Date],
            o.STATUS, o.[BILL-TO-NO] AS CorpID
     FROM dbo.AMS2_ORDERS o LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
     WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
