@@ -414,7 +414,8 @@ Namespace SqlServer
         End Sub
 
         ' datetime columns keep one text form (yyyy-MM-dd HH:mm:ss), so that '2024-01-02' written by a
-        ' script equals the DateTime parameter of an optimistic UPDATE; char(n) columns pad to n.
+        ' script equals the DateTime parameter of an optimistic UPDATE; char(n) columns pad to n;
+        ' varchar(n) columns drop the blanks past n, as SQL Server does with a char(8000) parameter of ''.
         Private Sub DateTriggers(t As List(Of Tok))
             Dim p = t.FindIndex(Function(x) x.IsOp("("))
             Dim tbl = t(p - 1).Text
@@ -427,6 +428,9 @@ Namespace SqlServer
                 If d.Count > 3 AndAlso (d(1).IsWord("char") OrElse d(1).IsWord("nchar")) AndAlso d(3).Kind = TokKind.Num Then
                     padCols.Add(q(d(0).Text))
                     pads.Add(q(d(0).Text) & " = " & q(d(0).Text) & " || substr('" & New String(" "c, CInt(d(3).Text)) & "', 1, " & d(3).Text & " - length(" & q(d(0).Text) & "))")
+                ElseIf d.Count > 3 AndAlso (d(1).IsWord("varchar") OrElse d(1).IsWord("nvarchar")) AndAlso d(3).Kind = TokKind.Num Then
+                    padCols.Add(q(d(0).Text))
+                    pads.Add(q(d(0).Text) & " = substr(" & q(d(0).Text) & ", 1, max(" & d(3).Text & ", length(rtrim(" & q(d(0).Text) & "))))")
                 End If
                 If d.Count < 2 OrElse Not d(1).Text.ToLowerInvariant().Contains("date") Then Continue For
                 Dim c = q(d(0).Text)
