@@ -13,13 +13,13 @@ CREATE TABLE dbo.Users (
     UserName varchar(50) NOT NULL,
     UserPassword varchar(50) NOT NULL,
     UserFullName varchar(50) NOT NULL,
-    UserEmail varchar(50) NOT NULL,
-    IsAccountLocked bit NOT NULL,
-    IsAdministrator bit NOT NULL,
-    DateCreated datetime NOT NULL,
+    UserEmail varchar(50) NOT NULL DEFAULT '',
+    IsAccountLocked bit NOT NULL DEFAULT 0,
+    IsAdministrator bit NOT NULL DEFAULT 0,
+    DateCreated datetime NOT NULL DEFAULT (GETDATE()),
     CurrentCompany varchar(10) NOT NULL,
     CurrentCatalog varchar(10) NOT NULL,
-    HPSessionName varchar(10) NOT NULL
+    HPSessionName varchar(10) NOT NULL DEFAULT ''
 )
 GO
 

@@ -304,6 +304,38 @@ Public Class ZenvoMexTests
     End Sub
 
     <Fact>
+    Public Sub AccountSetupSavesANewUserWithItsBoxesLeftAlone()
+        PointProfilerAtStandIn()
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmnew'")
+        Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
+            ' Users tab: a new user typed into the new-record line, Locked, Admin, Created, e-mail and
+            ' session left alone (issue 37).
+            Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabUSERS")
+            Dim g As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXUsers")
+            g.MoveToNewRecord()
+            TypeInto(g, g.Row, "UserName", "zmnew")
+            TypeInto(g, g.Row, "UserPassword", "pw")
+            TypeInto(g, g.Row, "UserFullName", "New User")
+            TypeInto(g, g.Row, "CurrentCompany", "HS61")
+            TypeInto(g, g.Row, "CurrentCatalog", "HS61")
+            Ctl(f, "UsersBindingNavigatorSaveItem").PerformClick()
+            Assert.Empty(d.Messages)
+        End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM dbo.Users WHERE UserName = 'zmnew' AND IsAccountLocked = 0 AND IsAdministrator = 0 AND DateCreated >= @p0", Date.Today))
+        ' The new user logs in.
+        Using d As New Dialogs(Login("zmnew", "pw")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+            Assert.Empty(d.Messages)
+        End Using
+        Assert.Equal("New User", Profiler.FullName)
+        Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+        End Using
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmnew'")
+        PointProfilerAtStandIn()
+    End Sub
+
+    <Fact>
     Public Sub AccountSetupSavesAndCopiesOptions()
         PointProfilerAtStandIn()
         Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmcopy'")

@@ -93,11 +93,14 @@ Public Class PUBDataSet
             column.MaxLength = 50
             column = MyBase.Columns.Add("UserEmail", GetType(String))
             column.AllowDBNull = false
+            column.DefaultValue = ""
             column.MaxLength = 50
             column = MyBase.Columns.Add("IsAccountLocked", GetType(Boolean))
             column.AllowDBNull = false
+            column.DefaultValue = false
             column = MyBase.Columns.Add("IsAdministrator", GetType(Boolean))
             column.AllowDBNull = false
+            column.DefaultValue = false
             column = MyBase.Columns.Add("DateCreated", GetType(Date))
             column.AllowDBNull = false
             column = MyBase.Columns.Add("CurrentCompany", GetType(String))
@@ -108,7 +111,14 @@ Public Class PUBDataSet
             column.MaxLength = 10
             column = MyBase.Columns.Add("HPSessionName", GetType(String))
             column.AllowDBNull = false
+            column.DefaultValue = ""
             column.MaxLength = 10
+        End Sub
+        
+        '''<summary>A new user's DateCreated is the time its row is made.</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub UsersDataTable_TableNewRow(ByVal sender As Object, ByVal e As Global.System.Data.DataTableNewRowEventArgs) Handles Me.TableNewRow
+            e.Row("DateCreated") = Date.Now
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
