@@ -129,6 +129,11 @@ Namespace Janus.Windows.GridEX
                 If r.RowType = RowType.GroupHeader Then
                     g.FillRectangle(Brushes.LightGray, m.Left, top, CInt(total * scale), lh)
                     g.DrawString(r.GroupCaption, bold, Brushes.Black, m.Left + 2 + r.Indent * 10, top + 2)
+                ElseIf r.Table IsNot GridEX.RootTable Then
+                    ' a child table's line (Hierarchical) prints its own columns in the grid's places, as the grid shows it
+                    Dim own As List(Of GridEXColumn) = r.Table.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
+                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols.Take(own.Count).ToList(), scale, m.Left, top, lh,
+                            Function(c) If(r.Captions, own(cols.IndexOf(c)).Caption, r.Cells(own(cols.IndexOf(c))).Text), Color.Empty)
                 Else
                     DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols, scale, m.Left, top, lh, Function(c) r.Cells(c).Text, Color.Empty)
                 End If
