@@ -1,15 +1,49 @@
 ' The base of the stand-ins' print documents (GridEXPrintDocument, SchedulePrintDocument), written for
-' this project: it evens out two ways in which Mono's printing differs from .NET's. Mono lays a
+' this project: it evens out the ways in which Mono's printing differs from .NET's. Mono lays a
 ' landscape page out wrongly (its preview on portrait paper, its margin bounds with the margins of the
-' other sides), so such a page goes on as portrait paper of the turned size; and the printer's
+' other sides), so such a page goes on as portrait paper of the turned size; the printer's
 ' (PostScript) graphics of libgdiplus places text in points whatever the page unit, so on paper the
-' page is drawn in points scaled to hundredths of an inch, where text and lines meet.
+' page is drawn in points scaled to hundredths of an inch, where text and lines meet; Mono's PrintDialog
+' leaves its status-dialog controller around the printer's on the document it was bound to, which
+' Mono's preview takes for its own (it prints to the printer and shows no page); and the Print button
+' of Mono's preview window does nothing.
 Imports System.Drawing.Printing
 
 Namespace Janus.Windows.Common
 
     Public Class JanusPrintDocument
         Inherits PrintDocument
+
+        ''' <summary>The settings taken from a PrintDialog put the printer's controller back on the document.</summary>
+        Public Shadows Property PrinterSettings As PrinterSettings
+            Get
+                Return MyBase.PrinterSettings
+            End Get
+            Set(ByVal value As PrinterSettings)
+                MyBase.PrinterSettings = value
+                PrintController = New StandardPrintController
+            End Set
+        End Property
+
+        ''' <summary>A preview printing the document gets a Print button that prints it to the printer.</summary>
+        Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
+            MyBase.OnBeginPrint(e)
+            If Not PrintController.IsPreview Then Return
+            For Each p As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog)().Where(Function(d) d.Document Is Me)
+                Dim bar As ToolBar = p.Controls.OfType(Of ToolBar)().First()
+                RemoveHandler bar.ButtonClick, AddressOf PrintFromPreview
+                AddHandler bar.ButtonClick, AddressOf PrintFromPreview
+            Next
+        End Sub
+
+        Private Sub PrintFromPreview(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+            Dim bar As ToolBar = CType(sender, ToolBar)
+            If bar.Buttons.IndexOf(e.Button) <> 0 OrElse CType(bar.Parent, PrintPreviewDialog).Document IsNot Me Then Return
+            Dim preview As PrintController = PrintController
+            PrintController = New StandardPrintController
+            Print()
+            PrintController = preview
+        End Sub
 
         Protected Overrides Sub OnQueryPageSettings(ByVal e As QueryPageSettingsEventArgs)
             MyBase.OnQueryPageSettings(e)
