@@ -123,7 +123,17 @@ Namespace Janus.Windows.GridEX
         Public Property HideColumnsWhenGrouped As InheritableBoolean = InheritableBoolean.False
         Public Property Hierarchical As Boolean
         Public Property RowHeaders As InheritableBoolean = InheritableBoolean.Default
-        Public Property ScrollBars As ScrollBars = ScrollBars.Automatic
+        Private _scrollBars As ScrollBars = ScrollBars.Automatic
+        ''' <summary>Applied to the grid: Automatic is the grid's Both, which shows each bar only when it is needed.</summary>
+        Public Property ScrollBars As ScrollBars
+            Get
+                Return _scrollBars
+            End Get
+            Set(ByVal value As ScrollBars)
+                _scrollBars = value
+                _grid.ScrollBars = If(value = ScrollBars.Automatic, System.Windows.Forms.ScrollBars.Both, CType(value, System.Windows.Forms.ScrollBars))
+            End Set
+        End Property
         Public Property SelectionMode As SelectionMode
         Public Property ThemedAreas As ThemedArea
         Public Property TotalRow As InheritableBoolean = InheritableBoolean.False
