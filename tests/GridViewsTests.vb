@@ -248,8 +248,6 @@ Public Class GridViewsTests
 
     <Fact>
     Public Sub PrintAfterPrintPreviewWritesTheViewsRowsIntoAPdfOfThePrinterStandIn()
-        ' cups-pdf writes into PDF under the printing user's home as /etc/passwd gives it.
-        Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
         Dim before = Date.Now
         Using d As New MainWindow.Dialogs(Function(w)
                                               If Not TypeOf w Is PrintPreviewDialog Then Return MainWindow.Login("admin", "admin")(w)
@@ -262,8 +260,7 @@ Public Class GridViewsTests
             commands("CommandPrintPreview").PerformClick()
             commands("CommandPrint").PerformClick()
             Dim names = Grid(f).GetRows().Select(Function(r) CStr(r.Cells("Salesperson Name").Value).Trim()).ToList()
-            Dim text = Function() String.Join("", Directory.GetFiles(pdfs, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= before).Select(Function(p) Process.Start(New ProcessStartInfo("pdftotext", "-q """ & p & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()))
-            Assert.True(MainWindow.WaitFor(Function() Directory.Exists(pdfs) AndAlso names.All(Function(n) text().Contains(n)), 60), String.Join(", ", names))
+            Assert.True(MainWindow.WaitFor(Function() names.All(Function(n) PrintedText(before).Contains(n)), 60), String.Join(", ", names))
             Assert.Empty(d.Messages)
         End Using
     End Sub

@@ -50,4 +50,12 @@ Friend Module StandIn
         dgv.EditingControl.Text = text
     End Sub
 
+    ' The text of the PDFs that the printer stand-in wrote since a time: cups-pdf writes into PDF under
+    ' the printing user's home as /etc/passwd gives it.
+    Friend Function PrintedText(ByVal since As Date) As String
+        Dim pdfs = IO.Path.Combine(IO.File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
+        If Not IO.Directory.Exists(pdfs) Then Return ""
+        Return String.Join("", IO.Directory.GetFiles(pdfs, "*.pdf").Where(Function(p) IO.File.GetLastWriteTime(p) >= since).Select(Function(p) Process.Start(New ProcessStartInfo("pdftotext", "-q """ & p & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()))
+    End Function
+
 End Module
