@@ -1456,7 +1456,7 @@ BEGIN
            o.TERMS, SUBSTRING(o.[CANCEL-DATE], 1, 6) AS YEARMONTH,
            CAST(o.[CANCEL-DATE] AS datetime) AS [Completion Date],
            o.STATUS, o.[BILL-TO-NO] AS CorpID
-    FROM dbo.AMS2_ORDERS o LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[CUST-NO]
+    FROM dbo.AMS2_ORDERS o LEFT JOIN PUB.dbo.NABASE_NA c ON c.[CUST-NO] = o.[BILL-TO-NO]
     WHERE o.[CANCEL-DATE] BETWEEN @F AND @T
     ORDER BY o.[ORDER-NO]
 END
