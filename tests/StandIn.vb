@@ -50,12 +50,22 @@ Friend Module StandIn
         dgv.EditingControl.Text = text
     End Sub
 
-    ' The text of the PDFs that the printer stand-in wrote since a time: cups-pdf writes into PDF under
-    ' the printing user's home as /etc/passwd gives it.
-    Friend Function PrintedText(ByVal since As Date) As String
+    ' The PDFs that the printer stand-in wrote since a time: cups-pdf writes into PDF under the printing
+    ' user's home as /etc/passwd gives it.
+    Friend Function PrintedFiles(ByVal since As Date) As IEnumerable(Of String)
         Dim pdfs = IO.Path.Combine(IO.File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
-        If Not IO.Directory.Exists(pdfs) Then Return ""
-        Return String.Join("", IO.Directory.GetFiles(pdfs, "*.pdf").Where(Function(p) IO.File.GetLastWriteTime(p) >= since).Select(Function(p) Process.Start(New ProcessStartInfo("pdftotext", "-q """ & p & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()))
+        If Not IO.Directory.Exists(pdfs) Then Return {}
+        Return IO.Directory.GetFiles(pdfs, "*.pdf").Where(Function(p) IO.File.GetLastWriteTime(p) >= since)
+    End Function
+
+    ' What a poppler tool (pdftotext, pdfinfo) writes out with these arguments.
+    Friend Function Poppler(ByVal tool As String, ByVal args As String) As String
+        Return Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+    End Function
+
+    ' The text of the PDFs that the printer stand-in wrote since a time.
+    Friend Function PrintedText(ByVal since As Date) As String
+        Return String.Join("", PrintedFiles(since).Select(Function(p) Poppler("pdftotext", "-q """ & p & """ -")))
     End Function
 
 End Module

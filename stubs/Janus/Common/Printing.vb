@@ -1,7 +1,9 @@
 ' The base of the stand-ins' print documents (GridEXPrintDocument, SchedulePrintDocument), written for
 ' this project: it evens out the ways in which Mono's printing differs from .NET's. Mono lays a
 ' landscape page out wrongly (its preview on portrait paper, its margin bounds with the margins of the
-' other sides), so such a page goes on as portrait paper of the turned size; the printer's
+' other sides), so while a landscape document prints its DefaultPageSettings are portrait paper of the
+' turned size (a copy, the document's own settings are put back at the end: Mono asks the printer for
+' the settings it began with, and landscape ones would turn the later pages again); the printer's
 ' (PostScript) graphics of libgdiplus places text in points whatever the page unit, so on paper the
 ' page is drawn in points scaled to hundredths of an inch, where text and lines meet; Mono's PrintDialog
 ' leaves its status-dialog controller around the printer's on the document it was bound to, which
@@ -25,9 +27,18 @@ Namespace Janus.Windows.Common
             End Set
         End Property
 
-        ''' <summary>A preview printing the document gets a Print button that prints it to the printer.</summary>
+        Private _landscape As PageSettings
+
+        ''' <summary>A landscape document prints on portrait paper of the turned size; a preview printing the
+        ''' document gets a Print button that prints it to the printer.</summary>
         Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
             MyBase.OnBeginPrint(e)
+            If DefaultPageSettings.Landscape Then
+                _landscape = DefaultPageSettings
+                DefaultPageSettings = CType(_landscape.Clone(), PageSettings)
+                DefaultPageSettings.PaperSize = New PaperSize(_landscape.PaperSize.PaperName, _landscape.PaperSize.Height, _landscape.PaperSize.Width)
+                DefaultPageSettings.Landscape = False
+            End If
             If Not PrintController.IsPreview Then Return
             For Each p As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog)().Where(Function(d) d.Document Is Me)
                 Dim bar As ToolBar = p.Controls.OfType(Of ToolBar)().First()
@@ -45,12 +56,10 @@ Namespace Janus.Windows.Common
             PrintController = preview
         End Sub
 
-        Protected Overrides Sub OnQueryPageSettings(ByVal e As QueryPageSettingsEventArgs)
-            MyBase.OnQueryPageSettings(e)
-            If e.PageSettings.Landscape Then
-                e.PageSettings.PaperSize = New PaperSize(e.PageSettings.PaperSize.PaperName, e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
-                e.PageSettings.Landscape = False
-            End If
+        Protected Overrides Sub OnEndPrint(ByVal e As PrintEventArgs)
+            If _landscape IsNot Nothing Then DefaultPageSettings = _landscape
+            _landscape = Nothing
+            MyBase.OnEndPrint(e)
         End Sub
 
         ''' <summary>The page's graphics, in hundredths of an inch also on the printer.</summary>
