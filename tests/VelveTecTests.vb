@@ -162,6 +162,25 @@ Public Class VelveTecTests
         Assert.Equal("<rcHpF8Key>", sent.Last())
     End Sub
 
+    <Fact>
+    Public Sub TerminalSetUpOnTheWorkerReachesTheScreenOnTheWindowThread()
+        ' Load sets the terminal up on BackgroundWorker1 (colours, Clear) while LogIntoHP3000 writes to
+        ' it here: the screen box may change on this thread only, else Connect could fail at random.
+        Dim f As New HostForm
+        opened.Add(f)
+        Dim screen = CType(Part(f, "AxR1winCtrl1"), Control).Controls(0).Controls(0)
+        Dim threads As New List(Of Integer)
+        AddHandler screen.TextChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        AddHandler screen.ForeColorChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        f.Ctl.HPWorkMode = "ADD"
+        f.Ctl.HPProgramName = "P=A6150.PUB.AMS2000"
+        f.Ctl.ReflectionRunProgram()
+        f.Ctl.Visible = True
+        f.Show()
+        Pump(Function() f.Running AndAlso screen.ForeColor = Color.FromArgb(255, 168, 31))
+        Assert.All(threads, Sub(t) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, t))
+    End Sub
+
     <Theory>
     <InlineData("C=SHOWME", "SHOWME")>
     <InlineData("C=SHOWJOB JOB=@S", "SHOWJOB JOB=@S")>

@@ -2,6 +2,7 @@
 ' screen that shows the session's 80x24 screen, a list of what the program sent, and a status line.
 ' The wrapper AxR1AXCTRLLib.AxR1winCtrl creates it by its ProgId and reaches it through IR1winCtrl.
 Imports System.Runtime.InteropServices
+Imports System.Threading
 Imports R1AXCTRLLib
 
 Namespace ReflectionStandIn
@@ -87,9 +88,13 @@ Namespace ReflectionStandIn
 
         ' --- display, called by the session from any thread ---
 
+        ' The thread that made the control, and its message loop, which runs work from other threads.
+        Private ReadOnly uiThread As Thread = Thread.CurrentThread
+        Private ReadOnly uiContext As SynchronizationContext = SynchronizationContext.Current
+
         Private Sub UI(work As Action)
             If IsDisposed OrElse Disposing Then Return
-            If InvokeRequired AndAlso IsHandleCreated Then BeginInvoke(work) Else work()
+            If Thread.CurrentThread Is uiThread Then work() Else uiContext.Post(Sub(state) work(), Nothing)
         End Sub
 
         ''' <summary>Shows the session's screen as it is when this runs.</summary>
