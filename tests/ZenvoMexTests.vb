@@ -336,6 +336,43 @@ Public Class ZenvoMexTests
     End Sub
 
     <Fact>
+    Public Sub AccountSetupShowsTheSignedInUserAndCompanyAndKeepsTheirProfile()
+        PointProfilerAtStandIn()
+        AddCompany("ZT06", "Second Co.")
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmsecond'")
+        Scalar("INSERT INTO dbo.Users (UserName, UserPassword, UserFullName, UserEmail, IsAccountLocked, IsAdministrator, DateCreated, CurrentCompany, CurrentCatalog, HPSessionName) " &
+               "VALUES (@p0, 'pw', @p1, '', 0, 0, '2026-01-01', @p2, @p2, 'MGR')", "zmsecond", "Second User", "ZT06")
+        Dim second = CInt(Scalar("SELECT UserID FROM dbo.Users WHERE UserName = 'zmsecond'"))
+        Using d As New Dialogs(Login("zmsecond", "pw")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+        End Using
+        ' Opened with admin's password and closed without a pick (issue 41).
+        Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
+            Assert.Equal("Second User", Ctl(f, "txtFullName").Text)
+            Assert.Equal("Second Co.", Ctl(f, "txtCompanyName").Text)
+            f.Close()
+        End Using
+        Assert.Equal({CStr(second), "Second User", "ZT06", "ZT06", "Second Co."},
+                     {CStr(Profiler.UserID), Profiler.FullName, Profiler.CurrentCompany, Profiler.CurrentCatalog, Profiler.CompanyName})
+        Assert.Contains("database=ZT06;", Profiler.SQLConnection)
+        ' A user and a company picked in the boxes are loaded.
+        Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
+            Dim users As Janus.Windows.GridEX.EditControls.MultiColumnCombo = Ctl(f, "txtFullName")
+            users.SelectedIndex = users.FindStringExact("Administrator")
+            Assert.Equal(1, Profiler.UserID)
+            Dim companies As Janus.Windows.GridEX.EditControls.MultiColumnCombo = Ctl(f, "txtCompanyName")
+            companies.SelectedIndex = companies.FindStringExact("Example Apparel Co.")
+            Assert.Equal("HS61", Profiler.CompanyAccount)
+        End Using
+        Using d As New Dialogs(Login("admin", "admin")), f As New LoginFormDALREREL
+            f.ChooseLogin(True)
+        End Using
+        Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmsecond'")
+        Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT06'")
+        PointProfilerAtStandIn()
+    End Sub
+
+    <Fact>
     Public Sub AccountSetupSavesAndCopiesOptions()
         PointProfilerAtStandIn()
         Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmcopy'")

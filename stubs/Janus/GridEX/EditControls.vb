@@ -370,6 +370,15 @@ Namespace Janus.Windows.GridEX.EditControls
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
+        ' Rows arriving in the bound list move its manager from no row to the first, and Mono's
+        ' ListControl then selects that row (on PositionChanged, or ItemChanged for a single row) as if
+        ' it were picked: a combo showing no row keeps none, as with a new list, and raises no ValueChanged.
+        Protected Overrides ReadOnly Property AllowSelection As Boolean
+            Get
+                Return SelectedIndex <> -1
+            End Get
+        End Property
+
         ' Mono refills the items of a bound list that gets rows with no selection but keeps the
         ' old text: clear it (Nothing, as "" picks a row without text, such as a company added
         ' without a name) so the box shows what Value holds.
