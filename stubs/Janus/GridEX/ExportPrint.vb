@@ -116,7 +116,12 @@ Namespace Janus.Windows.GridEX
             DrawThree(g, f, m.Left, m.Right, bottom, fh(), PageFooterLeft, PageFooterCenter, PageFooterRight)
             If GridEX Is Nothing Then Return
             Dim cols As List(Of GridEXColumn) = GridEX.RootTable.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
-            Dim total As Integer = Math.Max(1, cols.Sum(Function(c) c.Width))
+            ' Hierarchical: a child table's line prints its own columns in the grid's places, so the page has as many as the widest
+            ' table; a place past the root's columns is as wide as the widest child column there.
+            Dim levels As List(Of List(Of GridEXColumn)) = If(GridEX.Hierarchical, GridEX.Tables.Skip(1).Select(Function(t) t.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()).ToList(), New List(Of List(Of GridEXColumn)))
+            Dim places As List(Of GridEXColumn) = cols.Concat(Enumerable.Range(cols.Count, Math.Max(0, levels.Select(Function(l) l.Count).DefaultIfEmpty(0).Max() - cols.Count)).
+                Select(Function(i) levels.Where(Function(l) l.Count > i).Select(Function(l) l(i)).OrderByDescending(Function(c) c.Width).First())).ToList()
+            Dim total As Integer = Math.Max(1, places.Sum(Function(c) c.Width))
             Dim scale As Double = If(FitColumns <> FitColumnsMode.NoFit OrElse total > m.Width, m.Width / total, 1.0)
             If _line = 0 OrElse RepeatHeaders Then
                 DrawRow(g, bold, cols, scale, m.Left, top, lh, Function(c) c.Caption, Color.Gainsboro)
@@ -132,8 +137,8 @@ Namespace Janus.Windows.GridEX
                 ElseIf r.Table IsNot GridEX.RootTable Then
                     ' a child table's line (Hierarchical) prints its own columns in the grid's places, as the grid shows it
                     Dim own As List(Of GridEXColumn) = r.Table.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
-                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols.Take(own.Count).ToList(), scale, m.Left, top, lh,
-                            Function(c) If(r.Captions, own(cols.IndexOf(c)).Caption, r.Cells(own(cols.IndexOf(c))).Text), Color.Empty)
+                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), places.Take(own.Count).ToList(), scale, m.Left, top, lh,
+                            Function(c) If(r.Captions, own(places.IndexOf(c)).Caption, r.Cells(own(places.IndexOf(c))).Text), Color.Empty)
                 Else
                     DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols, scale, m.Left, top, lh, Function(c) r.Cells(c).Text, Color.Empty)
                 End If
