@@ -63,9 +63,14 @@ Friend Module StandIn
         Return Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
     End Function
 
+    ' The text of a PDF.
+    Friend Function PdfText(ByVal pdf As String) As String
+        Return Poppler("pdftotext", "-q """ & pdf & """ -")
+    End Function
+
     ' The text of the PDFs that the printer stand-in wrote since a time.
     Friend Function PrintedText(ByVal since As Date) As String
-        Return String.Join("", PrintedFiles(since).Select(Function(p) Poppler("pdftotext", "-q """ & p & """ -")))
+        Return String.Join("", PrintedFiles(since).Select(AddressOf PdfText))
     End Function
 
 End Module
