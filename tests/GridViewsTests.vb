@@ -264,4 +264,29 @@ Public Class GridViewsTests
             Assert.Empty(d.Messages)
         End Using
     End Sub
+
+    ' A wide view (Orders, 20 columns) prints its columns narrowed to the page and its font alike: on each
+    ' order's line every word ends before the next begins, so no cell's text runs under the next column.
+    <Fact>
+    Public Sub PrintOfAWideViewKeepsEachCellsTextInsideItsColumn()
+        Dim before = Date.Now
+        Dim pdf As String = Nothing
+        Using d As New MainWindow.Dialogs(MainWindow.Login("admin", "admin")), f = OpenView(d, "ButtonBarCommerce", "A2000")
+            MainWindow.Ctl(f, "UiCommandManager1").Commands("CommandPrint").PerformClick()
+            Assert.True(MainWindow.WaitFor(Function()
+                                               pdf = PrintedFiles(before).FirstOrDefault(Function(p) PdfText(p).Contains("000000100001"))
+                                               Return pdf IsNot Nothing
+                                           End Function, 60))
+        End Using
+        Dim words = Text.RegularExpressions.Regex.Matches(Poppler("pdftotext", "-bbox """ & pdf & """ -"), "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)""[^>]*>([^<]*)<").
+            Cast(Of Text.RegularExpressions.Match).Select(Function(m) New With {.Left = CDbl(m.Groups(1).Value), .Top = m.Groups(2).Value, .Right = CDbl(m.Groups(3).Value), .Word = m.Groups(4).Value})
+        Dim lines = words.GroupBy(Function(w) w.Top).Where(Function(l) l.Any(Function(w) w.Word Like "0000001000##")).ToList()
+        Assert.NotEmpty(lines)
+        For Each l In lines
+            Dim line = l.OrderBy(Function(w) w.Left).ToList()
+            For i = 1 To line.Count - 1
+                Assert.True(line(i - 1).Right <= line(i).Left, line(i - 1).Word & " runs under " & line(i).Word)
+            Next
+        Next
+    End Sub
 End Class

@@ -102,7 +102,19 @@ Namespace Janus.Windows.GridEX
             Dim m As Rectangle = e.MarginBounds
             Dim f As Font = If(GridEX Is Nothing OrElse GridEX.Font Is Nothing, SystemFonts.DefaultFont, GridEX.Font)
             Dim bold As New Font(f, FontStyle.Bold)
-            Dim lh As Integer = CInt(f.GetHeight(g)) + 4
+            Dim cols As List(Of GridEXColumn) = If(GridEX Is Nothing, New List(Of GridEXColumn), GridEX.RootTable.VisibleColumns()).Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
+            ' Hierarchical: a child table's line prints its own columns in the grid's places, so the page has as many as the widest
+            ' table; a place past the root's columns is as wide as the widest child column there.
+            Dim levels As List(Of List(Of GridEXColumn)) = If(GridEX IsNot Nothing AndAlso GridEX.Hierarchical, GridEX.Tables.Skip(1).Select(Function(t) t.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()).ToList(), New List(Of List(Of GridEXColumn)))
+            Dim places As List(Of GridEXColumn) = cols.Concat(Enumerable.Range(cols.Count, Math.Max(0, levels.Select(Function(l) l.Count).DefaultIfEmpty(0).Max() - cols.Count)).
+                Select(Function(i) levels.Where(Function(l) l.Count > i).Select(Function(l) l(i)).OrderByDescending(Function(c) c.Width).First())).ToList()
+            Dim total As Integer = Math.Max(1, places.Sum(Function(c) c.Width))
+            Dim scale As Double = If(FitColumns <> FitColumnsMode.NoFit OrElse total > m.Width, m.Width / total, 1.0)
+            ' columns narrowed to the page narrow the grid's font (and so its lines) alike, from the screen's pixels (1/96 inch)
+            ' to the page's units (1/100 inch), so a cell holds what it shows on the screen; the page header and footer keep theirs
+            Dim gf As Font = If(scale < 1, New Font(f.FontFamily, CSng(f.Size * scale * 96 / 100), f.Style, f.Unit), f)
+            Dim gbold As New Font(gf, FontStyle.Bold)
+            Dim lh As Integer = CInt(gf.GetHeight(g)) + 4
             Dim hh = Function() Height3(g, bold, PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
             Dim fh = Function() Height3(g, f, PageFooterLeft, PageFooterCenter, PageFooterRight)
             If _Page = 0 AndAlso GridEX IsNot Nothing Then
@@ -115,16 +127,8 @@ Namespace Janus.Windows.GridEX
             DrawThree(g, bold, m.Left, m.Right, m.Top, hh(), PageHeaderLeft, PageHeaderCenter, PageHeaderRight)
             DrawThree(g, f, m.Left, m.Right, bottom, fh(), PageFooterLeft, PageFooterCenter, PageFooterRight)
             If GridEX Is Nothing Then Return
-            Dim cols As List(Of GridEXColumn) = GridEX.RootTable.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
-            ' Hierarchical: a child table's line prints its own columns in the grid's places, so the page has as many as the widest
-            ' table; a place past the root's columns is as wide as the widest child column there.
-            Dim levels As List(Of List(Of GridEXColumn)) = If(GridEX.Hierarchical, GridEX.Tables.Skip(1).Select(Function(t) t.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()).ToList(), New List(Of List(Of GridEXColumn)))
-            Dim places As List(Of GridEXColumn) = cols.Concat(Enumerable.Range(cols.Count, Math.Max(0, levels.Select(Function(l) l.Count).DefaultIfEmpty(0).Max() - cols.Count)).
-                Select(Function(i) levels.Where(Function(l) l.Count > i).Select(Function(l) l(i)).OrderByDescending(Function(c) c.Width).First())).ToList()
-            Dim total As Integer = Math.Max(1, places.Sum(Function(c) c.Width))
-            Dim scale As Double = If(FitColumns <> FitColumnsMode.NoFit OrElse total > m.Width, m.Width / total, 1.0)
             If _line = 0 OrElse RepeatHeaders Then
-                DrawRow(g, bold, cols, scale, m.Left, top, lh, Function(c) c.Caption, Color.Gainsboro)
+                DrawRow(g, gbold, cols, scale, m.Left, top, lh, Function(c) c.Caption, Color.Gainsboro)
                 top += lh
             End If
             While _line < GridEX.RowCount AndAlso top + lh <= bottom - FooterDistance
@@ -133,14 +137,14 @@ Namespace Janus.Windows.GridEX
                 _line += 1
                 If r.RowType = RowType.GroupHeader Then
                     g.FillRectangle(Brushes.LightGray, m.Left, top, CInt(total * scale), lh)
-                    g.DrawString(r.GroupCaption, bold, Brushes.Black, m.Left + 2 + r.Indent * 10, top + 2)
+                    g.DrawString(r.GroupCaption, gbold, Brushes.Black, m.Left + 2 + r.Indent * 10, top + 2)
                 ElseIf r.Table IsNot GridEX.RootTable Then
                     ' a child table's line (Hierarchical) prints its own columns in the grid's places, as the grid shows it
                     Dim own As List(Of GridEXColumn) = r.Table.VisibleColumns().Where(Function(c) c.ColumnType <> ColumnType.Image).ToList()
-                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), places.Take(own.Count).ToList(), scale, m.Left, top, lh,
+                    DrawRow(g, If(r.RowType = RowType.Record, gf, gbold), places.Take(own.Count).ToList(), scale, m.Left, top, lh,
                             Function(c) If(r.Captions, own(places.IndexOf(c)).Caption, r.Cells(own(places.IndexOf(c))).Text), Color.Empty)
                 Else
-                    DrawRow(g, If(r.RowType = RowType.Record, f, bold), cols, scale, m.Left, top, lh, Function(c) r.Cells(c).Text, Color.Empty)
+                    DrawRow(g, If(r.RowType = RowType.Record, gf, gbold), cols, scale, m.Left, top, lh, Function(c) r.Cells(c).Text, Color.Empty)
                 End If
                 top += lh
             End While
