@@ -309,6 +309,8 @@ namespace SelmeZo.WinForms.ExControls
 				if (!DesignMode)
         		{
 					if (exists){
+						control.HandleCreated -= new EventHandler(_controls_HandleCreated);
+						control.HandleDestroyed -= new EventHandler(_controls_HandleDestroyed);
 						_controls_HandleDestroyed(control, EventArgs.Empty);
 					}
         		}
@@ -715,8 +717,7 @@ namespace SelmeZo.WinForms.ExControls
 		
 		private void DeleteAllTools()
 		{
-			// Keys are copied first because DeleteTool removes entries from _controls while the
-			// loop runs.
+			// Keys are copied into an array before the loop runs.
 			Control[] controlKeys = new Control[_controls.Keys.Count];
 			_controls.Keys.CopyTo(controlKeys, 0);
 			
@@ -728,18 +729,13 @@ namespace SelmeZo.WinForms.ExControls
 		
 		private void DeleteTool(Control ctrl)
 		{
-			// Without both handles, nothing is sent, but the control is still dropped from
-			// _controls.
+			// Without both handles, nothing is sent; the control stays in _controls so its tool
+			// is added again when its handle is recreated.
 			if (ctrl.IsHandleCreated == true && this.IsHandleCreated == true && DesignMode == false)
 			{
-				ctrl.HandleCreated -= new EventHandler(_controls_HandleCreated);
-				ctrl.HandleDestroyed -= new EventHandler(_controls_HandleDestroyed);
-				
 				CommCtrl.TOOLINFO ti = GetBasicToolInfo(ctrl);
 				User32.SendMessage(this.Handle,(int)CommCtrl.ToolTipMessages.TTM_DELTOOL,0,ref ti);
 			}
-
-			_controls.Remove(ctrl);
 		}
 
 		private void AddAllTools()
@@ -756,7 +752,7 @@ namespace SelmeZo.WinForms.ExControls
 		private void AddTool(Control control)
 		{
 			//auto-create tool tip handle.
-			if (!IsHandleCreated)
+			if (!IsHandleCreated && control.IsHandleCreated && TopLevelControl != null)
 			{
 				CreateHandle();
 			}
