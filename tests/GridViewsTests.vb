@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Imports Janus.Windows.GridEX
 Imports Xunit
 
-' The grid views of the main window (001, issue 9): the Views items of the navigator reach
+' The grid views of the main window (DALREREL): the Views items of the navigator reach
 ' UCGridMain.FillView, which loads the view's procedure from the stand-in SQL Server and shows it
 ' with its default or saved layout; the layout keys, the context menus and the toolbar.
 Public Class GridViewsTests

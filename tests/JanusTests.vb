@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports Janus.Windows.GridEX
 Imports Xunit
 
-' The Janus stand-ins (issues 3, 4, 5) as the parts use them: DALREREL's Sort, Group By and Show
+' The Janus stand-ins as the parts use them: DALREREL's Sort, Group By and Show
 ' Fields dialogs and its layout files on a grid bound to a table (3); the main window's menu,
 ' tool bar, button bar and panel keys reaching frmMainNet's handlers (4); AltaTec's task form
 ' taking its dates from CalendarCombos and UCTasks's calendar opening a task (5). Dialogs are
@@ -56,7 +56,7 @@ Public Class JanusTests
         End Using
     End Sub
 
-    ' ---------------------------------------------------------------- issue 3: grid rules
+    ' ---------------------------------------------------------------- grid rules
 
     <Fact>
     Public Sub SortDialogPutsItsKeysOnTheGridInLevelOrder()
@@ -151,7 +151,7 @@ Public Class JanusTests
         End Try
     End Sub
 
-    ' ---------------------------------------------------------------- issue 4: the main window
+    ' ---------------------------------------------------------------- the main window
 
     ' A click on a command's menu or tool-bar item, found by the instance's name.
     Private Shared Sub ClickCommand(f As Form, name As String)
@@ -225,7 +225,7 @@ Public Class JanusTests
         End Using
     End Sub
 
-    ' ---------------------------------------------------------------- issue 5: calendar, schedule
+    ' ---------------------------------------------------------------- calendar, schedule
 
     Private Shared Function Sql(text As String, ParamArray values() As Object) As Object
         Using cn As New SqlConnection("server=" & MainWindow.Server & ";database=PUB;user id=sa;password=sa;Pooling=False"), cmd As New SqlCommand(text, cn)

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Imports Janus.Windows.ButtonBar
 Imports Xunit
 
-' The main window of DALREREL (001, issue 8) against the stand-in SQL Server: frmMainNet opened as
+' The main window of DALREREL against the stand-in SQL Server: frmMainNet opened as
 ' Main opens it, the login answered as a user would, then the navigator, the Tools and Help
 ' commands, the colour picker, the panel keys and the AMS bar. Modal dialogs and message boxes are
 ' answered by a timer that runs inside their message loop.

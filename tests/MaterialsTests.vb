@@ -139,7 +139,7 @@ Public Class MaterialsTests
         Assert.Equal("CHANGED LONG TEXT", CStr(Sql("SELECT [LITERAL] FROM AMS2_TABLE WHERE [TABLE-KEY]=@Key", "86" & Key)).Trim)
     End Sub
 
-    ' The field typed last still has the focus when Save is clicked: Validate writes it into the row (issue 26).
+    ' The field typed last still has the focus when Save is clicked: Validate writes it into the row.
     <Fact>
     Public Sub FieldTypedLastIsSavedWithoutLeavingIt()
         SeedMaterialOnce("FOCTEST1", "TEAL")

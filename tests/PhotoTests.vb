@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ' LANREROPhoto against the stand-in SQL Server (stubs/SqlServer, started by tests/run): one test per
-' job of issue 17 — the grid's Photo and Sketch commands, the A1100/A6150 photos, the company logo.
+' job — the grid's Photo and Sketch commands, the A1100/A6150 photos, the company logo.
 Public Class PhotoTests
 
     Private Shared Sub PointProfilerAtStandIn()

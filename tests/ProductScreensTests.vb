@@ -7,7 +7,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
-' The product screens of issue 15 against the stand-in SQL Server (SQLSERVER_PORT): A1100 (product
+' The product screens against the stand-in SQL Server (SQLSERVER_PORT): A1100 (product
 ' information, opened from the Products view as UCGridMain does: StyleClr = LSet(id,8)+LSet(color,4),
 ' Show) and TMA3485 (contract terms of agreement, opened from the Production bar: New, Show).
 Public Class ProductScreensTests

@@ -3,7 +3,7 @@ Imports System.IO.Compression
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-' The report queue (004 LJPRNT): Form1 hosts UCSPD, which reads the host's spool files through the
+' The report queue (LJPRNT): Form1 hosts UCSPD, which reads the host's spool files through the
 ' terminal stand-in (stubs/Reflection answers from LJPRNT's sample host data in HP3000\ beside the
 ' tests), makes PDFs (stubs/Pcl2Pdf), zips them (stubs/C1Zip) and mails them (stubs/Smtp on port 25).
 ' Message boxes and dialogs are answered as a user would, by a timer that clicks their buttons.

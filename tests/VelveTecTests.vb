@@ -6,9 +6,9 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
-' VelveTec.ReflectionUserControl hosted as 001's frmReflection is (frmMainNet.ShowReflection), on the
+' VelveTec.ReflectionUserControl hosted as DALREREL's frmReflection is (frmMainNet.ShowReflection), on the
 ' Reflection stand-in (stubs/Reflection, reading what its session received) and the SQL stand-in:
-' one test per job of issue 11, then the rules those jobs rest on.
+' one test per job, then the rules those jobs rest on.
 Public Class VelveTecTests
     Implements IDisposable
 

@@ -142,7 +142,7 @@ Public Class VendorTests
             Assert.Equal("TEST SEWING CO", CStr(Ctl(f, "txt_Name").Text).Trim)
             Assert.Equal("Contractor", CStr(Ctl(f, "txt_accountTypeDescr").Text))
             Assert.Equal("SEWING", CStr(Ctl(f, "txt_ProcessLiteral").Text).Trim)
-            ' The country list is refilled after the contact is loaded: the combo still shows the contact's (issue 26).
+            ' The country list is refilled after the contact is loaded: the combo still shows the contact's.
             Assert.Equal("MEXICO", CStr(Ctl(f, "CountryMultiColumnCombo").Text))
             Assert.Empty(m.Texts)
         End Using
@@ -161,7 +161,7 @@ Public Class VendorTests
     End Sub
 
     ' M00100 of the starting data has the host's empty dates (00000000) in both calendars: picked after a
-    ' contact with dates, it shows no date and gives 00000000 back (issue 26).
+    ' contact with dates, it shows no date and gives 00000000 back.
     <Fact>
     Public Sub ContactWithEmptyHostDatesIsShown()
         SeedContractor()
@@ -193,8 +193,8 @@ Public Class VendorTests
         Assert.Equal("TEST SEWING CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
-    ' Add new fills the account with the placeholder {new}: Save refuses it (issue 26), also under Mono,
-    ' whose binding set the Cancel of txt_account_no's Validating back to False (issue 31).
+    ' Add new fills the account with the placeholder {new}: Save refuses it, also under Mono,
+    ' whose binding set the Cancel of txt_account_no's Validating back to False.
     <Fact>
     Public Sub AddedVendorLeftWithThePlaceholderAccountIsNotSaved()
         SeedContractor()
@@ -211,7 +211,7 @@ Public Class VendorTests
         Assert.Null(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = '{new}'"))
     End Sub
 
-    ' The factor button lists the vendors (GetVendorList|0|0|6): the picked one goes into the factor box (issue 26).
+    ' The factor button lists the vendors (GetVendorList|0|0|6): the picked one goes into the factor box.
     <Fact>
     Public Sub FactorPickedFromTheVendorListFillsTheFactor()
         SeedContractor()
@@ -268,7 +268,7 @@ Public Class VendorTests
 
     Private Shared Function OpenTable(ByVal tableNo As String) As InfoWin.FormTable
         ' Without the combo of stubs/Janus that raises ValueChanged only for a new value, the table pick recurses until the process dies.
-        Assert.True(GetType(System.ComponentModel.ISupportInitialize).IsAssignableFrom(GetType(Janus.Windows.GridEX.EditControls.MultiColumnCombo)), "stubs/Janus MultiColumnCombo lacks the issue 16 fix")
+        Assert.True(GetType(System.ComponentModel.ISupportInitialize).IsAssignableFrom(GetType(Janus.Windows.GridEX.EditControls.MultiColumnCombo)), "stubs/Janus MultiColumnCombo does not implement ISupportInitialize")
         UseCompanyHS61()
         Dim t As New InfoWin.FormTable
         t.ShowA8110()

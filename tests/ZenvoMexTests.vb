@@ -6,8 +6,8 @@ Imports System.Windows.Forms
 Imports Xunit
 Imports ZenvoMex
 
-' ZenvoMex (007) against the stand-in SQL Server (stubs/SqlServer, started by tests/run): the login of
-' issue 8 and the account setup of issue 10, driven through the forms. Modal dialogs and message boxes
+' ZenvoMex against the stand-in SQL Server (stubs/SqlServer, started by tests/run): the login and
+' the account setup, driven through the forms. Modal dialogs and message boxes
 ' are answered by a timer that runs inside their message loop.
 Public Class ZenvoMexTests
 
@@ -234,7 +234,7 @@ Public Class ZenvoMexTests
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             Assert.True(CType(Ctl(f, "TabAccounts"), Control).Enabled)
             ' Accounts tab: a new company typed into the new-record line, its name and the other fields the
-            ' DataSet allows empty left empty (issue 26), Save while the city is still in edit (issue 32).
+            ' DataSet allows empty left empty, Save while the city is still in edit.
             Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabAccounts")
             Dim g As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXCustomers")
             g.MoveToNewRecord()
@@ -309,7 +309,7 @@ Public Class ZenvoMexTests
         Scalar("DELETE FROM dbo.Users WHERE UserName = 'zmnew'")
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             ' Users tab: a new user typed into the new-record line, Locked, Admin, Created, e-mail and
-            ' session left alone (issue 37).
+            ' session left alone.
             Ctl(f, "DetailTab1").SelectedTab = Ctl(f, "TabUSERS")
             Dim g As Janus.Windows.GridEX.GridEX = Ctl(f, "GridEXUsers")
             g.MoveToNewRecord()
@@ -346,7 +346,7 @@ Public Class ZenvoMexTests
         Using d As New Dialogs(Login("zmsecond", "pw")), f As New LoginFormDALREREL
             f.ChooseLogin(True)
         End Using
-        ' Opened with admin's password and closed without a pick (issue 41).
+        ' Opened with admin's password and closed without a pick.
         Using d As New Dialogs(Login("admin", "admin")), f = OpenAccountSetup(d)
             Assert.Equal("Second User", Ctl(f, "txtFullName").Text)
             Assert.Equal("Second Co.", Ctl(f, "txtCompanyName").Text)
