@@ -70,15 +70,15 @@ Partial Public Class UCGridMain
     ''' without a listed case do nothing, and only the wait cursor is shown and cleared.
     ''' </summary>
     Private Sub GridEXMain_ColumnButtonClick(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles GridEXMain.ColumnButtonClick
-        Dim A1100 As Global.A1100.VBFORM
-        Dim MyForm2 As A6150.VBFORM
+        Dim productForm As Global.A1100.VBFORM
+        Dim materialForm As A6150.VBFORM
         Cursor = Cursors.WaitCursor
         Select Case sender.tag.ToString
             Case "A1100"
                 Select Case (e.Column.Key)
                     Case "Product ID"
-                        A1100 = New Global.A1100.VBFORM
-                        With A1100
+                        productForm = New Global.A1100.VBFORM
+                        With productForm
                             ' LSet pads or cuts each part to a fixed width, so the key is always
                             ' 12 characters. For example, product "AB12" and color "RED" give
                             ' "AB12    RED ".
@@ -89,8 +89,8 @@ Partial Public Class UCGridMain
             Case "A6240"
                 Select Case (e.Column.Key)
                     Case "Style"
-                        A1100 = New Global.A1100.VBFORM
-                        With A1100
+                        productForm = New Global.A1100.VBFORM
+                        With productForm
                             ' This is the same 12-character product key as in the A1100 view, but
                             ' here the product comes from the Style column.
                             .StyleClr = LSet(GridEXMain.GetValue("Style"), 8) + LSet(GridEXMain.GetValue("Color"), 4)
@@ -131,8 +131,8 @@ Partial Public Class UCGridMain
             Case "A6150"
                 Select Case (e.Column.Key)
                     Case "Material ID"
-                        MyForm2 = New A6150.VBFORM
-                        With MyForm2
+                        materialForm = New A6150.VBFORM
+                        With materialForm
                             ' The material key uses the same 8 + 4 layout as the product key, so
                             ' "M1" with color "BL" becomes "M1      BL  ".
                             .MaterialID = LSet(GridEXMain.GetValue("Material ID"), 8) + LSet(GridEXMain.GetValue("Color"), 4)
