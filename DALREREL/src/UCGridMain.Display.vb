@@ -107,7 +107,6 @@ Partial Public Class UCGridMain
     ''' </summary>
     Private Sub ShowView(ByVal IsVisible As Boolean)
         Dim GridPrint As Boolean = True
-        Dim MyWin32Exception As Win32Exception
 
         Application.DoEvents()
 
@@ -123,10 +122,9 @@ Partial Public Class UCGridMain
                 Me.GridEXMain.Reset()
                 Me.GridEXMain.ClearStructure()
             Catch ex As Win32Exception
-                MyWin32Exception = ex
-                MsgBox(MyWin32Exception.ErrorCode)
-                MsgBox(MyWin32Exception.NativeErrorCode)
-                MsgBox(MyWin32Exception.StackTrace)
+                MsgBox(ex.ErrorCode)
+                MsgBox(ex.NativeErrorCode)
+                MsgBox(ex.StackTrace)
                 Exit Sub
             End Try
         ElseIf IsVisible = GridPrint Then
