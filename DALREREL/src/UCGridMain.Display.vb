@@ -178,7 +178,7 @@ Partial Public Class UCGridMain
     ''' so that layout must contain all three. Every other report puts its label in the first cell,
     ''' which replaces that cell's shown value.
     ''' </summary>
-    Private Sub GridEXMain_FormattingRow1(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles GridEXMain.FormattingRow
+    Private Sub GridEXMain_FormattingRow(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles GridEXMain.FormattingRow
         Select Case e.Row.RowType
             Case Janus.Windows.GridEX.RowType.GroupFooter
                 If Me.GetWhat.Trim = "A6240" Then
