@@ -189,10 +189,10 @@ Public Class ProductScreensTests
 
     Private Shared Function OpenAgreements() As TMA3485.VBFORM
         UseCompany()
-        Dim obj2 As New TMA3485.VBFORM
-        obj2.Show()
-        WaitFor(Function() Ctl(obj2, "DALREREL_Import_AgreementBindingNavigator").Enabled)
-        Return obj2
+        Dim f As New TMA3485.VBFORM
+        f.Show()
+        WaitFor(Function() Ctl(f, "DALREREL_Import_AgreementBindingNavigator").Enabled)
+        Return f
     End Function
 
     Private Shared Sub Save(ByVal f As Form)

@@ -318,9 +318,9 @@ Namespace Janus.Windows.GridEX
                     If path.Count < 3 Then
                         Dim ct As New GridEXTable With {.ListProperty = p}
                         t.ChildTables.Add(ct)
-                        Dim sub1 As New List(Of PropertyDescriptor)(path)
-                        sub1.Add(p)
-                        FillTable(ct, ListBindingHelper.GetListItemProperties(_list, sub1.ToArray()), p.Name, sub1)
+                        Dim childPath As New List(Of PropertyDescriptor)(path)
+                        childPath.Add(p)
+                        FillTable(ct, ListBindingHelper.GetListItemProperties(_list, childPath.ToArray()), p.Name, childPath)
                     End If
                     Continue For
                 End If
