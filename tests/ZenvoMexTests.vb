@@ -168,11 +168,10 @@ Public Class ZenvoMexTests
         Dim setupSeen = False
         Using d As New Dialogs(Function(w)
                                    If TypeOf w Is frmSQLSetup Then
-                                       Dim s = w
                                        setupSeen = True
-                                       Assert.Equal("127.0.0.1,1", Ctl(s, "TxtSQLServerName").Text)
-                                       Ctl(s, "TxtSQLServerName").Text = Server
-                                       Ctl(s, "UiButtonOK").PerformClick()
+                                       Assert.Equal("127.0.0.1,1", Ctl(w, "TxtSQLServerName").Text)
+                                       Ctl(w, "TxtSQLServerName").Text = Server
+                                       Ctl(w, "UiButtonOK").PerformClick()
                                    Else
                                        Return Login("admin", "admin")(w)
                                    End If
