@@ -5,9 +5,9 @@ Imports Janus.Windows.GridEX
 Imports Xunit
 
 ' The Janus stand-ins as the parts use them: DALREREL's Sort, Group By and Show
-' Fields dialogs and its layout files on a grid bound to a table (3); the main window's menu,
-' tool bar, button bar and panel keys reaching frmMainNet's handlers (4); AltaTec's task form
-' taking its dates from CalendarCombos and UCTasks's calendar opening a task (5). Dialogs are
+' Fields dialogs and its layout files on a grid bound to a table; the main window's menu,
+' tool bar, button bar and panel keys reaching frmMainNet's handlers; AltaTec's task form
+' taking its dates from CalendarCombos and UCTasks's calendar opening a task. Dialogs are
 ' answered by MainWindow.Dialogs (MainWindowTests.vb), which runs inside their message loops.
 Public Class JanusTests
 

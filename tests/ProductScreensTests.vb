@@ -90,7 +90,7 @@ Public Class ProductScreensTests
 
     ' ---------------------------------------------------------------- A1100
 
-    ' Job 1: the style with its sizes, inventory, WIP, orders and the available-to-sell sums.
+    ' The style with its sizes, inventory, WIP, orders and the available-to-sell sums.
     <Fact>
     Public Sub ProductScreenShowsTheStyleWithAvailableToSell()
         Using f = OpenProduct("102T", "ASH")
@@ -109,7 +109,7 @@ Public Class ProductScreensTests
         End Using
     End Sub
 
-    ' Job 2: when the worker completes, the Task tab lists the tasks of project "A1100" + style/color.
+    ' When the worker completes, the Task tab lists the tasks of project "A1100" + style/color.
     <Fact>
     Public Sub ProductScreenTaskTabListsTheTasksOfTheStyle()
         Using f = OpenProduct("102T", "ASH")
@@ -120,7 +120,7 @@ Public Class ProductScreensTests
         End Using
     End Sub
 
-    ' Job 3: Print opens frmReports with the StyleInfo report of the style.
+    ' Print opens frmReports with the StyleInfo report of the style.
     <Fact>
     Public Sub ProductPrintShowsTheStyleInfoReport()
         Using f = OpenProduct("102T", "ASH")
@@ -147,7 +147,7 @@ Public Class ProductScreensTests
         End Using
     End Sub
 
-    ' Job 4: the style's photo on the screen, and a click on it opens the photo viewer.
+    ' The style's photo on the screen, and a click on it opens the photo viewer.
     <Fact>
     Public Sub ProductPhotoClickOpensThePhotoViewer()
         UseCompany()
@@ -177,7 +177,7 @@ Public Class ProductScreensTests
         End Try
     End Sub
 
-    ' Job 5: closing an unchanged screen asks nothing and closes it.
+    ' Closing an unchanged screen asks nothing and closes it.
     <Fact>
     Public Sub ProductScreenClosesWithoutAskingWhenNothingChanged()
         Dim f = OpenProduct("205P", "NAVY")
@@ -199,7 +199,7 @@ Public Class ProductScreensTests
         Item(f, "DALREREL_Import_AgreementBindingNavigatorSaveItem").PerformClick()
     End Sub
 
-    ' Jobs 1 and 2: the agreements of the company, browsable once the worker has completed.
+    ' The agreements of the company, browsable once the worker has completed.
     <Fact>
     Public Sub AgreementsScreenShowsTheHouseAgreement()
         Using f = OpenAgreements()
@@ -210,7 +210,7 @@ Public Class ProductScreensTests
         End Using
     End Sub
 
-    ' Job 3: edit the agreement text and Save Data writes it to the table.
+    ' An edit of the agreement text: Save Data writes it to the table.
     <Fact>
     Public Sub AgreementEditIsSaved()
         UseCompany()
@@ -228,7 +228,7 @@ Public Class ProductScreensTests
         End Try
     End Sub
 
-    ' Job 3: a new house's agreement is added and saved, then deleted and saved.
+    ' A new house's agreement is added and saved, then deleted and saved.
     <Fact>
     Public Sub AgreementAddAndDeleteAreSaved()
         Using f = OpenAgreements()
@@ -246,7 +246,7 @@ Public Class ProductScreensTests
         End Using
     End Sub
 
-    ' Job 4: closing with nothing unsaved asks nothing and closes the screen.
+    ' Closing with nothing unsaved asks nothing and closes the screen.
     <Fact>
     Public Sub AgreementsScreenClosesWithoutAskingWhenSaved()
         Dim f = OpenAgreements()
