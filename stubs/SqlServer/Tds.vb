@@ -415,7 +415,7 @@ Namespace SqlServer
                 If Not last Then
                     ' the DONEPROC just written gets the MORE bit
                     Dim buf = S.Out.Ms.GetBuffer()
-                    buf(CInt(S.Out.Ms.Length) - 12) = CByte(buf(CInt(S.Out.Ms.Length) - 12) Or 1)
+                    buf(CInt(S.Out.Ms.Length) - 12) = CByte(buf(CInt(S.Out.Ms.Length) - 12) Or TokenWriter.MORE)
                 End If
             End While
         End Sub
