@@ -25,7 +25,7 @@ Public Class Profiler
     ''' </summary>
     Public Shared Property CurrentCompanyIndex() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"))
+            Return GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", Value)
@@ -33,7 +33,7 @@ Public Class Profiler
     End Property
     Public Shared Property CurrentCatalog() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCatalog", ""))
+            Return GetSetting("DALREREL", "CurrentSettings", "CurrentCatalog", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CurrentSettings", "CurrentCatalog", Value)
@@ -42,7 +42,7 @@ Public Class Profiler
 
     Public Shared Property CurrentCompany() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompany", ""))
+            Return GetSetting("DALREREL", "CurrentSettings", "CurrentCompany", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CurrentSettings", "CurrentCompany", Value)
@@ -132,7 +132,7 @@ Public Class Profiler
         Get
             ' HP properties trim both on save and on read, so spaces around a stored value never
             ' reach the logon strings.
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPIPAddress", "192.168.1.1")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPIPAddress", "192.168.1.1").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPIPAddress", Value.Trim)
@@ -140,7 +140,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPFtpUser() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpUser", "mgr.tftp")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpUser", "mgr.tftp").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpUser", Value.Trim)
@@ -148,7 +148,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPFtpPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpPass", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpPass", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPFtpPass", Value.Trim)
@@ -157,7 +157,7 @@ Public Class Profiler
 
     Public Shared Property HPUser() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUser", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUser", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUser", Value.Trim)
@@ -166,7 +166,7 @@ Public Class Profiler
 
     Public Shared Property HPUserPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUserPass", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUserPass", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPUserPass", Value.Trim)
@@ -174,7 +174,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPAccount() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccount", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccount", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccount", Value.Trim)
@@ -182,7 +182,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPAccountPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccountPass", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccountPass", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPAccountPass", Value.Trim)
@@ -190,7 +190,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPGroup() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroup", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroup", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroup", Value.Trim)
@@ -198,7 +198,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPGroupPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroupPass", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroupPass", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPGroupPass", Value.Trim)
@@ -206,7 +206,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPSession() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPSession", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPSession", "").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPSession", Value.Trim)
@@ -215,7 +215,7 @@ Public Class Profiler
    
     Public Shared Property HPODBCType() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPODBCType", "ODBCse")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPODBCType", "ODBCse").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPODBCType", Value.Trim)
@@ -227,13 +227,13 @@ Public Class Profiler
             ' session MGR, user MGR, account HS61 and group PUB. With nothing stored it gives
             ' "MGR,MGR/.HS61/,PUB/", while HPSession and HPUser return empty strings. .Trim binds
             ' to the last GetSetting only, so only the group password is trimmed.
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPSession", "MGR")) & "," _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPUser", "MGR")) & "/" _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPUserPass", "")) & "." _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPAccount", "HS61")) & "/" _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPAccountPass", "")) & "," _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPGroup", "PUB")) & "/" _
-          & CStr(GetSetting("DALREREL", "CompanySettings" & CStr(GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1")), "HPGroupPass", "")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPSession", "MGR") & "," _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPUser", "MGR") & "/" _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPUserPass", "") & "." _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPAccount", "HS61") & "/" _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPAccountPass", "") & "," _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPGroup", "PUB") & "/" _
+          & GetSetting("DALREREL", "CompanySettings" & GetSetting("DALREREL", "CurrentSettings", "CurrentCompanyIndex", "1"), "HPGroupPass", "").Trim
 
         End Get
         Set(ByVal Value As String)
@@ -243,7 +243,7 @@ Public Class Profiler
 
     Public Shared Property HPPrinter() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinter", "LP")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinter", "LP").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinter", Value.Trim)
@@ -251,7 +251,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPPrinterL() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterL", "LP")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterL", "LP").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterL", Value.Trim)
@@ -259,7 +259,7 @@ Public Class Profiler
     End Property
     Public Shared Property HPPrinterP() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterP", "LP")).Trim
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterP", "LP").Trim
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPPrinterP", Value.Trim)
@@ -274,7 +274,7 @@ Public Class Profiler
     ''' </summary>
     Public Property EDI_Emails() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "EDI_Emails", "edi@orders.example;"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "EDI_Emails", "edi@orders.example;")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "EDI_Emails", Value)
@@ -282,7 +282,7 @@ Public Class Profiler
     End Property
     Public Property QRSFTPAddress() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPAddress", "ftp.qrs.com"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPAddress", "ftp.qrs.com")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPAddress", Value)
@@ -290,7 +290,7 @@ Public Class Profiler
     End Property
     Public Property QRSFTPUser() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPUser", "YOUR_QRS_FTP_USER"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPUser", "YOUR_QRS_FTP_USER")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPUser", Value)
@@ -298,7 +298,7 @@ Public Class Profiler
     End Property
     Public Property QRSFTPPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPPass", "YOUR_QRS_FTP_PASSWORD"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPPass", "YOUR_QRS_FTP_PASSWORD")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSFTPPass", Value)
@@ -306,7 +306,7 @@ Public Class Profiler
     End Property
     Public Property QRSAccount() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSAccount", "YOUR_QRS_ACCOUNT"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSAccount", "YOUR_QRS_ACCOUNT")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSAccount", Value)
@@ -314,7 +314,7 @@ Public Class Profiler
     End Property
     Public Property QRSMailbox() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailbox", "YOUR_QRS_MAILBOX"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailbox", "YOUR_QRS_MAILBOX")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailbox", Value)
@@ -322,7 +322,7 @@ Public Class Profiler
     End Property
     Public Property QRSMailboxPass() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailboxPass", "YOUR_QRS_MAILBOX_PASSWORD"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailboxPass", "YOUR_QRS_MAILBOX_PASSWORD")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "QRSMailboxPass", Value)
@@ -330,7 +330,7 @@ Public Class Profiler
     End Property
     Public Property HPInboundFile() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundFile", "ibm.recvedi.edtran27"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundFile", "ibm.recvedi.edtran27")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundFile", Value)
@@ -338,7 +338,7 @@ Public Class Profiler
     End Property
     Public Property HPInboundJob() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundJob", "transrecv.jmjob.edtran27"))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundJob", "transrecv.jmjob.edtran27")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "HPInboundJob", Value)
@@ -350,7 +350,7 @@ Public Class Profiler
 #Region "Company Methods"
     Public Shared Property CompanyAccount() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyAccount", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyAccount", "")
         End Get
         Set(ByVal Value As String)
             ' Value & "" turns Nothing into an empty string before it is saved.
@@ -359,7 +359,7 @@ Public Class Profiler
     End Property
     Public Shared Property CompanyName() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyName", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyName", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyName", Value & "")
@@ -368,7 +368,7 @@ Public Class Profiler
 
     Public Shared Property CompanyAddress() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyAddress", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyAddress", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyAddress", Value & "")
@@ -376,7 +376,7 @@ Public Class Profiler
     End Property
     Public Shared Property CompanyCity() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyCity", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyCity", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyCity", Value & "")
@@ -385,7 +385,7 @@ Public Class Profiler
 
     Public Shared Property CompanyState() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyState", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyState", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyState", Value & "")
@@ -394,7 +394,7 @@ Public Class Profiler
 
     Public Shared Property CompanyZip() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyZip", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyZip", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyZip", Value & "")
@@ -403,7 +403,7 @@ Public Class Profiler
 
     Public Shared Property CompanyPhone() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyPhone", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyPhone", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyPhone", Value & "")
@@ -412,7 +412,7 @@ Public Class Profiler
 
     Public Shared Property CompanyFax() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyFax", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyFax", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyFax", Value & "")
@@ -420,7 +420,7 @@ Public Class Profiler
     End Property
     Public Shared Property CompanyEmail() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyEmail", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyEmail", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyEmail", Value & "")
@@ -428,7 +428,7 @@ Public Class Profiler
     End Property
     Public Shared Property CompanyWebsite() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyWebsite", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyWebsite", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "CompanyWebsite", Value & "")
@@ -452,7 +452,7 @@ Public Class Profiler
     End Property
     Public Shared Property UserName() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserName", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserName", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserName", Value & "")
@@ -475,7 +475,7 @@ Public Class Profiler
     End Property
     Public Shared Property FullName() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "FullName", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "FullName", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "FullName", Value & "")
@@ -484,7 +484,7 @@ Public Class Profiler
 
     Public Shared Property UserEmail() As String
         Get
-            Return CStr(GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserEmail", ""))
+            Return GetSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserEmail", "")
         End Get
         Set(ByVal Value As String)
             Call SaveSetting("DALREREL", "CompanySettings" & CurrentCompanyIndex, "UserEmail", Value & "")
