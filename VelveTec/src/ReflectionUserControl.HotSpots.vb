@@ -229,10 +229,10 @@ Partial Public Class ReflectionUserControl
     ''' Predicate for Array.Exists. It rebuilds the name from PrgName because Array.Exists passes
     ''' only the resource name.
     ''' </summary>
-    Private Function FindXML(ByVal s As String) As Boolean
+    Private Function FindXML(ByVal resourceName As String) As Boolean
         Dim progName() As String
         progName = PrgName.Substring(2).Split(".")
-        If s.Trim = "VelveTec." & progName(0).Trim & ".xml" Then
+        If resourceName.Trim = "VelveTec." & progName(0).Trim & ".xml" Then
             Return True
         End If
         Return False
@@ -266,10 +266,10 @@ Partial Public Class ReflectionUserControl
 
     ' End of Reflection stuff
 
-    Private Function SetupPanelInfo(ByVal prg As String) As String
+    Private Function SetupPanelInfo(ByVal tableKey As String) As String
 
         ' Keys not listed return Nothing, which leaves the panel title as just " TABLE xx".
-        Select Case prg
+        Select Case tableKey
             Case "TABLE 01"
                 Return "Ship Via"
             Case "TABLE 26"

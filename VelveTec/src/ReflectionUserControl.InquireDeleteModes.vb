@@ -69,7 +69,7 @@ Partial Public Class ReflectionUserControl
         End With
     End Sub
 
-    Private Sub Setup_DELETE_WordMode(ByVal Program As String)
+    Private Sub Setup_DELETE_WorkMode(ByVal Program As String)
         With AxR1winCtrl1
             Select Case Program
                 Case "A3070"

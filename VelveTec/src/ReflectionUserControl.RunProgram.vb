@@ -167,7 +167,7 @@ Partial Public Class ReflectionUserControl
                 End Select
 
             Case "DELETE"
-                Call Setup_DELETE_WordMode(PrgName.Substring(2, 5))
+                Call Setup_DELETE_WorkMode(PrgName.Substring(2, 5))
 
         End Select
 

@@ -186,9 +186,9 @@ Partial Public Class ReflectionUserControl
     ''' This converts 1-based coordinates to the 0-based GetText arguments. For example, (1,1,1,80)
     ''' reads GetText(0,0,0,79).
     ''' </summary>
-    Private Function ReadScreen(ByVal strRow As Integer, ByVal strCol As Integer, _
+    Private Function ReadScreen(ByVal startRow As Integer, ByVal startCol As Integer, _
                                              ByVal endRow As Integer, ByVal endCol As Integer) As String
-        Return AxR1winCtrl1.GetActiveSession.GetText((strRow - 1), strCol - 1, endRow - 1, endCol - 1)
+        Return AxR1winCtrl1.GetActiveSession.GetText((startRow - 1), startCol - 1, endRow - 1, endCol - 1)
     End Function
     ''' <summary>
     ''' The bar is only a busy indicator. It climbs by 1 per tick and drops back to 0 after reaching

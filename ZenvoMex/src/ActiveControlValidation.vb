@@ -48,8 +48,8 @@ Public Module ActiveControlValidation
         For Each c As Control In parent.Controls
             For Each b As Binding In c.DataBindings
                 If b.DataSourceUpdateMode <> DataSourceUpdateMode.Never OrElse b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Position < 0 Then Continue For
-                Dim row = b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True).GetValue(b.BindingManagerBase.Current)
-                If Convert.ToString(TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)) <> Convert.ToString(row) Then b.WriteValue()
+                Dim rowValue = b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True).GetValue(b.BindingManagerBase.Current)
+                If Convert.ToString(TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)) <> Convert.ToString(rowValue) Then b.WriteValue()
             Next
             WriteWaiting(c)
         Next

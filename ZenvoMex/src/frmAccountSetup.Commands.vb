@@ -98,8 +98,8 @@ Partial Public Class frmAccountSetup
     End Sub
 
     Private Sub CommandCustom1_Click(ByVal sender As System.Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles CommandCustom1.Click
-        Dim zfrm As New frmCustomOptions
-        zfrm.ShowDialog(Me)
+        Dim customOptionsForm As New frmCustomOptions
+        customOptionsForm.ShowDialog(Me)
     End Sub
 
     Private Sub frmAccountSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

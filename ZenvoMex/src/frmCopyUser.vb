@@ -28,7 +28,7 @@ Public Class frmCopyUser
     End Function
 
     Private Sub CopyOptions()
-        Dim bValue As Boolean = True
+        Dim existingOption As Boolean = True
         Me.Cursor = Cursors.WaitCursor
         '** Get options ....
         Dim dr As SqlClient.SqlDataReader
@@ -42,7 +42,7 @@ Public Class frmCopyUser
             Dim result As Boolean = sqlToUpdate.dbFind("SELECT [OPTION] FROM PUB.dbo.UserOptions WHERE ([UserID] =" & txtToUser.Value & ") " & " AND" & " ([Account] = '" & SqlQuote(txtTOAccount.Text.Trim) & "')" & " AND" & " ([Option]='" & SqlQuote(dr.GetString(2).Trim) & "')" & " AND" & " ([OptionGroup]='" & SqlQuote(dr.GetString(1).Trim) & "')", Profiler.SQLConnectionStringPUB)
             If result = False Then
                 sqlToUpdate.DBupdate(" EXEC InsertUserOption '" & SqlQuote(txtTOAccount.Text.Trim) & "', " & " " & txtToUser.Value & "," & " '" & SqlQuote(dr.GetString(1).Trim) & "'," & " '" & SqlQuote(dr.GetString(2).Trim) & "'," & " '" & SqlQuote(dr.GetString(5).Trim) & "'," & " '" & SqlQuote(dr.GetString(12).Trim) & "'," & " " & Convert.ToInt32(dr.GetBoolean(6)) & "," & " " & Convert.ToInt32(dr.GetBoolean(7)) & "," & " " & Convert.ToInt32(dr.GetBoolean(8)) & "," & " " & Convert.ToInt32(dr.GetBoolean(9)) & "," & " " & Convert.ToInt32(dr.GetBoolean(10)) & "," & " " & Convert.ToInt32(dr.GetBoolean(11)) & "," & " " & Convert.ToInt32(dr.GetBoolean(3)), Profiler.SQLConnectionStringPUB)
-            ElseIf result = bValue Then
+            ElseIf result = existingOption Then
                 sqlToUpdate.DBupdate(" EXEC  UpdateUserOption '" & SqlQuote(txtTOAccount.Text.Trim) & "', " & " " & txtToUser.Value & "," & " '" & SqlQuote(dr.GetString(1).Trim) & "'," & " '" & SqlQuote(dr.GetString(2).Trim) & "'," & " " & Convert.ToInt32(dr.GetBoolean(3)), Profiler.SQLConnectionStringPUB)
             End If
         End While
