@@ -50,8 +50,7 @@ Public Class CachedCrystalReport
     ''' Nothing is returned for every request, so no customized cache key is ever supplied.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return (key)
+        Return Nothing
     End Function
 
 End Class

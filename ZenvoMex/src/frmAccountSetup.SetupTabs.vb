@@ -419,7 +419,7 @@ Partial Public Class frmAccountSetup
 
     End Sub
     Private Sub FillUPSqlSetupTab()
-        TxtSQLServerName.Text = CType(SQLServerName, String)
+        TxtSQLServerName.Text = SQLServerName
         txtSQLCatalogName.Text = SQLCatalogName
         TxtSQLUserName.Text = SQLUserName
         TxtSQLUserPassword.Text = SQLPassword

@@ -500,9 +500,7 @@ namespace SelmeZo.WinForms.ExControls
 		private int GetDelayTime(CommCtrl.ToolTipDelayTimes type)
 		{
 			int ttdt = (int)type;
-			int actualVal = User32.SendMessage(this.Handle,(int)CommCtrl.ToolTipMessages.TTM_GETDELAYTIME,ttdt,0);
-			
-			return actualVal;
+			return User32.SendMessage(this.Handle,(int)CommCtrl.ToolTipMessages.TTM_GETDELAYTIME,ttdt,0);
 		}
 		
 		private void SetDelayTime(CommCtrl.ToolTipDelayTimes type, int delayTime)
@@ -515,7 +513,7 @@ namespace SelmeZo.WinForms.ExControls
 				
 				// Setting TTDT_AUTOMATIC makes the control recompute the other three delays, so
 				// the cache is refreshed from it.
-				if ((int)type == (int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC){
+				if (type == CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC){
 					//get back the actual values from the native object.
 					_delayTimes[(int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOPOP] = GetDelayTime(CommCtrl.ToolTipDelayTimes.TTDT_AUTOPOP);
 					_delayTimes[(int)CommCtrl.ToolTipDelayTimes.TTDT_INITIAL] = GetDelayTime(CommCtrl.ToolTipDelayTimes.TTDT_INITIAL);
@@ -524,7 +522,7 @@ namespace SelmeZo.WinForms.ExControls
 			}
 			else
 			{
-				if ((int)type == (int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC)
+				if (type == CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC)
 					AutoAdjustDelayTimes();
 			}
 		}
