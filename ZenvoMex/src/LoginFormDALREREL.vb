@@ -300,7 +300,7 @@ Public Class LoginFormDALREREL
                     PasswordTextBox.SelectionLength = PasswordTextBox.Text.Length
                     MsgBox("Password Invalid. Please try again", MsgBoxStyle.Critical, "Invalid Password")
                 End If
-            Case 27 '' esc key
+            Case Keys.Escape '' esc key
                 RaiseEvent LoginCancelled()
                 IsAdministrator = False
                 Me.Close()

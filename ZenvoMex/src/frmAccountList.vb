@@ -6,7 +6,7 @@ Public Class frmAccountList
     Private Sub frmAccountList_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         '' Close  form on Escape key press
         Select Case e.KeyChar
-            Case Chr(27)
+            Case ChrW(Keys.Escape)
                 Me.Close()
         End Select
     End Sub

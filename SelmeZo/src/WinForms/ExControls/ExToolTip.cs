@@ -424,7 +424,7 @@ namespace SelmeZo.WinForms.ExControls
 		{
 			if (!DesignMode && IsHandleCreated)
 			{
-				int native_mnemonic = 0x00000002; //TTS_NOPREFIX 
+				int native_mnemonic = (int)CommCtrl.ToolTipStyles.TTS_NOPREFIX;
 				int windowStyle = GetStyle();
 				
 				// GetWindowLong returns 0 on failure; the style is left untouched rather than
@@ -451,7 +451,7 @@ namespace SelmeZo.WinForms.ExControls
 			if (!DesignMode && IsHandleCreated)
 			{
 			
-				int native_balloon = 0x00000040; //TTS_BALLOON
+				int native_balloon = (int)CommCtrl.ToolTipStyles.TTS_BALLOON;
 				
 				int windowStyle = GetStyle();
 
@@ -651,7 +651,7 @@ namespace SelmeZo.WinForms.ExControls
 		{
 			INITCOMMONCONTROLSEX initCommonControls;
 			initCommonControls = new INITCOMMONCONTROLSEX();
-			initCommonControls.dwICC = 0x000000FF;
+			initCommonControls.dwICC = CommCtrl.ICC_WIN95_CLASSES;
 			// The size must be filled in before the call.
 			initCommonControls.dwSize = Marshal.SizeOf(initCommonControls);
 			
