@@ -424,7 +424,7 @@ namespace SelmeZo.WinForms.ExControls
 		{
 			if (!DesignMode && IsHandleCreated)
 			{
-				int native_mnemonic = 0x00000002; //TTS_NOPREFIX 
+				int native_mnemonic = (int)CommCtrl.ToolTipStyles.TTS_NOPREFIX;
 				int windowStyle = GetStyle();
 				
 				// GetWindowLong returns 0 on failure; the style is left untouched rather than
@@ -451,7 +451,7 @@ namespace SelmeZo.WinForms.ExControls
 			if (!DesignMode && IsHandleCreated)
 			{
 			
-				int native_balloon = 0x00000040; //TTS_BALLOON
+				int native_balloon = (int)CommCtrl.ToolTipStyles.TTS_BALLOON;
 				
 				int windowStyle = GetStyle();
 
@@ -500,9 +500,7 @@ namespace SelmeZo.WinForms.ExControls
 		private int GetDelayTime(CommCtrl.ToolTipDelayTimes type)
 		{
 			int ttdt = (int)type;
-			int actualVal = User32.SendMessage(this.Handle,(int)CommCtrl.ToolTipMessages.TTM_GETDELAYTIME,ttdt,0);
-			
-			return actualVal;
+			return User32.SendMessage(this.Handle,(int)CommCtrl.ToolTipMessages.TTM_GETDELAYTIME,ttdt,0);
 		}
 		
 		private void SetDelayTime(CommCtrl.ToolTipDelayTimes type, int delayTime)
@@ -515,7 +513,7 @@ namespace SelmeZo.WinForms.ExControls
 				
 				// Setting TTDT_AUTOMATIC makes the control recompute the other three delays, so
 				// the cache is refreshed from it.
-				if ((int)type == (int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC){
+				if (type == CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC){
 					//get back the actual values from the native object.
 					_delayTimes[(int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOPOP] = GetDelayTime(CommCtrl.ToolTipDelayTimes.TTDT_AUTOPOP);
 					_delayTimes[(int)CommCtrl.ToolTipDelayTimes.TTDT_INITIAL] = GetDelayTime(CommCtrl.ToolTipDelayTimes.TTDT_INITIAL);
@@ -524,7 +522,7 @@ namespace SelmeZo.WinForms.ExControls
 			}
 			else
 			{
-				if ((int)type == (int)CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC)
+				if (type == CommCtrl.ToolTipDelayTimes.TTDT_AUTOMATIC)
 					AutoAdjustDelayTimes();
 			}
 		}
@@ -653,7 +651,7 @@ namespace SelmeZo.WinForms.ExControls
 		{
 			INITCOMMONCONTROLSEX initCommonControls;
 			initCommonControls = new INITCOMMONCONTROLSEX();
-			initCommonControls.dwICC = 0x000000FF;
+			initCommonControls.dwICC = CommCtrl.ICC_WIN95_CLASSES;
 			// The size must be filled in before the call.
 			initCommonControls.dwSize = Marshal.SizeOf(initCommonControls);
 			
