@@ -7,9 +7,7 @@ Module MOD_A1100
 
       Get
 
-         Dim TableName = "STYLES"
-
-         Return TableName
+         Return "STYLES"
 
       End Get
 

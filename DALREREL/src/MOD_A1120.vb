@@ -11,9 +11,7 @@ Module MOD_A1120
 
       Get
 
-         Dim MainTable As String = "STYLES"
-
-         Return MainTable
+         Return "STYLES"
 
       End Get
 

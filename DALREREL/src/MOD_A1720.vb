@@ -15,9 +15,7 @@ Module MOD_A1720
 
 		Get
 
-			Dim MainTable As String = "EDI_NRMA_Colors"
-
-			Return MainTable
+			Return "EDI_NRMA_Colors"
 
 		End Get
 

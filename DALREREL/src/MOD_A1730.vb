@@ -15,9 +15,7 @@ Module MOD_A1730
 
         Get
 
-            Dim MainTable As String = "EDI_SIZE_XREF"
-
-            Return MainTable
+            Return "EDI_SIZE_XREF"
 
         End Get
 

@@ -11,9 +11,7 @@ Module MOD_A2000
     End Property
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim TableName As String
-            TableName = "ORDERS"
-            Return TableName
+            Return "ORDERS"
         End Get
     End Property
     ''' <summary>

@@ -11,9 +11,7 @@ Module MOD_A3070
     End Property
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim TableName As String
-            TableName = "WIPHEADER"
-            Return TableName
+            Return "WIPHEADER"
         End Get
     End Property
     ''' <summary>

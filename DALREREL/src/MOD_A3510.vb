@@ -8,9 +8,7 @@ Module MOD_A3510
     End Property
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim TableName As String
-            TableName = "WIPCONTRACTOR"
-            Return TableName
+            Return "WIPCONTRACTOR"
         End Get
     End Property
 

@@ -8,9 +8,7 @@ Module MOD_A3700
     End Property
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim TableName As String
-            TableName = "WIPHEADER"
-            Return TableName
+            Return "WIPHEADER"
         End Get
     End Property
     ''' <summary>

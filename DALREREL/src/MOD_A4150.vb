@@ -9,8 +9,7 @@ Module MOD_A4150
 
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim Table As String = "SLSM"
-            Return Table
+            Return "SLSM"
         End Get
     End Property
 #End Region

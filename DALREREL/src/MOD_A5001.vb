@@ -8,8 +8,7 @@ Module MOD_A5001
     End Property
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim Table As String = "ORDERS"
-            Return Table
+            Return "ORDERS"
         End Get
     End Property
 #End Region

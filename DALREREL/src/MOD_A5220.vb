@@ -14,8 +14,7 @@ Module MOD_A5220
 
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim Table As String = "LINES"
-            Return Table
+            Return "LINES"
         End Get
     End Property
 

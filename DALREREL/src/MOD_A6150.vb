@@ -15,8 +15,7 @@ Module MOD_A6150
 
     Public ReadOnly Property GridMainTable() As String
         Get
-            Dim Table As String = "FAB"
-            Return Table
+            Return "FAB"
         End Get
     End Property
 
