@@ -5,18 +5,18 @@ Module [Global]
     '''  Hàm này dùng để lưu layout của tưng MODULE
     ''' </summary>
     ''' <param name="layoutfile">Đường dẫn của file layout mới, ví dụ: c:\\a1110.x5layout</param>
-    ''' <param name="GrTmp">tên grid cần lưu</param>
+    ''' <param name="grid">tên grid cần lưu</param>
     ''' <remarks></remarks>
-    Public Sub SaveGridLayout(ByVal layoutfile As String, ByVal GrTmp As Janus.Windows.GridEX.GridEX)
+    Public Sub SaveGridLayout(ByVal layoutfile As String, ByVal grid As Janus.Windows.GridEX.GridEX)
         Try
             ' FileMode.Create overwrites any existing file at this path, so a save replaces the
             ' view's previous layout.
             Dim fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Create)
-            GrTmp.SaveLayoutFile(fstr)
+            grid.SaveLayoutFile(fstr)
             fstr.Close()
             ' The grid's Tag is the view name. The setting changes only after the file is written,
             ' since an earlier exception jumps to the message box.
-            SaveLayoutName(GrTmp.Tag.ToString, layoutfile)
+            SaveLayoutName(grid.Tag.ToString, layoutfile)
         Catch ex As Exception
             ' Errors are shown and not rethrown, so the caller cannot tell whether the save
             ' worked.
@@ -29,16 +29,16 @@ Module [Global]
     ''' Hàm up laods layout file 
     ''' </summary>
     ''' <param name="layoutfile">Đường dẫn của file layout, ví dụ: c:\\Layout\\a1100.x5layout </param>
-    ''' <param name="GrTmp">Grid objsect</param>
+    ''' <param name="grid">Grid objsect</param>
     ''' <returns>True nếu up load ok, ngược lại thi up load default layout</returns>
     ''' <remarks></remarks>
-    Public Function LoadGridLayout(ByVal ViewName As String, ByVal layoutfile As String, ByVal GrTmp As Janus.Windows.GridEX.GridEX) As Boolean
+    Public Function LoadGridLayout(ByVal ViewName As String, ByVal layoutfile As String, ByVal grid As Janus.Windows.GridEX.GridEX) As Boolean
 
         Try
             ' FileMode.Open throws when the file is missing, and that or any load failure goes to
             ' the reset below.
             Dim fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Open)
-            GrTmp.LoadLayoutFile(fstr)
+            grid.LoadLayoutFile(fstr)
             fstr.Close()
         Catch ex As Exception
             MsgBox("The Last Layout File for the view ' " & layoutfile & "' Could not be located." & vbCrLf & "Will now load the Default view.", MsgBoxStyle.Information, "Problem opening Layout for View")

@@ -70,16 +70,16 @@ Partial Public Class frmMainNet
         Application.DoEvents()
         Select Case e.Command.Key
             Case "CommandLogin"
-                Dim fa As New ZenvoMex.LoginFormDALREREL
-                fa.ChooseLogin(True)
+                Dim loginForm As New ZenvoMex.LoginFormDALREREL
+                loginForm.ChooseLogin(True)
                 ' Rebuilds the navigator after the login choice.
                 SetupNavigator()
             Case "CommandAcct"
 
-                Dim facct As New ZenvoMex.frmAccountList
+                Dim accountList As New ZenvoMex.frmAccountList
                 ' SetupNavigator runs again on each account change while the dialog is open.
-                AddHandler facct.AccountChanged, AddressOf SetupNavigator
-                facct.ShowDialog(Me)
+                AddHandler accountList.AccountChanged, AddressOf SetupNavigator
+                accountList.ShowDialog(Me)
                 Exit Sub
             Case "CommandAMS"
                 uiPanelGroup1.SelectedPanel = uiPanelAMS
@@ -88,9 +88,9 @@ Partial Public Class frmMainNet
                 CloseDALREREL()
                 Exit Sub
             Case "CommandHelpAbout"
-                Dim ss As New SplashForm
-                ss.Label1.Visible = False
-                ss.ShowAbout(Me)
+                Dim aboutForm As New SplashForm
+                aboutForm.Label1.Visible = False
+                aboutForm.ShowAbout(Me)
                 Exit Sub
             Case "CommandHelpAMS2"
                 ' The help file is looked for in the startup folder.
@@ -113,8 +113,8 @@ Partial Public Class frmMainNet
                 ShowReflection("C=SHOWJOB JOB=@S", "Show HP Sessions", "ADD")
                 Exit Sub
             Case "CommandPrintQue"
-                Dim fx As New LJPRNT.Form1
-                fx.Show()
+                Dim reportQueue As New LJPRNT.Form1
+                reportQueue.Show()
                 Exit Sub
             Case "CommandShowJob"
                 ShowReflection("C=SHOWJOB JOB=@J", "Show Jobs", "ADD")

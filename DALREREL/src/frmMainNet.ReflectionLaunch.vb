@@ -279,20 +279,20 @@ Partial Public Class frmMainNet
     Private Sub ShowReflection(ByVal PRG As String, ByVal TITLE As String, ByVal WorkMode As String)
         System.Windows.Forms.Application.DoEvents()
 
-        Dim odForm As New frmReflection
+        Dim reflectionForm As New frmReflection
         ' The window title is the program title plus the current catalog, so windows from
         ' different catalogs can be told apart.
-        odForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
-        odForm.ReflectionUserControl1.HPWorkMode = WorkMode
+        reflectionForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
+        reflectionForm.ReflectionUserControl1.HPWorkMode = WorkMode
         ' The add overload sends one space as the main field rather than a grid value.
-        odForm.ReflectionUserControl1.HPMainFieldValue = " "
-        odForm.ReflectionUserControl1.HPProgramName = PRG
+        reflectionForm.ReflectionUserControl1.HPMainFieldValue = " "
+        reflectionForm.ReflectionUserControl1.HPProgramName = PRG
         ' Work mode, field value and program name are all assigned before ReflectionRunProgram is
         ' called.
-        odForm.ReflectionUserControl1.ReflectionRunProgram()
-        odForm.ReflectionUserControl1.BringToFront()
-        odForm.ReflectionUserControl1.Dock = DockStyle.Fill
-        odForm.ReflectionUserControl1.Visible = True
+        reflectionForm.ReflectionUserControl1.ReflectionRunProgram()
+        reflectionForm.ReflectionUserControl1.BringToFront()
+        reflectionForm.ReflectionUserControl1.Dock = DockStyle.Fill
+        reflectionForm.ReflectionUserControl1.Visible = True
 
         ' The icon follows whichever department panel is selected in uiPanelGroup1, not the
         ' program being opened. SelectedPanel must be set, and its ImageIndex must be a valid
@@ -302,9 +302,9 @@ Partial Public Class frmMainNet
         ' GetHicon makes a new GDI icon handle, and Icon.FromHandle does not take ownership of it,
         ' so disposing this Icon does not release the handle.
         Dim ico As System.Drawing.Icon = System.Drawing.Icon.FromHandle(bmp.GetHicon())
-        odForm.Icon = ico
+        reflectionForm.Icon = ico
 
-        odForm.Show()
+        reflectionForm.Show()
     End Sub
 
     '***************** SHOWING A CHILD FORM FROM PARENT FOR REFLECTION CONNECTION (FROM A BUTTONBAR ITEM)
@@ -313,24 +313,24 @@ Partial Public Class frmMainNet
         '   converted in an icon shape in purpose of assigning this to the child form.
         System.Windows.Forms.Application.DoEvents()
 
-        Dim odForm As New frmReflection
-        odForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
+        Dim reflectionForm As New frmReflection
+        reflectionForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
         ' This overload sets no main field value; it hands the button bar item to the child
         ' instead.
-        odForm.ReflectionUserControl1.JButnBarItem = butnbar
-        odForm.ReflectionUserControl1.HPWorkMode = WorkMode
-        odForm.ReflectionUserControl1.HPProgramName = PRG
-        odForm.ReflectionUserControl1.ReflectionRunProgram()
+        reflectionForm.ReflectionUserControl1.JButnBarItem = butnbar
+        reflectionForm.ReflectionUserControl1.HPWorkMode = WorkMode
+        reflectionForm.ReflectionUserControl1.HPProgramName = PRG
+        reflectionForm.ReflectionUserControl1.ReflectionRunProgram()
         ' Unlike the add overload, this one does not dock the control to fill or bring it to the
         ' front.
-        odForm.ReflectionUserControl1.Visible = True
+        reflectionForm.ReflectionUserControl1.Visible = True
 
         Dim imgIndex As Short = CShort(uiPanelGroup1.SelectedPanel.ImageIndex)
         Dim bmp As New System.Drawing.Bitmap(ImageList_ProgList.Images(imgIndex))
         Dim ico As System.Drawing.Icon = System.Drawing.Icon.FromHandle(bmp.GetHicon())
-        odForm.Icon = ico
+        reflectionForm.Icon = ico
 
-        odForm.Show()
+        reflectionForm.Show()
     End Sub
 
     '***************** SHOWING A CHILD FORM FROM PARENT FOR REFLECTION CONNECTION (PASSING A PARAMETER TO THE CHILD) ***********
@@ -339,20 +339,20 @@ Partial Public Class frmMainNet
         '   converted in an icon shape in purpose of assigning this to the child form.
         System.Windows.Forms.Application.DoEvents()
 
-        Dim odForm As New frmReflection
-        odForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
-        odForm.ReflectionUserControl1.HPWorkMode = WorkMode
-        odForm.ReflectionUserControl1.HPMainFieldValue = Value
-        odForm.ReflectionUserControl1.HPProgramName = PRG
-        odForm.ReflectionUserControl1.ReflectionRunProgram()
-        odForm.ReflectionUserControl1.Visible = True
+        Dim reflectionForm As New frmReflection
+        reflectionForm.Text = TITLE + "-" + ZenvoMex.Profiler.CurrentCatalog
+        reflectionForm.ReflectionUserControl1.HPWorkMode = WorkMode
+        reflectionForm.ReflectionUserControl1.HPMainFieldValue = Value
+        reflectionForm.ReflectionUserControl1.HPProgramName = PRG
+        reflectionForm.ReflectionUserControl1.ReflectionRunProgram()
+        reflectionForm.ReflectionUserControl1.Visible = True
 
         Dim imgIndex As Short = CShort(uiPanelGroup1.SelectedPanel.ImageIndex)
         Dim bmp As New System.Drawing.Bitmap(ImageList_ProgList.Images(imgIndex))
         Dim ico As System.Drawing.Icon = System.Drawing.Icon.FromHandle(bmp.GetHicon())
-        odForm.Icon = ico
+        reflectionForm.Icon = ico
 
-        odForm.Show()
+        reflectionForm.Show()
     End Sub
 
     ''' <summary>
@@ -362,12 +362,12 @@ Partial Public Class frmMainNet
     ''' </summary>
     Protected Sub EliminateProgram()
         Dim pPanel As Janus.Windows.UI.Dock.UIPanel = CType(uiPanelGroupMain.SelectedPanel, Janus.Windows.UI.Dock.UIPanel)
-        Dim pRound As ReflectionUserControl = _
+        Dim reflectionControl As ReflectionUserControl = _
         CType(pPanel.InnerContainer.Controls(0), ReflectionUserControl)
         ' The host session is disconnected while the control still exists. The control is disposed
         ' only after its panel has been removed from the group.
-        pRound.ReflectionDisconnect()
+        reflectionControl.ReflectionDisconnect()
         uiPanelGroupMain.Panels.Remove(uiPanelGroupMain.SelectedPanel)
-        pRound.Dispose()
+        reflectionControl.Dispose()
     End Sub
 End Class

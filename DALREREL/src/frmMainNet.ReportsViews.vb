@@ -33,7 +33,7 @@ Partial Public Class frmMainNet
     ''' </summary>
     Private Sub ListView_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim item As ListViewItem
-        Dim x() As String
+        Dim parts() As String
         Dim reprt As String
         Application.DoEvents()
        
@@ -55,9 +55,9 @@ Partial Public Class frmMainNet
             reprt = item.Text
             ' The code is the text before the first dash, trimmed. For example, "R100 - Sales"
             ' gives "R100". Text with no dash is passed whole.
-            x = reprt.Split("-")
+            parts = reprt.Split("-")
 
-            SetupMCP(x(0).Trim)
+            SetupMCP(parts(0).Trim)
 
         Next
 
@@ -70,12 +70,12 @@ Partial Public Class frmMainNet
     ''' the list handler.
     ''' </summary>
     Private Sub ButtonBar_rep_ItemClick(ByVal sender As Object, ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) Handles ButtonBarProducts_Rep.ItemClick, ButtonBarProduction_Rep.ItemClick, ButtonBarShipping_Rep.ItemClick, ButtonBarAccounting_Rep.ItemClick, ButtonBarBilling_Rep.ItemClick, ButtonBarCommerce_Rep.ItemClick, ButtonBarEDI_rep.ItemClick
-        Dim x() As String
+        Dim parts() As String
         Dim reprt As String
         Application.DoEvents()
         reprt = e.Item.Text
-        x = reprt.Split("-")
-        SetupMCP(x(0).Trim)
+        parts = reprt.Split("-")
+        SetupMCP(parts(0).Trim)
     End Sub
     Private Sub UiButtonLJPRNT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Application.DoEvents()
@@ -87,7 +87,7 @@ Partial Public Class frmMainNet
     ''' An empty code throws in Substring.
     ''' </summary>
     Private Sub SetupMCP(ByVal reprt As String)
-        Dim X As frmReports
+        Dim reportForm As frmReports
         Dim Report_Type As String
 
         Report_Type = reprt.Substring(0, 1)
@@ -105,11 +105,11 @@ Partial Public Class frmMainNet
 
             Case "M"
                 ' Each call creates a new window; none is reused.
-                X = New frmReports
-                X.Text = reprt
-                X.Show()
+                reportForm = New frmReports
+                reportForm.Text = reprt
+                reportForm.Show()
                 ' Report is set after Show, so the form's Load runs while Report is still Nothing.
-                X.MCP1.Report = reprt
+                reportForm.MCP1.Report = reprt
 
         End Select
 
@@ -210,8 +210,8 @@ Partial Public Class frmMainNet
     Private Sub SetupA8110()
 
         ' A new table form is created on every call.
-        Dim A8 As New InfoWin.FormTable
-        A8.ShowA8110()
+        Dim tableForm As New InfoWin.FormTable
+        tableForm.ShowA8110()
     End Sub
 #End Region
 

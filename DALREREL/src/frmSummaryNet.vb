@@ -19,19 +19,19 @@ Public Class frmSummaryNet
     End Sub
 
     Public Sub ShowSummary(ByRef gr As Janus.Windows.GridEX.GridEX)
-        Dim a As String
+        Dim settingsTitle As String
         M_GRIDEX = gr
         LoadFieldNames()
         LoadGroupNames()
         LoadSortNames()
-        a = "Fonts and other "
+        settingsTitle = "Fonts and other "
         If gr.View = Janus.Windows.GridEX.View.CardView Then
-            a = a & "Card"
+            settingsTitle = settingsTitle & "Card"
             cmdGroup.Enabled = False
         Else
-            a = a & "Table"
+            settingsTitle = settingsTitle & "Table"
         End If
-        a = a & " View settings"
+        settingsTitle = settingsTitle & " View settings"
 
         ' ShowDialog blocks until cmdOK sets DialogResult. Only after that is the grid reference
         ' cleared and the form closed.
@@ -42,63 +42,63 @@ Public Class frmSummaryNet
     End Sub
 
     Private Sub LoadFieldNames()
-        Dim b As String = ""
+        Dim fieldNames As String = ""
         Dim gc As Janus.Windows.GridEX.GridEXColumn
         For Each gc In M_GRIDEX.RootTable.Columns
             If gc.Visible Then
-                b = b & gc.Caption & ", "
+                fieldNames = fieldNames & gc.Caption & ", "
             End If
         Next
-        If b <> "" Then
+        If fieldNames <> "" Then
             ' Drops the trailing ", " separator, so "Name, Date, " becomes "Name, Date". With no
             ' visible columns the box stays blank rather than showing "None".
-            b = Microsoft.VisualBasic.Left(b, Len(b) - 2)
+            fieldNames = Microsoft.VisualBasic.Left(fieldNames, Len(fieldNames) - 2)
         End If
-        lblFields.Text = b
+        lblFields.Text = fieldNames
     End Sub
 
     Private Sub LoadGroupNames()
-        Dim s As String = ""
+        Dim groupNames As String = ""
         Dim gg As Janus.Windows.GridEX.GridEXGroup
         Dim gc As Janus.Windows.GridEX.GridEXColumn
         For Each gg In M_GRIDEX.RootTable.Groups
             gc = M_GRIDEX.RootTable.Columns(gg.Column.Index)
-            s = s & gc.Caption
+            groupNames = groupNames & gc.Caption
             ' Any order other than Ascending is reported as descending.
             If gg.SortOrder = Janus.Windows.GridEX.SortOrder.Ascending Then
-                s = s & " (ascending), "
+                groupNames = groupNames & " (ascending), "
             Else
-                s = s & " (descending), "
+                groupNames = groupNames & " (descending), "
             End If
 
         Next
-        If s = "" Then
-            s = "None"
+        If groupNames = "" Then
+            groupNames = "None"
         Else
-            s = Microsoft.VisualBasic.Left(s, Len(s) - 2)
+            groupNames = Microsoft.VisualBasic.Left(groupNames, Len(groupNames) - 2)
         End If
-        lblGroups.Text = s
+        lblGroups.Text = groupNames
     End Sub
     Private Sub LoadSortNames()
-        Dim s As String = ""
+        Dim sortNames As String = ""
         Dim gs As Janus.Windows.GridEX.GridEXSortKey
         Dim gc As Janus.Windows.GridEX.GridEXColumn
         For Each gs In M_GRIDEX.RootTable.SortKeys
             gc = M_GRIDEX.RootTable.Columns(gs.Column.Index)
-            s = s & gc.Caption
+            sortNames = sortNames & gc.Caption
             If gs.SortOrder = Janus.Windows.GridEX.SortOrder.Ascending Then
-                s = s & " (ascending), "
+                sortNames = sortNames & " (ascending), "
             Else
-                s = s & " (descending), "
+                sortNames = sortNames & " (descending), "
             End If
 
         Next
-        If s = "" Then
-            s = "None"
+        If sortNames = "" Then
+            sortNames = "None"
         Else
-            s = Microsoft.VisualBasic.Left(s, Len(s) - 2)
+            sortNames = Microsoft.VisualBasic.Left(sortNames, Len(sortNames) - 2)
         End If
-        Me.lblSort.Text = s
+        Me.lblSort.Text = sortNames
     End Sub
 
  
