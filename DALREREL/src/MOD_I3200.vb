@@ -13,8 +13,7 @@ Module MOD_I3200
 
     ReadOnly Property GridMainTable() As String
         Get
-            Dim lsTmp As String = "WIPHEADER"
-            GridMainTable = lsTmp
+            GridMainTable = "WIPHEADER"
         End Get
     End Property
 

@@ -12,8 +12,7 @@ Module MOD_MPC242
 
     ReadOnly Property GridMainTable() As String
         Get
-            Dim lsTmp As String = "ORDERS"
-            GridMainTable = lsTmp
+            GridMainTable = "ORDERS"
         End Get
     End Property
 

@@ -12,8 +12,7 @@ Module MOD_UTL1200
 
     ReadOnly Property GridMainTable() As String
         Get
-            Dim lsTmp As String = "EDI_Buyer_Items"
-            GridMainTable = lsTmp
+            GridMainTable = "EDI_Buyer_Items"
         End Get
     End Property
 
