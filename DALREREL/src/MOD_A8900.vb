@@ -18,19 +18,19 @@ StartSet:
                 GridMain.HeaderFormatStyle.Appearance = Janus.Windows.GridEX.Appearance.Flat
                 GridMain.FlatBorderColor = System.Drawing.Color.DarkRed
                 ' Every FromArgb color in this branch uses alpha 255, so each is fully opaque.
-                GridMain.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(220, Byte), Integer), CType(CType(171, Byte), Integer), CType(CType(171, Byte), Integer))
+                GridMain.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 220, 171, 171)
                 GridMain.RootTable.HeaderFormatStyle.BackColorAlphaMode = Janus.Windows.GridEX.AlphaMode.UseTransparent
                 GridMain.RootTable.HeaderFormatStyle.ForeColor = System.Drawing.Color.DarkRed
 
                 GridMain.SelectedFormatStyle.BackColor = System.Drawing.Color.Brown
 
-                GridMain.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(135, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(122, Byte), Integer))
+                GridMain.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 135, 118, 122)
 
-                GridMain.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(187, Byte), Integer), CType(CType(176, Byte), Integer), CType(CType(180, Byte), Integer))
-                GridMain.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(135, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(122, Byte), Integer))
+                GridMain.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 187, 176, 180)
+                GridMain.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.FromArgb(255, 135, 118, 122)
                 GridMain.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
 
-                GridMain.GroupRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(135, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(122, Byte), Integer))
+                GridMain.GroupRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 135, 118, 122)
                 GridMain.GroupRowFormatStyle.ForeColor = System.Drawing.Color.Yellow
                 GridMain.GroupMode = Janus.Windows.GridEX.GroupMode.Collapsed
 
@@ -39,15 +39,15 @@ StartSet:
 
                 GridMain.ControlStyle.ButtonAppearance = Janus.Windows.GridEX.ButtonAppearance.Flat
 
-                GridMain.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(187, Byte), Integer), CType(CType(176, Byte), Integer), CType(CType(180, Byte), Integer))
-                GridMain.ControlStyle.ScrollBarColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(151, Byte), Integer), CType(CType(136, Byte), Integer), CType(CType(139, Byte), Integer))
+                GridMain.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(255, 187, 176, 180)
+                GridMain.ControlStyle.ScrollBarColor = System.Drawing.Color.FromArgb(255, 151, 136, 139)
                 GridMain.ControlStyle.ControlTextColor = System.Drawing.Color.DarkRed
 
                 ' Columns are sized from current content before the RTN-AUTHORIZE-NO cell style is
                 ' applied.
                 GridMain.AutoSizeColumns()
 
-                GridMain.RootTable.Columns("RTN-AUTHORIZE-NO").CellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(187, Byte), Integer), CType(CType(176, Byte), Integer), CType(CType(180, Byte), Integer))
+                GridMain.RootTable.Columns("RTN-AUTHORIZE-NO").CellStyle.BackColor = System.Drawing.Color.FromArgb(255, 187, 176, 180)
                 GridMain.RootTable.Columns("RTN-AUTHORIZE-NO").CellStyle.FontBold = Janus.Windows.GridEX.TriState.True
 
                 ' The first two columns stay in view while the grid scrolls horizontally.

@@ -16,25 +16,25 @@ StartSet:
 
                 GridMain.RootTable.RowFormatStyle.ForeColor = Color.Black
                 GridMain.HeaderFormatStyle.Appearance = Janus.Windows.GridEX.Appearance.Flat
-                GridMain.FlatBorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(180, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(14, Byte), Integer))
-                GridMain.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(199, Byte), Integer))
+                GridMain.FlatBorderColor = System.Drawing.Color.FromArgb(255, 180, 109, 14)
+                GridMain.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 224, 217, 199)
                 ' With UseAlpha the alpha byte of 255 applies, so the header colors are opaque.
                 GridMain.RootTable.HeaderFormatStyle.BackColorAlphaMode = Janus.Windows.GridEX.AlphaMode.UseAlpha
-                GridMain.RootTable.HeaderFormatStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(180, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(14, Byte), Integer))
+                GridMain.RootTable.HeaderFormatStyle.ForeColor = System.Drawing.Color.FromArgb(255, 180, 109, 14)
                 GridMain.RootTable.HeaderFormatStyle.ForeColorAlphaMode = Janus.Windows.GridEX.AlphaMode.UseAlpha
 
                 GridMain.SelectedFormatStyle.BackColor = System.Drawing.Color.Goldenrod
 
-                GridMain.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(105, Byte), Integer), CType(CType(104, Byte), Integer), CType(CType(71, Byte), Integer))
+                GridMain.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 105, 104, 71)
                 GridMain.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.Tan
-                GridMain.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(105, Byte), Integer), CType(CType(104, Byte), Integer), CType(CType(71, Byte), Integer))
+                GridMain.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.FromArgb(255, 105, 104, 71)
                 GridMain.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
 
-                GridMain.GroupRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(105, Byte), Integer), CType(CType(104, Byte), Integer), CType(CType(71, Byte), Integer))
+                GridMain.GroupRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 105, 104, 71)
                 GridMain.GroupRowFormatStyle.ForeColor = System.Drawing.Color.Yellow
                 GridMain.GroupMode = Janus.Windows.GridEX.GroupMode.Collapsed
 
-                GridMain.AlternatingRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(228, Byte), Integer))
+                GridMain.AlternatingRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 241, 237, 228)
                 GridMain.AlternatingColors = True
 
                 GridMain.RootTable.Columns("Order ID").CellStyle.BackColor = System.Drawing.Color.Tan

@@ -445,18 +445,18 @@ Partial Public Class frmMainNet
         colorPicker.AutomaticColor = Color.Empty
 
         colorPicker.ColorEntries.Clear()
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((200), Byte), CType((140), Byte), CType((140), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((200), Byte), CType((170), Byte), CType((140), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((200), Byte), CType((200), Byte), CType((140), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((170), Byte), CType((200), Byte), CType((140), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((140), Byte), CType((200), Byte), CType((140), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((140), Byte), CType((200), Byte), CType((170), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((140), Byte), CType((200), Byte), CType((200), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((140), Byte), CType((170), Byte), CType((200), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((140), Byte), CType((140), Byte), CType((200), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((170), Byte), CType((140), Byte), CType((200), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((200), Byte), CType((140), Byte), CType((200), Byte))))
-        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(CType((200), Byte), CType((200), Byte), CType((200), Byte))))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(200, 140, 140)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(200, 170, 140)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(200, 200, 140)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(170, 200, 140)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(140, 200, 140)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(140, 200, 170)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(140, 200, 200)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(140, 170, 200)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(140, 140, 200)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(170, 140, 200)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(200, 140, 200)))
+        colorPicker.ColorEntries.Add(New Janus.Windows.EditControls.UIColorEntry(System.Drawing.Color.FromArgb(200, 200, 200)))
 
     End Sub
 
