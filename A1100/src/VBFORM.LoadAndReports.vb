@@ -127,11 +127,11 @@ Partial Public Class VBFORM
 
     Private Sub UserControlInfoGrid2_GridDoubleClick(ByVal Gridvalues As System.String) Handles UserControlInfoGrid2.GridDoubleClick
 
-        Dim GettingInfo1 As String
-        GettingInfo1 = UserControlInfoGrid2.WhatToList
+        Dim listName As String
+        listName = UserControlInfoGrid2.WhatToList
 
 
-        Select Case GettingInfo1
+        Select Case listName
 
             Case "TABLE PL|0|0|0"
 
@@ -285,11 +285,11 @@ Partial Public Class VBFORM
     ''' DBNull becomes 0. Any other value goes through CInt, which rounds fractions and throws on
     ''' text that is not numeric.
     ''' </summary>
-    Private Function ItsNull(ByVal ex As Object) As Integer
-        If IsDBNull(ex) Then
+    Private Function ItsNull(ByVal value As Object) As Integer
+        If IsDBNull(value) Then
             Return 0
         Else
-            Return CInt(ex)
+            Return CInt(value)
         End If
 
     End Function

@@ -259,11 +259,11 @@ Partial Public Class A6150F01
 
     Private Function CreateODBCAMS2_FAB_Insert(ByVal row As DataRow) As String
         Const WhoAmI = "CreateODBCAMS2_FAB_Insert"
-        Dim Snum As String
+        Dim RecLocStr As String
         ' A new row has no record location yet: the next one of the counter, a sign and 19 digits,
         ' e.g. "+0000000000000000042". Val turns it back into 42.
-        Snum = GetAMS2NextRecordLoc()
-        ALNETO_Rec_Loc = Val(Snum)
+        RecLocStr = GetAMS2NextRecordLoc()
+        ALNETO_Rec_Loc = Val(RecLocStr)
         ' The row keeps its host record and house, so a change or delete later in this session finds it.
         row(Me.A6150F01DataSet.GetA6150F01.RecordLocColumn) = ALNETO_Rec_Loc
         row(Me.A6150F01DataSet.GetA6150F01.HouseColumn) = CurrentCatalog.Substring(2, 2)
@@ -311,7 +311,7 @@ Partial Public Class A6150F01
                      " 0," & _
                      " 0," & _
                      " ' '," & _
-                     " '" & Snum & "')"
+                     " '" & RecLocStr & "')"
 
     End Function
 
@@ -357,9 +357,9 @@ Partial Public Class A6150F01
         UiStatusBar1.Panels.Item(1).Text = "Processing Adding Table " & Table_no.Trim() & "..."
         Application.DoEvents()
 
-        Dim snx As String
-        snx = GetAMS2NextRecordLoc()
-        AMS2_Rec_Loc = Val(snx)
+        Dim RecLocStr As String
+        RecLocStr = GetAMS2NextRecordLoc()
+        AMS2_Rec_Loc = Val(RecLocStr)
 
         With A6150F01DataSet.GetA6150F01
             ' TABLE_KEY is the table number, material and color joined, e.g. "86" & "ABC" & "12"
@@ -370,7 +370,7 @@ Partial Public Class A6150F01
                                      " '" & Table_no.Trim() & "'," & _
                                      " ?," & _
                                      " ?," & _
-                                     " '" & snx & "')"
+                                     " '" & RecLocStr & "')"
             command.Parameters.Clear()
             AddTextParameter(command, Table_no & TextOf(row(.MaterialColumn)) & TextOf(row(.ColorColumn)))
             AddTextParameter(command, row(.LongDescriptionColumn))

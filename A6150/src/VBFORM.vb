@@ -2,7 +2,7 @@ Imports Janus.Windows.GridEX
 Imports UCMCP.Win
 Imports SyleVio.Windows
 Public Class VBFORM
-    Dim tmpObj As Object
+    Dim LookupControl As Object
     Dim FabLoc As String = "  "
 
 
@@ -58,7 +58,7 @@ Public Class VBFORM
     Private Sub InfowinClick(ByVal Obj As Object, ByVal WhatToView As String, ByVal Title As String) Handles A6150F011.InfowinClick
         ' The control that asked for the lookup is kept so a later double-click can write the
         ' choice into its Text.
-        tmpObj = Obj
+        LookupControl = Obj
         Me.uiPanelInfo.Text = Title
         UserControlInfoGrid2.ProgramName = My.Application.Info.AssemblyName & ".NET"
         UserControlInfoGrid2.WhatToList = WhatToView
@@ -72,7 +72,7 @@ Public Class VBFORM
                 ' A fabric choice reloads the material with the location reset to two spaces
                 ' instead of filling a field.
                 Case "GetFabricList|0|0|0" : A6150F011.GetData(Gridvalues, "  ")
-                Case Else : tmpObj.text = Gridvalues
+                Case Else : LookupControl.text = Gridvalues
             End Select
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Grid DoubleClick error")

@@ -426,8 +426,8 @@ Public Class UserControlInfoGrid
                 ' Reached by views not handled above and by cases without Exit Sub. What(0) needs
                 ' at least 5 characters here, and TABLE views at least 8. The table code is the
                 ' two characters after "TABLE ", so "TABLE 34" gives "34".
-                Dim what1 As String = What(0).Substring(0, 5).Trim
-                Select Case what1
+                Dim viewPrefix As String = What(0).Substring(0, 5).Trim
+                Select Case viewPrefix
                     Case "TABLE"
                         Dim Tblnam As String = What(0).Substring(6, 2).Trim
                         Select Case Tblnam

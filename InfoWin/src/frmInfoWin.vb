@@ -174,9 +174,9 @@ Public Class frmInfoWin
     ''' <summary>
     ''' The double-clicked grid value becomes the result directly.
     ''' </summary>
-    Private Sub GexList_DoubleClick(ByVal gridvalueS As String)
+    Private Sub GexList_DoubleClick(ByVal gridValue As String)
         M_OK = True
-        IWValue = gridvalueS
+        IWValue = gridValue
         RaiseEvent OK_Click()
         Me.Close()
     End Sub

@@ -135,30 +135,30 @@ RetryFill:
 
         If Me.A6910F01DataSet.HasChanges() = True Then
             Using cn As New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)
-                Dim odbcrmd As New System.Data.Odbc.OdbcCommand
+                Dim odbcCmd As New System.Data.Odbc.OdbcCommand
                 Try
                     cn.Open()
-                    Dim SQLTransaction As System.Data.Odbc.OdbcTransaction = cn.BeginTransaction(IsolationLevel.Serializable)
-                    odbcrmd.Connection = cn
-                    odbcrmd.Transaction = SQLTransaction
+                    Dim odbcTrans As System.Data.Odbc.OdbcTransaction = cn.BeginTransaction(IsolationLevel.Serializable)
+                    odbcCmd.Connection = cn
+                    odbcCmd.Transaction = odbcTrans
 
                     'PROCESS INSERTS FIRST
-                    Process_ODBC_ALNETO_Inserts(odbcrmd)
+                    Process_ODBC_ALNETO_Inserts(odbcCmd)
                     ' Runs after the ODBC inserts have executed but before Commit.
                     Process_SQL_ALNETO_Insert()
 
                     'PROCESS CHANGES
                     If Me.A6910F01DataSet.HasChanges(DataRowState.Modified) = True Then
-                        ProcessALNETOChanges(odbcrmd)
+                        ProcessALNETOChanges(odbcCmd)
 
                     End If
 
                     'PROCESS DELETES
                     If Me.A6910F01DataSet.HasChanges(DataRowState.Deleted) = True Then
-                        ProcessALNETODeletes(odbcrmd)
+                        ProcessALNETODeletes(odbcCmd)
                     End If
 
-                    SQLTransaction.Commit()
+                    odbcTrans.Commit()
                     Console.WriteLine("Both records are written to database.")
                 Catch ex As System.Exception
                     MsgBox(ex.Message)
@@ -266,8 +266,8 @@ RetryFill:
         ' Pads the record location to a sign and 19 digits, e.g. 42 gives "+0000000000000000042",
         ' and Val turns it back into 42. Assigning the result to the Integer field throws
         ' OverflowException above 2,147,483,647.
-        Dim temp As String = Format(row("RECORD-LOC"), "+000000000000000000#")
-        ALNETO_Rec_Loc = Val(temp)
+        Dim recordLoc As String = Format(row("RECORD-LOC"), "+000000000000000000#")
+        ALNETO_Rec_Loc = Val(recordLoc)
 
         Return " INSERT INTO ALNETO.VENDOR " & _
                     "(ACCOUNT_NO, VENDOR_TYPE, FACTOR_NO, NAME, ADDRESS_1, ADDRESS_2, " & _
@@ -286,8 +286,8 @@ RetryFill:
         UiStatusBar1.Panels(1).Text = "Processing Adding Table " & Table_no.Trim & "..."
         Application.DoEvents()
 
-        Dim temp As String = GetAMS2NextRecordLoc()
-        AMS2_Rec_Loc = Val(temp)
+        Dim recordLoc As String = GetAMS2NextRecordLoc()
+        AMS2_Rec_Loc = Val(recordLoc)
 
         command.CommandText = " INSERT INTO AMS2.TABLE " & _
                                     "(HOUSE,TABLE_NO,TABLE_KEY,LITERAL,RECORD_LOC) " & _
@@ -300,7 +300,7 @@ RetryFill:
                           Table_no.Trim, _
                           Table_no & row.Item("ACCOUNT-NO"), _
                           row.Item("NAME"), _
-                          temp)
+                          recordLoc)
         Application.DoEvents()
         command.ExecuteNonQuery()
         Application.DoEvents()
@@ -366,9 +366,9 @@ RetryFill:
             ' Existence is checked in the SQL Server copy PUB.dbo.ALNETO_VENDOR, not in
             ' ALNETO.VENDOR. When the record location is absent there, the change goes to ODBC as
             ' an insert instead of an update.
-            Dim rexp As Boolean = RBSSQL.dbFind("SELECT [RECORD-LOC] FROM PUB.dbo.ALNETO_VENDOR WHERE [RECORD-LOC] = " & Format(C_R("RECORD-LOC"), "+000000000000000000#") & "", ZenvoMex.Profiler.SQLConnection)
+            Dim foundInSql As Boolean = RBSSQL.dbFind("SELECT [RECORD-LOC] FROM PUB.dbo.ALNETO_VENDOR WHERE [RECORD-LOC] = " & Format(C_R("RECORD-LOC"), "+000000000000000000#") & "", ZenvoMex.Profiler.SQLConnection)
 
-            If rexp = False Then
+            If foundInSql = False Then
                 'Create sql command to add to ODBC table since record was deleted from ODBC
 
                 command.CommandText = _
@@ -390,7 +390,7 @@ RetryFill:
                                   C_R("POLICY-EXP-DATE"), C_R("EMAIL"), C_R("WEBSITE"), C_R("FILLER20"), _
                                   Format(C_R("RECORD-LOC"), "+000000000000000000#"))
 
-            ElseIf rexp = changeds Then
+            ElseIf foundInSql = changeds Then
 
                 ' changeds is always True, so this is simply the found case. The UPDATE has 31
                 ' markers, 30 SET values plus the WHERE key, which is why RECORD-LOC is passed
@@ -517,12 +517,12 @@ RetryFill:
         Application.DoEvents()
 
         Dim D_R As DataRow
-        Dim temp As DataTable
+        Dim deletedRows As DataTable
 
-        temp = Me.A6910F01DataSet.Tables("ALNETO_VENDOR").GetChanges(DataRowState.Deleted)
-        temp.RejectChanges()
+        deletedRows = Me.A6910F01DataSet.Tables("ALNETO_VENDOR").GetChanges(DataRowState.Deleted)
+        deletedRows.RejectChanges()
 
-        For Each D_R In temp.Rows
+        For Each D_R In deletedRows.Rows
 
             command.CommandText = _
                    " DELETE FROM ALNETO.VENDOR " & " WHERE RECORD_LOC=?"
@@ -665,16 +665,16 @@ RetryFill:
 
 
     Private Sub txt_factor_no_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_factor_no.TextChanged
-        Dim temp As String = ""
+        Dim factorName As String = ""
         ' The factor name comes from NABASE_NA for type BY and from ALNETO_VENDOR otherwise. The
         ' choice uses whatever txt_AccountType holds at the moment the factor number changes.
         Select Case txt_AccountType.Text.Trim
             Case "BY"
-                temp = GetTableLiteral("select NAME FROM [PUB].dbo.NABASE_NA WHERE [CUST-NO]='" & padQuotes(txt_factor_no.Text.Trim) & "'", ZenvoMex.Profiler.SQLConnectionStringPUB)
+                factorName = GetTableLiteral("select NAME FROM [PUB].dbo.NABASE_NA WHERE [CUST-NO]='" & padQuotes(txt_factor_no.Text.Trim) & "'", ZenvoMex.Profiler.SQLConnectionStringPUB)
             Case Else
-                temp = GetTableLiteral("select NAME FROM [PUB].dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO]='" & padQuotes(txt_factor_no.Text.Trim) & "'", ZenvoMex.Profiler.SQLConnectionStringPUB)
+                factorName = GetTableLiteral("select NAME FROM [PUB].dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO]='" & padQuotes(txt_factor_no.Text.Trim) & "'", ZenvoMex.Profiler.SQLConnectionStringPUB)
         End Select
-        txt_FactorName.Text = temp
+        txt_FactorName.Text = factorName
     End Sub
 
 

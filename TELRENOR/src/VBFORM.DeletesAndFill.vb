@@ -106,13 +106,13 @@ Partial Public Class VBFORM
                 CountryMultiColumnCombo.SetDataBinding(Me.PUBDataSet, "CountriesFlag")
                 GetStatusesTableAdapter.Connection = New SqlConnection(SQLConnectionStringPUB)
                 GetStatusesTableAdapter.Fill(Me.PUBDataSet1.GetStatuses)
-            Catch Sex As SqlException
-                MsgBox(Sex.Message)
-                Select Case Sex.Number
+            Catch sqlEx As SqlException
+                MsgBox(sqlEx.Message)
+                Select Case sqlEx.Number
                     Case 53
                         MsgBox("The SQL Server Settings are incorrect." & vbLf & "Please correct the following settings." & vbLf & "If you need further assistance, please contact your network administrator.", MsgBoxStyle.Critical, "SQL Settings Error")
-                        Dim X As New ZenvoMex.frmSQLSetup
-                        X.ShowDialog()
+                        Dim frmSQL As New ZenvoMex.frmSQLSetup
+                        frmSQL.ShowDialog()
                         Continue Do
                 End Select
             Catch ex As Exception

@@ -89,16 +89,16 @@ Partial Public Class VBFORM
     Private Sub txt_processCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_processCode.TextChanged
         Try
             txt_ProcessLiteral.Text = ""
-            Dim Temp As SqlDataReader
+            Dim reader As SqlDataReader
             ' The table key is "PL" followed by the code, with quotes doubled. If several rows
             ' match, the last LITERAL wins; if none match, the box stays blank after being cleared
             ' above.
-            Temp = SQL.GetDataReader("select LITERAL FROM AMS2_TABLE WHERE [TABLE-KEY]='PL" & txt_processCode.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnection)
-            While Temp.Read
-                txt_ProcessLiteral.Text = Temp.GetString(0)
+            reader = SQL.GetDataReader("select LITERAL FROM AMS2_TABLE WHERE [TABLE-KEY]='PL" & txt_processCode.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnection)
+            While reader.Read
+                txt_ProcessLiteral.Text = reader.GetString(0)
             End While
-            Temp.Close()
-            Temp = Nothing
+            reader.Close()
+            reader = Nothing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Process Code Text Changed error")
         End Try
@@ -107,22 +107,22 @@ Partial Public Class VBFORM
 
     Private Sub txt_factor_no_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_factor_no.TextChanged
         Try
-            Dim Temp As SqlDataReader
-            Temp = Nothing
+            Dim reader As SqlDataReader
+            reader = Nothing
             txt_FactorName.Text = ""
             ' Buyers ("BY") are looked up by CUST-NO in the buyers table, and every other type by
             ' ACCOUNT-NO in the vendor table.
             Select Case txt_AccountType.Text.Trim
                 Case "BY" 'Search Buyers Table
-                    Temp = SQL.GetDataReader("select NAME FROM [PUB].dbo.NABASE_NA WHERE [CUST-NO]='" & txt_factor_no.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnectionStringPUB)
+                    reader = SQL.GetDataReader("select NAME FROM [PUB].dbo.NABASE_NA WHERE [CUST-NO]='" & txt_factor_no.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnectionStringPUB)
                 Case Else
-                    Temp = SQL.GetDataReader("select NAME FROM [PUB].dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO]='" & txt_factor_no.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnectionStringPUB)
+                    reader = SQL.GetDataReader("select NAME FROM [PUB].dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO]='" & txt_factor_no.Text.Trim.Replace("'", "''") & "'", Profiler.SQLConnectionStringPUB)
             End Select
-            While Temp.Read
-                txt_FactorName.Text = Temp.GetString(0)
+            While reader.Read
+                txt_FactorName.Text = reader.GetString(0)
             End While
-            Temp.Close()
-            Temp = Nothing
+            reader.Close()
+            reader = Nothing
 
 
         Catch ex As Exception

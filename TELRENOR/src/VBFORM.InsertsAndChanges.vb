@@ -122,8 +122,8 @@ Partial Public Class VBFORM
                         INSERT_AMS2_TABLE(Command, ROW, "VS")
                 End Select
                 Application.DoEvents()
-            Catch cpt As Exception
-                MsgBox(cpt.Message)
+            Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
             UpdateProgress()
         Next
@@ -135,8 +135,8 @@ Partial Public Class VBFORM
         UiStatusBar1.Panels(1).Text = "Processing Adding HP " & Table_no.Trim & "..."
         Application.DoEvents()
 
-        Dim Table_key As String = MOD_Global.GetAMS2NextRecordLoc
-        AMS2_Rec_Loc = Val(Table_key)
+        Dim Rec_Loc_Str As String = MOD_Global.GetAMS2NextRecordLoc
+        AMS2_Rec_Loc = Val(Rec_Loc_Str)
 
 
         ''''INSERT ONLY NEW VALUES
@@ -153,7 +153,7 @@ Partial Public Class VBFORM
                            " '" + Table_no & _
                             row.Item("ACCOUNT-NO") & "'," & _
                            " '" & padQuotes(row.Item("NAME")) & "'," & _
-                           " '" & Table_key & "'" & _
+                           " '" & Rec_Loc_Str & "'" & _
                            ")"
 
 
@@ -176,7 +176,7 @@ Partial Public Class VBFORM
                            " '" + Table_no.Trim & _
                             row.Item("ACCOUNT-NO") & "'," & _
                            " '" & padQuotes(row.Item("NAME")) & "'," & _
-                           " " & Table_key & _
+                           " " & Rec_Loc_Str & _
                            ")", _
                            SQLConnection)
 
