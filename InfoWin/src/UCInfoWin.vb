@@ -187,12 +187,12 @@ Public Class UCInfoWin
         GexList.ThemedAreas = Janus.Windows.GridEX.ThemedArea.None
         GexList.HeaderFormatStyle.Appearance = Janus.Windows.GridEX.Appearance.Flat
         GexList.FlatBorderColor = System.Drawing.Color.MediumBlue
-        GexList.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(255, Byte), Integer))
+        GexList.RootTable.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 168, 211, 255)
         GexList.RootTable.HeaderFormatStyle.ForeColor = System.Drawing.Color.MediumBlue
         GexList.CardColumnHeaderFormatStyle.BackColor = System.Drawing.Color.AliceBlue
         GexList.SelectedFormatStyle.BackColor = System.Drawing.Color.DodgerBlue
         GexList.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.SlateGray
-        GexList.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(182, Byte), Integer), CType(CType(199, Byte), Integer))
+        GexList.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 177, 182, 199)
         GexList.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.SlateGray
         GexList.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
         GexList.GroupRowFormatStyle.BackColor = System.Drawing.Color.SlateGray
@@ -200,10 +200,10 @@ Public Class UCInfoWin
         GexList.GroupMode = Janus.Windows.GridEX.GroupMode.Collapsible
         ' This replaces the DarkSeaGreen alternating colour set in InitializeComponent, because
         ' Load runs after it.
-        GexList.AlternatingRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(255, Byte), Integer))
+        GexList.AlternatingRowFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 227, 239, 255)
         GexList.AlternatingColors = True
         GexList.ControlStyle.ButtonAppearance = Janus.Windows.GridEX.ButtonAppearance.Skin
-        GexList.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(182, Byte), Integer), CType(CType(199, Byte), Integer))
+        GexList.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(255, 177, 182, 199)
         GexList.ControlStyle.ScrollBarColor = System.Drawing.Color.LightSlateGray
         GexList.ControlStyle.ControlTextColor = System.Drawing.Color.MediumBlue
         GexList.CellSelectionMode = Janus.Windows.GridEX.CellSelectionMode.EntireRow
