@@ -307,8 +307,7 @@ Partial Public Class VBFORM
                 outstring = outstring & Mid(instring, i, 1)
             End If
         Next
-        instring = outstring
-        Return (instring)
+        Return (outstring)
 
     End Function
 

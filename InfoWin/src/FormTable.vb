@@ -620,8 +620,7 @@ Public Class FormTable
                 outstring = outstring + Mid(instring, i, 1)
             End If
         Next i
-        instring = outstring
-        padQuotes = instring
+        padQuotes = outstring
     End Function
 
     Private Function GetXML(ByVal strIdentifier As String) As XmlDocument

@@ -73,8 +73,7 @@ Partial Public Class VBFORM
                 outtext = outtext & Mid(instring, ct, 1)
             End If
         Next
-        instring = outtext
-        Return instring
+        Return outtext
     End Function
     Private Sub BackgroundWorkerODBC_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerODBC.DoWork
         ProcessFinished = False

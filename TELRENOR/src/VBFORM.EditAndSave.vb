@@ -399,7 +399,6 @@ Partial Public Class VBFORM
     Private Sub ConnectOdbc()
         UiStatusBar1.Panels(1).Text = "Connecting to HP..."
         Application.DoEvents()
-        Dim TempString As String
         ' Any other HPODBCType value leaves the connection string as it was and makes no connect
         ' call.
         Select Case Profiler.HPODBCType
@@ -409,7 +408,7 @@ Partial Public Class VBFORM
                 RBSODBC.ConnectionString = "DSN=AMS2000" & Profiler.CurrentCompany.Trim & ";"
                 RBSODBC.ConnectHP()
             Case "Minisoft"
-                TempString = "DRIVER=HP3000 Data Access Driver;2" & _
+                RBSODBC.ConnectionString = "DRIVER=HP3000 Data Access Driver;2" & _
                     "DriverTable=;" & _
                     "Database0=AMS2,TWO,N,4;" & _
                       "Database1=AMSAUX,TWO,N,4;" & _
@@ -425,7 +424,6 @@ Partial Public Class VBFORM
                       "Account=" & Profiler.HPAccount & ";" & _
                       "Account Password=" & Profiler.HPAccountPass
 
-                RBSODBC.ConnectionString = TempString
                 RBSODBC.ConnectHP()
 
         End Select

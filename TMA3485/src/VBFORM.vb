@@ -166,8 +166,7 @@ restart:
                 tempString = tempString & Mid(origString, ctr, 1)
             End If
         Next ctr
-        origString = tempString
-        Return origString
+        Return tempString
 
 
     End Function
