@@ -114,7 +114,7 @@ Partial Public Class UserControlA6170
         If DTSA6170Header.Tables(0).Rows.Count > 0 Then
 
             Me.GridEXA6170.Hierarchical = True
-            Me.GridEXA6170.ThemedAreas = 0
+            Me.GridEXA6170.ThemedAreas = Janus.Windows.GridEX.ThemedArea.None
             Me.GridEXA6170.VisualStyle = Janus.Windows.GridEX.VisualStyle.Office2007
 
             Me.GridEXA6170.RootTable.RowFormatStyle.ForeColor = Color.Black
