@@ -48,7 +48,7 @@ Partial Public Class UCToday
         Me.GridEXTopSlsm.RetrieveStructure()
         GridEXTopSlsm.AutoSizeColumns()
         Me.GridEXTopSlsm.ColumnHeaders = Janus.Windows.GridEX.InheritableBoolean.True
-        Me.GridEXTopSlsm.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(211, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.GridEXTopSlsm.HeaderFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 168, 211, 255)
         Me.GridEXTopSlsm.HeaderFormatStyle.Appearance = Janus.Windows.GridEX.Appearance.Flat
         Me.GridEXTopSlsm.RootTable.HeaderFormatStyle.ForeColor = System.Drawing.Color.MediumBlue
         Me.GridEXTopSlsm.AllowEdit = Janus.Windows.GridEX.InheritableBoolean.False
@@ -397,7 +397,7 @@ Partial Public Class UCToday
             Me.GridEXOrders.CardColumnHeaderFormatStyle.BackColor = System.Drawing.Color.AliceBlue
             Me.GridEXOrders.SelectedFormatStyle.BackColor = System.Drawing.Color.DodgerBlue
             Me.GridEXOrders.GroupByBoxFormatStyle.BackColor = System.Drawing.Color.SlateGray
-            Me.GridEXOrders.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(182, Byte), Integer), CType(CType(199, Byte), Integer))
+            Me.GridEXOrders.GroupByBoxInfoFormatStyle.BackColor = System.Drawing.Color.FromArgb(255, 177, 182, 199)
             Me.GridEXOrders.GroupByBoxInfoFormatStyle.ForeColor = System.Drawing.Color.SlateGray
             Me.GridEXOrders.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
             Me.GridEXOrders.GroupRowFormatStyle.BackColor = System.Drawing.Color.SlateGray
@@ -410,11 +410,11 @@ Partial Public Class UCToday
             Me.GridEXOrders.RootTable.Columns("NAME").FilterEditType = Janus.Windows.GridEX.FilterEditType.DropDownList
             Me.GridEXOrders.ControlStyle.ButtonAppearance = Janus.Windows.GridEX.ButtonAppearance.Flat
 
-            Me.GridEXOrders.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(182, Byte), Integer), CType(CType(199, Byte), Integer))
+            Me.GridEXOrders.ControlStyle.ControlColor = System.Drawing.Color.FromArgb(255, 177, 182, 199)
             Me.GridEXOrders.ControlStyle.ScrollBarColor = System.Drawing.Color.LightSlateGray
             Me.GridEXOrders.ControlStyle.ControlTextColor = System.Drawing.Color.MediumBlue
             Me.GridEXOrders.RowFormatStyle.ForeColor = System.Drawing.Color.Black
-            Me.GridEXOrders.RootTable.Columns("OrderID").CellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(182, Byte), Integer), CType(CType(199, Byte), Integer))
+            Me.GridEXOrders.RootTable.Columns("OrderID").CellStyle.BackColor = System.Drawing.Color.FromArgb(255, 177, 182, 199)
             Me.GridEXOrders.RootTable.Columns("OrderID").CellStyle.FontBold = Janus.Windows.GridEX.TriState.True
             Me.GridEXOrders.RootTable.Columns("PO").EditType = Janus.Windows.GridEX.EditType.TextBox
             Me.GridEXOrders.RootTable.Columns("DEPT").EditType = Janus.Windows.GridEX.EditType.TextBox

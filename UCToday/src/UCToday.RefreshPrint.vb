@@ -205,7 +205,7 @@ Partial Public Class UCToday
     Private Sub FillupLabelInfo()
         Dim Adr() As String
         Dim S1 As String
-        S1 = CType(cmbFromCancelDate.Value, Date).ToLongDateString
+        S1 = cmbFromCancelDate.Value.ToLongDateString
 
         Adr = S1.Split(New [Char]() {" "c})
 
@@ -304,7 +304,7 @@ Partial Public Class UCToday
     Private Sub cmbFromCancelDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFromCancelDate.ValueChanged
         ' Picking any From date snaps To to the end of that month, so the range always covers one
         ' calendar month.
-        cmbToCancelDate.Value = DateSerial(cmbFromCancelDate.Value.Year, CType(cmbFromCancelDate.Value, Date).Month + 1, 0)
+        cmbToCancelDate.Value = DateSerial(cmbFromCancelDate.Value.Year, cmbFromCancelDate.Value.Month + 1, 0)
     End Sub
 
 

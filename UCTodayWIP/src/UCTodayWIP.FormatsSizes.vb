@@ -127,7 +127,7 @@ Partial Public Class UCTodayWIP
         TableSizes = VSDTSTable
         ' Invoke blocks until RebindSizes has run on the grid's thread. The fields are set first
         ' so that call sees the new dataset.
-        Dim isiHndlr As ComponentModel.ISynchronizeInvoke = CType(GridEXOrders, ComponentModel.ISynchronizeInvoke)
+        Dim isiHndlr As ComponentModel.ISynchronizeInvoke = GridEXOrders
         If isiHndlr.InvokeRequired Then
             Dim syncDelegate As New MethodInvoker(AddressOf RebindSizes)
             isiHndlr.Invoke(syncDelegate, Nothing)
