@@ -81,7 +81,7 @@ Public Class TaskGrid
         ' Skipped on an empty grid, where the DateDue column may not exist.
         If GridEXTask.RecordCount > 0 Then
 
-            GridEXTask.FindAll(GridEXTask.RootTable.Columns("DateDue"), CType(4, ConditionOperator), DueDate)
+            GridEXTask.FindAll(GridEXTask.RootTable.Columns("DateDue"), ConditionOperator.GreaterThanOrEqualTo, DueDate)
         End If
     End Sub
 
@@ -217,7 +217,7 @@ Public Class TaskGrid
         GridEXTask.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
         GridEXTask.GroupRowFormatStyle.BackColor = Color.SlateGray
         GridEXTask.GroupRowFormatStyle.ForeColor = Color.Yellow
-        GridEXTask.GroupMode = CType(2, Janus.Windows.GridEX.GroupMode)
+        GridEXTask.GroupMode = Janus.Windows.GridEX.GroupMode.Collapsed
         GridEXTask.AlternatingRowFormatStyle.BackColor = Color.AliceBlue
         GridEXTask.AlternatingColors = True
         ' An empty result leaves the columns unformatted and hides the grid.
@@ -253,7 +253,7 @@ Public Class TaskGrid
             GridEXTask.RootTable.Columns("Task").HeaderImageIndex = 2
             GridEXTask.ColumnAutoResize = True
         End If
-        GridEXTask.CellSelectionMode = CType(0, CellSelectionMode)
+        GridEXTask.CellSelectionMode = CellSelectionMode.None
         If DTSTasks.Tables(0).Rows.Count > 0 Then
             GridEXTask.AutoSizeColumns()
             GridEXTask.Visible = True
@@ -325,7 +325,7 @@ Public Class TaskGrid
         GridEXTask.GroupByBoxInfoFormatStyle.FontBold = Janus.Windows.GridEX.TriState.True
         GridEXTask.GroupRowFormatStyle.BackColor = Color.SlateGray
         GridEXTask.GroupRowFormatStyle.ForeColor = Color.Yellow
-        GridEXTask.GroupMode = CType(2, Janus.Windows.GridEX.GroupMode)
+        GridEXTask.GroupMode = Janus.Windows.GridEX.GroupMode.Collapsed
         GridEXTask.AlternatingRowFormatStyle.BackColor = Color.AliceBlue
         GridEXTask.AlternatingColors = True
         If DTSTasks.Tables(0).Rows.Count > 0 Then
@@ -362,7 +362,7 @@ Public Class TaskGrid
             GridEXTask.RootTable.Columns("Task").HeaderImageIndex = 2
             GridEXTask.ColumnAutoResize = True
         End If
-        GridEXTask.CellSelectionMode = CType(0, CellSelectionMode)
+        GridEXTask.CellSelectionMode = CellSelectionMode.None
 
         If DTSTasks.Tables(0).Rows.Count > 0 Then
             GridEXTask.AutoSizeColumns()
@@ -473,7 +473,7 @@ Public Class TaskGrid
 
         ' Within this area a negative row position means no data row was hit, so a double-click
         ' there opens a new task.
-        If area = CType(9, Janus.Windows.GridEX.GridArea) Then
+        If area = Janus.Windows.GridEX.GridArea.Cell Then
             If row < 0 Then
                 AddTask()
             Else
@@ -495,7 +495,7 @@ Public Class TaskGrid
         Dim area As Janus.Windows.GridEX.GridArea
         area = GridEXTask.HitTest() 'set GridArea 
 
-        If area = CType(9, Janus.Windows.GridEX.GridArea) Then
+        If area = Janus.Windows.GridEX.GridArea.Cell Then
             If row >= 0 Then
                 txtTaskDescription.Text = CStr(GridEXTask.GetValue(5))
                 lbl_AssignedTo.Text = CStr(GridEXTask.GetValue("AssignedToText"))

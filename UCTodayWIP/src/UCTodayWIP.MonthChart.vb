@@ -83,9 +83,10 @@ Partial Public Class UCTodayWIP
     End Sub
 
     Private Sub GridEXStatus_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXStatus.DoubleClick
-        ' The expression reads as (HitTest = 9) = False, so the handler continues only when
-        ' HitTest equals 9. HitTest is late bound on sender, which requires Option Strict Off.
-        If sender.HitTest = 9 = False Then
+        ' The expression reads as (HitTest = GridArea.Cell) = False, so the handler continues only
+        ' when HitTest is GridArea.Cell. HitTest is late bound on sender, which requires Option
+        ' Strict Off.
+        If sender.HitTest = GridArea.Cell = False Then
             Exit Sub
         End If
         UiTabControl.SelectedTab = UiTabPageDay
@@ -130,8 +131,8 @@ Partial Public Class UCTodayWIP
     End Sub
 
     Private Sub GridEXCustomers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXCustomers.DoubleClick
-        ' Same check as the status grid: only a HitTest of 9 goes on to filter the orders.
-        If sender.HitTest = 9 = False Then
+        ' Same check as the status grid: only a GridArea.Cell hit goes on to filter the orders.
+        If sender.HitTest = GridArea.Cell = False Then
             Exit Sub
         End If
         Dim AfcOrders As GridEXFilterCondition
