@@ -67,8 +67,6 @@ Partial Public Class UCTodayWIP
 		DTSTopSlsm = slsmDTSGrid
 		TableTopSlsm = slsmDTSTable
 		' '****** Rebind Grid
-		Dim h As ISynchronizeInvoke
-		h = GridEXTopSlsm
 		RebindContractor()
 		ShowTopContractor()
 
