@@ -78,17 +78,17 @@ Public Class AddTaskForm
         TimeDue = cbDueDate.Value & " " & cbDueTime.Text
         Dim TimeRemind As Date = cbRemindDate.Value & " " & cbRemindTime.Text
 
-        Dim x As Integer
-        ' X for Reminder Status represented to SQL as a bit where 0 is off and 1 On  , we switch the boolean propertis to the integer state(bit)
+        Dim Remind As Integer
+        ' Remind for Reminder Status represented to SQL as a bit where 0 is off and 1 On  , we switch the boolean propertis to the integer state(bit)
         If ckReminder.Checked = False Then
-            x = 0
+            Remind = 0
         Else
-            x = 1
+            Remind = 1
         End If
 
         User_ID = Profiler.UserID
 
-        Mydb.DBupdate("EXEC InsertTask  " & CStr(Project_ID) & "," & " " & CStr(User_ID) & "," & " " & cbAssignedTo.Value & "," & "'" & txtSummary.Text.Replace("'", "''") & "'," & "'" & txtDescription.Text.Replace("'", "''") & "'," & " " & cbPriority.Value & "," & " " & cbStatus.Value & "," & " " & TrackBar1.Value & "," & " '" & TimeDue & "'," & " " & x & "," & " '" & TimeRemind & "' ", Profiler.SQLConnectionStringPUB)
+        Mydb.DBupdate("EXEC InsertTask  " & CStr(Project_ID) & "," & " " & CStr(User_ID) & "," & " " & cbAssignedTo.Value & "," & "'" & txtSummary.Text.Replace("'", "''") & "'," & "'" & txtDescription.Text.Replace("'", "''") & "'," & " " & cbPriority.Value & "," & " " & cbStatus.Value & "," & " " & TrackBar1.Value & "," & " '" & TimeDue & "'," & " " & Remind & "," & " '" & TimeRemind & "' ", Profiler.SQLConnectionStringPUB)
 
         RaiseEvent TaskAdded()
 

@@ -119,7 +119,7 @@ Public Class EditTaskForm
 
         Loop
     End Sub
-    Private Sub AddTask()
+    Private Sub UpdateTask()
         ' Joins the date picker's value with the time box's text and parses the result under the
         ' current culture.
         Dim datedue As DateTime = cbDueDate.Value & " " & cbDueTime.Text
@@ -191,7 +191,7 @@ Public Class EditTaskForm
     ''' The three lists must be filled before GetTask, because GetTask sets SelectedIndex on them
     ''' and that needs their rows.
     ''' </summary>
-    Private Sub AddTaskForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EditTaskForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetStatusesTableAdapter.Connection = New SqlConnection(ZenvoMex.Profiler.SQLConnectionStringPUB)
         GetStatusesTableAdapter.Fill(Me.PUBDataSet.GetStatuses)
         GetPrioritiesTableAdapter.Connection = New SqlConnection(ZenvoMex.Profiler.SQLConnectionStringPUB)
@@ -203,7 +203,7 @@ Public Class EditTaskForm
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        AddTask()
+        UpdateTask()
     End Sub
 
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll

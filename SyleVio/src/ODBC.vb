@@ -314,9 +314,9 @@ Public Class ODBC
         'Function to form the Add SQL statement to add a record to the SQL database
         Dim temp As Integer
         Dim Fieldindex As Integer
-        Dim TempString As String
+        Dim ColumnType As String
         Fieldindex = 1
-        Dim TempSTR As String = ""
+        Dim FieldText As String = ""
         AddSQL = ""
         Fieldindex = 1
 
@@ -330,14 +330,14 @@ Public Class ODBC
         AddSQL = AddSQL & "[" & addDatatable.Columns(temp).ColumnName & "]) VALUES ("
 
         For temp = 0 To addDatatable.Columns.Count - 1
-            TempString = addDatatable.Columns(temp).DataType.Name
-            Select Case TempString
+            ColumnType = addDatatable.Columns(temp).DataType.Name
+            Select Case ColumnType
                 Case "String"
-                    TempSTR = Mid(HPData, Fieldindex, addDatatable.Columns(temp).MaxLength)
-                    If TempSTR.IndexOf(CChar("""")) >= 0 Then
-                        AddSQL = AddSQL & "'" & TempSTR.Replace("'", "''") & "' "
+                    FieldText = Mid(HPData, Fieldindex, addDatatable.Columns(temp).MaxLength)
+                    If FieldText.IndexOf(CChar("""")) >= 0 Then
+                        AddSQL = AddSQL & "'" & FieldText.Replace("'", "''") & "' "
                     Else
-                        AddSQL = AddSQL & Chr(34) & TempSTR & Chr(34) & " "
+                        AddSQL = AddSQL & Chr(34) & FieldText & Chr(34) & " "
                     End If
                     Fieldindex = Fieldindex + addDatatable.Columns(temp).MaxLength
 
@@ -367,9 +367,9 @@ Public Class ODBC
         'Function to form the column assignments of the Update SQL statement
         Dim temp As Integer
         Dim Fieldindex As Integer
-        Dim TempString As String
+        Dim ColumnType As String
         Fieldindex = 1
-        Dim TempSTR As String = ""
+        Dim FieldText As String = ""
         UpdateSQL = ""
         Fieldindex = 1
 
@@ -377,14 +377,14 @@ Public Class ODBC
         For temp = 0 To UPDatatable.Columns.Count - 1
             UpdateSQL = UpdateSQL & "[" & UPDatatable.Columns(temp).ColumnName & "]="
 
-            TempString = UPDatatable.Columns(temp).DataType.Name
-            Select Case TempString
+            ColumnType = UPDatatable.Columns(temp).DataType.Name
+            Select Case ColumnType
                 Case "String"
-                    TempSTR = Mid(HPData, Fieldindex, UPDatatable.Columns(temp).MaxLength)
-                    If TempSTR.IndexOf(CChar("""")) >= 0 Then
-                        UpdateSQL = UpdateSQL & "'" & TempSTR.Replace("'", "''") & "' "
+                    FieldText = Mid(HPData, Fieldindex, UPDatatable.Columns(temp).MaxLength)
+                    If FieldText.IndexOf(CChar("""")) >= 0 Then
+                        UpdateSQL = UpdateSQL & "'" & FieldText.Replace("'", "''") & "' "
                     Else
-                        UpdateSQL = UpdateSQL & Chr(34) & TempSTR & Chr(34) & " "
+                        UpdateSQL = UpdateSQL & Chr(34) & FieldText & Chr(34) & " "
                     End If
                     Fieldindex = Fieldindex + UPDatatable.Columns(temp).MaxLength
 

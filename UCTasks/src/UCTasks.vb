@@ -132,9 +132,9 @@ Public Class UCTasks
         TargetInvoke = GridEXStatus
 
         If TargetInvoke.InvokeRequired Then
-            Dim ShowString As New MethodInvoker(AddressOf RebindMonthChartGrid)
+            Dim RebindInvoker As New MethodInvoker(AddressOf RebindMonthChartGrid)
             ' Invoke is synchronous, so the grid is fully bound before the chart rebind starts.
-            TargetInvoke.Invoke(ShowString, Nothing)
+            TargetInvoke.Invoke(RebindInvoker, Nothing)
         Else
             RebindMonthChartGrid()
         End If
@@ -142,8 +142,8 @@ Public Class UCTasks
         ' puts the chart rebind on the UI thread.
         TargetInvoke = GridEXStatus
         If TargetInvoke.InvokeRequired Then
-            Dim ShowString As New MethodInvoker(AddressOf RebindMonthchartChart)
-            TargetInvoke.Invoke(ShowString, Nothing)
+            Dim RebindInvoker As New MethodInvoker(AddressOf RebindMonthchartChart)
+            TargetInvoke.Invoke(RebindInvoker, Nothing)
         Else
 
             RebindMonthchartChart()
@@ -309,8 +309,8 @@ Public Class UCTasks
         TargetInvoke = Schedule1
 
         If TargetInvoke.InvokeRequired Then
-            Dim ShowString As New MethodInvoker(AddressOf RebindDayCalendar)
-            TargetInvoke.Invoke(ShowString, Nothing)
+            Dim RebindInvoker As New MethodInvoker(AddressOf RebindDayCalendar)
+            TargetInvoke.Invoke(RebindInvoker, Nothing)
 
         Else
 

@@ -15,9 +15,9 @@ Partial Public Class UCTodayWIP
 
 		' Logging in as sa maps to the dbo schema, so the schema that qualifies the view name is
 		' dbo rather than the login name.
-		Dim SQLHostName As String = SQLUserName
-		If SQLHostName = "sa" Then
-			SQLHostName = "dbo"
+		Dim SchemaName As String = SQLUserName
+		If SchemaName = "sa" Then
+			SchemaName = "dbo"
 		End If
 
 		' The group stays disabled and collapsed until the query result arrives; ShowTopContractor
@@ -42,7 +42,7 @@ Partial Public Class UCTodayWIP
 			Sqlcmd = "USE " & CurrentCatalog & " BEGIN SET ROWCOUNT 10 SELECT  NAME," & _
 						" ([OPEN] + FIRSTS) - (DAMAGES + SECONDS + LOST + INCOMPLETE) AS TOTAL, [OPEN]," & _
 						" [FIRSTS], [DAMAGES], [SECONDS], [LOST], [INCOMPLETE], [CONTR-NO] " & _
-						" FROM [" + Replace(SQLHostName.Trim, "]", "]]") + "].[TOP CONTRACTOR UNITS] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & _
+						" FROM [" + Replace(SchemaName.Trim, "]", "]]") + "].[TOP CONTRACTOR UNITS] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & _
 						" ORDER BY " & _
 						" ([OPEN] + FIRSTS) - (DAMAGES + SECONDS + LOST + INCOMPLETE) DESC" & _
 						" END"
@@ -51,7 +51,7 @@ Partial Public Class UCTodayWIP
 			Sqlcmd = "USE " & CurrentCatalog & " BEGIN SET ROWCOUNT 10 SELECT  NAME," & _
 						" ([OPEN] + FIRSTS) - (DAMAGES + SECONDS + LOST + INCOMPLETE) AS TOTAL, [OPEN]," & _
 						" [FIRSTS], [DAMAGES], [SECONDS], [LOST], [INCOMPLETE], [CONTR-NO] " & _
-						" FROM [" + Replace(SQLHostName.Trim, "]", "]]") + "].[TOP CONTRACTOR COSTS] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & _
+						" FROM [" + Replace(SchemaName.Trim, "]", "]]") + "].[TOP CONTRACTOR COSTS] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & _
 						" ORDER BY " & _
 						" ([OPEN] + FIRSTS) - (DAMAGES + SECONDS + LOST + INCOMPLETE) DESC" & _
 						" END"
@@ -194,13 +194,13 @@ Partial Public Class UCTodayWIP
 		' The filter applies only when Status sorts after a single space, so an empty or all-blank
 		' Status loads every status.
 		If Status > " " Then
-			Dim Cancel As String
+			Dim DeliveredStatus As String
 			' In the delivered view, first-quality rows carry a blank status, so "1ST" is matched
 			' there as a blank. FillupContractors maps the same blank back to '1ST'.
 			If Status = "1ST" Then
-				Cancel = " "
+				DeliveredStatus = " "
 			Else
-				Cancel = Status
+				DeliveredStatus = Status
 			End If
 			' Each SELECT returns the sum in column 0 and the CANCEL date in column 1.
 			' RebindDayCalendar and RebindDayGridexYear read the rows by those positions.
@@ -209,7 +209,7 @@ Partial Public Class UCTodayWIP
 							" GROUP BY CANCEL" & _
 							" UNION" & _
 							" SELECT SUM(" & MonthChartSELECTION & ")," & _
-							"CANCEL FROM [TODAY DAY WIP DELIVERED] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & " AND [STATUS]='" + Replace(Cancel, "'", "''") + "'" & _
+							"CANCEL FROM [TODAY DAY WIP DELIVERED] WHERE YEARMONTH=" & Val(mcmbYear.Text & mcmbMonth.Text) & " AND [STATUS]='" + Replace(DeliveredStatus, "'", "''") + "'" & _
 							" GROUP BY CANCEL" & _
 							" END"
 		Else
