@@ -111,8 +111,8 @@ Namespace DALRERELDataTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=dbserver.example;Initial Catalog=HS61;Integrated Security=True;User ID=sa;Connect "& _ 
-                "Timeout=0;Encrypt=False;Packet Size=4096;Workstation ID=workstation.example"
+            Me._connection.ConnectionString = "Data Source=dbserver.example;Initial Catalog=HS61;Integrated Security=True;User ID=sa;"& _ 
+                "Encrypt=False;Packet Size=4096;Workstation ID=workstation.example"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
