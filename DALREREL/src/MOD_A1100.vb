@@ -24,9 +24,10 @@ AGAIN:
       If ViewName = "" Or ViewName = "Default" Then
 
 
-         Dim gpm As New UCGridProducts
-         ' The default view copies the first layout from a new UCGridProducts grid.
-         GridMain.LoadLayout(gpm.GridEX1.Layouts(0))
+         Using gpm As New UCGridProducts
+            ' The default view copies the first layout from a new UCGridProducts grid.
+            GridMain.LoadLayout(gpm.GridEX1.Layouts(0))
+         End Using
 
       Else
          Dim ok As Boolean = LoadGridLayout("A1100", ViewName, GridMain)
