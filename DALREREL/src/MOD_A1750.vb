@@ -65,6 +65,7 @@ Retry:
         ProgressbarFrom.ProgressMax = UPCGrid.RowCount
         ProgressbarFrom.Title = "Saving UPC Records to " & SaveFiledialog.FileName
         ProgressbarFrom.Show()
+        Try
         Dim SQLconnection As New SQL
         ' Option 2217 only switches the description source: off uses LONG-DESCR, on uses
         ' ITEM-DESCR. The rest of each record is the same.
@@ -123,8 +124,10 @@ Retry:
                         Next
                 End Select
         End Select
-        ProgressbarFrom.Close()
-        FileClose(1)
+        Finally
+            ProgressbarFrom.Close()
+            FileClose(1)
+        End Try
     End Sub
     ''' <summary>
     ''' Returns two CSV fields, code and description, joined by a comma.
