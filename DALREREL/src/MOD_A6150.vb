@@ -34,9 +34,10 @@ A6150_GridexView_Loop:
         LayoutName = My.Settings.A6150LastView.Trim
 
         If LayoutName = "" Or LayoutName = "Default" Then
-            Dim gridfabC As New UCGridFabric
-            ' UCGridFabric's GridEX1 must hold at least one layout, because index 0 is read.
-            GridMain.LoadLayout(gridfabC.GridEX1.Layouts(0))
+            Using gridfabC As New UCGridFabric
+                ' UCGridFabric's GridEX1 must hold at least one layout, because index 0 is read.
+                GridMain.LoadLayout(gridfabC.GridEX1.Layouts(0))
+            End Using
         Else
             If [Global].LoadGridLayout("A6150", LayoutName, GridMain) = False Then GoTo A6150_GridexView_Loop
         End If
