@@ -187,7 +187,7 @@ Namespace StyleInfoDataSetTableAdapters
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection
             Me._connection.ConnectionString = "Data Source=sqlserver.example;Initial Catalog=HS61;Integrated Security=True;User ID=sa;Conne"& _ 
-                "ct Timeout=0;Encrypt=False;Packet Size=4096;Workstation ID=workstation.example"
+                "ct Timeout=15;Encrypt=False;Packet Size=4096;Workstation ID=workstation.example"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
