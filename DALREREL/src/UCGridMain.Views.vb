@@ -208,8 +208,11 @@ Partial Public Class UCGridMain
                     ' FileMode.Create overwrites a file that already exists at the chosen path.
                     Dim stream As New System.IO.FileStream( _
                             SaveFileDialog1.FileName, System.IO.FileMode.Create)
-                    GridEXExporter1.Export(stream)
-                    stream.Close()
+                    Try
+                        GridEXExporter1.Export(stream)
+                    Finally
+                        stream.Close()
+                    End Try
                 End If
             Case Is > ""
                 ' Both the key and the category name are trimmed before the host sees them. The
