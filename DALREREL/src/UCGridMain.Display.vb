@@ -158,8 +158,11 @@ Partial Public Class UCGridMain
     ''' </summary>
     Private Sub LoadGridLayout(ByVal layoutfile As String, ByVal GrTmp As Janus.Windows.GridEX.GridEX)
         Dim fs As New FileStream(layoutfile, FileMode.Open)
-        GrTmp.LoadLayoutFile(fs)
-        fs.Close()
+        Try
+            GrTmp.LoadLayoutFile(fs)
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
 
@@ -168,8 +171,11 @@ Partial Public Class UCGridMain
     ''' </summary>
     Private Sub SaveGridLayout(ByVal layoutfile As String, ByVal GrTmp As Janus.Windows.GridEX.GridEX)
         Dim fs As New FileStream(layoutfile, FileMode.Create)
-        GrTmp.SaveLayoutFile(fs)
-        fs.Close()
+        Try
+            GrTmp.SaveLayoutFile(fs)
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
 
