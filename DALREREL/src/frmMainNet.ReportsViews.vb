@@ -371,7 +371,6 @@ Partial Public Class frmMainNet
 #Region "Multi Company "
     Sub ChangeHouseClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        MsgBox("i'm here")
         ' Only the clicked item is checked here; the other items keep their state.
         sender.checked = True
         ' The menu index is zero-based and the company index one-based, so item 0 selects company
@@ -418,7 +417,9 @@ Partial Public Class frmMainNet
         ' existing file.
         Xml = GetXML("DALREREL" & "." & ProgramName.Trim & ".xml") ' <- my resource: embed an XMLFile and set its build action to Embedded
 
-        Xml.Save(Application.StartupPath & "\" & ProgramName.Trim & ".xml")
+        If Xml.DocumentElement IsNot Nothing Then
+            Xml.Save(Application.StartupPath & "\" & ProgramName.Trim & ".xml")
+        End If
 
     End Sub
 
