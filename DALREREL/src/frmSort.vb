@@ -184,5 +184,6 @@ Friend Class frmSort
         Dim fillBrush As LinearGradientBrush = New LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(197, 221, 250), Color.FromArgb(128, 167, 225), LinearGradientMode.ForwardDiagonal)
 
         formGraphics.FillRectangle(fillBrush, Me.DisplayRectangle)
+        fillBrush.Dispose()
     End Sub
 End Class
