@@ -160,6 +160,7 @@ Public Class frmSummaryNet
         Dim b As System.Drawing.Drawing2D.LinearGradientBrush
         b = New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(197, 221, 250), Color.FromArgb(128, 167, 225), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
         g.FillRectangle(b, Me.DisplayRectangle)
+        b.Dispose()
 
     End Sub
 
