@@ -104,7 +104,7 @@ Partial Public Class ReflectionUserControl
         ' Uses HPProgramName, with the same 7-character minimum as PrgName.
         Dim PrgID As String = HPProgramName.Substring(2, 5)
         If PrgID = "A6500" Then
-            ' Only this branch trims. The branches below compare the text as keyed.
+            ' This branch and the B0000 branch trim. The other branches below compare the text as keyed.
             If txtKeyItem1.Text.Trim > "" Then
                 HPMainFieldValue = txtKeyItem1.Text
             Else
@@ -147,7 +147,7 @@ Partial Public Class ReflectionUserControl
                 Exit Sub
             End If
         ElseIf PrgID = "B0000" Then
-            If txtKeyItem1.Text > "" Then
+            If txtKeyItem1.Text.Trim > "" Then
                 HPMainFieldValue = txtKeyItem1.Text
             Else
                 MsgBox("Please key in a Picking Ticket number and Click on View to your right.")
