@@ -223,6 +223,10 @@ Partial Public Class ReflectionUserControl
     ''' This sets up the terminal look and the event rules once, when the control loads.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf BackgroundWorker1_DoWork), sender, e)
+            Return
+        End If
 
         With AxR1winCtrl1.GetActiveSession
             'Set the status bar 
@@ -291,7 +295,7 @@ Partial Public Class ReflectionUserControl
     End Sub
 
     ''' <summary>
-    ''' Timer1 animates the bar until LogIntoHP3000 reaches its end or event 4 or 9 stops it.
+    ''' Timer1 animates the bar until LogIntoHP3000 returns or event 4 or 9 stops it.
     ''' </summary>
     Public Sub ReflectionRunProgram()
 
@@ -347,8 +351,11 @@ Partial Public Class ReflectionUserControl
                     MsgBox("The HP3000 IP Address setup in your Profile is unaccessable or incorrect.", 16, _
                             "HP3000 Connection Problem")
                     MsgBox(ex.Message)
-                    ' If the connection fails, this returns before the end of the method, so the
-                    ' settings and the timer reset at the bottom are skipped.
+                    ' If the connection fails, this returns before the end of the method, so data
+                    ' processing and the timer are reset here first.
+                    .ProcessDataComm = True
+                    UiProgressBar1.Value = 0
+                    Timer1.Enabled = False
                     Exit Sub
                 End Try
 
@@ -363,6 +370,9 @@ Partial Public Class ReflectionUserControl
                     .Transmit(CR)
                 Else
                     MsgBox("An HP3000 user must be setup in the Profile.", 48)
+                    .ProcessDataComm = True
+                    UiProgressBar1.Value = 0
+                    Timer1.Enabled = False
                     Exit Sub
                 End If
                 System.Windows.Forms.Application.DoEvents()
