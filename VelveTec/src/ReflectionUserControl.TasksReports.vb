@@ -196,6 +196,7 @@ Partial Public Class ReflectionUserControl
         If TaskValue.Trim > "" Then
             TaskGrid1.ProjectName = TaskValue
             ' The tab is shown again only once the grid raises TasksRetrieved.
+            RemoveHandler TaskGrid1.TasksRetrieved, AddressOf EnableTaskTab
             AddHandler TaskGrid1.TasksRetrieved, AddressOf EnableTaskTab
             TaskGrid1.GetTasks()
         Else
@@ -416,7 +417,7 @@ Partial Public Class ReflectionUserControl
         End Select
 
 
-        Application.DoEvents()
+        If Not Me.InvokeRequired Then Application.DoEvents()
         'build report to retrieve data
         crConnectionInfo = New ConnectionInfo
         With crConnectionInfo
@@ -449,9 +450,7 @@ Partial Public Class ReflectionUserControl
 
             reportDocument1.Database.Tables.Item(i).Location = reportDocument1.Database.Tables.Item(i).Name
         Next i
-        ' The viewer gets the same log-on list, so it can connect when it refreshes the report.
-        CrystalReportViewer1.LogOnInfo = crTableLogOnInfos
-        Application.DoEvents()
+        If Not Me.InvokeRequired Then Application.DoEvents()
 
     End Sub
     ''' <summary>
@@ -459,9 +458,15 @@ Partial Public Class ReflectionUserControl
     ''' when DoWork threw, so the button and the progress bar are always reset.
     ''' </summary>
     Protected Sub ReportDone()
+        ' The viewer gets the same log-on list, so it can connect when it refreshes the report.
+        If crTableLogOnInfos IsNot Nothing Then CrystalReportViewer1.LogOnInfo = crTableLogOnInfos
         CrystalReportViewer1.ReportSource = reportDocument1
-        ' SELECTION is applied to every report, not only the one it was built for.
-        CrystalReportViewer1.SelectionFormula = SELECTION
+        ' SELECTION is applied only to the report it was built for.
+        If ReportName = "FabricReciever" Then
+            CrystalReportViewer1.SelectionFormula = SELECTION
+        Else
+            CrystalReportViewer1.SelectionFormula = ""
+        End If
         CrystalReportViewer1.DisplayGroupTree = False
         Timer1.Enabled = False
         UiProgressBar1.Visible = False
@@ -474,6 +479,9 @@ Partial Public Class ReflectionUserControl
     End Sub
 
     Private Sub BackgroundWorkerRPT_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerRPT.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("The report could not be loaded: " & e.Error.Message)
+        End If
         ReportDone()
     End Sub
 End Class
