@@ -3,6 +3,7 @@ Public Class LoginFormDALREREL
 
     Private ChangeToLoginUser As Boolean
     Private IsAdministrator As Boolean
+    Private LoginMessageShown As Boolean
 
     Public Event LoginCancelled()
 
@@ -17,6 +18,7 @@ Public Class LoginFormDALREREL
         Dim foundPassword As Boolean
 
         Do
+            LoginMessageShown = False
             Dim myDBConnection As New System.Data.SqlClient.SqlConnection(SQLConnectionStringPUB)
             Dim mySelectCommand As New System.Data.SqlClient.SqlCommand("GetUser", myDBConnection)
             mySelectCommand.CommandType = CommandType.StoredProcedure
@@ -36,6 +38,7 @@ Public Class LoginFormDALREREL
                     UsernameTextBox.SelectionStart = 0
                     UsernameTextBox.SelectionLength = UsernameTextBox.Text.Length
                     MsgBox("Invalid User Name or User does not exist.", MsgBoxStyle.Critical, "Invalid User")
+                    LoginMessageShown = True
                     Return False
                 End If
 
@@ -143,7 +146,12 @@ Public Class LoginFormDALREREL
         Dim mySelectCommand As New System.Data.SqlClient.SqlCommand("EXEC GetCompany @Account", myDBConnection)
         mySelectCommand.Parameters.AddWithValue("@Account", Account)
         myDBConnection.Open()
-        myDataReader = mySelectCommand.ExecuteReader(CommandBehavior.CloseConnection)
+        Try
+            myDataReader = mySelectCommand.ExecuteReader(CommandBehavior.CloseConnection)
+        Catch
+            myDBConnection.Close()
+            Throw
+        End Try
 
         Try
             myDataReader.Read()
@@ -268,7 +276,7 @@ Public Class LoginFormDALREREL
         ''
         If VerifyPassword(UsernameTextBox.Text, PasswordTextBox.Text) Then
             Me.Close()
-        Else
+        ElseIf Not LoginMessageShown Then
             '' Password was invalid, so let the user know and prompt them to try again.
             '' Select all the text they typed on the password box so it can be replaced with new typed data.
             '' 
@@ -292,7 +300,7 @@ Public Class LoginFormDALREREL
                 ''
                 If VerifyPassword(UsernameTextBox.Text, PasswordTextBox.Text) Then
                     Me.Close()
-                Else
+                ElseIf Not LoginMessageShown Then
                     '' Password was invalid, so let the user know and prompt them to try again.
                     '' Select all the text they typed on the password box so it can be replaced with new typed data.
                     '' 
