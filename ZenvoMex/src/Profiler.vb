@@ -12,7 +12,7 @@ Public Class Profiler
     ''' This is the ODBC installer entry point. A Declare without a charset marshals these strings
     ''' as ANSI.
     ''' </summary>
-    Public Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Integer, ByVal lpszDriver As String, ByVal lpszAttributes As String) As Long
+    Public Declare Function SQLConfigDataSource Lib "ODBCCP32.DLL" (ByVal hwndParent As Integer, ByVal fRequest As Integer, ByVal lpszDriver As String, ByVal lpszAttributes As String) As Integer
     Public Const ODBC_REMOVE_DSN = 3   '  /* Remove data source            */
     Public Const vbAPINull& = 0 'null pointer
 
