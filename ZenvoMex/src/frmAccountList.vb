@@ -36,10 +36,12 @@ Public Class frmAccountList
             Case Is = "CommandDefault"
                 ChangeAccount()
             Case "CommandRefresh"
-                Me.GetcompaniesDTS.Clear()
-                ' RunWorkerAsync throws if the worker is still busy, so a refresh must not start
-                ' while a load is running.
-                Me.BackgroundWorkerGetCompanyList.RunWorkerAsync()
+                If Not Me.BackgroundWorkerGetCompanyList.IsBusy Then
+                    Me.GetcompaniesDTS.Clear()
+                    ' RunWorkerAsync throws if the worker is still busy, so a refresh must not start
+                    ' while a load is running.
+                    Me.BackgroundWorkerGetCompanyList.RunWorkerAsync()
+                End If
         End Select
     End Sub
 
@@ -94,6 +96,8 @@ Public Class frmAccountList
         ' ProfileChanged from the setup form is passed on to callers as AccountChanged.
         AddHandler AccountSetupForm.ProfileChanged, AddressOf AcctCHanged
         AccountSetupForm.ShowDialog(Me)
+        RemoveHandler AccountSetupForm.ProfileChanged, AddressOf AcctCHanged
+        AccountSetupForm.Dispose()
         Me.BackgroundWorkerGetCompanyList.RunWorkerAsync()
     End Sub
     '############################################################
