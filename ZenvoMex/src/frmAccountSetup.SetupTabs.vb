@@ -23,6 +23,7 @@ Partial Public Class frmAccountSetup
         FillUpEDITab()
         ' RunWorkerAsync throws if the worker is still busy, and the worker adds the "Options"
         ' table, so AcountSetup must be called only once per form.
+        Me.CommandGetOptions1.Enabled = Janus.Windows.UI.InheritableBoolean.False
         BackgroundWorkerOptions.RunWorkerAsync()
     End Sub
     '************************************************
@@ -456,7 +457,6 @@ Partial Public Class frmAccountSetup
     ''' table has been filled here.
     ''' </summary>
     Private Sub BackgroundWorkerOptions_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerOptions.DoWork
-        Me.CommandGetOptions1.Enabled = Janus.Windows.UI.InheritableBoolean.False
         ' The table must exist before GetOptions fills it. Tables.Add throws if "Options" is
         ' already in the dataset, so this worker can run only once per form instance.
         CreateUserOptionsDataset()
@@ -464,6 +464,10 @@ Partial Public Class frmAccountSetup
     End Sub
 
     Private Sub BackgroundWorkerOptions_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerOptions.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "GetOptions Exception")
+            Exit Sub
+        End If
         Me.GridEXOptions.SetDataBinding(UserOptionsDTS, "Options")
         ' RetrieveStructure builds grid columns from the table, including the company columns
         ' added at run time. The groups below refer to those columns, so they must come after it.
@@ -505,6 +509,7 @@ Partial Public Class frmAccountSetup
         Dim OptionsDataReader As SqlDataReader
         Dim OptionRow As DataRow
         OptionsDataReader = SyleVio.SQL.GetDataReader("GetUserOptions 1,'Default'", SQLConnectionStringPUB)
+        Try
         While OptionsDataReader.Read()
             OptionRow = UserOptionsDTS.Tables("Options").NewRow()
             ' The UserID column is Int16, so any ID passed in must fit in 32767.
@@ -515,6 +520,7 @@ Partial Public Class frmAccountSetup
             OptionRow("Option") = OptionsDataReader.GetString(2)
             OptionRow("Description") = OptionsDataReader.GetString(5)
             TempDataReader = SyleVio.SQL.GetDataReader("GetCompanies", SQLConnectionStringPUB)
+            Try
             While TempDataReader.Read()
                 ' Company columns are added on the first option only; later options reuse them and
                 ' just fill values.
@@ -523,13 +529,18 @@ Partial Public Class frmAccountSetup
                     UserOptionsDTS.Tables("Options").Columns(TempDataReader.GetString(0)).DefaultValue = False
                 End If
                 Dim UserOptionsDataReader As SqlDataReader = SyleVio.SQL.GetDataReader("GetUserOption " & CType(UserID, String) & ",'" & Replace(TempDataReader.GetString(0).Trim(), "'", "''") & "','" & Replace(OptionsDataReader.GetString(2).Trim(), "'", "''") & "','" & Replace(OptionsDataReader.GetString(1).Trim(), "'", "''") & "'", SQLConnectionStringPUB)
+                Try
                 While UserOptionsDataReader.Read()
                     ' If GetUserOption returns several rows, the last one read sets the cell.
                     OptionRow(TempDataReader.GetString(0)) = UserOptionsDataReader.GetBoolean(3)
                 End While
+                Finally
                 UserOptionsDataReader.Close()
+                End Try
             End While
+            Finally
             TempDataReader.Close()
+            End Try
             ' Later checks overwrite earlier ones, so column 11 wins over 10, and so on down to 6.
             ' Columns 7 and 10 both map to "Programs", and 9 and 11 to "Reports". If none is set,
             ' Grouping stays DBNull. GetBoolean throws on DBNull, so columns 6 to 11 must hold
@@ -555,7 +566,9 @@ Partial Public Class frmAccountSetup
             ' If we got to here then add the data row to the datatable
             UserOptionsDTS.Tables("Options").Rows.Add(OptionRow)
         End While
+        Finally
         OptionsDataReader.Close()
+        End Try
         ' Marks the loaded rows Unchanged, so only edits made in the grid show as pending changes.
         UserOptionsDTS.AcceptChanges()
     End Sub
@@ -612,6 +625,7 @@ Partial Public Class frmAccountSetup
         ' column.
         GetOptions(txtUser.Value)
         GridEXOptions.CollapseGroups()
+        Me.CommandGetOptions1.Enabled = Janus.Windows.UI.InheritableBoolean.True
         Me.Cursor = Cursors.Default
     End Sub
 
