@@ -28,6 +28,7 @@ Partial Public Class frmAccountSetup
         ' Only rows in the Modified state are taken, so rows that were added or deleted in the
         ' grid are not written by this loop.
         Dim DTSCH As DataTable = UserOptionsDTS.Tables("Options").GetChanges(DataRowState.Modified)
+        If DTSCH Is Nothing Then DTSCH = UserOptionsDTS.Tables("Options").Clone()
         For X = 0 To DTSCH.Rows.Count - 1
             ' Each column from index 5 on stands for one account, and its column name is written
             ' as the Account value.
@@ -73,6 +74,7 @@ Partial Public Class frmAccountSetup
                                          " " & System.Convert.ToInt32(DTSCH.Rows(X)(I))
                         RBSSQLs.DBupdate()
                     End If
+                    LANREROReader.Close()
                 ElseIf FOUND = ExistingOption Then
                     'This will be used to update the User Option with an account ID
                     If IsDBNull(DTSCH.Rows(X)(I)) = False Then
@@ -137,6 +139,7 @@ Partial Public Class frmAccountSetup
         Select Case e.Column.Key
             Case "LOGO"
                 PhotoFrm = New LANREROPhoto.FrmMain
+                AddHandler PhotoFrm.FormClosed, AddressOf LogoSaved
                 ' Reads the Account value of the grid's current row, so the editor opens for the
                 ' customer whose button was clicked.
                 PhotoFrm.HPMainFieldValue = CStr(GridEXCustomers.GetValue("Account"))
