@@ -36,6 +36,7 @@ Public Class frmCopyUser
         Dim sqlToUpdate As New SyleVio.SQL(SyleVio.SQL.DatabaseType.SQL)
         '  GetUserOptions 
         dr = SyleVio.SQL.GetDataReader("GetUserOptions " & txtFromUser.Value & ",'" & SqlQuote(txtfromAccount.Text.Trim) & "'", Profiler.SQLConnectionStringPUB)
+        Try
         While dr.Read
             ' UserOptions 
             'Check if exists... 
@@ -46,8 +47,10 @@ Public Class frmCopyUser
                 sqlToUpdate.DBupdate(" EXEC  UpdateUserOption '" & SqlQuote(txtTOAccount.Text.Trim) & "', " & " " & txtToUser.Value & "," & " '" & SqlQuote(dr.GetString(1).Trim) & "'," & " '" & SqlQuote(dr.GetString(2).Trim) & "'," & " " & Convert.ToInt32(dr.GetBoolean(3)), Profiler.SQLConnectionStringPUB)
             End If
         End While
-        dr.Close()
-        Me.Cursor = Cursors.Default
+        Finally
+            dr.Close()
+            Me.Cursor = Cursors.Default
+        End Try
         MsgBox("Options copied" & vbLf & " From user " & txtFromUser.Text & vbLf & " To User " & txtToUser.Text, MsgBoxStyle.Information, "Copy Options")
 
     End Sub
