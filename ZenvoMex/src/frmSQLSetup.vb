@@ -19,11 +19,14 @@ Public Class frmSQLSetup
     End Sub
 
     Private Sub TxtSQLServerName_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtSQLServerName.ButtonClick
-        Dim SQLInstanceFrom As New frmSQLInstances
-        SQLInstanceFrom.ShowDialog(Me)
+        Using SQLInstanceFrom As New frmSQLInstances
+            SQLInstanceFrom.ShowDialog(Me)
 
-        ' ShowDialog blocks, so this runs only after the instance list closes.
-        TxtSQLServerName.Text = SQLInstanceFrom.SQLServer
+            ' ShowDialog blocks, so this runs only after the instance list closes.
+            If Not String.IsNullOrEmpty(SQLInstanceFrom.SQLServer) Then
+                TxtSQLServerName.Text = SQLInstanceFrom.SQLServer
+            End If
+        End Using
 
     End Sub
 
