@@ -29,7 +29,7 @@ Public Class frmSQLInstances
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
-        If ListBoxSqlServers.SelectedIndex > -1 Then
+        If ListBoxSqlServers.SelectedIndex > -1 AndAlso Not BackgroundWorkerListServers.IsBusy Then
             SQLServer = ListBoxSqlServers.SelectedItem.ToString
         End If
         Me.Close()
@@ -80,6 +80,10 @@ Public Class frmSQLInstances
     End Sub
 
     Private Sub BackgroundWorkerListServers_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerListServers.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            ListBoxSqlServers.Items.Clear()
+            Return
+        End If
         DisplayData(table)
     End Sub
 #End Region
