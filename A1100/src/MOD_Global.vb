@@ -22,12 +22,15 @@ Module MOD_Global
             ' The stored text carries a leading plus sign, which CInt accepts.
             nextcode = CInt(RBSodbcreader.GetString(0))
             nextcode = nextcode + 1
-            RBSodbcreader.Close()
-            RBSodbcreader = Nothing
         Catch ex As System.Data.Odbc.OdbcException
             MsgBox(ex.Message)
+            Return tyy
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return tyy
+        Finally
+            If RBSodbcreader IsNot Nothing Then RBSodbcreader.Close()
+            RBSodbcreader = Nothing
         End Try
 
         ' The 41st location is written as "+0000000000000000041", a plus sign and 19 digits.
