@@ -216,8 +216,8 @@ Namespace StyleInfoDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection
-            Me._connection.ConnectionString = "Data Source=dbhost.example;Initial Catalog=HS61;Integrated Security=True;User ID=sa;Con"& _ 
-                "nect Timeout=0;Encrypt=False;Packet Size=4096;Workstation ID=dbhost.example"
+            Me._connection.ConnectionString = "Data Source=dbhost.example;Initial Catalog=HS61;Integrated Security=True;User ID=sa;"& _ 
+                "Encrypt=False;Packet Size=4096;Workstation ID=dbhost.example"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
