@@ -35,8 +35,12 @@ Public Class VBFORM
 
     'Populates the Program tab of Info table with data from the database
     Private Sub vbform_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        DALREREL_Import_AgreementTableAdapter.Connection = New SqlClient.SqlConnection(Profiler.SQLConnection)
-        Me.DALREREL_Import_AgreementTableAdapter.Fill(Me.TMADataset.DALREREL_Import_Agreement)
+        Try
+            DALREREL_Import_AgreementTableAdapter.Connection = New SqlClient.SqlConnection(Profiler.SQLConnection)
+            Me.DALREREL_Import_AgreementTableAdapter.Fill(Me.TMADataset.DALREREL_Import_Agreement)
+        Catch ex As Exception
+            ' The worker's completed handler fills again and offers the settings dialog.
+        End Try
 
         Me.Text = Profiler.CurrentCatalog.Trim & "-Contract Terms Of Agreement"
 
