@@ -43,6 +43,7 @@ Partial Class PUBDataSet
                 End Select
 
             Catch ex As Exception
+                CantDelete = True
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "ALNETO_VENDOR Row Deleting")
             End Try
 
