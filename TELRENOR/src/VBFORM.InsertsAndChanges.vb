@@ -52,35 +52,35 @@ Partial Public Class VBFORM
                                          "FILLER20, " + _
                                          "RECORD_LOC " + _
                                         ") VALUES (" + _
-                                        "'" & ROW.Item("ACCOUNT-NO") & "'," & _
-                                        " '" & ROW.Item("VENDOR-TYPE") & "'," & _
-                                        " '" & ROW.Item("FACTOR-NO") & "'," & _
+                                        "'" & padQuotes(ROW.Item("ACCOUNT-NO")) & "'," & _
+                                        " '" & padQuotes(ROW.Item("VENDOR-TYPE")) & "'," & _
+                                        " '" & padQuotes(ROW.Item("FACTOR-NO")) & "'," & _
                                         " '" & padQuotes(ROW.Item("NAME")) & "', " & _
                                         " '" & padQuotes(ROW.Item("ADDRESS-1")) & "'," & _
                                         " '" & padQuotes(ROW.Item("ADDRESS-2")) & "', " & _
                                         " '" & padQuotes(ROW.Item("CITY")) & "', " & _
                                         " '" & padQuotes(ROW.Item("STATE")) & "', " & _
-                                        " '" & ROW.Item("ZIP-CODE") & "', " & _
+                                        " '" & padQuotes(ROW.Item("ZIP-CODE")) & "', " & _
                                         " '" & padQuotes(ROW.Item("COUNTRY")) & "', " & _
                                         " '" & padQuotes(ROW.Item("CONTACT-NAME")) & "', " & _
-                                        " '" & ROW.Item("TELEPHONE") & "', " & _
-                                        " '" & ROW.Item("MOBIL") & "'," & _
-                                        " '" & ROW.Item("FAX") & "', " & _
-                                        " '" & ROW.Item("GARMENT-REG") & "'," & _
+                                        " '" & padQuotes(ROW.Item("TELEPHONE")) & "', " & _
+                                        " '" & padQuotes(ROW.Item("MOBIL")) & "'," & _
+                                        " '" & padQuotes(ROW.Item("FAX")) & "', " & _
+                                        " '" & padQuotes(ROW.Item("GARMENT-REG")) & "'," & _
                                         " '" & ROW.Item("GR-EXP-DATE") & "', " & _
-                                        " '" & ROW.Item("PROCESS-CODE") & "', " & _
+                                        " '" & padQuotes(ROW.Item("PROCESS-CODE")) & "', " & _
                                         " '" & ROW.Item("DATE-LAST-ORDER") & "', " & _
-                                        " '" & ROW.Item("STATUS") & "', " & _
+                                        " '" & padQuotes(ROW.Item("STATUS")) & "', " & _
                                         " '" & padQuotes(ROW.Item("NOTES")) & "', " & _
                                         " '" & padQuotes(ROW.Item("REGULAR-TERMS")) & "'," & _
                                         " '" & ROW.Item("DATE-CREATED") & "', " & _
                                         " '" & ROW.Item("DATE-LAST-CHANGD") & "'," & _
-                                       " '" & ROW.Item("WORKERS-COMP-NO") & "', " & _
-                                        " '" & ROW.Item("POLICY-NO") & "', " & _
+                                       " '" & padQuotes(ROW.Item("WORKERS-COMP-NO")) & "', " & _
+                                        " '" & padQuotes(ROW.Item("POLICY-NO")) & "', " & _
                                         " '" & ROW.Item("POLICY-EXP-DATE") & "'," & _
                                         " '" & padQuotes(ROW.Item("EMAIL")) & "', " & _
                                         " '" & padQuotes(ROW.Item("WEBSITE")) & "', " & _
-                                        " '" & ROW.Item("FILLER20") & "', " & _
+                                        " '" & padQuotes(ROW.Item("FILLER20")) & "', " & _
                                         " '" & Rec_Loc_Str & "'" & _
                                          ")"
                 Application.DoEvents()
@@ -151,7 +151,7 @@ Partial Public Class VBFORM
                            "'" + Profiler.CurrentCatalog.Substring(2, 2) + "'," + _
                            " '" + Table_no.Trim + "'," + _
                            " '" + Table_no & _
-                            row.Item("ACCOUNT-NO") & "'," & _
+                            padQuotes(row.Item("ACCOUNT-NO")) & "'," & _
                            " '" & padQuotes(row.Item("NAME")) & "'," & _
                            " '" & Rec_Loc_Str & "'" & _
                            ")"
@@ -174,7 +174,7 @@ Partial Public Class VBFORM
                            "'" + Profiler.CurrentCatalog.Substring(2, 2) + "'," + _
                            " '" + Table_no.Trim + "'," + _
                            " '" + Table_no.Trim & _
-                            row.Item("ACCOUNT-NO") & "'," & _
+                            padQuotes(row.Item("ACCOUNT-NO")) & "'," & _
                            " '" & padQuotes(row.Item("NAME")) & "'," & _
                            " " & Rec_Loc_Str & _
                            ")", _
