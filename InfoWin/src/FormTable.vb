@@ -35,6 +35,7 @@ Public Class FormTable
             Return Tablekey
         End Get
         Set(ByVal Value As String)
+            Tablekey = Value
             'Need to loop into row and get the description
             If Value > " " Then
                 If GridEXInfo.RecordCount > 0 Then
@@ -119,6 +120,14 @@ Public Class FormTable
             If DTSTable.HasChanges(DataRowState.Added) Then
                 ProcessTableInserts(tmpTABLE, progressvalue, shouldReturn)
                 If shouldReturn Then
+                    'Rows already written to both databases are no longer pending
+                    Dim accepted As Integer = 0
+                    For Each addedRow As DataRow In DTSTable.Tables(0).Rows
+                        If accepted < r AndAlso addedRow.RowState = DataRowState.Added Then
+                            addedRow.AcceptChanges()
+                            accepted += 1
+                        End If
+                    Next
                     Return
                 End If
             End If
@@ -155,6 +164,10 @@ Public Class FormTable
             Application.DoEvents()
 
             Record_Loc = GetAMS2NextRecordLoc()          'Refelects on the AMS2_RECORD-LOC table in MS SQL
+            If Record_Loc = "" Then
+                shouldReturn = True
+                Return
+            End If
             AMS2_Rec_loc = Val(Record_Loc)  'sets record loc to Integer
 
             'ODBC and MS SQL PROCESSING BOTH
@@ -168,7 +181,7 @@ Public Class FormTable
                                 " VALUES ( '" & CurrentCatalog.Substring(2, 2) & "', " & _
                                 " '" & TableNO & " '," & _
                                 " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -179,7 +192,7 @@ Public Class FormTable
                                     " VALUES  ('" & CurrentCatalog.Substring(2, 2) & "', " & _
                                     " '" & TableNO & " '," & _
                                     " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                    " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                    " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -192,14 +205,14 @@ Public Class FormTable
                                " VALUES ( '" & CurrentCatalog.Substring(2, 2) & "', " & _
                                " '" & TableNO & " '," & _
                                " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                               " '" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "', " & _
+                               " '" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "', " & _
                                " " & Val(Record_Loc) & ")"
 
                     RBSODBC.SQLStatement = " INSERT INTO AMS2.TABLE (HOUSE, TABLE_NO, TABLE_KEY, LITERAL, RECORD_LOC)" & _
                     " VALUES  ('" & CurrentCatalog.Substring(2, 2) & "', " & _
                     " '" & TableNO & " '," & _
                     " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                    " '" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "'," & _
+                    " '" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "'," & _
                     " '" & Record_Loc & "')"
             End Select
             'Update AMS2 ODBC
@@ -239,6 +252,7 @@ Public Class FormTable
                 If MsgBox("Table " & TableNO & "Record " & tmpTABLE.Rows(r).Item(0) & " does not Exist." & vbLf & "Would you like to re-add it?", _
                         MsgBoxStyle.YesNo, "A8110 Updating Record") = MsgBoxResult.No Then Exit For
                 Record_Loc = GetAMS2NextRecordLoc()      'LOAD CURRENT INVOICE RECORD-KEY
+                If Record_Loc = "" Then Exit For
                 AMS2_Rec_loc = Val(Record_Loc)           'sets record loc to Integer
 
                 Dim TABLECASE As String
@@ -250,7 +264,7 @@ Public Class FormTable
                                 " VALUES ( '" & CurrentCatalog.Substring(2, 2) & "', " & _
                                 " '" & TableNO & " '," & _
                                 " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -260,7 +274,7 @@ Public Class FormTable
                                     " VALUES  ('" & CurrentCatalog.Substring(2, 2) & "', " & _
                                     " '" & TableNO & " '," & _
                                     " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                    " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                    " '" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -272,14 +286,14 @@ Public Class FormTable
                                                " VALUES ( '" & CurrentCatalog.Substring(2, 2) & "', " & _
                                                " '" & TableNO & " '," & _
                                                " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                               " '" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "', " & _
+                                               " '" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "', " & _
                                                " " & Val(Record_Loc) & " " & _
                                                " )"
                         RBSODBC.SQLStatement = " INSERT INTO AMS2.TABLE (HOUSE, TABLE_NO, TABLE_KEY, LITERAL, RECORD_LOC)" & _
                                     " VALUES  ('" & CurrentCatalog.Substring(2, 2) & "', " & _
                                     " '" & TableNO & " '," & _
                                     " '" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                    " '" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "'," & _
+                                    " '" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "'," & _
                                     " '" & Record_Loc & "') "
                 End Select
 
@@ -294,7 +308,7 @@ Public Class FormTable
                         RBSSQL.SQLStatement = " UPDATE AMS2_TABLE SET [HOUSE]='" & padQuotes(tmpTABLE.Rows(r).Item("HOUSE").ToString) & "', " & _
                                 " [TABLE-NO]='" & TableNO & " '," & _
                                 " [TABLE-KEY]='" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                " [LITERAL]='" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                " [LITERAL]='" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                 padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -306,7 +320,7 @@ Public Class FormTable
                         RBSODBC.SQLStatement = " UPDATE AMS2.TABLE SET HOUSE='" & padQuotes(tmpTABLE.Rows(r).Item("HOUSE").ToString) & "', " & _
                                     " TABLE_NO='" & TableNO & " '," & _
                                     " TABLE_KEY='" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                    " LITERAL='" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1)), 10) & _
+                                    " LITERAL='" & LSet(padQuotes(tmpTABLE.Rows(r).Item(1).ToString), 10) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(2).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(3).ToString) & _
                                     padQuotes(tmpTABLE.Rows(r).Item(4).ToString) & _
@@ -320,7 +334,7 @@ Public Class FormTable
                         RBSSQL.SQLStatement = " UPDATE AMS2_TABLE SET [HOUSE]='" & padQuotes(tmpTABLE.Rows(r).Item("HOUSE").ToString) & "', " & _
                                 " [TABLE-NO]='" & TableNO & " '," & _
                                 " [TABLE-KEY]='" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                " [LITERAL]='" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "', " & _
+                                " [LITERAL]='" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "', " & _
                                 " [RECORD-LOC]= " & tmpTABLE.Rows(r).Item("RECORD-LOC") & " " & _
                                 " WHERE" & _
                                 " [RECORD-LOC]= " & tmpTABLE.Rows(r).Item("RECORD-LOC")
@@ -328,7 +342,7 @@ Public Class FormTable
                         RBSODBC.SQLStatement = " UPDATE AMS2.TABLE SET HOUSE='" & padQuotes(tmpTABLE.Rows(r).Item("HOUSE").ToString) & "', " & _
                                     " TABLE_NO='" & TableNO & " '," & _
                                     " TABLE_KEY='" & TableNO & padQuotes(tmpTABLE.Rows(r).Item(0).ToString) & "'," & _
-                                    " LITERAL='" & padQuotes(tmpTABLE.Rows(r).Item(1)) & "'," & _
+                                    " LITERAL='" & padQuotes(tmpTABLE.Rows(r).Item(1).ToString) & "'," & _
                                     " RECORD_LOC='" & Format(tmpTABLE.Rows(r).Item("RECORD-LOC"), "+000000000000000000#") & "'" & _
                                     " WHERE" & _
                                     " RECORD_LOC='" & Format(tmpTABLE.Rows(r).Item("RECORD-LOC"), "+000000000000000000#") & "'"
@@ -458,7 +472,19 @@ Public Class FormTable
     Private Sub ComboTableNo_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboTableNo.ValueChanged
         GridEXInfo.UpdateData()
         If DTSTable.HasChanges Then
-            MsgBox("The current Table has changes. Do you want to update?", MsgBoxStyle.YesNoCancel)
+            Dim newTableNo As Object = sender.Value
+            Select Case MsgBox("The current Table has changes. Do you want to update?", MsgBoxStyle.YesNoCancel)
+                Case MsgBoxResult.Cancel
+                    RemoveHandler ComboTableNo.ValueChanged, AddressOf ComboTableNo_ValueChanged
+                    ComboTableNo.Value = TableNO
+                    AddHandler ComboTableNo.ValueChanged, AddressOf ComboTableNo_ValueChanged
+                    Exit Sub
+                Case MsgBoxResult.Yes
+                    ProcessTable()
+                    If DTSTable.HasChanges Then Exit Sub
+                    ComboTableNo.Value = newTableNo
+                    Exit Sub
+            End Select
         End If
         If sender.Value.length > 1 Then
             sender.SelectAll()
@@ -576,8 +602,8 @@ Public Class FormTable
         'This function returns a Record_Loc from the SQL database, updates AMS2_RECORD Loc SQL table "AMS2_RECORD_LOC"
         Dim DirectLoc As Integer
 
+        Dim Data_Reader As SqlClient.SqlDataReader = Nothing
         Try
-            Dim Data_Reader As SqlClient.SqlDataReader
             Data_Reader = SyleVio.SQL.GetDataReader("SELECT [RECORD-LOC] FROM [AMS2_RECORD-LOC]", SQLConnection)
             Data_Reader.Read()
             DirectLoc = Data_Reader.GetValue(0)
@@ -586,8 +612,12 @@ Public Class FormTable
             Data_Reader.Close()
         Catch sqlEX As SqlClient.SqlException
             MsgBox(sqlEX.Message)
+            Return ""
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return ""
+        Finally
+            If Data_Reader IsNot Nothing Then Data_Reader.Close()
         End Try
         RBSSQL.SQLStatement = " UPDATE [AMS2_RECORD-LOC]" & _
                               " SET [RECORD-LOC]='" & Format(DirectLoc, "+000000000000000000#") & "'" & _
