@@ -252,6 +252,7 @@ Public Class UCInfoWin
         End If
         If ShowIT Then
             Visible = True
+            Exit Sub
         Else
             ' With ShowIT False the current row is accepted at once, with no user action, and
             ' OK_Click is raised from within this call.
@@ -267,7 +268,7 @@ Public Class UCInfoWin
                 ' The loop is inclusive, so NoOfCol 0 returns column 0 only and NoOfCol 2 joins
                 ' columns 0, 1 and 2 with no separator, e.g. "AB" and "12" become "AB12".
                 For i As Integer = 0 To NoOfCol
-                    IWValue += GexList.GetValue(i)
+                    IWValue &= GexList.GetValue(i)
                 Next
             Else
                 IWValue = ""
@@ -287,7 +288,7 @@ Public Class UCInfoWin
         ' Same inclusive range as in ChooseInfo: NoOfCol + 1 leading columns of the current row
         ' are joined into IWValue.
         For i As Integer = 0 To NoOfCol
-            IWValue += GexList.GetValue(i)
+            IWValue &= GexList.GetValue(i)
         Next
         RaiseEvent OK_Click()
 
