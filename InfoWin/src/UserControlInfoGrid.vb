@@ -305,10 +305,10 @@ Public Class UserControlInfoGrid
                         'Next is a purchase
                     Case "GetFabricPOs"
                         Select Case PRGNAME.Trim
-                            ' This event branch has no Exit Sub, so the generic block below also
-                            ' runs.
+                            ' This event branch exits before the generic block below.
                             Case "A6500.NET"
                                 RaiseEvent GridDoubleClick(LSet(GridEXInfo.GetValue(1), 6))
+                                Exit Sub
                             Case "P=A6510.PUB.AMS2000"
                                 ' PO in 6 characters, two tabs, style 8, color 4, then the open
                                 ' quantity as text with no padding.
