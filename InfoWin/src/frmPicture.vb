@@ -22,12 +22,21 @@ Public Class frmPicture
         Set(ByVal Value As String)
             ' Nothing or an empty path leaves the current image untouched.
             If Value > "" Then
+                Dim oldImage As System.Drawing.Image = PictureBox1.Image
                 PictureBox1.Image = System.Drawing.Image.FromFile(Value)
+                If Not oldImage Is Nothing Then oldImage.Dispose()
             End If
         End Set
     End Property
 
-    Private Sub frmPicture_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
+    Private Sub frmPicture_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click, PictureBox1.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmPicture_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        If Not PictureBox1.Image Is Nothing Then
+            PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
+        End If
     End Sub
 End Class
