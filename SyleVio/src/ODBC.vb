@@ -149,14 +149,16 @@ Public Class ODBC
         Try
             MyHPconnection.Close()
         Catch exc As Exception
-
+            DBError = exc.Message
         End Try
+        IsConnected = False
     End Sub
 
     Friend WithEvents bwDBGet As BackgroundWorker
 
     Public Sub dbget(ByVal dbCommand As String)
         'Function to retrieve data and puts it a datatable to be stored
+        SQLStatement = dbCommand
         Try
             Using MyHPconnection As New OdbcConnection(ProFile.ODBCConnection)
                 MyHPdataAdapter = New OdbcDataAdapter(SQLStatement, MyHPconnection)
@@ -170,11 +172,13 @@ Public Class ODBC
             DBError = oexc.Message
             MsgBox("There was a problem with DBGet via ODBC the following statement: " & DBselectCMD & vbCrLf & _
                 "The following error is :" & oexc.Message)
+            Exit Sub
 
         Catch ex As Exception
             DBError = ex.Message
             MsgBox("There was a problem with DBGet via ODBC the following statement: " & DBselectCMD & vbCrLf & _
                 "The following error is :" & ex.Message)
+            Exit Sub
         End Try
 
         If MyDataset.Tables(DBtable).Rows.Count = 0 Then
@@ -222,6 +226,7 @@ Public Class ODBC
     End Sub
 
     Private Sub bwDBGet_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles bwDBGet.RunWorkerCompleted
+        If e.Cancelled OrElse e.Error IsNot Nothing Then Exit Sub
         If MyDataset.Tables(DBtable).Rows.Count = 0 Then
             DBError = "17"
             RaiseEvent NoDataRetrieved(DBtable)
@@ -284,7 +289,7 @@ Public Class ODBC
         DBError = ""
 
         Try
-            Using MyHPconnectionDBFind As New OdbcConnection(ProFile.ODBCConnection)
+            Using MyHPconnectionDBFind As New OdbcConnection(If(String.IsNullOrEmpty(ConnectionString), ProFile.ODBCConnection, ConnectionString))
                 myCommand = New OdbcCommand(ODBCStatement, MyHPconnectionDBFind)
                 MyHPconnectionDBFind.Open()
 
@@ -350,7 +355,7 @@ Public Class ODBC
                     Fieldindex = Fieldindex + 5
 
                 Case "Int64"
-                    AddSQL = AddSQL & Val(Mid(HPData, Fieldindex, 19))
+                    AddSQL = AddSQL & Int64Text(Mid(HPData, Fieldindex, 19))
                     Fieldindex = Fieldindex + 19
 
             End Select
@@ -361,6 +366,15 @@ Public Class ODBC
         AddSQL = Mid(AddSQL, 1, Len(AddSQL) - 1)
         AddSQL = AddSQL & ")"
 
+    End Function
+
+    Friend Shared Function Int64Text(ByVal Field As String) As String
+        'Formats a 64-bit field without passing through a Double
+        Dim Result As Long
+        If Long.TryParse(Trim(Field), Result) Then
+            Return Result.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        End If
+        Return CStr(Val(Field))
     End Function
 
     Public Function UpdateSQL(ByVal UPDatatable As DataTable, ByVal TableName As String, ByVal SQLCatalog As String, ByVal HPData As String) As String
@@ -397,7 +411,7 @@ Public Class ODBC
                     Fieldindex = Fieldindex + 5
 
                 Case "Int64"
-                    UpdateSQL = UpdateSQL & Val(Mid(HPData, Fieldindex, 19))
+                    UpdateSQL = UpdateSQL & Int64Text(Mid(HPData, Fieldindex, 19))
                     Fieldindex = Fieldindex + 19
 
             End Select
@@ -413,24 +427,27 @@ Public Class ODBC
     Public Function GetDataReader(ByVal ODBCStatement As String) As OdbcDataReader
         'Function to return a data reader for the statement
         Dim myCommand As OdbcCommand
+        Dim myConnection As OdbcConnection = Nothing
 
         Try
-            MyHPconnection = New OdbcConnection(ProFile.ODBCConnection)
-            MyHPconnection.Open()
+            myConnection = New OdbcConnection(ProFile.ODBCConnection)
+            myConnection.Open()
 
-            myCommand = New OdbcCommand(ODBCStatement, MyHPconnection)
+            myCommand = New OdbcCommand(ODBCStatement, myConnection)
 
             With myCommand
-                GetDataReader = .ExecuteReader
+                GetDataReader = .ExecuteReader(CommandBehavior.CloseConnection)
             End With
 
         Catch OdbcError As OdbcException
             DBError = OdbcError.Message
+            If myConnection IsNot Nothing Then myConnection.Close()
             MsgBox("There was a problem with Getdatareader via ODBC the following statement: " & ODBCStatement & vbCrLf & _
                 "The following error is :" & OdbcError.Message)
 
         Catch Error1 As Exception
             DBError = Error1.Message
+            If myConnection IsNot Nothing Then myConnection.Close()
             MsgBox("There was a problem with Getdatareader via ODBC the following statement: " & ODBCStatement & vbCrLf & _
                 "The following error is :" & Error1.Message)
         End Try
