@@ -158,6 +158,7 @@ Public Class SQL
             MyCoammand = New SqlCommand(DBselectCMD, MyConnection)
             MyCoammand.CommandType = CommandType.Text 'open the connecton and get the info 
             myDataAdapter = New SqlDataAdapter(MyCoammand)
+            DBError = ""
             myDataAdapter.Fill(MyDataset, DBtable)
         Catch sqlExcept As SqlException
             DBError = sqlExcept.Message
@@ -181,9 +182,10 @@ Public Class SQL
                 MyConnection = Nothing
             End If
         End Try
-        DBError = ""
         ' if no data is returned the dataset table will have 0 rows 
-        If MyDataset.Tables(DBtable).Rows.Count = 0 Then
+        If MyDataset.Tables(DBtable) Is Nothing Then
+            RaiseEvent NoDataRetrieved(DBtable)
+        ElseIf MyDataset.Tables(DBtable).Rows.Count = 0 Then
             DBError = "17"
             RaiseEvent NoDataRetrieved(DBtable)
         Else
@@ -532,7 +534,7 @@ Public Class SQL
             MsgBox("There was a problem with SQL GetDataReader following statement: " & SQLStatement & vbCrLf & "The following error is :" & ex.Message)
 
         Finally
-
+            If cmd IsNot Nothing AndAlso cmd.Connection IsNot Nothing Then cmd.Connection.Dispose()
         End Try
     End Function
     Public Shared Function GetDataReader(ByVal SQLStatement As String, ByVal ConnectionString As String, ByVal cmdtype As CommandType) As SqlDataReader
@@ -555,7 +557,7 @@ Public Class SQL
             MsgBox("There was a problem with SQL GetDataReader following statement: " & SQLStatement & vbCrLf & "The following error is :" & ex.Message)
 
         Finally
-
+            If cmd IsNot Nothing AndAlso cmd.Connection IsNot Nothing Then cmd.Connection.Dispose()
         End Try
     End Function
     Public Shared Function GetDataSet(ByVal SQLStatement As String, ByVal ConnectionString As String) As DataSet
