@@ -152,13 +152,13 @@ Partial Public Class UCToday
 
     End Sub
     Private Sub GridEXYear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXYear.Click
-        ' Column 0 holds the year, so only month columns move the calendar.
-        If GridEXYear.Col > 0 Then
+        ' Column 0 holds the year and column 13 the total, so only month columns move the calendar.
+        If GridEXYear.Col > 0 And GridEXYear.Col < 13 Then
             ' Months with a zero count are ignored.
             If CInt(GridEXYear.GetValue(GridEXYear.Col)) > 0 Then
-                ' Builds month/day/year text that is converted to a Date under the current
-                ' culture. For example, Col 3 gives "03/01/" followed by the year cell.
-                ScheduleDay.Date = Format(GridEXYear.Col, "0#") + "/01/" + GridEXYear.GetValue(0)
+                ' Builds the first day of the clicked month. For example, Col 3 gives March 1
+                ' of the year cell.
+                ScheduleDay.Date = New Date(CInt(GridEXYear.GetValue(0)), GridEXYear.Col, 1)
             End If
         End If
     End Sub
@@ -298,8 +298,8 @@ Partial Public Class UCToday
         ' The pie charts the column that the grid shows, following MonthChartSELECTION.
         Dim Measure As String = If(MonthChartSELECTION = "UNITS", "UNITS", "DOLLARS")
         SeriesCount = 0
-        ' A ReDim bound of Rows.Count gives Rows.Count + 1 slots. Slots past SeriesCount keep
-        ' Nothing and 0.
+        ' A ReDim bound of Rows.Count gives Rows.Count + 1 slots. They are cut to SeriesCount
+        ' once the rows are read.
         ReDim XValues(DTSMonthChart.Tables(0).Rows.Count)
         ReDim YValues(DTSMonthChart.Tables(0).Rows.Count)
         Chart2.Visible = False
@@ -319,6 +319,8 @@ Partial Public Class UCToday
                 End If
             Next
         End If
+        ReDim Preserve XValues(SeriesCount - 1)
+        ReDim Preserve YValues(SeriesCount - 1)
 
         Try
             Chart2.Series(0).Points.Clear()
