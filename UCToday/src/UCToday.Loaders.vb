@@ -181,7 +181,7 @@ Partial Public Class UCToday
                 If MonthChartSELECTION = "UNITS" Then
                     apptExisting.Text = Format(CInt(appt.Text) + CInt(apptExisting.Text), "N0")
                 Else
-                    apptExisting.Text = Format(CInt(appt.Text) + CInt(apptExisting.Text), "C")
+                    apptExisting.Text = Format(CDbl(appt.Text) + CDbl(apptExisting.Text), "C")
                 End If
 
             Else
@@ -192,7 +192,9 @@ Partial Public Class UCToday
         Next
 
         'Show Calendar...set Date of Calendar...
-        Me.ScheduleDay.Date = CDate(Me.DTSDayCalendar.Tables(0).Rows(0).Item("CANCEL"))
+        If Me.DTSDayCalendar.Tables(0).Rows.Count > 0 Then
+            Me.ScheduleDay.Date = CDate(Me.DTSDayCalendar.Tables(0).Rows(0).Item("CANCEL"))
+        End If
         'When done creating day swap to day view
         Me.ScheduleDay.Visible = True
         Me.UiTabPageDay.Enabled = True
@@ -461,6 +463,7 @@ Partial Public Class UCToday
             Me.GridEXOrders.RootTable.ChildTables(0).Columns("S12").FormatString = "###,##0;(###,##0); "
             Me.GridEXOrders.Visible = True
             Me.UiTabPageDetail.Enabled = True
+            Me.UiTabPageDetail.Visible = True
         Else
             Me.GridEXOrders.Visible = False
         End If
