@@ -187,7 +187,6 @@ Partial Public Class UCToday
         End If
 
         Me.RebindAllYearsTo()
-        RaiseEvent YEARSFILLED()
     End Sub
 
     Private Sub RebindAllYearsTo()
@@ -281,6 +280,10 @@ Partial Public Class UCToday
     ''' Status works as a prefix there.
     ''' </summary>
     Private Sub BackgroundWorkerStatusClick_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerStatusClick.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf BackgroundWorkerStatusClick_DoWork), sender, e)
+            Return
+        End If
 
         Dim CustomerFilter As Janus.Windows.GridEX.GridEXFilterCondition
         CustomerFilter = New Janus.Windows.GridEX.GridEXFilterCondition(GridEXCustomers.RootTable.Columns("STATUS"), Janus.Windows.GridEX.ConditionOperator.Equal, Status)
@@ -299,6 +302,9 @@ Partial Public Class UCToday
         UiProgressBar1.Visible = False
         Timer2.Enabled = False
         Me.Cursor = Cursors.Arrow
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+        End If
     End Sub
 
     Private Sub cmbFromCancelDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFromCancelDate.ValueChanged
