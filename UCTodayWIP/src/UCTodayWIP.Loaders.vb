@@ -277,7 +277,7 @@ Partial Public Class UCTodayWIP
 				If MonthChartSELECTION = "UNITS" Then
 					DayGridAppt.Text = Format$(CInt(DayCalendarAppt.Text) + CInt(DayGridAppt.Text), "N0")
 				Else
-					DayGridAppt.Text = Format$(CInt(DayCalendarAppt.Text) + CInt(DayGridAppt.Text), "C")
+					DayGridAppt.Text = Format$(CDec(DayCalendarAppt.Text) + CDec(DayGridAppt.Text), "C")
 				End If
 			Else
 				' If it don't exist add a new appointment
@@ -297,7 +297,7 @@ Partial Public Class UCTodayWIP
 	Private Sub RebindDayGridexYear()
 		Dim iCount As Integer
 		' Indexes 1 to 12 hold the months and 13 holds the total. Index 0 is never used.
-		Dim MyArrayMonths(13) As Integer
+		Dim MyArrayMonths(13) As Decimal
 		Dim ReportField As String
 
 		Dim tYear As Date
