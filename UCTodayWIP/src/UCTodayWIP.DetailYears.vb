@@ -65,6 +65,7 @@ Partial Public Class UCTodayWIP
             For i = 0 To OD2DTSGrid.Tables(0).Rows.Count - 1
                 ' Only the first character of REC-CODE decides the reason.
                 REC_CODE = Mid(OD2DTSGrid.Tables(0).Rows(i).Item("REC-CODE"), 1, 1)
+                REASON = ""
                 If REC_CODE = " " Then
                     REASON = " "
                 ElseIf REC_CODE = "D" Then
