@@ -29,6 +29,7 @@ AGAIN:
          ' The default view copies the first layout from a new UCGridCostSheets grid. Unlike
          ' A1120, it isn't saved to a file.
          GridMain.LoadLayout(gc.GridEX1.Layouts(0))
+         gc.Dispose()
 
       Else
 

@@ -13,6 +13,7 @@ StartSet:
                 Dim TempGrid As New UCGridImport
                 ' Layouts(0) requires GridEX1 on UCGridImport to hold at least one layout.
                 GridMain.LoadLayout(TempGrid.GridEX1.Layouts(0))
+                TempGrid.Dispose()
                 ' Leaves before any save, so this default is never written to a .gxl file here.
                 Exit Sub
             Case Else
