@@ -11,9 +11,9 @@ Module [Global]
         Try
             ' FileMode.Create overwrites any existing file at this path, so a save replaces the
             ' view's previous layout.
-            Dim fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Create)
-            grid.SaveLayoutFile(fstr)
-            fstr.Close()
+            Using fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Create)
+                grid.SaveLayoutFile(fstr)
+            End Using
             ' The grid's Tag is the view name. The setting changes only after the file is written,
             ' since an earlier exception jumps to the message box.
             SaveLayoutName(grid.Tag.ToString, layoutfile)
@@ -37,9 +37,9 @@ Module [Global]
         Try
             ' FileMode.Open throws when the file is missing, and that or any load failure goes to
             ' the reset below.
-            Dim fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Open)
-            grid.LoadLayoutFile(fstr)
-            fstr.Close()
+            Using fstr As New System.IO.FileStream(layoutfile, System.IO.FileMode.Open)
+                grid.LoadLayoutFile(fstr)
+            End Using
         Catch ex As Exception
             MsgBox("The Last Layout File for the view ' " & layoutfile & "' Could not be located." & vbCrLf & "Will now load the Default view.", MsgBoxStyle.Information, "Problem opening Layout for View")
             ' The stored last layout for the view no longer names the file that failed.
