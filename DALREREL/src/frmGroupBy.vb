@@ -178,5 +178,6 @@ Friend Class frmGroupBy
         Dim lgBrush As System.Drawing.Drawing2D.LinearGradientBrush
         lgBrush = New System.Drawing.Drawing2D.LinearGradientBrush(Me.DisplayRectangle, Color.FromArgb(197, 221, 250), Color.FromArgb(128, 167, 225), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
         g.FillRectangle(lgBrush, Me.DisplayRectangle)
+        lgBrush.Dispose()
     End Sub
 End Class
