@@ -247,6 +247,31 @@ Public Class GridViewsTests
     End Sub
 
     <Fact>
+    Public Sub AnInovisExportThatStopsOnARowLeavesTheNextExportWorking()
+        Settings()("A1750LastView") = "Default"
+        Dim csv = Path.Combine(Path.GetTempPath(), "inovis-again.csv")
+        File.Delete(csv)
+        ' A UPC of a style missing from AMS2_STYLES has no description, so its row stops the export.
+        MainWindow.Sql("INSERT INTO dbo.EDI_UPC VALUES ('012345678999', '61', '999Z    RED ', '03', '020', '00003', 'N', 4799)", "HS61")
+        Try
+            Using d As New MainWindow.Dialogs(MainWindow.LoginAnd("DialogForm", Sub(w)
+                                                                                    w.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
+                                                                                    w.BeginInvoke(Sub() CType(w.AcceptButton, Button).PerformClick())
+                                                                                End Sub)), f = OpenView(d, "ButtonBarEDI", "A1750")
+                Dim export = MainWindow.Ctl(MainWindow.Ctl(f, "UCGridMain1"), "UiCommandManager1").Commands("CommandInovisMakeCSVAllStyles")
+                Assert.ThrowsAny(Of Exception)(Sub() export.PerformClick())
+                MainWindow.Sql("DELETE FROM dbo.EDI_UPC WHERE [UPC-NUMBER] = '012345678999'", "HS61")
+                Show(f, "ButtonBarEDI", "A1750")
+                File.Delete(csv)
+                export.PerformClick()
+                Assert.Equal(3, File.ReadAllLines(csv).Length)
+            End Using
+        Finally
+            MainWindow.Sql("DELETE FROM dbo.EDI_UPC WHERE [UPC-NUMBER] = '012345678999'", "HS61")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PrintAfterPrintPreviewWritesTheViewsRowsIntoAPdfOfThePrinterStandIn()
         Dim before = Date.Now
         Using d As New MainWindow.Dialogs(Function(w)
