@@ -272,6 +272,21 @@ Public Class GridViewsTests
     End Sub
 
     <Fact>
+    Public Sub ADamagedLayoutFileCanBeSavedOverOnceTheDefaultViewIsBack()
+        Dim bad = Path.Combine(Folder, "A4150-damaged.gxl")
+        Directory.CreateDirectory(Folder)
+        File.WriteAllText(bad, "not a layout")
+        Settings()("A4150LastView") = bad
+        Using d As New MainWindow.Dialogs(MainWindow.Login("admin", "admin")), f = OpenView(d, "ButtonBarCommerce", "A4150")
+            Assert.Single(d.Messages)
+            GetType(DALREREL.frmMainNet).Assembly.GetType("DALREREL.Global").GetMethod("SaveGridLayout").Invoke(Nothing, {bad, Grid(f)})
+            Assert.Equal(bad, CStr(Settings()("A4150LastView")))
+            Assert.Single(d.Messages)
+        End Using
+        Settings()("A4150LastView") = "Default"
+    End Sub
+
+    <Fact>
     Public Sub PrintAfterPrintPreviewWritesTheViewsRowsIntoAPdfOfThePrinterStandIn()
         Dim before = Date.Now
         Using d As New MainWindow.Dialogs(Function(w)
