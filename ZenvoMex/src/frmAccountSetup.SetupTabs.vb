@@ -436,9 +436,10 @@ Partial Public Class frmAccountSetup
         End If
     End Sub
     Private Sub TxtSQLServerName_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtSQLServerName.ButtonClick
-        Dim SQL As New frmSQLInstances
-        SQL.ShowDialog(Me)
-        TxtSQLServerName.Text = SQL.SQLServer
+        Using SQL As New frmSQLInstances
+            SQL.ShowDialog(Me)
+            If Not String.IsNullOrEmpty(SQL.SQLServer) Then TxtSQLServerName.Text = SQL.SQLServer
+        End Using
     End Sub
     Private Sub FillUpEDITab()
         txtQRSFTPaddress.Text = PROFILE.QRSFTPAddress
