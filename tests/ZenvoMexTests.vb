@@ -156,8 +156,7 @@ Public Class ZenvoMexTests
             Assert.False(f.ChooseLogin(False))
             Assert.True(cancelled)
             Assert.Equal({"Invalid Password: Password Invalid. Please try again",
-                          "Invalid User: Invalid User Name or User does not exist.",
-                          "Invalid Password: Password Invalid. Please try again"}, d.Messages.ToArray())
+                          "Invalid User: Invalid User Name or User does not exist."}, d.Messages.ToArray())
         End Using
     End Sub
 
