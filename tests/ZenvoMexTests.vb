@@ -185,6 +185,22 @@ Public Class ZenvoMexTests
     End Sub
 
     <Fact>
+    Public Sub SqlSetupKeepsTheServerNameWhenTheInstanceListFindsNone()
+        Using d As New Dialogs(Function(w)
+                                   If Not TypeOf w Is frmSQLInstances Then Return True
+                                   WaitFor(Function() Not CType(Ctl(w, "BackgroundWorkerListServers"), System.ComponentModel.BackgroundWorker).IsBusy)
+                                   Ctl(w, "OK_Button").PerformClick()
+                                   Return True
+                               End Function), f As New frmSQLSetup
+            f.Show()
+            Dim box As Control = Ctl(f, "TxtSQLServerName")
+            box.Text = Server
+            box.Controls.OfType(Of Button)().First().PerformClick()
+            Assert.Equal(Server, box.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AccountListSetAsCurrentSwitchesTheAccountAndRefreshReloads()
         PointProfilerAtStandIn()
         AddCompany("ZT01", "Test Switch Co.")
