@@ -217,6 +217,7 @@ Public Class ZenvoMexTests
             ' A company added meanwhile shows after Refresh.
             AddCompany("ZT02", "Test Refresh Co.")
             Ctl(f, "CommandRefresh1").PerformClick()
+            Ctl(f, "CommandRefresh1").PerformClick()
             WaitFor(Function() accounts().Contains("ZT02"))
             Assert.Contains("ZT02", accounts())
             grid.Row = grid.GetRows().ToList().FindIndex(Function(r) CStr(r.Cells("Account").Value) = "ZT01")
