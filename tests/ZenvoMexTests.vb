@@ -271,11 +271,16 @@ Public Class ZenvoMexTests
             cells.GetType().GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {New DataGridViewCellEventArgs(logo, grid.Row)})
             Dim photo = Application.OpenForms.OfType(Of LANREROPhoto.FrmMain)().Single()
             Assert.Equal("HS61", photo.HPMainFieldValue)
+            ' A logo stored while the photo window is open is kept by the next save.
+            Scalar("UPDATE dbo.Company SET LOGO = @p0 WHERE Account = 'HS61'", New Byte() {1, 2, 3})
             photo.Close()
+            hs61 = CType(Ctl(f, "PUBDataSetCompanies"), PUBDataSetCompanies).Company.Rows.Cast(Of DataRow).First(Function(r) CStr(r("Account")) = "HS61")
             hs61("PHONE") = "213-555-0100"
             Ctl(f, "SaveToolStripButton").PerformClick()
+            Assert.Equal(New Byte() {1, 2, 3}, Scalar("SELECT LOGO FROM dbo.Company WHERE Account = 'HS61'"))
             Assert.Empty(d.Messages)
         End Using
+        Scalar("UPDATE dbo.Company SET LOGO = NULL WHERE Account = 'HS61'")
         Scalar("DELETE FROM dbo.Company WHERE Account = 'ZT03'")
     End Sub
 
