@@ -591,7 +591,7 @@ Public Class HP3000
                         ch1 += 5
                     Else
                         If FieldName = "Int64" Then
-                            s &= Val(Mid(HPData, ch1, 19))
+                            s &= ODBC.Int64Text(Mid(HPData, ch1, 19))
                             ch1 += 19
                         End If
                     End If
@@ -631,7 +631,7 @@ Public Class HP3000
                         ch1 += 5
                     Else
                         If FieldName = "Int64" Then
-                            s &= Val(Mid(HPData, ch1, 19))
+                            s &= ODBC.Int64Text(Mid(HPData, ch1, 19))
                             ch1 += 19
                         End If
                     End If
@@ -710,7 +710,7 @@ Public Class HP3000
                         ch1 += 5
                     Else
                         If FieldName = "Int64" Then
-                            s &= Val(Mid(HPData, ch1, 19))
+                            s &= ODBC.Int64Text(Mid(HPData, ch1, 19))
                             ch1 += 19
                         End If
                     End If
@@ -750,7 +750,7 @@ Public Class HP3000
                         ch1 += 5
                     Else
                         If FieldName = "Int64" Then
-                            s &= Val(Mid(HPData, ch1, 19))
+                            s &= ODBC.Int64Text(Mid(HPData, ch1, 19))
                             ch1 += 19
                         End If
                     End If

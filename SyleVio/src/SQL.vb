@@ -471,7 +471,7 @@ Public Class SQL
                     SQLStatement = SQLStatement & Val(Mid(HPData, nffdp, 5))
                     nffdp = nffdp + 5
                 Case "Int64"
-                    SQLStatement = SQLStatement & Val(Mid(HPData, nffdp, 19))
+                    SQLStatement = SQLStatement & ODBC.Int64Text(Mid(HPData, nffdp, 19))
                     nffdp = nffdp + 19
             End Select
             SQLStatement = SQLStatement & ","
@@ -507,7 +507,7 @@ Public Class SQL
                     SQLStatement = SQLStatement & Val(Mid(HPData, nffdp, 5))
                     nffdp = nffdp + 5
                 Case "Int64"
-                    SQLStatement = SQLStatement & Val(Mid(HPData, nffdp, 19))
+                    SQLStatement = SQLStatement & ODBC.Int64Text(Mid(HPData, nffdp, 19))
                     nffdp = nffdp + 19
             End Select
             SQLStatement = SQLStatement & ","
