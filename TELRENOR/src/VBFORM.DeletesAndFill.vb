@@ -131,6 +131,7 @@ Partial Public Class VBFORM
     End Sub
     Private Sub GetTasks()
         TaskGrid1.ProjectName = "TELRENOR" & txt_account_no.Text.Trim
+        RemoveHandler TaskGrid1.TasksRetrieved, AddressOf EnableTaskTab
         AddHandler TaskGrid1.TasksRetrieved, AddressOf EnableTaskTab
         TaskGrid1.GetTasks()
     End Sub
