@@ -20,4 +20,15 @@ Public Class SyleVioTests
                      s.UpdateSQL(MirrorTable(), "AMS2_FAB", "HS61", "FAB001" & "00012" & "0000000345"))
     End Sub
 
+    <Fact>
+    Public Sub Int64FieldsKeepAllDigits()
+        Dim t As New DataTable("AMS2_RECORD-LOC")
+        t.Columns.Add("RECORD-LOC", GetType(Long))
+        Dim o As New SyleVio.ODBC, s As New SyleVio.SQL()
+        Assert.EndsWith("VALUES (1234567890123456789)", o.AddSQL(t, "AMS2_RECORD-LOC", "HS61", "1234567890123456789"))
+        Assert.Equal("[RECORD-LOC]=1234567890123456789", o.UpdateSQL(t, "AMS2_RECORD-LOC", "HS61", "1234567890123456789"))
+        Assert.EndsWith("VALUES (1234567890123456789)", s.AddSQL(t, "AMS2_RECORD-LOC", "HS61", "1234567890123456789"))
+        Assert.Equal("[RECORD-LOC]=1234567890123456789", s.UpdateSQL(t, "AMS2_RECORD-LOC", "HS61", "1234567890123456789"))
+    End Sub
+
 End Class
