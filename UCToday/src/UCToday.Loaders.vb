@@ -208,9 +208,8 @@ Partial Public Class UCToday
     Private Sub RebindDayGridexYear()
 
         ' Slots 1 to 12 are filled by Date.Month and slot 13 holds the total; slot 0 stays unused.
-        ' The slots are Integer, so dollar amounts are converted to whole numbers as they are
-        ' added. For example, January 100 and February 250 give a total of 350.
-        Dim year(13) As Integer
+        ' For example, January 100 and February 250.50 give a total of 350.50.
+        Dim year(13) As Decimal
         Dim StringFormat As String
         '======================================================
         'Create a new DataTable.
