@@ -220,9 +220,10 @@ Partial Public Class UCTodayWIP
             ' The grid stays hidden during restructuring and is shown again only when there are
             ' rows.
             GridEXOrders.Visible = True
-            ' The detail tab is enabled only once data is present. An empty result leaves it as it
-            ' was.
+            ' The detail tab is enabled and shown only once data is present. An empty result leaves
+            ' it as it was.
             UiTabPageDetail.Enabled = True
+            UiTabPageDetail.Visible = True
         Else
             GridEXOrders.Visible = False
         End If
