@@ -285,8 +285,8 @@ Partial Public Class UCTodayWIP
     End Sub
 
     Private Sub RebindMonthchartChart()
-        ' A VB array bound is its upper index, so each array holds Rows.Count + 1 slots. Unticked
-        ' rows leave the trailing slots as Nothing and 0.
+        ' A VB array bound is its upper index, so each array holds Rows.Count + 1 slots. They are
+        ' cut to the ticked rows once the rows are read.
         Dim Vertical(DTSMonthChart.Tables(0).Rows.Count) As String
         Dim ArrayPtr As Integer = 0
         Dim VerticalValue(DTSMonthChart.Tables(0).Rows.Count) As Integer
@@ -303,6 +303,8 @@ Partial Public Class UCTodayWIP
                 End If
             Next
         End If
+        ReDim Preserve Vertical(ArrayPtr - 1)
+        ReDim Preserve VerticalValue(ArrayPtr - 1)
 
         Try
             Chart2.Series(0).Points.DataBindXY(Vertical, VerticalValue)
