@@ -79,6 +79,7 @@ Public Class VendorTests
     Private Class MessageBoxes
         Implements IDisposable
         Public ReadOnly Texts As New List(Of String)
+        Public Answer As String
         Private WithEvents _timer As New Timer With {.Interval = 150}
         Public Sub New()
             _timer.Start()
@@ -88,7 +89,8 @@ Public Class VendorTests
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 If f.Visible AndAlso text IsNot Nothing Then
                     Texts.Add(CStr(text.GetValue(f)))
-                    f.Close()
+                    Dim b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text = Answer)
+                    If b IsNot Nothing Then b.PerformClick() Else f.Close()
                 End If
             Next
         End Sub
@@ -351,6 +353,55 @@ Public Class VendorTests
             Assert.Null(Literal("96T1"))
             Assert.Equal("SEASON T2", CStr(Literal("96T2")).Trim)
             Assert.Equal("SEASON T2", CStr(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = '96T2'")).Trim)
+        End Using
+    End Sub
+
+    Private Shared Sub AddCodes(ByVal t As Control, ByVal ParamArray keys() As String)
+        For Each c In keys
+            Sql(ZenvoMex.Profiler.SQLConnection, "DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = @p0", "96" & c)
+            Host("DELETE FROM AMS2.TABLE WHERE TABLE_KEY = ?", "96" & c)
+            Dim r = Codes(t).NewRow()
+            r("CODE") = c
+            If c <> "T4" Then r("VALUE") = "SEASON " & c
+            Codes(t).Rows.Add(r)
+        Next
+    End Sub
+
+    ' Another table picked with codes unsaved: Yes saves them, then the other table opens.
+    <Fact>
+    Public Sub UnsavedCodesAreSavedWhenYesIsAnsweredOnAnotherTable()
+        Using m As New MessageBoxes With {.Answer = "Yes"}, t = OpenTable("96")
+            AddCodes(t, "T7")
+            Ctl(t, "ComboTableNo").Value = "95"
+            Assert.Equal("SEASON T7", CStr(Literal("96T7")).Trim)
+            Assert.Equal("WOMENS", CStr(Codes(t).Select("CODE = '01'").Single()("VALUE")).Trim)
+        End Using
+    End Sub
+
+    ' The host refuses the second new code: Save again adds that one, and the first only once.
+    <Fact>
+    Public Sub CodesSavedBeforeAHostErrorAreNotSavedTwice()
+        Using m As New MessageBoxes, t = OpenTable("96")
+            AddCodes(t, "T5", "T6")
+            Dim taken = Format(CLng(Sql(ZenvoMex.Profiler.SQLConnection, "SELECT [RECORD-LOC] FROM [AMS2_RECORD-LOC]")) + 2, "+000000000000000000#")
+            Host("INSERT INTO AMS2.TABLE VALUES ('61', '96', '96ZZ', 'TAKEN', ?)", taken)
+            Member(t, "UiCommandManager1").Commands("CommandSave").PerformClick()
+            Host("DELETE FROM AMS2.TABLE WHERE RECORD_LOC = ?", taken)
+            SaveTable(t)
+            Assert.Equal(1, CInt(Sql(ZenvoMex.Profiler.SQLConnection, "SELECT COUNT(*) FROM AMS2_TABLE WHERE [TABLE-KEY] = '96T5'")))
+            Assert.Equal(1, CInt(Host("SELECT COUNT(*) FROM AMS2.TABLE WHERE TABLE_KEY = '96T5'")))
+            Assert.Equal("SEASON T6", CStr(Literal("96T6")).Trim)
+        End Using
+    End Sub
+
+    ' A new code left without a value is saved with a blank one.
+    <Fact>
+    Public Sub CodeWithoutAValueIsSaved()
+        Using m As New MessageBoxes, t = OpenTable("96")
+            AddCodes(t, "T4")
+            SaveTable(t)
+            Assert.Equal("", CStr(Literal("96T4")).Trim)
+            Assert.Empty(m.Texts)
         End Using
     End Sub
 End Class
