@@ -284,4 +284,35 @@ Public Class ProductScreensTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM dbo.DALREREL_Import_Agreement WHERE Agreement = 'Not saved'")))
     End Sub
 
+    ' With the SQL Server out of reach the screen still opens and says why it is empty (the server
+    ' is back once that is said).
+    <Fact>
+    Public Sub AgreementsScreenOpensWhenTheServerIsOutOfReach()
+        UseCompany()
+        ZenvoMex.Profiler.SQLServerName = "127.0.0.1,1;Connect Timeout=2"
+        Dim said As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each box In Application.OpenForms.Cast(Of Form)().ToList()
+                                   Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   If text Is Nothing Then Continue For
+                                   said.Add(CStr(text.GetValue(box)))
+                                   UseCompany()
+                                   box.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Using f As New TMA3485.VBFORM
+                f.Show()
+                WaitFor(Function() said.Count > 0 AndAlso Not f.IsDisposed AndAlso Ctl(f, "DALREREL_Import_AgreementBindingNavigator").Enabled)
+                Assert.False(f.IsDisposed)
+                Assert.NotEmpty(said)
+            End Using
+        Finally
+            t.Dispose()
+            UseCompany()
+        End Try
+    End Sub
+
 End Class
