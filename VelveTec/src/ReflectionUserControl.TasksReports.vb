@@ -417,7 +417,6 @@ Partial Public Class ReflectionUserControl
         End Select
 
 
-        If Not Me.InvokeRequired Then Application.DoEvents()
         'build report to retrieve data
         crConnectionInfo = New ConnectionInfo
         With crConnectionInfo
@@ -450,7 +449,6 @@ Partial Public Class ReflectionUserControl
 
             reportDocument1.Database.Tables.Item(i).Location = reportDocument1.Database.Tables.Item(i).Name
         Next i
-        If Not Me.InvokeRequired Then Application.DoEvents()
 
     End Sub
     ''' <summary>
