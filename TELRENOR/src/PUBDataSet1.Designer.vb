@@ -607,8 +607,7 @@ Namespace PUBDataSet1TableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=dbserver.example;Initial Catalog=PUB;Persist Security Info=True;User ID=sa;Pass" & _
-                "word=<password>"
+            Me._connection.ConnectionString = Global.ZenvoMex.Profiler.SQLConnectionStringPUB
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

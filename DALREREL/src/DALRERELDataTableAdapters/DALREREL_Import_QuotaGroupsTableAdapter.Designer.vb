@@ -167,8 +167,7 @@ Namespace DALRERELDataTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=203.0.113.10;Initial Catalog=PUB;Persist Security Info=True;User I"& _ 
-                "D=sa;Password=<password>"
+            Me._connection.ConnectionString = Global.ZenvoMex.Profiler.SQLConnectionStringPUB
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
