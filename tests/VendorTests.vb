@@ -235,6 +235,17 @@ Public Class VendorTests
         End Using
         Assert.Equal("20270315", Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [POLICY-EXP-DATE] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct))
         Assert.Equal("20270315", Host("SELECT POLICY_EXP_DATE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct))
+        ' A day-first culture reads a host date the same: 13 March, not month 13.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Using c As New TELRENOR.LANREROCalendar
+                c.HP3000Date = "20270313"
+                Assert.Equal(New Date(2027, 3, 13), c.Value.Date)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

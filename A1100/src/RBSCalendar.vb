@@ -11,8 +11,8 @@ Partial Public Class RBSCalendar
         End Get
         Set(ByVal Value As String)
             If Value Is Nothing Then Exit Property
-            ' "20240315" becomes "03/15/2024"; other lengths leave the date unchanged.
-            If Value > " " And Value.Length = 8 Then Me.Value = CDate(Value.Substring(4, 2) & "/" & Value.Substring(6, 2) & "/" & Value.Substring(0, 4))
+            ' "20240315" becomes "2024-03-15", which reads the same in every culture; other lengths leave the date unchanged.
+            If Value > " " And Value.Length = 8 Then Me.Value = CDate(Value.Substring(0, 4) & "-" & Value.Substring(4, 2) & "-" & Value.Substring(6, 2))
         End Set
     End Property
 

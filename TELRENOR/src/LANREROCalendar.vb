@@ -21,9 +21,9 @@ Public Class LANREROCalendar
             ' Nothing, blank or non-eight-character input leaves Value unchanged.
             If value > " " Then
                 If value.Length = 8 Then
-                    ' Reorders yyyyMMdd into MM/dd/yyyy for CDate, which reads it in the current
+                    ' Reorders yyyyMMdd into yyyy-MM-dd, which CDate reads the same whatever the
                     ' culture's date order.
-                    d = value.Substring(4, 2) & "/" & value.Substring(6, 2) & "/" & value.Substring(0, 4)
+                    d = value.Substring(0, 4) & "-" & value.Substring(4, 2) & "-" & value.Substring(6, 2)
                     ' The host's empty date (00000000) is no date: the box shows none and gives 00000000 back.
                     If Not IsDate(d) Then IsNullDate = True : Exit Property
                     Me.Value = CDate(d)
