@@ -160,14 +160,12 @@ Public Class frmInfoWin
 
     Private Sub ToolBar1_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
         ' Buttons are matched by their caption, so renaming "OK" or "CANCEL" stops them from
-        ' working.
+        ' working. ChooseInfo raises OK_Click or Cancel_Click once the dialog has closed.
         Select Case e.Button.Text
             Case "OK"
                 M_OK = True
-                RaiseEvent OK_Click()
                 Me.Close()
             Case "CANCEL"
-                RaiseEvent Cancel_Click()
                 Me.Close()
         End Select
     End Sub
@@ -177,7 +175,6 @@ Public Class frmInfoWin
     Private Sub GexList_DoubleClick(ByVal gridValue As String)
         M_OK = True
         IWValue = gridValue
-        RaiseEvent OK_Click()
         Me.Close()
     End Sub
 
