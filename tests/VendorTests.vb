@@ -176,13 +176,15 @@ Public Class VendorTests
         End Using
     End Sub
 
-    ' Add new while a contact is shown: the new row becomes the current one and is saved with one record location.
+    ' Add new while a contact is shown: the new row becomes the current one and is saved with one record location;
+    ' the contact's edit made before Add new is saved with it.
     <Fact>
     Public Sub AddedVendorIsSavedInSqlAndOnTheHost()
         SeedContractor()
         Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "DELETE FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = 'M09902'")
         Host("DELETE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = 'M09902'")
         Using m As New MessageBoxes, f = OpenContact(Acct)
+            Type(Ctl(f, "txt_contactName"), "Text", "JUAN NUEVO")
             Item(f, "BindingNavigatorAddNewItem").PerformClick()
             For Each v In {"txt_account_no|M09902", "txt_AccountType|M", "txt_Name|NEW MILL CO", "txt_Status|A", "txt_processCode|SW"}
                 Type(Ctl(f, v.Split("|"c)(0)), "Text", v.Split("|"c)(1))
@@ -193,6 +195,8 @@ Public Class VendorTests
         Dim loc = Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [RECORD-LOC] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = 'M09902'")
         Assert.Equal("NEW MILL CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE RECORD_LOC = ?", Format(loc, "+000000000000000000#"))).Trim)
         Assert.Equal("TEST SEWING CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
+        Assert.Equal("JUAN NUEVO", CStr(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [CONTACT-NAME] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct)).Trim)
+        Assert.Equal("JUAN NUEVO", CStr(Host("SELECT CONTACT_NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
     ' Add new fills the account with the placeholder {new}: Save refuses it, also under Mono,

@@ -158,10 +158,6 @@ Partial Public Class VBFORM
             ' ACCOUNT-NO is made writable so a new record can be given its key. It is locked again
             ' when an existing contact is picked from the list.
             Me.PUBDataSet.Tables("ALNETO_VENDOR").Columns("ACCOUNT-NO").ReadOnly = False
-            ' AcceptChanges marks every pending edit in the whole dataset as unchanged, so
-            ' anything not yet saved drops out of HasChanges and is never sent by ProcessTable or
-            ' the table adapters.
-            Me.PUBDataSet.AcceptChanges()
             txt_account_no.Focus()
             txt_account_no.BackColor = Color.Yellow
         Catch ex As Exception
