@@ -269,6 +269,29 @@ Public Class VendorTests
         End Using
     End Sub
 
+    ' The contact deleted on the Document tab and saved there leaves the host, with its contractor code (table 12).
+    <Fact>
+    Public Sub ContactDeletedOnTheDocumentTabIsDeletedOnTheHost()
+        SeedContractor()
+        Sql(ZenvoMex.Profiler.SQLConnection, "DELETE FROM AMS2_TABLE WHERE [TABLE-KEY] = @p0", "12" & Acct)
+        Sql(ZenvoMex.Profiler.SQLConnection, "INSERT INTO AMS2_TABLE VALUES ('61', '12', @p0, 'TEST SEWING CO', 990301)", "12" & Acct)
+        Host("DELETE FROM AMS2.TABLE WHERE TABLE_KEY = ?", "12" & Acct)
+        Host("INSERT INTO AMS2.TABLE VALUES ('61', '12', ?, 'TEST SEWING CO', ?)", "12" & Acct, Format(990301, "+000000000000000000#"))
+        Using m As New MessageBoxes, f As New TELRENOR.VBFORM
+            f.Show()
+            Dim doc = Ctl(f, "A6910F011")
+            Raise(Member(doc, "OpenToolStripButton"), "OnClick")
+            PickFromPanel(f, Acct)
+            WaitFor(Function() Member(doc, "GetA6910F01BindingSource").Count > 0)
+            Member(doc, "BindingNavigatorDeleteItem").PerformClick()
+            Member(doc, "SaveToolStripButton").PerformClick()
+            Assert.Empty(m.Texts)
+        End Using
+        Assert.Null(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct))
+        Assert.Null(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = ?", "12" & Acct))
+        Assert.Null(Literal("12" & Acct))
+    End Sub
+
     <Fact>
     Public Sub ContractorWithWorkInProcessIsNotDeleted()
         UseCompanyHS61()

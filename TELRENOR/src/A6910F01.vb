@@ -508,7 +508,7 @@ RetryFill:
 
     ''' <summary>
     ''' GetChanges returns a copy, and the current values of the deleted rows in it cannot be read.
-    ''' RejectChanges on that copy sets them back to Unchanged so RECORD-LOC and VENDOR-TYPE can be
+    ''' RejectChanges on that copy sets them back to Unchanged so RecordLoc and VendorType can be
     ''' read. The form's own table keeps its Deleted rows.
     ''' </summary>
     Private Sub ProcessALNETODeletes(ByVal command As System.Data.Odbc.OdbcCommand)
@@ -519,14 +519,14 @@ RetryFill:
         Dim D_R As DataRow
         Dim deletedRows As DataTable
 
-        deletedRows = Me.A6910F01DataSet.Tables("ALNETO_VENDOR").GetChanges(DataRowState.Deleted)
+        deletedRows = Me.A6910F01DataSet.GetA6910F01.GetChanges(DataRowState.Deleted)
         deletedRows.RejectChanges()
 
         For Each D_R In deletedRows.Rows
 
             command.CommandText = _
                    " DELETE FROM ALNETO.VENDOR " & " WHERE RECORD_LOC=?"
-            SetTextParameters(command, Format(D_R("RECORD-LOC"), "+000000000000000000#"))
+            SetTextParameters(command, Format(D_R("RecordLoc"), "+000000000000000000#"))
 
             Application.DoEvents()
             command.ExecuteNonQuery()
@@ -534,7 +534,7 @@ RetryFill:
             UpdateProgress()
 
             Application.DoEvents()
-            Select Case D_R("VENDOR-TYPE").ToString.Trim
+            Select Case D_R("VendorType").ToString.Trim
 
                 Case "M"
                     UpdateProgress()
@@ -578,7 +578,7 @@ RetryFill:
         UiStatusBar1.Panels(1).Text = "Processing Deletes on HP Table " & TABLE_NO.Trim & " ..."
         Application.DoEvents()
 
-        Dim changereader As SqlDataReader = SyleVio.SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & padQuotes(TABLE_NO.Trim & row.Item("ACCOUNT-NO").ToString.Trim) & "'", ZenvoMex.Profiler.SQLConnection)
+        Dim changereader As SqlDataReader = SyleVio.SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & padQuotes(TABLE_NO.Trim & row.Item("AccountNo").ToString.Trim) & "'", ZenvoMex.Profiler.SQLConnection)
         While changereader.Read
 
             command.CommandText = _
