@@ -128,6 +128,8 @@ Public Class VendorTests
     Private Shared Sub SaveAndWait(ByVal f As Control)
         Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
         WaitFor(Function() CStr(Ctl(f, "UiStatusBar1").Panels(1).Text) = "Finished Processing")
+        ' The worker's completion marks the save finished; closing before it asks to wait.
+        WaitFor(Function() CBool(f.GetType().GetField("ProcessFinished", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
     End Sub
 
     ' Types into a bound box (or picks in it) and leaves it: the binding of its bound property writes on validation.
