@@ -80,7 +80,9 @@ Partial Public Class frmMainNet
             BackgroundWorkerLoad.RunWorkerAsync()
 
         Catch ex As Exception
-
+            ' The error is shown and the login still follows.
+            MsgBox(ex.Message)
+            BackgroundWorkerLoad.RunWorkerAsync()
         End Try
     End Sub
 
