@@ -29,6 +29,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AnErrorWhileTheWindowLoadsIsShownAndTheLoginStillFollows()
+        ' A file where the per-user DALREREL folder belongs makes Load fail at its first step.
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "DALREREL")
+        If IO.Directory.Exists(folder) Then IO.Directory.Move(folder, folder & ".kept")
+        IO.File.WriteAllText(folder, "")
+        Try
+            Using d As New MainWindow.Dialogs(MainWindow.Login("admin", "admin")), f = MainWindow.Open()
+                Assert.True(MainWindow.WaitFor(Function() CBool(MainWindow.Ctl(f, "uiPanelProducts").Enabled)))
+                Assert.Single(d.Messages)
+            End Using
+        Finally
+            IO.File.Delete(folder)
+            If IO.Directory.Exists(folder & ".kept") Then IO.Directory.Move(folder & ".kept", folder)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AWrongPasswordSaysSoAndCancelClosesTheProgram()
         Dim f As Form = Nothing
         Using d As New MainWindow.Dialogs(Function(w)
@@ -50,9 +67,9 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub NavigatorFollowsTheOptionsAndASecondLoginOrAccountChangeAddsNoDuplicates()
-        ' A database-driven view item on the Products bar, and the Billing group switched off.
+        ' A database-driven view and report item on the Products bar, and the Billing group switched off.
         MainWindow.Sql("DELETE FROM dbo.UserOptions WHERE Account = 'HS61' AND [Option] = 'ZV01'")
-        MainWindow.Sql("INSERT INTO dbo.UserOptions VALUES ('HS61', 1, 'Products', 'ZV01', 'Test View', 'A4150', 0, 0, 1, 0, 1, 0, 1)")
+        MainWindow.Sql("INSERT INTO dbo.UserOptions VALUES ('HS61', 1, 'Products', 'ZV01', 'Test View', 'A4150', 0, 0, 1, 1, 1, 0, 1)")
         MainWindow.Sql("UPDATE dbo.UserOptions SET IsAvailable = 0 WHERE Account = 'HS61' AND [Option] = 'Billing Group'")
         Try
             Using d As New MainWindow.Dialogs(Function(w)
@@ -74,6 +91,9 @@ Public Class MainWindowTests
                 Assert.False(CBool(MainWindow.Ctl(f, "uiPanelBilling").Enabled))
                 Assert.True(CBool(MainWindow.Ctl(f, "uiPanelCommerce").Enabled))
                 Assert.Equal("A4150", views.Items("ZV01").TagString)
+                ' Also a report: the report bar shows its own item, and the view keeps its text.
+                Assert.Equal("Test View", views.Items("ZV01").Text)
+                Assert.Equal("ZV01-Test View", reports.Groups(1).Items("ZV01").Text)
                 Assert.Equal("MPC242-ORDERS ON HOLD FILE", reports.Groups(1).Items("MPC242").Text)
                 Dim count = Function() views.Items.Cast(Of ButtonBarItem).Count(Function(i) i.Key = "ZV01")
                 ' Tools > Change Login, then Tools > Account Setup > Set As Current.

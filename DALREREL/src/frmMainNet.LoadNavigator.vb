@@ -318,6 +318,8 @@ Partial Public Class frmMainNet
                 ' Report items get the text "code-name", for example "A100-Sales Summary", and are
                 ' aligned Far, unlike the Near alignment used on the other bars.
                 If dr.GetBoolean(6) Then
+                    ' The report bar gets an item of its own, so an item already on the main or program bar keeps its text.
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
@@ -375,6 +377,7 @@ Partial Public Class frmMainNet
                     End If
                 End If
                 If dr.GetBoolean(6) Then
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
@@ -427,6 +430,7 @@ Partial Public Class frmMainNet
                     End If
                 End If
                 If dr.GetBoolean(6) Then
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
@@ -518,6 +522,7 @@ Partial Public Class frmMainNet
                     End If
                 End If
                 If dr.GetBoolean(6) Then
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
@@ -572,6 +577,7 @@ Partial Public Class frmMainNet
                     End If
                 End If
                 If dr.GetBoolean(6) Then
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
@@ -626,6 +632,7 @@ Partial Public Class frmMainNet
                     End If
                 End If
                 If dr.GetBoolean(6) Then
+                    itm = New ButtonBarItem With {.Key = itm.Key, .TagString = itm.TagString}
                     itm.ImageAlignment = Janus.Windows.ButtonBar.Alignment.Far
                     itm.Text = dr.GetString(0).Trim & "-" & dr.GetString(1).Trim
                     If dr.GetBoolean(8) Then
