@@ -79,6 +79,14 @@ Public Class MaterialsTests
         Next
     End Sub
 
+    ' Closes each message box (Mono's MessageBoxForm) that opens while it runs.
+    Private Shared Function ClosingMessageBoxes() As Timer
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(x) x.Close())
+        t.Start()
+        Return t
+    End Function
+
     <Fact>
     Public Sub MaterialIdOpensTheMaterialWithItsLiterals()
         Using f = OpenMaterial(LSet("JERSEY01", 8) & LSet("BLK", 4))
@@ -121,6 +129,29 @@ Public Class MaterialsTests
         Assert.Equal("A", CStr(Host("SELECT STATUS FROM AMS2.FAB WHERE FABRIC_CLR=?", Key)).Trim)
         Assert.Equal("M00110", CStr(Sql("SELECT [MILL-NO] FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", Key)))
         Assert.Equal(450, CInt(Sql("SELECT [FAB-COST] FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", Key)))
+    End Sub
+
+    ' The shown material's cost is cleared and a new material added: the host refuses the change, so neither
+    ' the host nor the mirror gets the new material.
+    <Fact>
+    Public Sub AddedMaterialIsNotMirroredWhenTheHostSaveFails()
+        SeedMaterialOnce("RBKTEST1", "GRAY")
+        Using m = ClosingMessageBoxes(), f = OpenMaterial("RBKTEST1GRAY")
+            TypeInto(f, "NumericEditBox1", Nothing)
+            ToolItem(f, "BindingNavigatorAddNewItem").PerformClick()
+            For Each v In {"txtMaterial|RBKNEW01", "txtColor|PINK", "txtLocation|01", "Textbox004|58", "Textbox005|YD", "Textbox008|20",
+                           "txtStatus|A ", "Textbox015|NEW PINK", "Textbox016|NEW", "Textbox017|TWILL", "txt_Vendor|M00110",
+                           "txtOrigin|CN", "txtSeason|24", "txtDivision|02", "txtType|WV", "txtGroup|02", "txtContent|02", "txtCare|01",
+                           "Textbox042|NO", "EditBox1|MILL-A1"}
+                TypeInto(f, v.Split("|"c)(0), v.Split("|"c)(1))
+            Next
+            For Each n In {"NumericEditBox1", "NumericEditBox2", "NumericEditBox3"}
+                TypeInto(f, n, 1D)
+            Next
+            ToolItem(f, "SaveToolStripButton").PerformClick()
+        End Using
+        Assert.Null(Host("SELECT FABRIC_CLR FROM AMS2.FAB WHERE FABRIC_CLR=?", "RBKNEW01PINK"))
+        Assert.Null(Sql("SELECT [FABRIC/CLR] FROM AMS2_FAB WHERE [FABRIC/CLR]=@Key", "RBKNEW01PINK"))
     End Sub
 
     <Fact>

@@ -154,8 +154,8 @@ Partial Public Class A6150F01
 
     ''' <summary>
     ''' Adds, changes and deletes go through one Serializable ODBC transaction in that order. The
-    ''' SQL Server mirror from Process_SQL_AMS2_FAB_Insert runs on the adapter's own connection, so
-    ''' it is not part of that transaction.
+    ''' SQL Server mirror runs on the adapter's own connection, so it is not part of that transaction:
+    ''' it is written only after the transaction commits.
     ''' </summary>
     Private Sub ProcessTable()
         'Use the odbc connection to write
@@ -179,7 +179,6 @@ Partial Public Class A6150F01
                     If Me.A6150F01DataSet.HasChanges(DataRowState.Added) Then
                         'we need to process each table add
                         Process_ODBC_Inserts(cmd)
-                        Process_SQL_AMS2_FAB_Insert()
                     End If
                     If Me.A6150F01DataSet.HasChanges(DataRowState.Modified) Then
                         ProcessChanges(cmd)
@@ -191,7 +190,8 @@ Partial Public Class A6150F01
                     ' The insert loops catch errors per row, so Commit still runs and keeps the
                     ' rows that did succeed.
                     Transaction.Commit()
-                    ' The SQL mirror follows: changes and deletes through UpdateA6150F01/DeleteA6150F01.
+                    ' The SQL mirror follows: adds the host took, then changes and deletes through UpdateA6150F01/DeleteA6150F01.
+                    Process_SQL_AMS2_FAB_Insert()
                     GetA6150F01TableAdapter.Update(Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
                     Me.A6150F01DataSet.AcceptChanges()
                     Console.WriteLine("Both records are written to database.")
@@ -233,8 +233,10 @@ Partial Public Class A6150F01
             Application.DoEvents()
             Dim row As DataRow
             ' Each row gets its FAB insert and then its table 86 insert. If the FAB insert fails,
-            ' that row's table insert is skipped and the loop goes on.
+            ' that row's table insert is skipped and the loop goes on. A row whose host inserts fail
+            ' keeps the error in RowError, so Process_SQL_AMS2_FAB_Insert does not mirror it.
             For Each row In Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.Added)
+                row.ClearErrors()
                 Try
 
                     Command.CommandText = CreateODBCAMS2_FAB_Insert(row)
@@ -248,6 +250,7 @@ Partial Public Class A6150F01
 
                     Application.DoEvents()
                 Catch er As Exception
+                    row.RowError = er.Message
                     MsgBox(er.Message)
                 End Try
                 UpdateProgress()
@@ -385,8 +388,9 @@ Partial Public Class A6150F01
     End Sub
 
     ''' <summary>
-    ''' Called after the ODBC inserts. It adds one row per added record through the adapter
-    ''' connection set up by the last GetData. A failed row is reported and skipped.
+    ''' Called after the ODBC transaction commits. It adds one row per added record that the host took
+    ''' (no RowError) through the adapter connection set up by the last GetData. A failed row is
+    ''' reported and skipped.
     ''' </summary>
     Private Sub Process_SQL_AMS2_FAB_Insert()
         Const WhoAmI = "Process_SQL_AMS2_FAB_Insert"
@@ -395,6 +399,7 @@ Partial Public Class A6150F01
 
             Dim row As DataRow
             For Each row In Me.A6150F01DataSet.GetA6150F01.Select("", "", DataViewRowState.Added)
+                If row.HasErrors Then Continue For
 
                 Try
                     ' Substring(2) keeps everything from index 2 on, not just the two characters
