@@ -30,6 +30,7 @@ Public Class ReportQueueTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         driver.Stop()
+        ZenvoMex.Profiler.HPIPAddress = "127.0.0.1"
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
@@ -136,6 +137,32 @@ Public Class ReportQueueTests
         Assert.Equal("SHIP.HS61", CStr(row.Cells("OWNER").Value).Trim)
         Assert.Equal("2", CStr(row.Cells("PAGES").Value).Trim)
         Assert.Equal("12/14/26", CStr(row.Cells("DATE").Value))
+    End Sub
+
+    ' Opening the queue with the host unreachable and no capture from an earlier run says so and
+    ' lists nothing; the queue stays usable.
+    <Fact>
+    Public Sub QueueWithTheHostUnreachableSaysSoAndListsNothing()
+        ZenvoMex.Profiler.HPIPAddress = ""
+        File.Delete(Path.Combine(Application.StartupPath, "LISTSPF.XML"))
+        Dim said As New List(Of String)
+        For n = 1 To 3
+            answers.Enqueue(Function(f)
+                                said.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                f.Close()
+                                Return True
+                            End Function)
+        Next
+        Dim other As LJPRNT.Form1 = Nothing
+        Dim fault = FaultIn(Sub()
+                                other = New LJPRNT.Form1
+                                other.Show()
+                                WaitFor(Function() Find(Of Button)(other, "btnRefresh").Enabled)
+                            End Sub)
+        Assert.Null(fault)
+        Assert.StartsWith("The HP3000 IP Address", said(0))
+        Assert.Contains("LISTSPF.XML", said.Last())
+        Assert.Empty(Find(Of Janus.Windows.GridEX.GridEX)(other, "GridEXSPD").GetRows())
     End Sub
 
     ' Trash, confirmed, deletes the selected spool file on the host and lists the queue again.

@@ -1074,9 +1074,15 @@ Public Class UCSPD
         Dim MyDataSet As New DataSet
         Dim MyDatarow As DataRow 'Define a Datarow to add to our DTS
         ' The table is emptied and refilled from the newest capture. The "LISTSPF" table must
-        ' already exist, which is why CreateSPDDTS runs before the first read.
+        ' already exist, which is why CreateSPDDTS runs before the first read. With no capture (the
+        ' host was not reached) the user is told and the list stays empty.
         SPDDTS.Tables("LISTSPF").Clear()
-        MyDataSet.ReadXml(Application.StartupPath & "\LISTSPF.XML")
+        Try
+            MyDataSet.ReadXml(Application.StartupPath & "\LISTSPF.XML")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim i As Integer
         For i = 0 To MyDataSet.Tables("TEXT").Rows.Count - 1
             ' In the LISTSPF capture, a line starting with "#" opens an entry, and the line after
@@ -1148,7 +1154,7 @@ Public Class UCSPD
     ''' <summary>
     ''' The setup runs here, on the UI thread, after the worker finishes. Order matters: table
     ''' first, then the host capture, then the read. The action buttons start disabled in the
-    ''' designer and are enabled only once the first list has loaded.
+    ''' designer and are enabled only once the first read has run.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
