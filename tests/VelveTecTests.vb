@@ -154,6 +154,27 @@ Public Class VelveTecTests
     End Sub
 
     <Fact>
+    Public Sub OwnWindowsBarItemRunsTheItemsProgram()
+        ' VelveTec's own window: a click on its bar item (A1100) starts the program of the item's tag.
+        Using f As New VelveTec.Form1, closer As New Timer With {.Interval = 150}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(m) m.Modal).ToList().ForEach(Sub(m) m.Close())
+            closer.Start()
+            f.Show()
+            Dim member = Function(o As Object, name As String) o.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+            Dim ctl = CType(member(f, "ReflectionUserControl1"), VelveTec.ReflectionUserControl)
+            Dim running = False
+            AddHandler ctl.ProgramRunning, Sub() running = True
+            Dim bar = CType(member(f, "ButtonBar1"), Janus.Windows.ButtonBar.ButtonBar)
+            Dim handler = GetType(Janus.Windows.ButtonBar.ButtonBar).GetField("ItemClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(bar)
+            CType(handler, [Delegate]).DynamicInvoke(bar, New Janus.Windows.ButtonBar.ItemEventArgs(bar.Groups(0).Items(0)))
+            Pump(Function() running)
+            Dim sent = CType(CType(member(ctl, "AxR1winCtrl1"), AxR1AXCTRLLib.AxR1winCtrl).GetActiveSession(), Reflection1.Session).Sent
+            Assert.Equal("RUN A1100.PUB.AMS2000", sent(sent.Count - 3))
+            Assert.Equal("<rcHpF8Key>", sent.Last())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub QuickLaunchAndToolbarNewRunTheProgramInAddMode()
         ' Quick launch "A6150" + Enter, and toolbar New on the Materials view (tag A6150).
         Dim f = ShowReflection("P=A6150.PUB.AMS2000", "ADD")

@@ -29,13 +29,12 @@ Public Class Form1
                                      ByVal e As Janus.Windows.ButtonBar.ItemEventArgs) _
                                      Handles ButtonBar1.ItemClick
 
-        ' Every item click starts the same program with the same key value. The clicked item's
-        ' TagString is not read here.
+        ' The clicked item's TagString names the host program, which starts in ADD mode with no key
+        ' value.
         Me.ReflectionUserControl1.JButnBarItem = e.Item
-        Me.ReflectionUserControl1.HPProgramName = "P=A6150.PUB.AMS2000"
+        Me.ReflectionUserControl1.HPProgramName = e.Item.TagString
         Me.ReflectionUserControl1.HPWorkMode = "ADD"
-        ' The value is passed as written, spaces included. Trimming it changes what is sent.
-        Me.ReflectionUserControl1.HPMainFieldValue = "102T    ASH "
+        Me.ReflectionUserControl1.HPMainFieldValue = Nothing
 
         Me.ReflectionUserControl1.ReflectionRunProgram()
         ' The control is shown only after the run call returns.
