@@ -40,6 +40,20 @@ Public Class HP3000Tests
     End Sub
 
     <Fact>
+    Public Sub DBCLOSERewindStartsTheSerialReadAgain()
+        UseCompanyHS61()
+        Const Base = "  AMS2;", DSet = "01FAB"
+        Dim hp As New SyleVio.HP3000
+        Dim status As String = "", buffer As String = ""
+        hp.DBOPEN(Base, "", 1, status)
+        hp.DBget(Base, DSet, 2, status, "*", buffer, "")
+        hp.DBget(Base, DSet, 2, status, "*", buffer, "")
+        hp.DBCLOSE(Base, DSet, 3, status)
+        Assert.StartsWith("00000", hp.DBget(Base, DSet, 2, status, "*", buffer, ""))
+        Assert.Equal("61JERSEY01BLK", buffer.Substring(0, 13))
+    End Sub
+
+    <Fact>
     Public Sub ConnectHPAndRunAnAMS2TableStatement()
         UseCompanyHS61()
         Using cn As New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)

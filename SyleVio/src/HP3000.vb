@@ -79,6 +79,7 @@ Public Class HP3000
         End If
         If MODE_OPEN = 3 Then
             RowNumber = 0
+            FM_STATUS_AREA(Val(DSET)) = Nothing
         End If
         Return FormatStatusArea(0, 0, 0, 0, 0, 0, RowNumber)
     End Function
