@@ -54,6 +54,16 @@ Public Class HP3000Tests
     End Sub
 
     <Fact>
+    Public Sub DBgetBeforeAnyFindReturnsItsConditionWord()
+        UseCompanyHS61()
+        Const Base = "  AMS2;", DSet = "01FAB"
+        Dim status As String = "", buffer As String = ""
+        Assert.StartsWith("00015", New SyleVio.HP3000().DBget(Base, DSet, 5, status, "*", buffer, "FABRIC"))
+        Assert.StartsWith("00014", New SyleVio.HP3000().DBget(Base, DSet, 6, status, "*", buffer, "FABRIC"))
+        Assert.StartsWith("00017", New SyleVio.HP3000().DBget(Base, DSet, 1, status, "*", buffer, "FABRIC"))
+    End Sub
+
+    <Fact>
     Public Sub ConnectHPAndRunAnAMS2TableStatement()
         UseCompanyHS61()
         Using cn As New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)

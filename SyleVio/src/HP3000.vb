@@ -310,7 +310,7 @@ Public Class HP3000
                 End If
             Case 8
         End Select
-        If FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
+        If FM.Tables.Contains(FMTableName) AndAlso FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
             r_n = FM.Tables(FMTableName).Rows.Item(RowNumber - 1)("RECORD-LOC")
             FillHD1(FMTableName, CStr(MODE), M_HD1, c_w)
             If c_w = 0 Then
@@ -318,8 +318,12 @@ Public Class HP3000
             End If
         Else
             Select Case MODE
+                Case "1", "8"
+                    c_w = 17
                 Case "2"
                     c_w = 11
+                Case "3"
+                    c_w = 10
                 Case "4"
                     c_w = 17
                 Case "5"
@@ -387,14 +391,18 @@ Public Class HP3000
                 If Not c_w = 17 Then RowNumber = 1 : c_l = FM.Tables(FMTableName).Rows.Count
             Case 8
         End Select
-        If FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
+        If FM.Tables.Contains(FMTableName) AndAlso FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
             r_n = FM.Tables(FMTableName).Rows.Item(RowNumber - 1)("RECORD-LOC")
             FillHD1(FMTableName, CStr(MODE), M_HD1, c_w)
             If c_w = 0 Then HD1 = M_HD1
         Else
             Select Case MODE
+                Case "1", "8"
+                    c_w = 17
                 Case "2"
                     c_w = 11
+                Case "3"
+                    c_w = 10
                 Case "4"
                     c_w = 17
                 Case "5"
@@ -458,14 +466,18 @@ Public Class HP3000
                 If Not c_w = 17 Then RowNumber = 1 : c_l = FM.Tables(FMTableName).Rows.Count
             Case 8
         End Select
-        If FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
+        If FM.Tables.Contains(FMTableName) AndAlso FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
             r_n = FM.Tables(FMTableName).Rows.Item(RowNumber - 1)("RECORD-LOC")
             FillHD1(FMTableName, CStr(MODE), M_HD1, c_w)
             If c_w = 0 Then HD1 = M_HD1
         Else
             Select Case MODE
+                Case "1", "8"
+                    c_w = 17
                 Case "2"
                     c_w = 11
+                Case "3"
+                    c_w = 10
                 Case "4"
                     c_w = 17
                 Case "5"
@@ -537,14 +549,18 @@ Public Class HP3000
             Case 8
         End Select
 
-        If FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
+        If FM.Tables.Contains(FMTableName) AndAlso FM.Tables(FMTableName).Rows.Count > 0 And RowNumber <= c_l And RowNumber > 0 Then
             r_n = FM.Tables(FMTableName).Rows.Item(RowNumber - 1)("RECORD-LOC")
             FillHD1(FMTableName, CStr(MODE), M_HD1, c_w)
             If c_w = 0 Then HD1 = M_HD1
         Else
             Select Case MODE
+                Case "1", "8"
+                    c_w = 17
                 Case "2"
                     c_w = 11
+                Case "3"
+                    c_w = 10
                 Case "4"
                     c_w = 17
                 Case "5"
