@@ -64,6 +64,27 @@ Public Class HP3000Tests
     End Sub
 
     <Fact>
+    Public Sub DBfindThatFailsReturnsNoEntry()
+        UseCompanyHS61()
+        Const Base = "  AMS2;", DSet = "01NOSUCH"
+        Dim hp As New SyleVio.HP3000
+        Dim status As String = "", buffer As String = ""
+        hp.DBOPEN(Base, "", 1, status)
+        ' The set has no mirror table: the failed query is shown in a message box, close it.
+        Using tm As New Timer With {.Interval = 150}
+            AddHandler tm.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then f.Close()
+                                    Next
+                                End Sub
+            tm.Start()
+            Assert.StartsWith("00017", hp.DBfind(Base, DSet, 1, status, "FABRIC", "TWILL200"))
+            Assert.StartsWith("00017", status)
+            Assert.StartsWith("00015", hp.DBget(Base, DSet, 5, status, "*", buffer, "FABRIC"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectHPAndRunAnAMS2TableStatement()
         UseCompanyHS61()
         Using cn As New System.Data.Odbc.OdbcConnection(ZenvoMex.Profiler.ODBCConnection)

@@ -205,6 +205,9 @@ Public Class HP3000
         Catch myerror As Exception
             MsgBox(myerror.Message)
             c_w = 17
+            FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, d_l, 0, 0, 0, 0, 0)
+            STATUS_AREA = FM_STATUS_AREA(d_l)
+            Return FM_STATUS_AREA(d_l)
         End Try
         If FM.Tables(FMTableName).Rows.Count > 0 Then
             c_w = 0
@@ -237,6 +240,9 @@ Public Class HP3000
         Catch myerror As Exception
             MsgBox(myerror.Message)
             c_w = 17
+            FM_STATUS_AREA(d_l) = FormatStatusArea(c_w, d_l, 0, 0, 0, 0, 0)
+            STATUS_AREA = FM_STATUS_AREA(d_l)
+            Return FM_STATUS_AREA(d_l)
         End Try
 
         If FM.Tables(FMTableName).Rows.Count > 0 Then
