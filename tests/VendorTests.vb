@@ -201,6 +201,34 @@ Public Class VendorTests
         Assert.Equal("JUAN NUEVO", CStr(Host("SELECT CONTACT_NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct)).Trim)
     End Sub
 
+    ' The host refuses the added vendor (its record location is taken there): neither it nor the contact's
+    ' edit reaches SQL, and a second Save, once the host takes it, writes both.
+    <Fact>
+    Public Sub VendorRefusedByTheHostIsNotSavedInSqlAndIsSavedLater()
+        SeedContractor()
+        Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "DELETE FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = 'M09903'")
+        Host("DELETE FROM ALNETO.VENDOR WHERE ACCOUNT_NO IN ('M09903', 'X09903')")
+        Dim taken = Format(CLng(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [RECORD-LOC] FROM dbo.[ALNETO_RECORD-LOC]")) + 1, "+000000000000000000#")
+        Host("INSERT INTO ALNETO.VENDOR (ACCOUNT_NO, VENDOR_TYPE, RECORD_LOC) VALUES ('X09903', 'M', ?)", taken)
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Type(Ctl(f, "txt_contactName"), "Text", "JUAN NUEVO")
+            Item(f, "BindingNavigatorAddNewItem").PerformClick()
+            For Each v In {"txt_account_no|M09903", "txt_AccountType|M", "txt_Name|REFUSED MILL CO", "txt_Status|A", "txt_processCode|SW"}
+                Type(Ctl(f, v.Split("|"c)(0)), "Text", v.Split("|"c)(1))
+            Next
+            Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
+            WaitFor(Function() m.Texts.Count > 0 AndAlso Not Member(f, "BackgroundWorkerODBC").IsBusy)
+            Assert.Null(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = 'M09903'"))
+            Assert.Equal("ANA TEST", CStr(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [CONTACT-NAME] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct)).Trim)
+            Host("DELETE FROM ALNETO.VENDOR WHERE ACCOUNT_NO = 'X09903'")
+            Item(f, "ALNETO_VENDORBindingNavigatorSaveItem").PerformClick()
+            WaitFor(Function() Not Member(f, "BackgroundWorkerODBC").IsBusy)
+        End Using
+        Assert.Equal("REFUSED MILL CO", CStr(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = 'M09903'")).Trim)
+        Assert.Equal("REFUSED MILL CO", CStr(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = 'M09903'")).Trim)
+        Assert.Equal("JUAN NUEVO", CStr(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT [CONTACT-NAME] FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct)).Trim)
+    End Sub
+
     ' Add new fills the account with the placeholder {new}: Save refuses it, also under Mono,
     ' whose binding set the Cancel of txt_account_no's Validating back to False.
     <Fact>

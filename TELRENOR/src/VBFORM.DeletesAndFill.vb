@@ -81,7 +81,6 @@ Partial Public Class VBFORM
     End Sub
     Private Sub BackgroundWorkerODBC_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerODBC.RunWorkerCompleted
         ProcessFinished = True
-        Me.PUBDataSet.AcceptChanges()
         BindingNavigatorAddNewItem.Enabled = True
         Me.Cursor = Cursors.Default
     End Sub

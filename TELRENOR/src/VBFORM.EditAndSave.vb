@@ -345,6 +345,7 @@ Partial Public Class VBFORM
         ' DoEvents lets the status text repaint before the long work starts.
         Application.DoEvents()
         If Me.PUBDataSet.HasChanges Then
+            Dim committed As Boolean = False
             Using cn As OdbcConnection = New OdbcConnection(Profiler.ODBCConnection)
                 Dim cm As OdbcCommand = New OdbcCommand()
                 Try
@@ -367,6 +368,7 @@ Partial Public Class VBFORM
                     Application.DoEvents()
                     ' Commit is reached only if all three steps return without an exception.
                     OdbcTrans.Commit()
+                    committed = True
                     Application.DoEvents()
                 Catch ex As Exception
                     MsgBox(ex.Message)
@@ -380,14 +382,18 @@ Partial Public Class VBFORM
             Catch ex As Exception
                 progressvalue = 1
             End Try
-            ALNETO_VENDORTableAdapter.Update(Me.PUBDataSet.ALNETO_VENDOR)
-            DALREREL_Import_BusinessContactsTableAdapter.Update(Me.PUBDataSet.DALREREL_Import_BusinessContacts)
-            ' The host writes and the adapter Updates above rely on the Added, Modified and
-            ' Deleted row states, so AcceptChanges must stay after both of them.
-            Me.PUBDataSet.AcceptChanges()
-            ' Clear empties the dataset after a save, so the form shows no contact until the next
-            ' lookup fills it again.
-            Me.PUBDataSet.Clear()
+            ' The SQL copy is written only when the host committed: after a host error the
+            ' disposed connection rolls the host work back and the changes stay pending.
+            If committed Then
+                ALNETO_VENDORTableAdapter.Update(Me.PUBDataSet.ALNETO_VENDOR)
+                DALREREL_Import_BusinessContactsTableAdapter.Update(Me.PUBDataSet.DALREREL_Import_BusinessContacts)
+                ' The host writes and the adapter Updates above rely on the Added, Modified and
+                ' Deleted row states, so AcceptChanges must stay after both of them.
+                Me.PUBDataSet.AcceptChanges()
+                ' Clear empties the dataset after a save, so the form shows no contact until the next
+                ' lookup fills it again.
+                Me.PUBDataSet.Clear()
+            End If
         End If
         UiStatusBar1.Panels(0).Visible = False
         UiStatusBar1.Panels(1).Text = "Finished Processing"

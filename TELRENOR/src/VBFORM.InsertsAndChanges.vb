@@ -123,7 +123,9 @@ Partial Public Class VBFORM
                 End Select
                 Application.DoEvents()
             Catch ex As Exception
-                MsgBox(ex.Message)
+                ' A row the host refuses fails the whole save: ProcessTable shows the error and
+                ' rolls the host transaction back.
+                Throw
             End Try
             UpdateProgress()
         Next
