@@ -316,6 +316,8 @@ Public Class VendorTests
             Member(doc, "BindingNavigatorDeleteItem").PerformClick()
             Member(doc, "SaveToolStripButton").PerformClick()
             Assert.Empty(m.Texts)
+            ' Saved, the delete is no longer pending: Save again does not send it a second time.
+            Assert.False(Member(doc, "A6910F01DataSet").HasChanges())
         End Using
         Assert.Null(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct))
         Assert.Null(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = ?", "12" & Acct))

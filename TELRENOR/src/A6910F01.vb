@@ -121,10 +121,11 @@ RetryFill:
 
     ''' <summary>
     ''' Sends the pending rows in a fixed order inside one serializable ODBC transaction: inserts,
-    ''' then changes, then deletes. The SQL Server writes made along the way use their own
-    ''' connections and are not part of that transaction, so a rollback leaves them in place. An
-    ''' exception in the change or delete step skips Commit, and disposing the connection rolls the
-    ''' ODBC work back. Insert errors are caught per row and do not stop the commit.
+    ''' then changes, then deletes. The code-table SQL Server writes made along the way use their
+    ''' own connections and are not part of that transaction, so a rollback leaves them in place.
+    ''' An exception in any step, an insert of one row included, skips Commit, and disposing the
+    ''' connection rolls the ODBC work back. The added rows go to the SQL Server copy only after
+    ''' Commit, and the saved rows are then accepted so that a later Save does not send them again.
     ''' </summary>
     Private Sub ProcessTable()
         UiStatusBar1.Panels(1).Text = "Processing..."
@@ -144,8 +145,6 @@ RetryFill:
 
                     'PROCESS INSERTS FIRST
                     Process_ODBC_ALNETO_Inserts(odbcCmd)
-                    ' Runs after the ODBC inserts have executed but before Commit.
-                    Process_SQL_ALNETO_Insert()
 
                     'PROCESS CHANGES
                     If Me.A6910F01DataSet.HasChanges(DataRowState.Modified) = True Then
@@ -159,6 +158,10 @@ RetryFill:
                     End If
 
                     odbcTrans.Commit()
+                    ' Runs once the ODBC work is committed, so the SQL Server copy gets only what the
+                    ' host has.
+                    Process_SQL_ALNETO_Insert()
+                    Me.A6910F01DataSet.AcceptChanges()
                     Console.WriteLine("Both records are written to database.")
                 Catch ex As System.Exception
                     MsgBox(ex.Message)
@@ -254,7 +257,9 @@ RetryFill:
                     'End AMS Table insert
                     Application.DoEvents()
                 Catch ex As Exception
-                    MsgBox(ex.Message)
+                    ' A row the host refuses fails the whole save: ProcessTable shows the error and
+                    ' rolls the host transaction back.
+                    Throw
                 End Try
                 UpdateProgress()
             Next
