@@ -152,6 +152,22 @@ Public Class VendorTests
         End Using
     End Sub
 
+    ' Enter pressed again in the account box before the first search is done: the account is shown, with no error.
+    <Fact>
+    Public Sub AccountEnteredTwiceIsShown()
+        SeedContractor()
+        Using m As New MessageBoxes, f = OpenContact(Acct)
+            Dim box = Ctl(f, "txt_account_no")
+            box.Text = "M00100"
+            For i = 1 To 2
+                box.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
+            Next
+            WaitFor(Function() CStr(Ctl(f, "txt_Name").Text).Trim = "TEXTILE MILLS INC")
+            Assert.Equal("TEXTILE MILLS INC", CStr(Ctl(f, "txt_Name").Text).Trim)
+            Assert.Empty(m.Texts)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EditedContactIsSavedInSqlAndOnTheHost()
         SeedContractor()

@@ -54,9 +54,9 @@ Partial Public Class VBFORM
     End Sub
 
     Private Sub txt_account_no_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_account_no.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            ' RunWorkerAsync throws if BackgroundWorkerStart is still busy, so the worker must be
-            ' idle here.
+        ' RunWorkerAsync throws if BackgroundWorkerStart is still busy. A search still running
+        ' fills the dataset with the account in the box when it completes, so none is started then.
+        If e.KeyCode = Keys.Enter AndAlso Not BackgroundWorkerStart.IsBusy Then
             BackgroundWorkerStart.RunWorkerAsync()
         End If
     End Sub
@@ -228,11 +228,12 @@ Partial Public Class VBFORM
                     Select Case uiPanelInfo.Text
                         Case "Business Contacts"
                             ' The key is locked again before the chosen number is written, and
-                            ' then the worker runs the search for it.
+                            ' then the worker runs the search for it, unless a search still
+                            ' running will read the number when it completes.
                             Me.PUBDataSet.Tables("ALNETO_VENDOR").Columns("ACCOUNT-NO").ReadOnly = True
                             txt_account_no.Text = Gridvalues
                             txt_account_no.Focus()
-                            BackgroundWorkerStart.RunWorkerAsync()
+                            If Not BackgroundWorkerStart.IsBusy Then BackgroundWorkerStart.RunWorkerAsync()
                         Case "Factors"
                             txt_factor_no.Text = Gridvalues
                             txt_factor_no.Focus()
