@@ -282,6 +282,35 @@ Public Class JanusTests
         Assert.False(CBool(Sql("SELECT Remind FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
     End Sub
 
+    ' On a day-first machine (en-GB) the due date reaches the server as the same day, not with day
+    ' and month swapped.
+    <Fact>
+    Public Sub AddTaskOnADayFirstMachineKeepsTheDueDay()
+        UsePub()
+        Dim pid = NewProject("JANUSGB")
+        Dim due = New Date(Date.Today.Year + 1, 2, 3, 14, 30, 0)
+        Dim form As New AltaTec.AddTaskForm With {.ProjectID = pid, .ProjectName = "JANUSGB"}
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Using d As New MainWindow.Dialogs(Function(w)
+                                                  If w IsNot form Then Return True
+                                                  F(w, "cbDueDate").Value = due.Date
+                                                  F(w, "cbDueTime").Value = due
+                                                  F(w, "txtSummary").Text = "Ship in February"
+                                                  F(w, "cbPriority").Value = 1
+                                                  F(w, "cbStatus").Value = 1
+                                                  w.BeginInvoke(New MethodInvoker(Sub() F(w, "btnOK").PerformClick()))
+                                                  Return True
+                                              End Function)
+                form.ShowDialog()
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(due, CDate(Sql("SELECT DateDue FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
+    End Sub
+
     <Fact>
     Public Sub TasksCalendarShowsTheDaysTasksAndADoubleClickOpensOne()
         UsePub()

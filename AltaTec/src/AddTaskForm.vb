@@ -88,7 +88,7 @@ Public Class AddTaskForm
 
         User_ID = Profiler.UserID
 
-        Mydb.DBupdate("EXEC InsertTask  " & CStr(Project_ID) & "," & " " & CStr(User_ID) & "," & " " & cbAssignedTo.Value & "," & "'" & txtSummary.Text.Replace("'", "''") & "'," & "'" & txtDescription.Text.Replace("'", "''") & "'," & " " & cbPriority.Value & "," & " " & cbStatus.Value & "," & " " & TrackBar1.Value & "," & " '" & TimeDue & "'," & " " & Remind & "," & " '" & TimeRemind & "' ", Profiler.SQLConnectionStringPUB)
+        Mydb.DBupdate("EXEC InsertTask  " & CStr(Project_ID) & "," & " " & CStr(User_ID) & "," & " " & cbAssignedTo.Value & "," & "'" & txtSummary.Text.Replace("'", "''") & "'," & "'" & txtDescription.Text.Replace("'", "''") & "'," & " " & cbPriority.Value & "," & " " & cbStatus.Value & "," & " " & TrackBar1.Value & "," & " '" & TimeDue.ToString("s") & "'," & " " & Remind & "," & " '" & TimeRemind.ToString("s") & "' ", Profiler.SQLConnectionStringPUB)
 
         RaiseEvent TaskAdded()
 
