@@ -75,8 +75,8 @@ Public Class AddTaskForm
         Dim TimeDue As Date
         Dim Mydb As New SyleVio.SQL(SyleVio.SQL.DatabaseType.MSSQL2008)
         'Catenated Combo.Value(Date) and combo.Value (Time) in in one Date/Time description
-        TimeDue = cbDueDate.Value & " " & cbDueTime.Text
-        Dim TimeRemind As Date = cbRemindDate.Value & " " & cbRemindTime.Text
+        TimeDue = cbDueDate.Value.Date & " " & cbDueTime.Text
+        Dim TimeRemind As Date = cbRemindDate.Value.Date & " " & cbRemindTime.Text
 
         Dim Remind As Integer
         ' Remind for Reminder Status represented to SQL as a bit where 0 is off and 1 On  , we switch the boolean propertis to the integer state(bit)

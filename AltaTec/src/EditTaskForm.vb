@@ -124,7 +124,7 @@ Public Class EditTaskForm
         ' current culture.
         Dim datedue As DateTime = cbDueDate.Value & " " & cbDueTime.Text
         ' Built even when the reminder is unchecked, and sent either way.
-        Dim daterem As DateTime = cbRemindDate.Value & " " & cbRemindTime.Text
+        Dim daterem As DateTime = cbRemindDate.Value.Date & " " & cbRemindTime.Text
         Dim rememInt As Integer
         If ckReminder.Checked = False Then
             rememInt = 0
