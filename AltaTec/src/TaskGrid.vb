@@ -30,6 +30,10 @@ Public Class TaskGrid
     ''' </summary>
     Private UsersTasks As Boolean
     Public IsAssignedTo As Boolean
+    ''' <summary>
+    ''' Set by NewTask: the add form opens once the project lookup has given Project_ID.
+    ''' </summary>
+    Private NewTaskPending As Boolean
 
 
     <Category("LANRERO")> _
@@ -108,8 +112,8 @@ Public Class TaskGrid
     <Description("Add a new users task.")> _
     Public Sub NewTask()
         UsersTasks = True
+        NewTaskPending = True
         FillupProject()
-        AddTask()
         
 
     End Sub
@@ -145,6 +149,7 @@ Public Class TaskGrid
                     Project_ID = CInt(PDTS.Tables(0).Rows(0).Item(0))
                     ' In user mode the project only gives Project_ID; the grid keeps the user's list.
                     If UsersTasks = False Then FillUpTasks(Project_ID)
+                    If NewTaskPending Then OpenNewTask()
                 End If
             Else
                 AddProject("Project")
@@ -172,6 +177,7 @@ Public Class TaskGrid
                         FillUpTasks(Project_ID)
 
                     End If
+                    If NewTaskPending Then OpenNewTask()
                 End If
             Else
                 MsgBox("Couldn't Add the Project")
@@ -395,6 +401,11 @@ Public Class TaskGrid
         f.ProjectName = ProjectName
         f.ShowDialog(Me)
 
+    End Sub
+
+    Private Sub OpenNewTask()
+        NewTaskPending = False
+        AddTask()
     End Sub
 
     Protected Sub EditTask(ByVal tid As Integer)
