@@ -289,13 +289,12 @@ Public Class UCTasks
 #Region "Calendar Code"
 
     Private Sub FillupDayCalendar()
-        ' The tab stays disabled until RebindDayCalendar has bound new data, so the calendar
-        ' cannot be used halfway through a reload.
+        ' The tab stays disabled until RebindDayCalendar has bound new data or NoDayCalendar has
+        ' emptied the calendar, so the calendar cannot be used halfway through a reload.
         UiTabPageDay.Enabled = False
         CmpSQL = New SyleVio.ClassSQL
-        ' Only DBGetComplete is handled for this query; no NoDataRetrieved handler is attached
-        ' here.
         AddHandler CmpSQL.DBGetComplete, AddressOf ViewDayCalendar
+        AddHandler CmpSQL.NoDataRetrieved, AddressOf NoDayCalendar
         CmpSQL.SQLTable = "Tasks"
         CmpSQL.dbget("EXEC GetTaskCalendar " & ZenvoMex.Profiler.UserID, ZenvoMex.Profiler.SQLConnectionStringPUB, "GetTaskStatusCount")
     End Sub
@@ -345,6 +344,14 @@ Public Class UCTasks
         Schedule1.Visible = True
         UiTabPageDay.Enabled = True
 
+    End Sub
+
+    ''' <summary>
+    ''' No task is due for the user: the calendar is emptied and the tab enabled again.
+    ''' </summary>
+    Private Sub NoDayCalendar(ByVal VDDTSTable As String)
+        Schedule1.Appointments.Clear()
+        UiTabPageDay.Enabled = True
     End Sub
 
     Private Sub RebindDayGridexYear()
