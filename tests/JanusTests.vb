@@ -253,51 +253,29 @@ Public Class JanusTests
         Return CInt(Sql("SELECT ProjectID FROM dbo.Projects WHERE ProjectName = @p0", name))
     End Function
 
-    <Fact>
-    Public Sub AddTaskTakesTheDueDateAndTimeFromItsCalendarCombos()
+    ' On a day-first machine (en-GB) too the due date reaches the server as the same day, not with
+    ' day and month swapped.
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("en-GB")>
+    Public Sub AddTaskTakesTheDueDateAndTimeFromItsCalendarCombos(ByVal cultureName As String)
         UsePub()
         Dim pid = NewProject("JANUSCAL")
-        Dim due = Date.Today.AddDays(9).AddHours(14).AddMinutes(30)
+        Dim due = New Date(Date.Today.Year + 1, 2, 3, 14, 30, 0)
         Dim form As New AltaTec.AddTaskForm With {.ProjectID = pid, .ProjectName = "JANUSCAL"}
         Dim added = False, shown As String = Nothing
         AddHandler form.TaskAdded, Sub() added = True
-        Using d As New MainWindow.Dialogs(Function(w)
-                                              If w IsNot form Then Return True
-                                              F(w, "cbDueDate").Value = due.Date
-                                              F(w, "cbDueTime").Value = due
-                                              F(w, "ckReminder").Checked = False
-                                              F(w, "txtSummary").Text = "Dye lot due"
-                                              ' Load fills the lists but picks no priority or status: the boxes show none.
-                                              shown = F(w, "cbPriority").Text & "|" & F(w, "cbStatus").Text & "|" & F(w, "cbAssignedTo").Text
-                                              F(w, "cbPriority").Value = 1
-                                              F(w, "cbStatus").Value = 1
-                                              w.BeginInvoke(New MethodInvoker(Sub() F(w, "btnOK").PerformClick()))
-                                              Return True
-                                          End Function)
-            form.ShowDialog()
-        End Using
-        Assert.True(added)
-        Assert.Equal("||Administrator", shown)
-        Assert.Equal(due, CDate(Sql("SELECT DateDue FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
-        Assert.False(CBool(Sql("SELECT Remind FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
-    End Sub
-
-    ' On a day-first machine (en-GB) the due date reaches the server as the same day, not with day
-    ' and month swapped.
-    <Fact>
-    Public Sub AddTaskOnADayFirstMachineKeepsTheDueDay()
-        UsePub()
-        Dim pid = NewProject("JANUSGB")
-        Dim due = New Date(Date.Today.Year + 1, 2, 3, 14, 30, 0)
-        Dim form As New AltaTec.AddTaskForm With {.ProjectID = pid, .ProjectName = "JANUSGB"}
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(cultureName)
         Try
             Using d As New MainWindow.Dialogs(Function(w)
                                                   If w IsNot form Then Return True
                                                   F(w, "cbDueDate").Value = due.Date
                                                   F(w, "cbDueTime").Value = due
-                                                  F(w, "txtSummary").Text = "Ship in February"
+                                                  F(w, "ckReminder").Checked = False
+                                                  F(w, "txtSummary").Text = "Dye lot due"
+                                                  ' Load fills the lists but picks no priority or status: the boxes show none.
+                                                  shown = F(w, "cbPriority").Text & "|" & F(w, "cbStatus").Text & "|" & F(w, "cbAssignedTo").Text
                                                   F(w, "cbPriority").Value = 1
                                                   F(w, "cbStatus").Value = 1
                                                   w.BeginInvoke(New MethodInvoker(Sub() F(w, "btnOK").PerformClick()))
@@ -308,7 +286,10 @@ Public Class JanusTests
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
+        Assert.True(added)
+        Assert.Equal("||Administrator", shown)
         Assert.Equal(due, CDate(Sql("SELECT DateDue FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
+        Assert.False(CBool(Sql("SELECT Remind FROM dbo.Tasks WHERE ProjectID = @p0", pid)))
     End Sub
 
     <Fact>
