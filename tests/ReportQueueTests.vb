@@ -292,6 +292,52 @@ Public Class ReportQueueTests
         File.Delete(zipPath)
     End Sub
 
+    ' A download with a short record line: ZIP shows the error, and the next ZIP still makes the PDF.
+    <Fact>
+    Public Sub ZipAfterAReportThatFailedToConvertPacksThePdf()
+        Dim host = Reflection1.Session.HostFolder
+        Dim bad = Path.Combine(Path.GetTempPath(), "ljprnt-short-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(bad)
+        For Each f In Directory.GetFiles(host)
+            File.Copy(f, Path.Combine(bad, Path.GetFileName(f)))
+        Next
+        Dim lines = File.ReadAllLines(Path.Combine(host, "XXPCLXX")).ToList()
+        lines.Insert(2, "WR")
+        File.WriteAllLines(Path.Combine(bad, "XXPCLXX"), lines)
+        Dim said As New List(Of String)
+        Try
+            For Each folder In {bad, host}
+                Reflection1.Session.HostFolder = folder
+                SelectReport("#O1234")
+                Dim zipPath = bad & If(folder = bad, "-first", "") & ".zip"
+                answers.Enqueue(Function(f)
+                                    Dim name = FindAll(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                    If name Is Nothing Then Return False
+                                    name.Text = zipPath
+                                    Return ClickButton(f, "Save")
+                                End Function)
+                Answer("No")
+                For n = 1 To 3
+                    answers.Enqueue(Function(f)
+                                        said.Add(folder & ": " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                        f.Close()
+                                        Return True
+                                    End Function)
+                Next
+                Click("btnZIP")
+                answers.Clear()
+            Next
+        Finally
+            Reflection1.Session.HostFolder = host
+        End Try
+        Assert.Equal(1, said.Count)
+        Assert.StartsWith(bad, said(0))
+        Using zip = ZipFile.OpenRead(bad & ".zip")
+            Assert.Equal({"O1234_M8001.pdf"}, zip.Entries.Select(Function(e) e.Name))
+        End Using
+        Directory.Delete(bad, True)
+    End Sub
+
     Private Shared Iterator Function FindAll(c As Control) As IEnumerable(Of Control)
         For Each ch As Control In c.Controls
             Yield ch

@@ -665,6 +665,8 @@ Public Class UCSPD
             End If
         Catch ex As System.Exception
             MsgBox(ex.Message)
+            FileClose(9)
+            F.Close()
             Exit Sub
         End Try
 
