@@ -63,6 +63,25 @@ Public Class HP3000Tests
         Assert.StartsWith("00017", New SyleVio.HP3000().DBget(Base, DSet, 1, status, "*", buffer, "FABRIC"))
     End Sub
 
+    ' A mirror record whose text item is NULL is read, with the item blank.
+    <Fact>
+    Public Sub DBgetReadsARecordWithANullItem()
+        UseCompanyHS61()
+        Using cn As New System.Data.SqlClient.SqlConnection(ZenvoMex.Profiler.SQLConnection), cmd As New System.Data.SqlClient.SqlCommand(
+            "CREATE TABLE dbo.AMS2_NULLITEM (HOUSE varchar(2) NOT NULL, NOTE varchar(4) NULL, [RECORD-LOC] bigint NOT NULL); " &
+            "INSERT INTO dbo.AMS2_NULLITEM VALUES ('61', NULL, 7)", cn)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Const Base = "  AMS2;", DSet = "01NULLITEM"
+        Dim hp As New SyleVio.HP3000
+        Dim status As String = "", buffer As String = ""
+        hp.DBOPEN(Base, "", 1, status)
+        hp.DBfind(Base, DSet, 1, status, "HOUSE", "61")
+        Assert.StartsWith("00000", hp.DBget(Base, DSet, 5, status, "*", buffer, "HOUSE"))
+        Assert.Equal("61    +", buffer.Substring(0, 7))
+    End Sub
+
     <Fact>
     Public Sub DBfindThatFailsReturnsNoEntry()
         UseCompanyHS61()

@@ -837,7 +837,7 @@ Public Class HP3000
             For i = 0 To FM.Tables(FMTableName).Columns.Count - 1
                 s = FM.Tables(FMTableName).Columns(i).DataType.Name
                 If s = "String" Then
-                    M_HD1 &= LSet(FM.Tables(FMTableName).Rows(RowNumber - 1).Item(i), FM.Tables(FMTableName).Columns(i).MaxLength)
+                    M_HD1 &= LSet(FM.Tables(FMTableName).Rows(RowNumber - 1).Item(i).ToString, FM.Tables(FMTableName).Columns(i).MaxLength)
                 Else
                     If s = "Int32" Then
                         M_HD1 &= Format(FM.Tables(FMTableName).Rows(RowNumber - 1).Item(i), "+000000000;-000000000")
