@@ -340,6 +340,23 @@ Public Class VendorTests
         Assert.Null(Literal("12" & Acct))
     End Sub
 
+    ' Closed with an added contact that repeats the shown one's account and type: that edit cannot be
+    ' ended, and the unsaved-changes question is still asked; No keeps the window open.
+    <Fact>
+    Public Sub ClosingWithAnEditThatCannotBeEndedAsksFirst()
+        SeedContractor()
+        Using m As New MessageBoxes With {.Answer = "No"}, f = OpenContact(Acct)
+            Type(Ctl(f, "txt_contactName"), "Text", "JUAN NUEVO")
+            Item(f, "BindingNavigatorAddNewItem").PerformClick()
+            For Each v In {"txt_account_no|" & Acct, "txt_AccountType|C", "txt_Name|COPY CO"}
+                Type(Ctl(f, v.Split("|"c)(0)), "Text", v.Split("|"c)(1))
+            Next
+            f.Close()
+            Assert.True(f.Visible)
+            Assert.Contains("You haven't saved your changes", m.Texts.Last())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ContractorWithWorkInProcessIsNotDeleted()
         UseCompanyHS61()

@@ -44,7 +44,10 @@ Partial Public Class VBFORM
                 End If
             End If
         Catch ex As Exception
-
+            ' An edit that cannot be ended is unsaved too, so the same question is asked.
+            If MsgBox(ex.Message & vbLf & "You haven't saved your changes. Are you sure you want to exit?", MsgBoxStyle.YesNo, "TELRENOR-Business Contacts") = MsgBoxResult.No Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
