@@ -63,6 +63,7 @@ Partial Public Class A6150F01
                                                 " WHERE" & _
                                                 " RECORD_LOC='" & Format(row(.RecordLocColumn), "+000000000000000000#") & "'"
             End With
+            rdr.Close()
             Application.DoEvents()
             command.ExecuteNonQuery()
             Application.DoEvents()
@@ -81,7 +82,7 @@ Partial Public Class A6150F01
         With A6150F01DataSet.GetA6150F01
             rdr = SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & MOD_Global.padQuotes(TABLE_NO.Trim & row(.MaterialColumn) & row(.ColorColumn)) & "'", Profiler.SQLConnection)
             While rdr.Read
-                If rdr.GetString(3).Trim = row(.LongDescriptionColumn).ToString.Trim Then Exit Sub
+                If rdr.GetString(3).Trim = row(.LongDescriptionColumn).ToString.Trim Then Exit While
                 command.CommandText = " UPDATE AMS2.TABLE" & _
                                     " SET HOUSE='" & Profiler.HPAccount.Substring(2, 2) & "'," & _
                                     " TABLE_NO='" & TABLE_NO.Trim & "'," & _
@@ -94,6 +95,7 @@ Partial Public Class A6150F01
                 command.ExecuteNonQuery()
                 Application.DoEvents()
             End While
+            rdr.Close()
         End With
     End Sub
 
@@ -135,6 +137,7 @@ Partial Public Class A6150F01
                 command.ExecuteNonQuery()
                 Application.DoEvents()
             End While
+            rdr.Close()
         End With
         Application.DoEvents()
     End Sub

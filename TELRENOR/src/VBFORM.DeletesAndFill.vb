@@ -62,6 +62,7 @@ Partial Public Class VBFORM
             MOD_Global.RBSSQL.DBupdate(" DELETE FROM AMS2_TABLE WHERE [RECORD-LOC]=" & DR2.GetValue(4), ZenvoMex.Profiler.SQLConnection)
             Application.DoEvents()
         End While
+        DR2.Close()
         Application.DoEvents()
     End Sub
     Private Function padQuotes(ByVal instring As String) As String
