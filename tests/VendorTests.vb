@@ -330,7 +330,16 @@ Public Class VendorTests
             PickFromPanel(f, Acct)
             WaitFor(Function() Member(doc, "GetA6910F01BindingSource").Count > 0)
             Member(doc, "BindingNavigatorDeleteItem").PerformClick()
+            ' Save clicked again while the deletes are under way does nothing.
+            Dim again As New Timer With {.Interval = 1}
+            AddHandler again.Tick, Sub()
+                                       If CStr(Member(doc, "UiStatusBar1").Panels(1).Text) <> "Processing Deletes..." Then Exit Sub
+                                       again.Stop()
+                                       Member(doc, "SaveToolStripButton").PerformClick()
+                                   End Sub
+            again.Start()
             Member(doc, "SaveToolStripButton").PerformClick()
+            Assert.False(again.Enabled)
             Assert.Empty(m.Texts)
             ' Saved, the delete is no longer pending: Save again does not send it a second time.
             Assert.False(Member(doc, "A6910F01DataSet").HasChanges())
@@ -338,6 +347,7 @@ Public Class VendorTests
         Assert.Null(Host("SELECT NAME FROM ALNETO.VENDOR WHERE ACCOUNT_NO = ?", Acct))
         Assert.Null(Host("SELECT LITERAL FROM AMS2.TABLE WHERE TABLE_KEY = ?", "12" & Acct))
         Assert.Null(Literal("12" & Acct))
+        Assert.Null(Sql(ZenvoMex.Profiler.SQLConnectionStringPUB, "SELECT NAME FROM dbo.ALNETO_VENDOR WHERE [ACCOUNT-NO] = @p0", Acct))
     End Sub
 
     ' Closed with an added contact that repeats the shown one's account and type: that edit cannot be

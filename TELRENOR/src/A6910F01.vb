@@ -41,8 +41,14 @@ Public Class A6910F01
                 ' EndEdit pushes the edit in the bound controls into the row. Without it,
                 ' HasChanges does not see the current row's edit and it is not saved.
                 Me.GetA6910F01BindingSource.EndEdit()
-                If (Me.A6910F01DataSet.HasChanges()) Then
-                    ProcessTable()
+                ' A click that comes in through ProcessTable's DoEvents while a save runs does nothing.
+                If (Me.A6910F01DataSet.HasChanges()) AndAlso ProcessFinished Then
+                    ProcessFinished = False
+                    Try
+                        ProcessTable()
+                    Finally
+                        ProcessFinished = True
+                    End Try
                 End If
             End If
 
@@ -124,14 +130,15 @@ RetryFill:
     ''' then changes, then deletes. The code-table SQL Server writes made along the way use their
     ''' own connections and are not part of that transaction, so a rollback leaves them in place.
     ''' An exception in any step, an insert of one row included, skips Commit, and disposing the
-    ''' connection rolls the ODBC work back. The added rows go to the SQL Server copy only after
-    ''' Commit, and the saved rows are then accepted so that a later Save does not send them again.
+    ''' connection rolls the ODBC work back. The added rows go to the SQL Server copy, and the deleted
+    ''' ones leave it, only after Commit, and the saved rows are then accepted so that a later Save
+    ''' does not send them again.
     ''' </summary>
     Private Sub ProcessTable()
         UiStatusBar1.Panels(1).Text = "Processing..."
         UiStatusBar1.Panels(0).ProgressBarValue = 0
         ' DoEvents lets the status text repaint. Here and in the steps below, it also runs any
-        ' queued clicks while the save is in progress.
+        ' queued clicks while the save is in progress; a Save click among them does nothing.
         Application.DoEvents()
 
         If Me.A6910F01DataSet.HasChanges() = True Then
@@ -161,6 +168,9 @@ RetryFill:
                     ' Runs once the ODBC work is committed, so the SQL Server copy gets only what the
                     ' host has.
                     Process_SQL_ALNETO_Insert()
+                    For Each D_R As DataRow In Me.A6910F01DataSet.GetA6910F01.Select("", "", DataViewRowState.Deleted)
+                        GetA6910F01TableAdapter.Delete(D_R("RecordLoc", DataRowVersion.Original))
+                    Next
                     Me.A6910F01DataSet.AcceptChanges()
                     Console.WriteLine("Both records are written to database.")
                 Catch ex As System.Exception
@@ -474,11 +484,11 @@ RetryFill:
         Dim changereader As SqlDataReader = SyleVio.SQL.GetDataReader("SELECT * FROM AMS2_TABLE WHERE [TABLE-KEY]='" & padQuotes(TABLE_NO.Trim & row.Item("ACCOUNT-NO").ToString.Trim) & "'", ZenvoMex.Profiler.SQLConnection)
 
         While changereader.Read
-            ' Exit Sub on the first row whose literal already matches the name, so later rows with
+            ' Exit While on the first row whose literal already matches the name, so later rows with
             ' the same key are never checked.
             If changereader.GetString(3).Trim = row.Item("NAME").ToString.Trim Then
                 'DO NOTHING  
-                Exit Sub
+                Exit While
             Else
 
 
@@ -508,6 +518,7 @@ RetryFill:
 
             End If
         End While
+        changereader.Close()
     End Sub
 
 
@@ -599,6 +610,7 @@ RetryFill:
             Application.DoEvents()
 
         End While
+        changereader.Close()
         Application.DoEvents()
     End Sub
 

@@ -104,7 +104,7 @@ End Namespace
 
 Namespace A6910F01DataSetTableAdapters
 
-    ''' <summary>The business contact of one account (dbo.GetA6910F01 of the company catalog); Insert adds one to PUB.</summary>
+    ''' <summary>The business contact of one account (dbo.GetA6910F01 of the company catalog); Insert adds one to PUB, Delete removes one.</summary>
     Public Class GetA6910F01TableAdapter
         Inherits PUBDataSetTableAdapters.SqlTableAdapter
         Public Sub New()
@@ -123,6 +123,18 @@ Namespace A6910F01DataSetTableAdapters
                     cm.Parameters.AddWithValue("@p" & i, If(TypeOf v Is Date, Format(v, "yyyyMMdd"), If(IsDBNull(v), If(i = 15 OrElse i = 17 OrElse i = 21 OrElse i = 22 OrElse i = 25, "00000000", ""), v)))
                 Next
                 cm.Parameters.AddWithValue("@p29", CLng(Val(GetALNETONextRecordLoc())))
+                If Connection.State <> ConnectionState.Open Then Connection.Open()
+                Try
+                    Return cm.ExecuteNonQuery()
+                Finally
+                    Connection.Close()
+                End Try
+            End Using
+        End Function
+
+        Public Function Delete(ByVal RecordLoc As Long) As Integer
+            Using cm As New SqlCommand("DELETE FROM PUB.dbo.ALNETO_VENDOR WHERE [RECORD-LOC] = @p0", Connection)
+                cm.Parameters.AddWithValue("@p0", RecordLoc)
                 If Connection.State <> ConnectionState.Open Then Connection.Open()
                 Try
                     Return cm.ExecuteNonQuery()
