@@ -269,12 +269,7 @@ Public Class ReportQueueTests
         Dim first = Enumerable.Range(0, Grid.RowCount).First(Function(i) Grid.GetRow(i).RowType = Janus.Windows.GridEX.RowType.Record AndAlso CStr(Grid.GetRow(i).Cells("SPOOLID").Value).Trim = "#O1234")
         Grid.Controls.OfType(Of DataGridView)().Single().Rows(first).Selected = True
         Session.Sent.Clear()
-        answers.Enqueue(Function(f)
-                            Dim name = FindAll(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                            If name Is Nothing Then Return False
-                            name.Text = zipPath
-                            Return ClickButton(f, "Save")
-                        End Function)
+        AnswerSaveAs(zipPath)
         Answer("No")
         Click("btnZIP")
         Assert.Contains("PRINTSPF O1234.OUT.HPSPOOL >XXPCLXX", SentLines())
@@ -309,13 +304,7 @@ Public Class ReportQueueTests
             For Each folder In {bad, host}
                 Reflection1.Session.HostFolder = folder
                 SelectReport("#O1234")
-                Dim zipPath = bad & If(folder = bad, "-first", "") & ".zip"
-                answers.Enqueue(Function(f)
-                                    Dim name = FindAll(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                    If name Is Nothing Then Return False
-                                    name.Text = zipPath
-                                    Return ClickButton(f, "Save")
-                                End Function)
+                AnswerSaveAs(bad & If(folder = bad, "-first", "") & ".zip")
                 Answer("No")
                 For n = 1 To 3
                     answers.Enqueue(Function(f)
@@ -336,6 +325,16 @@ Public Class ReportQueueTests
             Assert.Equal({"O1234_M8001.pdf"}, zip.Entries.Select(Function(e) e.Name))
         End Using
         Directory.Delete(bad, True)
+    End Sub
+
+    ''' <summary>Answers the next save dialog with this file name.</summary>
+    Private Sub AnswerSaveAs(fileName As String)
+        answers.Enqueue(Function(f)
+                            Dim name = FindAll(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            If name Is Nothing Then Return False
+                            name.Text = fileName
+                            Return ClickButton(f, "Save")
+                        End Function)
     End Sub
 
     Private Shared Iterator Function FindAll(c As Control) As IEnumerable(Of Control)

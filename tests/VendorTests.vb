@@ -333,7 +333,7 @@ Public Class VendorTests
             ' Save clicked again while the deletes are under way does nothing.
             Dim again As New Timer With {.Interval = 1}
             AddHandler again.Tick, Sub()
-                                       If CStr(Member(doc, "UiStatusBar1").Panels(1).Text) <> "Processing Deletes..." Then Exit Sub
+                                       If Not CStr(Member(doc, "UiStatusBar1").Panels(1).Text).Contains("Deletes") Then Exit Sub
                                        again.Stop()
                                        Member(doc, "SaveToolStripButton").PerformClick()
                                    End Sub

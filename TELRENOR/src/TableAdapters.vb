@@ -123,25 +123,24 @@ Namespace A6910F01DataSetTableAdapters
                     cm.Parameters.AddWithValue("@p" & i, If(TypeOf v Is Date, Format(v, "yyyyMMdd"), If(IsDBNull(v), If(i = 15 OrElse i = 17 OrElse i = 21 OrElse i = 22 OrElse i = 25, "00000000", ""), v)))
                 Next
                 cm.Parameters.AddWithValue("@p29", CLng(Val(GetALNETONextRecordLoc())))
-                If Connection.State <> ConnectionState.Open Then Connection.Open()
-                Try
-                    Return cm.ExecuteNonQuery()
-                Finally
-                    Connection.Close()
-                End Try
+                Return Execute(cm)
             End Using
         End Function
 
         Public Function Delete(ByVal RecordLoc As Long) As Integer
             Using cm As New SqlCommand("DELETE FROM PUB.dbo.ALNETO_VENDOR WHERE [RECORD-LOC] = @p0", Connection)
                 cm.Parameters.AddWithValue("@p0", RecordLoc)
-                If Connection.State <> ConnectionState.Open Then Connection.Open()
-                Try
-                    Return cm.ExecuteNonQuery()
-                Finally
-                    Connection.Close()
-                End Try
+                Return Execute(cm)
             End Using
+        End Function
+
+        Private Function Execute(ByVal cm As SqlCommand) As Integer
+            If Connection.State <> ConnectionState.Open Then Connection.Open()
+            Try
+                Return cm.ExecuteNonQuery()
+            Finally
+                Connection.Close()
+            End Try
         End Function
     End Class
 End Namespace
